@@ -1,0 +1,67 @@
+Partial Class frmMainHR
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents lblUser4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUser5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUser7 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUser8 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem38 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem39 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents tabBenifits As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents LayoutControl3 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents btnEditDependant As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtOtherInsPlan As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents bsBenefits As System.Windows.Forms.BindingSource
+    Friend WithEvents txtMedDepPlan As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtMedSelfPlan As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtLifePlan As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtOtherPlan As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtCreditPlan As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txt401Plan As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtPensionPlan As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents dataDependants As DevExpress.XtraEditors.DataNavigator
+    Friend WithEvents bsDependants As System.Windows.Forms.BindingSource
+    Friend WithEvents gridDependants As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colUniqueID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colEmployID3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colName1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDOB1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRelation As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSSNo1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGender As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents dateOtherInsWithdraw As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateOtherInsJoined As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateOtherInsEligile As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblInsuranceOther As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dateMedDepWithdraw As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateMedDepJoined As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateMedDepEligible As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblMedicalDependants As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dateMedSelfWithdraw As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateMedSelfJoined As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateMedSelfEligible As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblMedicalSelf As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dateLifeWithdraw As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateLifeJoined As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateLifeEligible As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblLifeInsurance As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dateOtherWithdraw As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateOtherJoined As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateOtherEligible As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblOther As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dateCreditWithdraw As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateCreditJoined As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dateCreditUnionEligible As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblCreditUnion As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents date401Withdraw As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents date401Joined As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents date401Eligible As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lbl401k As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents datePensionWithdraw As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents datePensionJoined As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents DateEdit1 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LayoutControlGroup4 As DevExpress.XtraLayout.LayoutControlGroup
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmTileMenu1
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmMainAssets
+	Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmMainAssets
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents lblSerialNo As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtSerialNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents bsAssets As System.Windows.Forms.BindingSource
+    Friend WithEvents MCMainDataSet As JaltaVan.MCMainDataSet
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents rmPrintOptions As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbQuickPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPrintPreview As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rmAssemblyPrintOptions As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbAssPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAssQuickPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAssPreview As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rmSettings As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbCurrentFields As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbSpecialLists As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbOpenProperties As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbExitModule As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents smallImages As System.Windows.Forms.ImageList
+    Friend WithEvents rbDBMoveFirst As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDBMovePrevious As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDBMoveNext As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDBMoveLast As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDBAddNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDBDelete As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDBPostChanges As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDBCancelChanges As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbClipPaste As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbClipCut As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbClipCopy As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbMeterCollection As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbMetersEditor As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblCurrentRecord As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblRecordxOFx As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents rbBillofMaterials As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAssetWO As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bnNotes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rmBillofMaterials As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbMaterials_SubAssemblies As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rmAssetNotes As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbAssemblyNotes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbCopyAsset As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPasteAsset As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbFilterWizard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbReportWizard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDefaultSort As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmMainProperties
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents grpTreeDocs As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents imagesTree As System.Windows.Forms.ImageList
+    Friend WithEvents PopupTreeMenu As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents rbAddRootFolder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAddSubFolder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAddNewDoc As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDeleteFolder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDeleteDocument As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRefresh As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRenameFolder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtTreeDocDescription As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDocDescription As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grpTreeDetails As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtTreeDetails As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents btnOpenLink As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtLinkedDoc As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents OpenDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents rmPrintOptions As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbPrintRecord As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPrintDirect As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPrintPreview As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPropNotes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rgNotes As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbPrintNotes As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPrintAssets As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPrintInventory As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rgPrintOptions As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents txtItemNotes As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents lblRoomArea As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem4 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents colUniqueID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colParentUID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDescription2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colClassification1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQty As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colManufacturer1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colModel As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSerialNo1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSupplierName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVendorUID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNotes2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colItemPic As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRoomArea As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents rbInventoryRooms As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rmInventory As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents txtDescription As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtContact As DevExpress.XtraEditors.TextEdit
+End Class

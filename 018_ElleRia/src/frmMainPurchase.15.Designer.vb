@@ -1,0 +1,67 @@
+Partial Class frmMainPurchase
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents btnSaveItems As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControlItem22 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents rbRptBuyReceive As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbVendorRpt As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAddresses As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtAsset As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents lblAsset As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lgPriority As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents rbAssetHistory As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rgHistory As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rmGridOptions As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbGridPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbGridSave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbGridReset As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SbtnUsedOn As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cboUsedOn As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnDepartment As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cboDepartment As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LayoutControlGroup14 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem14 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents lblDepartment As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem23 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUsedOn As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem26 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup3 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlGroup4 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents lblVendor As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem50 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem10 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlGroup5 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents lblShipTo As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem51 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem52 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem21 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem16 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlGroup6 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents lblUser2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUser3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUser4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem9 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem13 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents lblUser1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem15 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem17 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents EmptySpaceItem18 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents rmHelp As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbHelp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbBrowseHelp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents RepositoryItemCalcEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents rbBtachReceive As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colUniqueID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPONum As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDate1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDocType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSupplier As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPriority As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDateRequired As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDatePromised As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colStatus As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCostFreight As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class ucInspections
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class MCMainDataSet
+End Class

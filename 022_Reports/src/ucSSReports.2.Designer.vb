@@ -1,0 +1,53 @@
+Partial Class ucSSReports
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgCreate As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents smallImages As System.Windows.Forms.ImageList
+    Friend WithEvents largeImages As System.Windows.Forms.ImageList
+    Friend WithEvents RibbonStatusBar1 As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents fp1 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents fp1_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents rnNewReport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbProperties As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents cboFontStyles As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents riFontStyle As DevExpress.XtraEditors.Repository.RepositoryItemFontEdit
+    Friend WithEvents RepositoryItemComboBox1 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents rbBold As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbItalic As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbUnderline As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bgFonts As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents rmBorders As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents bgColors As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents cpForeColor As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents riForeColor As DevExpress.XtraEditors.Repository.RepositoryItemColorEdit
+    Friend WithEvents cpFillColor As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents riFillColor As DevExpress.XtraEditors.Repository.RepositoryItemColorEdit
+    Friend WithEvents rgFonts As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents cboFontSize As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemComboBox2 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents rbAlignLeft As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAlignCenter As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAlignRight As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ButtonGroupAlign As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents ButtonGroupAlign2 As DevExpress.XtraBars.BarButtonGroup
+    Friend WithEvents rbMergeAcross As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbWordWrap As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rgAlignment As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rmDelete As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rmFormat As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbZoomIn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbZoomOut As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rgCells As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgZoom As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbBorderBottom As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbBorderTop As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbBorderLeft As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbBorderRight As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbBorderNone As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbBorderAll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbBorderOutside As DevExpress.XtraBars.BarButtonItem
+End Class

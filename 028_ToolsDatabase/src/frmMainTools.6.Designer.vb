@@ -1,0 +1,66 @@
+Partial Class frmMainTools
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents rgExit As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ckShowGrouping As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ckFilterRow As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents cboClassification As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboLocation As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboStorageLocation As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboBuilding As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboManufacturer As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboModelNo As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents rmSpecialFields As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbSpecialCurrent As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbSpecialLists As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents gridSpecial As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView4 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LayoutControlItem15 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup3 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents bsSpecial As System.Windows.Forms.BindingSource
+    Friend WithEvents taSpecial As Tools_Database.MCMainDataSetTableAdapters.SpecialTableAdapter
+    Friend WithEvents dataSpecial As DevExpress.XtraEditors.DataNavigator
+    Friend WithEvents LayoutControlItem16 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtUser8 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser7 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser6 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser5 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents colUniqueID1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colParentUID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colModuleNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGroupName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colField10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents txtUser1 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser2 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser3 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtUser4 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents lblUser5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUser6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUser7 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblUser8 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ckSelected As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem6 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents btnSaveBarcode As DevExpress.XtraEditors.SimpleButton
+
+End Class
