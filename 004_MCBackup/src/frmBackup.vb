@@ -44,7 +44,7 @@ Public Class frmBackup
 
         ' Cuts off the file name after the last backslash, e.g. C:\App\MCBackup.exe gives C:\App.
         For lpctr = Len(Temp) To 1 Step -1
-            If Mid(Temp, lpctr, 1) = "\" Then
+            If Mid(Temp, lpctr, 1) = IO.Path.DirectorySeparatorChar Then
                 Temp = Mid(Temp, 1, lpctr - 1)
                 Exit For
             End If
@@ -57,7 +57,7 @@ Public Class frmBackup
 
         On Error GoTo Reply
 
-        MyPath = RunPath() & "\"
+        MyPath = RunPath() & IO.Path.DirectorySeparatorChar
 
         If IsPM = False Then
             MyPath = MyPath & "Maintenance Coordinator.exe"

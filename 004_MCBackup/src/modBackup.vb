@@ -1,22 +1,4 @@
 Module modBackup
-    ''' <summary>
-    ''' One settings-file record. Field order and fixed lengths define the on-disk layout, so
-    ''' changing either misreads existing settings files.
-    ''' </summary>
-    Public Structure DatabasePathsFile
-        <VBFixedString(300)> Dim MainDB As String
-        <VBFixedString(300)> Dim WorkDB As String
-        <VBFixedString(300)> Dim BuyDB As String
-        <VBFixedString(300)> Dim UserDB As String
-        <VBFixedString(300)> Dim IssueDB As String
-        <VBFixedString(300)> Dim SafeDB As String
-        <VBFixedString(300)> Dim Future2 As String
-        <VBFixedString(30)> Dim UserUID As String
-        Dim IsDemo As Boolean
-        Dim RemoteWO As Boolean
-        Dim Future3 As Boolean
-        Dim Future4 As Boolean
-    End Structure
     Public Maindb As String
     Public WOdb As String
     Public POdb As String
@@ -50,24 +32,6 @@ Module modBackup
     End Function
 
 
-    ''' <summary>
-    ''' Reverses sScramble by lowering each character code by 2, e.g. "cd" becomes "ab".
-    ''' </summary>
-    Public Function sUnScramble(ByVal SWord As String) As String
-        Dim l As Integer
-        Dim TChar As String
-        Dim TWord As String
-        Dim TASNum As Integer
-        sUnScramble = ""
-        TWord = ""
-
-        For l = 1 To Len(SWord)
-            TChar = Mid$(SWord, l, 1)
-            TASNum = Asc(TChar) - 2
-            TWord = TWord & Chr(TASNum)
-        Next l
-        sUnScramble = TWord
-    End Function
 
     ''' <summary>
     ''' Only the exact Jet prefix written by CreateConnection is removed. Any other text comes back
@@ -127,7 +91,7 @@ Module modBackup
 
         ' The copy keeps the source file name, so an existing backup with that name is
         ' overwritten.
-        NewPath = DesPath & "\" & myFile
+        NewPath = IO.Path.Combine(DesPath, myFile)
         Try
             IO.File.Copy(MyPath, NewPath, True)
             Result = myFile & " successfully Backed up. " & vbNewLine & vbNewLine
@@ -237,23 +201,6 @@ Module modBackup
     End Function
 
 
-    Public Function sScramble(ByVal SWord As String) As String
-        Dim l As Integer
-        Dim TChar As String
-        Dim TWord As String
-        Dim TASNum As Integer
-        sScramble = ""
-        TWord = ""
-
-        For l = 1 To Len(SWord)
-            TChar = Mid$(SWord, l, 1)
-            TASNum = Asc(TChar) + 2
-            TWord = TWord & Chr(TASNum)
-        Next l
-
-        sScramble = TWord
-
-    End Function
 
     Public Function GetAppDataPath() As String
         Dim AppDta As String
@@ -281,15 +228,6 @@ Module modBackup
                 DefaultSettingsFilePath = GetAppDataPath() & "\" & "PMset.set"
             End If
         End If
-    End Function
-    Public Function CreateConnection(ByVal FilePath As String) As String
-        Dim TSTR As String = ""
-        ' GetDBPath strips exactly this text, so the two must stay identical.
-        Dim ProviderStr As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
-        TSTR = ProviderStr & FilePath
-
-        CreateConnection = TSTR
-
     End Function
 
 

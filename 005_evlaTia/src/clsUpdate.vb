@@ -212,8 +212,7 @@ Public Class clsUpdate
         Dim cnDev As New OleDb.OleDbConnection(strConn)
         Dim rs As ADODB.Recordset
         Dim cn As ADODB.Connection
-        Dim clsid As New Guid("00000514-0000-0010-8000-00AA006D2EA4")
-        cn = Activator.CreateInstance(Runtime.InteropServices.Marshal.GetTypeFromCLSID(clsid))
+        cn = New ADODB.Connection
         Dim xUsers As String = ""
         ADOUserList = ""
         With cn
@@ -263,6 +262,10 @@ Public Class clsUpdate
         End If
         ' Both paths return True.
         ApplyBuyUpdates = True
+    End Function
+    ''' <summary>The same Jet connection string opened in exclusive mode.</summary>
+    Private Function BuildExclusiveConn(strConn As String) As String
+        Return strConn.TrimEnd(";"c) & ";Mode=Share Exclusive"
     End Function
     '
     Public Function ColumnExists(ByVal strConn As String, ByVal TableName As String, ByVal ColumnName As String) As Boolean

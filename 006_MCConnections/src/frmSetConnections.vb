@@ -169,7 +169,7 @@ Cont:
         Dim i As Integer
         GetFileNameOnly = ""
         For i = Len(FilePath) To 1 Step -1
-            If Mid(FilePath, i, 1) = "\" Then
+            If Mid(FilePath, i, 1) = IO.Path.DirectorySeparatorChar Then
                 'returned value EXCLUDES the backslash
                 GetFileNameOnly = Mid(FilePath, i + 1, Len(FilePath))
                 Exit For

@@ -5,7 +5,7 @@ Module modDBData
 
     Dim FirstTime As Boolean = True
     ''' <summary>
-    ''' Copies the first row of selectSQL into TableName as a new row and returns True once the copy
+    ''' Copies every row of selectSQL into TableName as new rows and returns True once the copy
     ''' steps finish.
     ''' </summary>
     Public Function NewCopy(ByVal strConn As String, ByVal TableName As String, _
@@ -86,8 +86,7 @@ Module modDBData
         If rdrSource.IsClosed Then Return res
         If rdrSource.HasRows Then
             Dim nIndex As Integer = -1
-            ' Read is called once, so only the first row returned by selectSQL is copied.
-            rdrSource.Read()
+            Do While rdrSource.Read()
             nreqRow = ds.Tables(TableName).NewRow
 
             nreqRow.BeginEdit()
@@ -120,6 +119,7 @@ Module modDBData
             Dim SeqCmd As New OleDbCommand("SELECT @@IDENTITY", cnopp)
             nreqRow("UniqueID") = CInt(SeqCmd.ExecuteScalar())
             nIndex = nreqRow(IndexField)
+            Loop
         End If
         rdr.Close()
         rdrSource.Close()
@@ -280,6 +280,7 @@ Public Function oleSave(ByVal da As OleDbDataAdapter, _
 
             da.Update(ds, tblName)
             ds.AcceptChanges()
+            OK = True
         Catch ex As Exception
             ' Errors whose text mentions DeleteCommand are never shown.
             If InStr(ex.Message, "DeleteCommand") < 1 Then

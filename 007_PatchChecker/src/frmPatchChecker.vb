@@ -109,7 +109,7 @@ L0:
     End Sub
 
     Private Sub btnExit_Click(sender As System.Object, e As System.EventArgs) Handles btnExit.Click
-        Dim strExePath As String = AppPath() & "\" & ExeName 'formatting for dynamic naming
+        Dim strExePath As String = IO.Path.Combine(AppPath(), ExeName) 'formatting for dynamic naming
         LaunchApp(strExePath)
         Me.Dispose()
     End Sub
@@ -146,8 +146,8 @@ L0:
     Private Sub Decompress_v2(Patch As String)
 
         Dim TempDir As String = System.IO.Path.GetTempPath & "Patches"
-        Dim TempExtract As String = TempDir & "\Extract"
-        Dim TempZip As String = TempDir & "\result.zip"
+        Dim TempExtract As String = IO.Path.Combine(TempDir, "Extract")
+        Dim TempZip As String = IO.Path.Combine(TempDir, "result.zip")
         Dim PatchLocation As String = AppPath()
         Dim RC As DialogResult
         Dim Updated As Boolean
@@ -165,7 +165,7 @@ L0:
 
         If IO.Directory.Exists(TempExtract) = True Then
             Try
-                Kill(TempExtract & "\*.*")
+                Kill(IO.Path.Combine(TempExtract, "*.*"))
             Catch ex As Exception
 
             End Try

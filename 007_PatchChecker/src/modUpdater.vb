@@ -1,8 +1,8 @@
 Module modUpdater
     Public DALTATOProductName As String = "Maintenance Coordinator ACC"
-    Public WebFile As String = "http://www.vendor.example/downloads/MC_ACCPatch.zip"
+    Public WebFile As String = GetSetting(DALTATOProductName, "Update", "WebFile", "http://www.vendor.example/downloads/MC_ACCPatch.zip")
     Public ExeName As String = "Maintenance Coordinator.exe"
-    Public PDFFile As String = "http://www.vendor.example/PDFDocs/v8ACCRevisions.pdf"
+    Public PDFFile As String = GetSetting(DALTATOProductName, "Update", "PDFFile", "http://www.vendor.example/PDFDocs/v8ACCRevisions.pdf")
     Public Sub LaunchApp(ByVal App_Path As String, Optional Commandline As String = "")
         Try
             System.Diagnostics.Process.Start(App_Path, Commandline)
@@ -16,7 +16,7 @@ Module modUpdater
         AppPath = System.Reflection.Assembly.GetExecutingAssembly().Location
         LName = Len(AppPath)
         For x = LName To 1 Step -1
-            If Mid(AppPath, x, 1) = "\" Then
+            If Mid(AppPath, x, 1) = IO.Path.DirectorySeparatorChar Then
                 AppPath = Mid(AppPath, 1, x - 1)
                 Exit For
             End If

@@ -3,12 +3,12 @@ Public Class clsModules
         mMainMemu = 0
         mSchedule = 1
         mRequests = 2
-        mParts = 3
-        mAssets = 4
-        mBuy = 5
-        mVendor = 6
+        Inventory = 3
+        Assets = 4
+        Purchasing = 5
+        Contacts = 6
         mPersonal = 7
-        mHR = 8
+        Employees = 8
         mTools = 9
         mProcedures = 10
         mReports = 11
@@ -16,8 +16,8 @@ Public Class clsModules
         mForms = 13
         mMIssues = 14
         mGIssues = 15
-        mProperties = 16
-        mSafety = 17
+        Properties = 16
+        Safety = 17
         mMobile = 18
     End Enum
 
@@ -232,7 +232,7 @@ Public Class clsModules
             Exit Function
         End If
 
-        MainSettingRDR = daltatoDataReader(strSQL, DBPaths.MainDB)
+        MainSettingRDR = daltatoDataReader(strSQL, sUnScramble(Trim(DBPaths.MainDB)))
 
         If MainSettingRDR.HasRows Then
             MainSettingRDR.Read()
@@ -268,6 +268,9 @@ Public Class clsModules
                 DBPaths.IssueDB = sScramble(CreateConnection(GetAppDataPath() & "\IxreRix.mdb"))
                 DBPaths.SafeDB = sScramble(CreateConnection(GetAppDataPath() & "\BellaVel.mdb"))
                 FilePut(FileNumber, DBPaths, 1)
+                For Each dbName As String In New String() {"MCMain", "MCWork", "ZalroZa", "Personal", "IxreRix", "BellaVel"}
+                    CreateDatabase(GetAppDataPath() & "\" & dbName & ".mdb", dbName)
+                Next
 
                 AssignConnections()
 
@@ -355,7 +358,7 @@ Public Class clsModules
             'we should only have one row
             'since GUID is primary key
             rdr.Read()
-            If rdr("Level") = 1 Then
+            If rdr("ULevel") = 1 Then
                 GetUserRights = StrDup(20, "Y")
                 isSystemAdmin = True
                 isModuleAdmin = True

@@ -126,9 +126,8 @@ Public Class frmConnections
                 .Filter = "All Files|*.*|Database Settings|*.set"
                 ' FilterIndex is 1-based, so 2 selects the "*.set" entry.
                 .FilterIndex = 2
-                .ShowDialog()
             End With
-            If OpenDialog.FileName <> "" Then OpenDBSettings(OpenDialog.FileName)
+            If OpenDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then OpenDBSettings(OpenDialog.FileName)
         Catch ex As Exception
             MessageBox.Show(Err.Description, "Error Opening File", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -251,6 +250,7 @@ Public Class frmConnections
         ' The button's own DialogResult is Cancel, so OK is set here. SavePaths repeats the same
         ' single-user check, which has already passed at this point.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        AssignConnections()
         SavePaths()
         Me.Tag = "Changed"
         MessageBox.Show("The application should be restarted so the new connections can be applied.", "Changes Made", MessageBoxButtons.OK, MessageBoxIcon.Information)

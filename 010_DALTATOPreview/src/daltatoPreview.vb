@@ -29,13 +29,13 @@ Public Class daltatoPreview
                 Case pntAction.pNoDialog
                     frm.C1PrintDocument1.Print()
                 Case pntAction.pExport
-                    ExportDocument()
+                    ExportDocument(frm)
                 Case pntAction.pSaveTo
                     ' A blank or whitespace-only path falls back to the save dialog.
                     If Trim(SaveFileTo) <> "" Then
                         frm.C1PrintDocument1.Export(SaveFileTo)
                     Else
-                        ExportDocument()
+                        ExportDocument(frm)
                     End If
                 ' ShowDialog blocks until the preview closes, so Dispose runs only afterwards.
                 Case Else
@@ -52,7 +52,7 @@ Public Class daltatoPreview
 
     End Function
 
-    Private Function ExportDocument() As Boolean
+    Private Function ExportDocument(ByVal frm As frmPrintPreview) As Boolean
         ExportDocument = False
 
         '------------------------------
@@ -66,7 +66,6 @@ Public Class daltatoPreview
         Filter += "Bmp Images (*.bmp)|*.bmp|XML Page Specification (*.xps)|*.xps"
 
         Dim myEx As Exception
-        Dim frm As New frmPrintPreview
         With frm.SaveDialog
             .AddExtension = True ' add extensions automatically
             .Filter = Filter ' file types to export to

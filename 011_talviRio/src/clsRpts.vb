@@ -12,6 +12,7 @@ Public Class clsRpts
         cCadetBlue
         cDarkCyan
         cWhite
+        cDarkGreen
 
     End Enum
 
@@ -23,6 +24,7 @@ Public Class clsRpts
         bgLightYellow
         bgYellow
         bgLightGray
+        bgWhite
 
     End Enum
 
@@ -34,6 +36,7 @@ Public Class clsRpts
         bdLeft
         bdRight
         bdOutside
+        bdLeftBottomRight
     End Enum
 
     Public Enum BrdColor
@@ -149,6 +152,8 @@ Public Class clsRpts
                 curCell.Font.Color = Color.CadetBlue
             Case cColor.cWhite
                 curCell.Font.Color = Color.White
+            Case cColor.cDarkGreen
+                curCell.Font.Color = Color.DarkGreen
             Case Else
                 curCell.Font.Color = Color.Black
         End Select
@@ -329,6 +334,8 @@ L0:
                 cell.FillColor = Color.Yellow
             Case bgColor.bgLightGray
                 cell.FillColor = Color.LightGray
+            Case bgColor.bgWhite
+                cell.FillColor = Color.White
         End Select
         Dim bStyle As Integer
         Select Case BrdStyle
@@ -379,6 +386,13 @@ L0:
                 cell.Borders.TopBorder.Color = bColor
             Case BordPos.bdOutside
                 cell.Borders.SetOutsideBorders(bColor, bStyle)
+            Case BordPos.bdLeftBottomRight
+                cell.Borders.LeftBorder.LineStyle = bStyle
+                cell.Borders.LeftBorder.Color = bColor
+                cell.Borders.BottomBorder.LineStyle = bStyle
+                cell.Borders.BottomBorder.Color = bColor
+                cell.Borders.RightBorder.LineStyle = bStyle
+                cell.Borders.RightBorder.Color = bColor
         End Select
 
     End Sub

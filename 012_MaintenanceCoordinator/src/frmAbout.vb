@@ -57,7 +57,7 @@ Public NotInheritable Class frmAbout
 
         ' The date is read from this file name under RunPath(), so renaming the executable changes
         ' which file is read.
-        CodeFile = RunPath() & "\Maintenance Coordinator.exe"
+        CodeFile = IO.Path.Combine(RunPath(), "Maintenance Coordinator.exe")
 
         strReply = ""
 

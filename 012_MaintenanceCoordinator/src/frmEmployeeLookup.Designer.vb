@@ -94,7 +94,7 @@ Partial Class frmEmployeeLookup
         Me.dataEmployees = New DevExpress.XtraEditors.DataNavigator()
         Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.taEmployees = New Maintenance_Coordinator.MCMainDataSetTableAdapters.EmployeesTableAdapter()
+        Me.taEmployees = New MCMainDataSetTableAdapters.EmployeesTableAdapter()
         ReferenceLabel = New System.Windows.Forms.Label()
         EmailLabel = New System.Windows.Forms.Label()
         CrewLabel = New System.Windows.Forms.Label()

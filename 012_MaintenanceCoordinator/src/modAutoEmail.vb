@@ -383,7 +383,6 @@ L0:
         mainCmd.Parameters.AddWithValue("@ContactID", strUID)
         Dim mainReader As OleDbDataReader
         mainReader = mainCmd.ExecuteReader()
-        mainReader = mainCmd.ExecuteReader()
         If mainReader.HasRows = True Then
             mainReader.Read()
             If IsDBNull(mainReader.Item("ContactEmail")) = False Then
@@ -532,7 +531,7 @@ L0:
                     OneWO.PrintWorkOrder(MainConnect, _
                                          modGenModules.connWork, _
                                          rdr.Item("UniqueID"), _
-                                         renteZo.printWO.pntAction.xSave, _
+                                         renteZo.printWO.pntAction.pSaveTo, _
                                          AttachPDF, _
                                          False)
                     Dim strTo As String = GetWORecipients(rdr)
@@ -573,7 +572,7 @@ L0:
                     OneWO.PrintWorkOrder(MainConnect, _
                                          modGenModules.connWork, _
                                          rdr.Item("UniqueID"), _
-                                         renteZo.printWO.pntAction.XPrint, _
+                                         renteZo.printWO.pntAction.pNoDialog, _
                                          "", _
                                          False)
                 End If
@@ -645,7 +644,7 @@ L2:
                     Dim mail As New fenraLio.clsMail
 
                     If mail.sendMail(modGenModules.connMain, NewPOTo, "New Purchase Requisition Created", xBody, "", "") = 1 Then
-                        UpdateWorkOrder(rdr.Item("UniqueID"), "NewNoticeSent")
+                        UpdateRequisition(rdr.Item("UniqueID"))
                     End If
                     mail = Nothing
                 End If
@@ -684,7 +683,7 @@ L2:
                     If mail.sendMail(modGenModules.connMain, NewIssueTo, "New Issue Reported", xBody, "", "") = 1 Then
                         ' Emailed is set only when sendMail returns 1. Otherwise the issue is
                         ' offered again while it stays inside the window.
-                        UpdateIssue(rdr.Item("UniqueID"))
+                        UpdateIssue(rdr.Item("IssueID"))
                     End If
                     mail = Nothing
                 End If
@@ -915,12 +914,12 @@ L0:
         TaskPriority = Choose(Index + 1, "<B>URGENT</B>", "HIGH", "Normal", "Low")
     End Function
     ''' <summary>
-    ''' Guid.Empty returns False without touching the database.
+    ''' 0 returns False without touching the database.
     ''' </summary>
-    Private Function UpdateRequisition(ByVal UID As Guid) As Boolean
+    Private Function UpdateRequisition(ByVal UID As Integer) As Boolean
         On Error GoTo L0
         UpdateRequisition = False
-        If UID = Guid.Empty Then Exit Function
+        If UID = 0 Then Exit Function
 
         Dim SQL As String = "SELECT UniqueID, SentEmail, UseEmail"
         SQL &= " FROM Purchase WHERE UniqueID = '" & UID.ToString & "'"

@@ -110,17 +110,7 @@ FunctionLeave:
     End Function
 
     Public Function RunPath() As String
-        Dim PathLen As Integer
-        Dim RetPath As String = System.Reflection.Assembly.GetExecutingAssembly.Location
-        PathLen = Len(RetPath)
-        For i As Integer = PathLen To 1 Step -1
-            If Mid(RetPath, PathLen, 1) = "\" Then
-                RetPath = Mid(RetPath, 1, PathLen - 1)
-                Exit For
-            End If
-            PathLen = PathLen - 1
-        Next
-        Return RetPath
+        Return IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Function
 
     Private Function VerifyActivation() As Boolean
@@ -678,7 +668,7 @@ FunctionLeave:
             strConnectMess = strConnectMess & "Connection: " & ConString & vbCrLf & vbCrLf
             strConnectMess = strConnectMess & "SQL Select: " & SearchMainSettings
             If MessageBox.Show(strConnectMess, "Open Main Connection", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Error) = DialogResult.Yes Then
-                Dim strNewApp As String = AppPath() & "\MCConnections.exe"
+                Dim strNewApp As String = IO.Path.Combine(AppPath(), "MCConnections.exe")
                 LaunchApp(strNewApp)
             End If
             End
@@ -702,7 +692,7 @@ FunctionLeave:
         Catch ex As Exception
             Dim strAddition As String = vbCrLf & vbCrLf & "Error connecting to database. Please restart the application"
             MessageBox.Show(ex.Message & strAddition, "IsPasswordOn", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            LaunchApp(AppPath() & "\MCConnections.exe")
+            LaunchApp(IO.Path.Combine(AppPath(), "MCConnections.exe"))
             Main_dbConnection.Close()
 
             End

@@ -49,21 +49,10 @@ Module modGenModules
         End If
     End Sub
     ''' <summary>
-    ''' Cuts the assembly location at its last backslash. For example, "C:\App\MC.exe" gives
-    ''' "C:\App" with no trailing backslash. A path without a backslash comes back unchanged.
+    ''' The folder of the executables, without a trailing separator.
     ''' </summary>
     Public Function AppPath() As String ' Path to executables
-        Dim strPath As String
-        Dim strLen As Integer
-        strPath = System.Reflection.Assembly.GetExecutingAssembly.Location
-        strLen = Len(strPath)
-        For i = strLen To 1 Step -1
-            If Mid(strPath, i, 1) = "\" Then
-                strPath = Mid(strPath, 1, i - 1)
-                Exit For
-            End If
-        Next
-        AppPath = strPath
+        AppPath = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Function
     ''' <summary>
     ''' Reads record 1 of MCSet.set into DBPaths. An empty or too-short file gets the default Access

@@ -232,7 +232,7 @@ LOAD_APPLICATION:
                 .Item("Postal") = "000000"
                 .Item("PWOn") = False
                 .Item("Telephone") = "555-010-0100"
-                .Item("Fax") = "555-010-0101"
+                .Item("FaxNo") = "555-010-0101"
                 .Item("TaxID") = ""
                 .Item("WebSite") = "www.company.example"
                 .Item("Email") = "sales@company.example"
@@ -244,7 +244,7 @@ LOAD_APPLICATION:
                 .Item("UseOutlook") = False
                 .Item("AutoExportType") = 0
                 .Item("AutoWOTypes") = 0
-                .Item("AutoEmailTo") = ""
+                .Item("AutoEmailTo") = "0"
                 .Item("AutoIncludeSafety") = False
                 .Item("AutoIncludeIssues") = False
             End With

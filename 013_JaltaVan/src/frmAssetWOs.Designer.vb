@@ -25,7 +25,7 @@ Partial Class frmAssetWOs
         Me.largeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.bsWorkOrders = New System.Windows.Forms.BindingSource(Me.components)
-        Me.MCWorkDataSet = New JaltaVan.MCWorkDataSet()
+        Me.MCWorkDataSet = New MCWorkDataSet()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colUniqueID = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colWOType = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -97,7 +97,7 @@ Partial Class frmAssetWOs
         Me.DataNavigator1 = New DevExpress.XtraEditors.DataNavigator()
         Me.btnClose = New DevExpress.XtraEditors.SimpleButton()
         Me.btnPrint = New DevExpress.XtraEditors.SimpleButton()
-        Me.taWorkOrders = New JaltaVan.MCWorkDataSetTableAdapters.WorkOrdersTableAdapter()
+        Me.taWorkOrders = New MCWorkDataSetTableAdapters.WorkOrdersTableAdapter()
         CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.bsWorkOrders, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MCWorkDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -592,8 +592,8 @@ Partial Class frmAssetWOs
     Friend WithEvents btnClose As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnPrint As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents bsWorkOrders As System.Windows.Forms.BindingSource
-    Friend WithEvents MCWorkDataSet As JaltaVan.MCWorkDataSet
-    Friend WithEvents taWorkOrders As JaltaVan.MCWorkDataSetTableAdapters.WorkOrdersTableAdapter
+    Friend WithEvents MCWorkDataSet As MCWorkDataSet
+    Friend WithEvents taWorkOrders As MCWorkDataSetTableAdapters.WorkOrdersTableAdapter
     Friend WithEvents colUniqueID As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colWOType As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colStartDate As DevExpress.XtraGrid.Columns.GridColumn

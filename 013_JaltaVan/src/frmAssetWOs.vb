@@ -36,7 +36,7 @@ Public Class frmAssetWOs
             Dim drv As DataRowView = bsWorkOrders.Current
 
             Dim tmpPrint As New renteZo.printWO
-            tmpPrint.PrintWorkOrder(AssetsData.MainConnect, AssetsData.WOConnect, drv.Item("UniqueID"), , , False)
+            tmpPrint.PrintWorkOrder(MainConnect, WOConnect, drv.Item("UniqueID"), , , False)
             tmpPrint = Nothing
 
             Me.Cursor = Cursors.Default

@@ -42,7 +42,7 @@ Public Class frmReplace
         strQuery += "WHERE (Generated <> 'True') AND (RecurranceInfo = 'None') AND (WOType < '5')"
         sUpdate = "UPDATE " & TbleName & " SET " & Col & " = " & Me.txtNewText.Text
         sUpdate += " WHERE " & Col & " = " & Me.txtOldText.Text
-
+        PerfomUpdate(sUpdate)
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Hide()

@@ -56,9 +56,9 @@ Public Class mdiImports
 
         If IsPM = True Then
             ' GetSetting returns the fallback value when no skin is stored for this application.
-            DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting(PMSkinRegPath, SkinRegRoot, "Skin", DefaultSkinName.ToString())
+            DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting(PMSkinRegPath, SkinRegRoot, "Skin", DefaultSkinName.SkinName)
         Else
-            DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting(MCSkinRegPath, SkinRegRoot, "Skin", DefaultSkinName.ToString())
+            DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting(MCSkinRegPath, SkinRegRoot, "Skin", DefaultSkinName.SkinName)
         End If
 
 

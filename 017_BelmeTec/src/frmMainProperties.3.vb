@@ -57,6 +57,7 @@ Partial Public Class frmMainProperties
             taTreeDocs.Fill(Me.MCMainDataSet.TreeDocs)
             taSpecial.Fill(Me.MCMainDataSet.Special)
             taProp_Inventory.Fill(Me.MCMainDataSet.Prop_Inventory)
+            taEquipment.Fill(Me.MCMainDataSet.Equipment)
             bsTreeDocs.Filter = "FolderUID = -10"
 
         Catch exc As Exception
@@ -166,7 +167,7 @@ Partial Public Class frmMainProperties
         End If
         Dim newUid As Integer
         Try
-            Me.bsProperties.AddNew()
+            Me.bsProperties.Position = Me.bsProperties.IndexOf(Me.bsProperties.AddNew())
             newUid = -1
             ' Set check all fields with a default value 
             Dim drv As System.Data.DataRowView = bsProperties.Current
@@ -186,7 +187,7 @@ Partial Public Class frmMainProperties
             ' The refill can change the row order, so when the description no longer matches, the
             ' record is found by Description. Find returns the first match, so with duplicate
             ' descriptions an earlier record can be selected.
-            If drv("Description") <> NewName Then
+            If CType(bsProperties.Current, System.Data.DataRowView)("Description") <> NewName Then
                 Me.bsProperties.Position = bsProperties.Find("Description", NewName)
             End If
 

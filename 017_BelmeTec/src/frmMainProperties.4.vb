@@ -227,7 +227,7 @@ Partial Public Class frmMainProperties
 
         ' The new row is linked to the current property through ParentUID and starts with a
         ' default description.
-        bsInventory.AddNew()
+        bsInventory.Position = bsInventory.IndexOf(bsInventory.AddNew())
         InvRow = bsInventory.Current
         InvRow.Item("ParentUID") = ParentRow.Item("UniqueID")
         InvRow.Item("Description") = "new item"
@@ -291,7 +291,7 @@ Partial Public Class frmMainProperties
     End Sub
     Private Sub TreeView1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles TreeView1.DragDrop
 
-        TreeDragDrop(sender, e, "TreeDocs", "FolderID", "UniqueID", "Description")
+        TreeDragDrop(sender, e, "TreeDocs", "FolderUID", "UniqueID", "Description")
 
     End Sub
 
@@ -668,7 +668,7 @@ Partial Public Class frmMainProperties
         Dim intUID As Integer
         Dim WOID As Integer
 
-        rbPrintAssets.Enabled = False
+        rbPrintNotes.Enabled = False
         If bsProperties.Count > 0 Then
             Me.Cursor = Cursors.WaitCursor
             proprow = bsProperties.Current
@@ -678,7 +678,7 @@ Partial Public Class frmMainProperties
             Me.Cursor = Cursors.Default
         End If
 
-        rbPrintAssets.Enabled = True
+        rbPrintNotes.Enabled = True
     End Sub
 
     Private Sub rbInventoryRooms_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbInventoryRooms.ItemClick

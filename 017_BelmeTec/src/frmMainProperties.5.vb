@@ -164,11 +164,11 @@ Partial Public Class frmMainProperties
             Exit Sub
         End If
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.PropertiesContactTitles, "Contact Title", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Prop_Title, "Contact Title", False, False) = 1 Then
             cboContactTitle.Text = lk.qwkText
             ' The combo is refilled after a pick so entries added or renamed inside the lookup
             ' dialog show up in the drop-down.
-            FillQuickCombo(cboContactTitle, Quick_Type.PropertiesContactTitles, False)
+            FillQuickCombo(cboContactTitle, Quick_Type.Prop_Title, False)
         End If
         lk = Nothing
     End Sub
@@ -179,9 +179,9 @@ Partial Public Class frmMainProperties
             Exit Sub
         End If
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.PropertiesItemDescription, "Item Description", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Prop_Desc, "Item Description", False, False) = 1 Then
             cboItemDescription.Text = lk.qwkText
-            FillQuickCombo(cboItemDescription, Quick_Type.PropertiesItemDescription, False)
+            FillQuickCombo(cboItemDescription, Quick_Type.Prop_Desc, False)
         End If
         lk = Nothing
 
@@ -193,9 +193,9 @@ Partial Public Class frmMainProperties
             Exit Sub
         End If
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.PropertiesRoomArea, "Rooms or Areas", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Prop_Room, "Rooms or Areas", False, False) = 1 Then
             cboRoomArea.Text = lk.qwkText
-            FillQuickCombo(cboRoomArea, Quick_Type.PropertiesRoomArea, False)
+            FillQuickCombo(cboRoomArea, Quick_Type.Prop_Room, False)
         End If
         lk = Nothing
 
@@ -207,9 +207,9 @@ Partial Public Class frmMainProperties
             Exit Sub
         End If
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.PropertiesClassifications, "Classifications", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Prop_Class, "Classifications", False, False) = 1 Then
             cboClassification.Text = lk.qwkText
-            FillQuickCombo(cboClassification, Quick_Type.PropertiesClassifications, False)
+            FillQuickCombo(cboClassification, Quick_Type.Prop_Class, False)
         End If
         lk = Nothing
 
@@ -221,9 +221,9 @@ Partial Public Class frmMainProperties
             Exit Sub
         End If
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.PropertiesManufacturer, "Manufacturer", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Pro_Maker, "Manufacturer", False, False) = 1 Then
             cboManufacturer.Text = lk.qwkText
-            FillQuickCombo(cboManufacturer, Quick_Type.PropertiesManufacturer, False)
+            FillQuickCombo(cboManufacturer, Quick_Type.Pro_Maker, False)
         End If
         lk = Nothing
     End Sub
@@ -236,9 +236,9 @@ Partial Public Class frmMainProperties
         Dim lk As New zalsaRex.clsLookups
         ' The same Quick_Type is passed to the dialog and to the refill, so the list shown matches
         ' the list edited.
-        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.PropertiesItemModelNo, "Suppliers", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Prop_Vend, "Suppliers", False, False) = 1 Then
             cboSupplierName.Text = lk.qwkText
-            FillQuickCombo(cboSupplierName, Quick_Type.PropertiesItemModelNo, False)
+            FillQuickCombo(cboSupplierName, Quick_Type.Prop_Vend, False)
         End If
         lk = Nothing
     End Sub
@@ -249,9 +249,9 @@ Partial Public Class frmMainProperties
             Exit Sub
         End If
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.PropertiesCountry, "Countries", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Prop_Country, "Countries", False, False) = 1 Then
             cboCountry.Text = lk.qwkText
-            FillQuickCombo(cboCountry, Quick_Type.PropertiesCountry, False)
+            FillQuickCombo(cboCountry, Quick_Type.Prop_Country, False)
         End If
         lk = Nothing
     End Sub

@@ -92,8 +92,8 @@ Module modProperties
             If Mid(strAll, 10, 1) = "0" Then Rt_Setup = False
             If Mid(strAll, 11, 1) = "0" Then Rt_Assets = False
             If Mid(strAll, 13, 1) = "0" Then Rt_Parts = False
-            If Mid(strAll, 13, 1) = "0" Then Rt_Tree = False
-            If Mid(strAll, 13, 1) = "0" Then Rt_Notes = False
+            If Mid(strAll, 14, 1) = "0" Then Rt_Tree = False
+            If Mid(strAll, 15, 1) = "0" Then Rt_Notes = False
             If Mid(strAll, 12, 1) = "0" Then Rt_WOs = False
         End If
 
@@ -180,6 +180,12 @@ Module modProperties
         pExport
         pSaveTo
     End Enum ' Used for report actions with printing and exporting
+
+    Public Enum pntElem
+        pAssets = 1
+        pInvent = 2
+        pNotes = 3
+    End Enum ' The element printPropertyElements prints after the property details
 
     Public Sub LaunchApp(ByVal App_Path As String)
         Try

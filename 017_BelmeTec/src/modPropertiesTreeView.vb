@@ -622,19 +622,19 @@ errHandle:
             .Item("Description") = newFolder
             .EndEdit()
         End With
-        ' The tree node is added only when the insert succeeded.
+        ' The tree node is added only when the insert succeeded. The adapter's connection is
+        ' held open so that @@IDENTITY is read on the connection of the insert.
+        Dim cn As OleDbConnection = da.SelectCommand.Connection
+        cn.Open()
         If UpdateFolders(da, ds, "Folders") Then
             'Get the ID of the new Folder
-            Dim cn As New OleDbConnection(strConnect)
-            cn.Open()
             'The following query is artificial for the purpose of Get the current Identity
             Dim cm As New OleDbCommand("SELECT @@IDENTITY", cn)
             NewID = CInt(cm.ExecuteScalar)
-            '* Retrieve the new identity ID (if required)
-            NewID = CInt(dr("UniqueID"))
             nParent = TreeList.SelectedNode
             TreeAddChildNode(TreeList, True, CType(nParent, TreeNode), newFolder, NewID.ToString)
         End If
+        cn.Close()
 
     End Sub
 
@@ -642,7 +642,6 @@ errHandle:
                                ByVal strConnect As String, _
                                ByVal ModuleID As Short, _
                                Optional ByVal DocType As Short = 0)
-        Dim RowPosn As Integer
         Dim da As OleDbDataAdapter
         Dim ds As DataSet
         Dim dr As DataRow
@@ -682,28 +681,17 @@ errHandle:
             .Item("Description") = newFolder
             .EndEdit()
         End With
-        ' RowPosn is the index the new row got when it was appended, which equals the number of
-        ' folders loaded for this ModuleID. With 7 folders it is 7.
-        RowPosn = ds.Tables("Folders").Rows.IndexOf(dr)
+        ' The adapter's connection is held open so that @@IDENTITY is read on the connection of
+        ' the insert.
+        Dim cn As OleDbConnection = da.SelectCommand.Connection
+        cn.Open()
         If UpdateFolders(da, ds, "Folders") Then
             'Get the ID of the new Folder
-            Dim cn As New OleDbConnection(strConnect)
-            cn.Open()
-            ' Clear empties the table so that Fill does not add the reloaded rows to the ones
-            ' already held.
-            ds.Clear()
-            da.Fill(ds, "Folders")
-            ' The refill is again ordered by Description, and the row at the same index as before
-            ' is taken as the new folder.
-            dr = ds.Tables("Folders").Rows.Item(RowPosn)
             'The following query is artificial for the purpose of Get the current Identity
             Dim cm As New OleDbCommand("SELECT @@IDENTITY", cn)
-            ' retrieve the new identity value (if required)
-            NewID = CInt(cm.ExecuteScalar)
-
             ' The root key and tag are built from this FolderID, so routines that strip the "R"
             ' prefix find this row.
-            NewID = CInt(dr("FolderID")) 'an alternative 
+            NewID = CInt(cm.ExecuteScalar)
             'the total number of nodes will always make sure its unique
             RootIndex = TreeList.Nodes.Count + 1
             Rootkey = "R" & Trim(NewID.ToString)
@@ -711,6 +699,7 @@ errHandle:
             rTree.Tag = Rootkey
 
         End If
+        cn.Close()
 
     End Sub
 
@@ -784,14 +773,18 @@ errHandle:
         dr.Item(DescriptionField) = newDoc
         dr.EndEdit()
 
-        ' The node and the confirmation appear only after the insert succeeded.
+        ' The node and the confirmation appear only after the insert succeeded. The adapter's
+        ' connection is held open so that @@IDENTITY is read on the connection of the insert.
+        da.SelectCommand.Connection.Open()
         If UpdateFolders(da, ds, docsTable) Then
+            NewID = CInt(New OleDbCommand("SELECT @@IDENTITY", da.SelectCommand.Connection).ExecuteScalar)
             TreeAddChildNode(TreeList, False, _
                              nParent, newDoc, NewID.ToString)
             MessageBox.Show(newDoc & " has been added", "New", _
                                MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End If
+        da.SelectCommand.Connection.Close()
 
     End Sub
     '  Tree Reassign |=====================================================================================|

@@ -103,7 +103,7 @@ Public Class frmAccUpgrade
     End Sub
 
     Private Sub btnDesinationSafety_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesinationSafety.Click
-        Dim strSource As String = BrowseDB("Destination: Purchasing Database")
+        Dim strSource As String = BrowseDB("Destination: Safety Database")
         If Trim(strSource) <> "" Then
             txtDestinationSafetyConnection.Text = strSource
             connDesSafe = strSource
@@ -139,9 +139,9 @@ Public Class frmAccUpgrade
         sSource = Mid(sSource, 1, X - 1)
         ' Both converter executables are expected in the folder RunPath returns. Answering Yes
         ' below picks the version 6 one.
-        RTFApp = RunPath() & "\RTFConverter.exe"
+        RTFApp = IO.Path.Combine(RunPath(), "RTFConverter.exe")
         If MessageBox.Show("Is this upgrade for Version 6 of our software or before?", "Upgrade Source DB", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-            RTFApp = RunPath() & "\RTFConverter6.exe"
+            RTFApp = IO.Path.Combine(RunPath(), "RTFConverter6.exe")
         End If
         Try
             ' Process.Start does not wait, so the upgrade button is enabled while the converter

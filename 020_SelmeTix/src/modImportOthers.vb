@@ -1074,9 +1074,9 @@ Trap_Error:
         Dim oldfield As Integer
 
         nRowCnt = GetRowCount(TBSource, connSrc)
-        ' Only the source name comes from connSrcPO for GetRowCount; the rows themselves come
-        ' from AccessReader.
-        rdrSource = AccessReader(strSQLselectSource)
+        Dim connSource As OleDbConnection = New OleDbConnection(connSrc)
+        connSource.Open()
+        rdrSource = New OleDbCommand(strSQLselectSource, connSource).ExecuteReader
         If rdrSource.IsClosed Then Exit Sub
 
         If rdrSource.HasRows Then
@@ -1210,7 +1210,7 @@ Trap_Error:
                 drDest.Item("Address1") = rdr.Item("Address1")
             End If
             If Not IsDBNull(rdr.Item("Address2")) Then
-                drDest.Item("Address1") = rdr.Item("Address2")
+                drDest.Item("Address2") = rdr.Item("Address2")
             End If
             If Not IsDBNull(rdr.Item("City")) Then
                 drDest.Item("City") = rdr.Item("City")

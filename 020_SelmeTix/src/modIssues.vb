@@ -74,7 +74,7 @@ Module modIssues
                 ' 50, 25, 20 or 10.
                 If Not IsDBNull(ScrReader("AssignedTo")) Then newRow("AssignedTo") = Mid(CStr(ScrReader("AssignedTo")), 1, 40)
                 If Not IsDBNull(ScrReader("Comments")) Then newRow("CompletionNotes") = ScrReader("Comments")
-                If Not IsDBNull(ScrReader("Date")) Then newRow("Date") = ScrReader("IssueDate")
+                If Not IsDBNull(ScrReader("Date")) Then newRow("Date") = ScrReader("Date")
                 If Not IsDBNull(ScrReader("Done")) Then newRow("IsCompleted") = ScrReader("Done")
                 If Not IsDBNull(ScrReader("Issue")) Then newRow("IssueDetails") = ScrReader("Issue")
                 If Not IsDBNull(ScrReader("Line")) Then newRow("Line") = Mid(CStr(ScrReader("Line")), 1, 50)

@@ -77,7 +77,7 @@ Module modIssuesSafety
                 If IsDate(DESDataReader!Date3) Then newDESRow("EmployDate") = DESDataReader!Date3
                 If IsDate(DESDataReader!Date4) Then newDESRow("CoordDate") = DESDataReader!Date4
                 If IsDate(DESDataReader!Date5) Then newDESRow("ManagerDate") = DESDataReader!Date5
-                If Not IsDBNull(DESDataReader!DaysLost) Then newDESRow("DaysLost") = Mid(DESDataReader!HomePhone, 1, 15)
+                If Not IsDBNull(DESDataReader!DaysLost) Then newDESRow("DaysLost") = Mid(DESDataReader!DaysLost, 1, 15)
                 If Not IsDBNull(DESDataReader!Description) Then newDESRow("Description") = DESDataReader!Description
                 If Not IsDBNull(DESDataReader!Equipment) Then newDESRow("EquipName") = Mid(DESDataReader!Equipment, 1, 60)
                 If Not IsDBNull(DESDataReader!FirstAid) Then newDESRow("TreatmentProvided") = DESDataReader!FirstAid
@@ -94,9 +94,7 @@ Module modIssuesSafety
                 If Not IsDBNull(DESDataReader!Investigate5) Then newDESRow("PlantManager") = Mid(DESDataReader!Investigate5, 1, 30)
                 If Not IsDBNull(DESDataReader!Location) Then newDESRow("Location") = Mid(DESDataReader!Location, 1, 30)
                 If Not IsDBNull(DESDataReader!MechCnt) Then
-                    ' MechCnt goes through GetNewContactUID. Injured and witness rows use
-                    ' GetNewEmployeeUID instead.
-                    newDESRow("EmployID") = GetNewContactUID(DESDataReader!MechCnt)
+                    newDESRow("EmployID") = GetNewEmployeeUID(DESDataReader!MechCnt)
                 End If
                 If Not IsDBNull(DESDataReader!Name) Then newDESRow("EmployName") = Mid(DESDataReader!Name, 1, 40)
                 If Not IsDBNull(DESDataReader!Notes) Then newDESRow("Notes") = DESDataReader!Notes

@@ -428,7 +428,7 @@ ErrorHandler:
         Dim NewUID As Integer
 
         NewUID = -1
-        sql = "SELECT oldID, BlanketID, PONum FROM BlanketID WHERE oldID = " & OldCntNo & " ORDER BY PONum"
+        sql = "SELECT oldID, BlanketID, PONum FROM BlanketPO WHERE oldID = " & OldCntNo & " ORDER BY PONum"
         conn = connDesPO
         cn = New OleDb.OleDbConnection(conn)
 

@@ -11,7 +11,6 @@ Module modUpgradeUtility2
     ''' </summary>
     Public PBar1 As ProgressBar = frmAccUpgrade.ProgressBar
     Public PBar2 As ProgressBar = frmAccUpgrade.ProgressBar2
-    Public DESPaths As DatabasePathsFile
     Public connSrcMain As String = ""
     Public connDesMain As String = ""
     Public connDesWO As String = ""
@@ -21,57 +20,9 @@ Module modUpgradeUtility2
     Public connDesIssues As String = ""
     Public connScrSAFE As String = ""
     Public connDesSafe As String = ""
-    Public SCRPaths As AccessPathsFile
     Public MainConnection As String = ""
     Public lblImporting As Label = frmAccUpgrade.lblImportingTable
-    Public mAssets = 4
     Public ImportPM As Boolean = False
-
-    ''' <summary>
-    ''' VBFixedString fixes each string's length in the record, so field order and sizes define the
-    ''' record layout; changing either one shifts every later field.
-    ''' </summary>
-    Structure DatabasePathsFile
-        <VBFixedString(300)> Public MainDB As String
-        <VBFixedString(300)> Public WorkDB As String
-        <VBFixedString(300)> Public BuyDB As String
-        <VBFixedString(300)> Public UserDB As String
-        <VBFixedString(300)> Public ProDB As String
-        <VBFixedString(300)> Public Future1 As String
-        <VBFixedString(300)> Public Future2 As String
-        <VBFixedString(30)> Public UserUID As String
-        Public IsDemo As Boolean
-        Public RemoteWO As Boolean
-        Public Future3 As Boolean
-        Public Future4 As Boolean
-    End Structure
-
-    ''' <summary>
-    ''' Same rule as DatabasePathsFile: order and fixed lengths define the record layout.
-    ''' </summary>
-    Structure AccessPathsFile
-        <VBFixedString(300)> Public Primary As String
-        <VBFixedString(300)> Public Issues As String
-        <VBFixedString(300)> Public Personal As String
-        <VBFixedString(300)> Public Client As String
-        <VBFixedString(300)> Public Purchase As String
-        <VBFixedString(300)> Public SafeDB As String
-        <VBFixedString(300)> Public WorkDB As String
-        <VBFixedString(30)> Public LastUser As String
-        Public UserCnt As Integer
-        Public UseClients As Boolean
-        Public RemoteWO As Boolean
-        Public UseOutlook As Boolean
-        <VBFixedString(50)> Public SMTP As String
-        <VBFixedString(60)> Public EAddress As String
-        <VBFixedString(60)> Public EFrom As String
-        <VBFixedString(60)> Public Password As String
-        Public UseSPA As Boolean
-        Public EPort As Short
-        <VBFixedString(60)> Public EUser As String
-        <VBFixedString(60)> Public EPassword As String
-        <VBFixedString(216)> Public Future As String
-    End Structure
 
     ''' <summary>
     ''' Returns the folder of the running assembly with no trailing backslash. For example,
@@ -87,7 +38,7 @@ Module modUpgradeUtility2
         lngLen = Len(sPath)
 
         For X = lngLen To 1 Step -1
-            If Mid$(sPath, X, 1) = "\" Then
+            If Mid$(sPath, X, 1) = IO.Path.DirectorySeparatorChar Then
                 sPath = Mid$(sPath, 1, X - 1)
                 Exit For
             End If
@@ -224,7 +175,7 @@ Module modUpgradeUtility2
         Dim CnnTemp As OleDbConnection
         Dim sSql As String
         Dim AssetName As String = "unknown"
-        Dim strConn As String = MainConnection
+        Dim strConn As String = connDesMain
 
 
         sSql = "SELECT EquipID, Description FROM Equipment WHERE EquipID = " & CntNo & " ORDER BY Description"
@@ -268,7 +219,7 @@ Module modUpgradeUtility2
         Dim CnnTemp As OleDbConnection
         Dim sSql As String
         Dim AssetRef As String = " "
-        Dim strConn As String = MainConnection
+        Dim strConn As String = connDesMain
 
 
         sSql = "SELECT EquipID, Reference FROM Equipment WHERE EquipID = " & CntNo & " ORDER BY Description"
@@ -804,8 +755,8 @@ ConvertQuicK_Err:
     End Function
 
     ''' <summary>
-    ''' Finds the new UniqueID for an old property counter through oldID. This lookup reads
-    ''' connSrcMain, not connDesMain. Returns -1 when there is no match or the connection fails.
+    ''' Finds the new UniqueID for an old property counter through the temporary oldID column in
+    ''' the destination database. Returns -1 when there is no match or the connection fails.
     ''' </summary>
     Public Function GetNewPropertyUID(OldCntNo As Integer) As Integer
         Dim RstTemp As OleDbDataReader
@@ -816,12 +767,12 @@ ConvertQuicK_Err:
 
 
         sSql = "SELECT oldID, UniqueID, Description FROM Properties WHERE oldID = " & OldCntNo & " ORDER BY Description"
-        CnnTemp = New OleDbConnection(connSrcMain)
+        CnnTemp = New OleDbConnection(connDesMain)
         Try
             CnnTemp.Open()
         Catch excCon As Exception
             If Command() = "DevDebug" Then
-                Dim strError As String = excCon.Message & "(Open Connection)" & vbCrLf & vbCrLf & sSql & vbCrLf & vbCrLf & connSrcMain
+                Dim strError As String = excCon.Message & "(Open Connection)" & vbCrLf & vbCrLf & sSql & vbCrLf & vbCrLf & connDesMain
                 MessageBox.Show(strError, "Get New Property UID", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             CnnTemp.Close()
@@ -842,66 +793,6 @@ ConvertQuicK_Err:
         Return NewCntNo
 
     End Function
-
-    ''' <summary>
-    ''' Fills the ByRef outputs from the first Inventory row with this oldID. The strings are reset
-    ''' to "" first, but PartUID is left as the caller passed it when there is no match.
-    ''' </summary>
-    Public Sub GetPartInfo(OldCntNo As Integer, ByRef PartRef As String, ByRef PartUID As Guid, ByRef Descript As String, ByRef PartNo As String, ByRef UnitType As String)
-        Dim RstTemp As OleDbDataReader
-        Dim CmdTemp As OleDbCommand
-        Dim CnnTemp As OleDbConnection
-        Dim sSql As String
-
-        PartRef = ""
-        Descript = ""
-        PartNo = ""
-        UnitType = ""
-
-        sSql = "SELECT * FROM Inventory WHERE oldID = " & OldCntNo & " ORDER BY Description"
-        CnnTemp = New OleDbConnection(connDesMain)
-        Try
-            CnnTemp.Open()
-        Catch excCon As Exception
-            If Command() = "DevDebug" Then
-                Dim strError As String = excCon.Message & "(Open Connection)" & vbCrLf & vbCrLf & sSql & vbCrLf & vbCrLf & connDesMain
-                MessageBox.Show(strError, "Get New Part UID", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
-            CnnTemp.Close()
-            Exit Sub
-        End Try
-
-        CmdTemp = New OleDbCommand(sSql, CnnTemp)
-
-        RstTemp = CmdTemp.ExecuteReader
-        If RstTemp.HasRows Then
-            RstTemp.Read()
-            ' UniqueID is read without a null check, unlike the fields below.
-            PartUID = RstTemp.Item("UniqueID")
-            If Not IsDBNull(RstTemp.Item("Reference")) Then
-                PartRef = RstTemp.Item("Reference")
-            End If
-
-            If Not IsDBNull(RstTemp.Item("Description")) Then
-                Descript = RstTemp.Item("Description")
-            End If
-
-            If Not IsDBNull(RstTemp.Item("PartNo")) Then
-                PartNo = RstTemp.Item("PartNo")
-            End If
-
-            If Not IsDBNull(RstTemp.Item("UnitType")) Then
-                UnitType = RstTemp.Item("UnitType")
-            End If
-
-        End If
-
-
-        RstTemp.Close()
-        CnnTemp.Close()
-
-    End Sub
-
 
     ''' <summary>
     ''' Adds a temporary oldID column to each destination table so rows copied from the old database

@@ -79,6 +79,7 @@ Public Class frmMainProcedures
 
     End Sub
     Public Sub LoadandConnect(ByVal strConnect As String, ByVal moduleID As Int16, Optional ByVal DocCaption As String = "Documents Database", Optional ByVal dReadOnly As Boolean = False)
+        ModuleNo = moduleID
         RibbonControl1.ApplicationCaption = DocCaption
 
         RefreshTree()
@@ -284,6 +285,8 @@ L0:
         Dim msg As String
 
         SelectedTile = ""
+        ' Mono keeps the list position when a filter shortens the list, so the walk starts from the first row.
+        If bsDocs.Count > 0 Then bsDocs.MoveFirst()
         bsDocs.RemoveFilter()
         bsDocs.Filter = "FolderID = " & FolderNo
         TileGroup2.Items.Clear()

@@ -142,8 +142,8 @@ Partial Class frmNewDoc
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents LargeImages As System.Windows.Forms.ImageList
-    Friend WithEvents RadioGroup1 As DevExpress.XtraEditors.RadioGroup
-    Friend WithEvents txtDocName As DevExpress.XtraEditors.TextEdit
+    Public WithEvents RadioGroup1 As DevExpress.XtraEditors.RadioGroup
+    Public WithEvents txtDocName As DevExpress.XtraEditors.TextEdit
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 ''' folder and P for a document. Code throughout strips the prefix with Mid(tag, 2) to get the id,
 ''' so tags must keep this shape.
 ''' </summary>
-Module modTreeView
+Public Module modTreeView
     ''' <summary>
     ''' Shared by TreeAddSubFolder, TreeAddRootFolder and OnRowUpdated, which closes it after each
     ''' row event.
@@ -24,7 +24,7 @@ Module modTreeView
     ''' Set by InitalizeTreeView. TreeRemoveRecord connects with it, so the tree must be initialised
     ''' before any folder is removed.
     ''' </summary>
-    Dim strTreeConnect As String = ""
+    Friend strTreeConnect As String = ""
 
     ''' <summary>
     ''' Returns an open reader, or Nothing after showing a message when strSql is blank, the
@@ -417,6 +417,7 @@ ErrHand:    'Error Logging Improvement
             newFolderRecNo = TreeList.Nodes.Count + 1
             NewKey = "R" & Trim(intNewKey.ToString)
             NewLevelNode = TreeList.Nodes.Add(NewKey, strMsg, ClosedFolderImage, SelectedImage)
+            NewLevelNode.Tag = NewKey
         End If
 
     End Sub
@@ -638,15 +639,15 @@ ErrHand:    'Error Logging Improvement
         FolderAdp.SelectCommand.Parameters.AddWithValue("@FolderID", RecNo)
         FolderSet = New DataSet("DocFolders")
         FolderAdp.Fill(FolderSet, "DocFolders")
+        If FolderSet.Tables("DocFolders").Rows.Count < 1 Then Exit Sub
         FolderRow = FolderSet.Tables("DocFolders").Rows(0)
-        If FolderRow.Table.Rows.Count < 1 Then Exit Sub
         With FolderRow
             .BeginEdit()
             ' ToRoot is the marker sent by TreeMoveToRootFolder, and it makes the folder top-level
-            ' with an empty ParentID. Any other value is a parent id cut to 40 characters.
+            ' with ParentID -1, as TreeAddRootFolder writes. Any other value is a parent id cut to 40 characters.
             If Trim(NewParentID) = "ToRoot" Then
                 .Item("IsParent") = True
-                .Item("ParentID") = ""
+                .Item("ParentID") = -1
             Else
                 .Item("IsParent") = False
                 .Item("ParentID") = Trim(Mid(NewParentID, 1, 40))
@@ -791,8 +792,8 @@ ErrHand:    'Error Logging Improvement
         FolderSet = New DataSet("DocFolders")
         FolderAdp.Fill(FolderSet, "DocFolders")
 
+        If FolderSet.Tables("DocFolders").Rows.Count < 1 Then Exit Sub
         FolderRow = FolderSet.Tables("DocFolders").Rows(0)
-        If FolderRow.Table.Rows.Count < 1 Then Exit Sub
         With FolderRow
             .BeginEdit()
             .Item("Description") = strMsg
@@ -875,8 +876,9 @@ ErrHand:    'Error Logging Improvement
         If Mid(sourceNode.Tag, 1, 1) = "P" Then strType = "Doc"
         sourceRecNo = Mid(sourceNode.Tag, 2, 100)
         dn = tree.SelectedNode
-        ' The parent id is read from the destination tag before the node is moved.
-        ParentRecNo = Mid(dn.Tag, 2, 100)
+        ' The parent id is read from the destination tag before the node is moved; a drop outside any
+        ' node makes the folder top-level, as the tree shows it.
+        If dn IsNot Nothing Then ParentRecNo = Mid(dn.Tag, 2, 100) Else ParentRecNo = "ToRoot"
         ' A TreeNode can have only one parent, so it is detached before being added under the
         ' destination.
         sourceNode.Remove()
@@ -966,7 +968,7 @@ ErrHand:    'Error Logging Improvement
     Private Sub OnRowUpdated(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs)
         If e.StatementType = StatementType.Insert Then
             Dim command As OleDbCommand
-            command = New OleDbCommand("SELECT @@IDENTITY", connection)
+            command = New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection)
             e.Row("FolderID") = CInt(command.ExecuteScalar())
             e.Status = UpdateStatus.SkipCurrentRow
         End If

@@ -64,9 +64,9 @@ Public Class clsLookups
                        Optional ByVal bLookOnly As Boolean = False,
                        Optional ByVal DetailsUID As String = "") As Short
         ShowParts = 2
-        ' The connection string stays in the per-user registry under PM\Temp while the dialog is
+        ' The connection string stays in the per-user registry under MC\Temp while the dialog is
         ' open. It is deleted after the dialog closes, whatever the result.
-        SaveSetting("PM", "Temp", "Connect", strConnect)
+        SaveSetting("MC", "Temp", "Connect", strConnect)
         GetMCSet()
         ' connMain is read only after GetMCSet has run, so these two lines must stay in this
         ' order.
@@ -83,20 +83,20 @@ Public Class clsLookups
 
             If Not IsDBNull(drv("PartCnt")) Then recUID = drv("PartCnt")
             If Not IsDBNull(drv("Description")) Then recDescription = drv("Description")
-            If Not IsDBNull(drv("PartCnt")) Then recRef = drv("Reference")
+            If Not IsDBNull(drv("Reference")) Then recRef = drv("Reference")
             If Not IsDBNull(drv("Manufacturer")) Then recMaker = drv("Manufacturer")
             If Not IsDBNull(drv("PartNo")) Then recPartNo = drv("PartNo")
 
         End If
 
-        DeleteSetting("PM", "Temp", "Connect")
+        DeleteSetting("MC", "Temp", "Connect")
         frmPL.Dispose()
     End Function
     Function ShowVendors(ByVal strConnect As String,
                          Optional ByVal bReadOnly As Boolean = False,
                          Optional ByVal bLookOnly As Boolean = False) As Short
         ShowVendors = 2
-        SaveSetting("PM", "Temp", "Connect", strConnect)
+        SaveSetting("MC", "Temp", "Connect", strConnect)
         GetMCSet()
         cConnString = connMain
         Dim frmVL As New frmVendors
@@ -129,7 +129,7 @@ Public Class clsLookups
 
         End If
 
-        DeleteSetting("PM", "Temp", "Connect")
+        DeleteSetting("MC", "Temp", "Connect")
         frmVL.Dispose()
 
     End Function
@@ -137,7 +137,7 @@ Public Class clsLookups
                         ByVal dialogReadOnly As Boolean,
                         Optional ByVal LookupOnly As Boolean = False,
                         Optional ByVal DetailsUID As String = "") As Short
-        SaveSetting("PM", "Temp", "Connect", strConnect)
+        SaveSetting("MC", "Temp", "Connect", strConnect)
         GetMCSet()
         cConnString = connMain
         ShowAssets = 2
@@ -154,7 +154,7 @@ Public Class clsLookups
             ShowAssets = 1
         End If
         frmAL.Dispose()
-        DeleteSetting("PM", "Temp", "Connect")
+        DeleteSetting("MC", "Temp", "Connect")
     End Function
     Function ShowEmployees(ByVal strConnect As String,
                            Optional ByVal bReadOnly As Boolean = False,
@@ -164,7 +164,7 @@ Public Class clsLookups
         ' Unlike ShowParts and ShowVendors, cConnString here takes the caller's string directly
         ' rather than connMain.
         cConnString = strConnect
-        SaveSetting("PM", "Temp", "Connect", strConnect)
+        SaveSetting("MC", "Temp", "Connect", strConnect)
         GetMCSet()
         Dim frmEL As New frmEmployLook
         ' A non-blank DetailsUID opens that one record in details mode. A blank one opens the full
@@ -191,7 +191,7 @@ Public Class clsLookups
             If Not IsDBNull(drv("JobTitle")) Then recTitle = drv("JobTitle")
             If Not IsDBNull(drv("HireDate")) Then recHireDate = drv("HireDate")
         End If
-        DeleteSetting("PM", "Temp", "Connect")
+        DeleteSetting("MC", "Temp", "Connect")
         frmEL.Dispose()
     End Function
     Function ShowQuick(ByVal strConnect As String, _
@@ -201,7 +201,7 @@ Public Class clsLookups
                        Optional ByVal dReadOnly As Boolean = False) As Short
         ShowQuick = 2
         cConnString = strConnect
-        SaveSetting("PM", "Temp", "Connect", strConnect)
+        SaveSetting("MC", "Temp", "Connect", strConnect)
         Dim frmQL As New frmQuickLook
         ' Only the QItem column of the chosen row is returned, in qwkText.
         frmQL.LoadandConnect(QwkType, dTitle, UseUserFields, dReadOnly)
@@ -211,7 +211,7 @@ Public Class clsLookups
             If Not IsDBNull(drv("QItem")) Then qwkText = drv("QItem")
             ShowQuick = 1
         End If
-        DeleteSetting("PM", "Temp", "Connect")
+        DeleteSetting("MC", "Temp", "Connect")
         frmQL.Dispose()
     End Function
     Function ShowDateRange(Optional ByVal ShowAllDates As Boolean = True, _
@@ -272,7 +272,7 @@ Public Class clsLookups
     Function ShowAddPart(ByVal strConnect As String,
                          Optional ByVal dialogReadOnly As Boolean = False,
                          Optional ByVal LookupOnly As Boolean = False) As Short
-        SaveSetting("PM", "Temp", "Connect", strConnect)
+        SaveSetting("MC", "Temp", "Connect", strConnect)
         cConnString = strConnect
         ShowAddPart = 2
         Dim frmAP As New frmAddPart
@@ -291,7 +291,7 @@ Public Class clsLookups
             recPartUnitType = frmAP.cboPartUnitType.Text
             ShowAddPart = 1
         End If
-        DeleteSetting("PM", "Temp", "Connect")
+        DeleteSetting("MC", "Temp", "Connect")
         frmAP.Dispose()
     End Function
     ''' <summary>

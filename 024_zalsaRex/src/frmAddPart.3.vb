@@ -79,7 +79,7 @@ Partial Public Class frmAddPart
     End Sub
 
 
-    Private Sub bsParts_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bsParts_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsInventory.PositionChanged
         ShowSelected()
     End Sub
 
@@ -143,7 +143,7 @@ Partial Public Class frmAddPart
         Else
 
 
-            Dim strSQL As String = "SELECT * FROM Inventory WHERE UniqueID = ?"
+            Dim strSQL As String = "SELECT * FROM Inventory WHERE Reference = ?"
 
             ' The connection string comes from the VB registry settings under "MC", "Temp",
             ' "Connect", falling back to My.Settings when that value is absent.
@@ -166,7 +166,7 @@ Partial Public Class frmAddPart
             Dim myCommand As OleDbCommand = New OleDbCommand(strSQL, myConnection)
             ' OleDb binds parameters by position to the ? placeholders, so the name given here is
             ' not used for matching.
-            myCommand.Parameters.AddWithValue("UniqueID", IDtoCheck)
+            myCommand.Parameters.AddWithValue("Reference", IDtoCheck)
             Dim myReader As OleDbDataReader
             myReader = myCommand.ExecuteReader()
 
@@ -383,7 +383,7 @@ Partial Public Class frmAddPart
 
 #End Region
 
-    Private Sub bsParts_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs)
+    Private Sub bsParts_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsInventory.AddingNew
         AddingRecord = True
     End Sub
 
@@ -391,7 +391,7 @@ Partial Public Class frmAddPart
     ''' AddingNew sets the flag, so the new row's CurrentChanged fills defaults instead of showing
     ''' details. AddPart clears the flag first, so later moves show the selected part normally.
     ''' </summary>
-    Private Sub bsParts_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bsParts_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsInventory.CurrentChanged
         If AddingRecord = True Then
             AddPart()
         Else
@@ -465,7 +465,7 @@ Partial Public Class frmAddPart
 
         frmP.LoadandConnect(3020, "Quick Selection", False, False)
 
-        If frmP.DialogResult = Windows.Forms.DialogResult.OK Then
+        If frmP.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The combo is refilled with the same list code passed to the lookup form.
             Me.cboLocation.Text = frmP.Tag
             modLookups.FillQuickAssignCombo(cboLocation, 3020, True)
@@ -479,7 +479,7 @@ Partial Public Class frmAddPart
 
         frmP.LoadandConnect(3030, "Quick Selection", False, False)
 
-        If frmP.DialogResult = Windows.Forms.DialogResult.OK Then
+        If frmP.ShowDialog = Windows.Forms.DialogResult.OK Then
             Me.cboPartsAccount.Text = frmP.Tag
             modLookups.FillQuickAssignCombo(cboPartsAccount, 3030, True)
         End If
@@ -494,7 +494,7 @@ Partial Public Class frmAddPart
 
         frmP.LoadandConnect(3030, "Quick Selection", False, False)
 
-        If frmP.DialogResult = Windows.Forms.DialogResult.OK Then
+        If frmP.ShowDialog = Windows.Forms.DialogResult.OK Then
             Me.cboAccount.Text = frmP.Tag
             modLookups.FillQuickAssignCombo(cboAccount, 3030, True)
         End If
@@ -573,11 +573,11 @@ Partial Public Class frmAddPart
     End Sub
 
 
-    Private Sub bsCompare_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs)
+    Private Sub bsCompare_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsParts_Compare.AddingNew
         AddingCompare = True
     End Sub
 
-    Private Sub bsCompare_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bsCompare_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsParts_Compare.CurrentChanged
         If AddingCompare = True Then AddCompare()
     End Sub
 
@@ -607,12 +607,12 @@ Partial Public Class frmAddPart
 
             Dim rowview2 As DataRowView = CType(Me.bsParts_Compare.Current, DataRowView)
 
-            rowview2("CoName") = VendorName
-            rowview2("ContactCnt") = newID
+            rowview2("ContactCo") = VendorName
+            rowview2("ContactID") = newID
             ' PartCnt ties the comparison row to the part currently selected in bsInventory.
-            rowview2("PartCnt") = rowview("PartCnt")     'during AddNew will blank this out
+            rowview2("ParentID") = rowview("PartCnt")     'during AddNew will blank this out
             ' The date is stored as a short-date string in the current culture's format.
-            rowview2("Date") = FormatDateTime(Now(), DateFormat.ShortDate)
+            rowview2("ActDate") = FormatDateTime(Now(), DateFormat.ShortDate)
             Me.dateCompare.EditValue = FormatDateTime(Now(), DateFormat.ShortDate)
             Me.txtCompareVendor.Text = VendorName
             txtCompareVendor.Tag = newID

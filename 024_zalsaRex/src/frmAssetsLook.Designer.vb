@@ -949,7 +949,7 @@ Partial Class frmAssetsLook
         '
         'ckInService
         '
-        Me.ckInService.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.bsAssets, "InService", True))
+        Me.ckInService.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.bsAssets, "InService", True))
         Me.ckInService.Location = New System.Drawing.Point(318, 209)
         Me.ckInService.Name = "ckInService"
         Me.ckInService.Size = New System.Drawing.Size(104, 24)

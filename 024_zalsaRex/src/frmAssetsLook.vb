@@ -209,12 +209,12 @@ Public Class frmAssetsLook
 
     Private Sub DeleteRecord()
         Dim mydrv As DataRowView
-        Dim EquipGuid As Guid
+        Dim EquipGuid As Integer
         Dim myDesc As String
         Dim message As String
 
         mydrv = CType(bsAssets.Current, DataRowView)
-        EquipGuid = CType(mydrv("EquipID"), System.Guid)
+        EquipGuid = CType(mydrv("EquipID"), Integer)
         myDesc = CType(mydrv("Description"), String)
         message = "Do you really want to delete the selected asset?" & vbCrLf & vbCrLf & myDesc
 
@@ -316,11 +316,11 @@ Public Class frmAssetsLook
         Me.Hide()
 
     End Sub
-    Private Sub bsAssets_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs)
+    Private Sub bsAssets_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsAssets.AddingNew
         AddingRecord = True
     End Sub
 
-    Private Sub bsAssets_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bsAssets_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsAssets.PositionChanged
         Dim mydrv As DataRowView
 
         If AddingRecord Then

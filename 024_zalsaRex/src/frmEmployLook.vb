@@ -66,8 +66,8 @@ Public Class frmEmployLook
 
         Call RefreshEmployees()
 
-        ' RecID is compared as text against MechCnt.
-        bsEmployees.Filter = "MechCnt = '" & RecID & "'"
+        ' RecID is compared as text against EmployID.
+        bsEmployees.Filter = "EmployID = '" & RecID & "'"
 
         tabLookup.PageVisible = False
         dataEmployees.Visible = False
@@ -214,11 +214,11 @@ Public Class frmEmployLook
 
     End Function
 
-    Private Sub bsEmployees_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs)
+    Private Sub bsEmployees_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsEmployees.AddingNew
         AddingRecord = True
     End Sub
 
-    Private Sub bsEmployees_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bsEmployees_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsEmployees.CurrentChanged
         If AddingRecord Then Call AddEmployee()
     End Sub
 
@@ -242,7 +242,7 @@ Public Class frmEmployLook
 
     End Sub
 
-    Private Sub bsEmployees_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bsEmployees_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsEmployees.PositionChanged
         If AddingRecord = False Then
             If bsEmployees.Count > 0 Then
                 Dim iRec As DataRowView

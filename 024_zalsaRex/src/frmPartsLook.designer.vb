@@ -297,7 +297,6 @@ Partial Class frmPartsLook
         '
         Me.bsInventory.DataMember = "Inventory"
         Me.bsInventory.DataSource = Me.MCMainDataSet
-        Me.bsInventory.Sort = "Description"
         '
         'MCMainDataSet
         '

@@ -170,7 +170,7 @@ PartsError:
             Dim drv As DataRowView = bsInventory.Current
             drv("Description") = "New Item"
             drv("InStockQty") = 0
-            drv("Discontinued") = False
+            drv("Discontinue") = False
             tabControl.SelectedTabPage = tabDetails
             txtDescription.Focus()
             HasChanges = True
@@ -231,8 +231,8 @@ PartsError:
 
 
         Dim cConnectString = connMain
-        strSelectSQL = "SELECT PartCnt FROM Parts WHERE PartCnt = " & PartID.ToString
-        strDeleteSQL = "DELETE Parts WHERE PartCnt = @UniqueID_del"
+        strSelectSQL = "SELECT PartCnt FROM Inventory WHERE PartCnt = " & PartID.ToString
+        strDeleteSQL = "DELETE Inventory WHERE PartCnt = @UniqueID_del"
         ' create the data adapter and dataset to hold 
         ' a table of data
         Me.Cursor = Cursors.WaitCursor
@@ -280,11 +280,11 @@ PartsError:
     End Function
 
 
-    Private Sub bsInventory_AddingNew(ByVal sender As System.Object, ByVal e As System.ComponentModel.AddingNewEventArgs)
+    Private Sub bsInventory_AddingNew(ByVal sender As System.Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles bsInventory.AddingNew
         AddingRecord = True
     End Sub
 
-    Private Sub bsInventory_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bsInventory_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsInventory.CurrentChanged
         If AddingRecord Then AddPart()
     End Sub
 
@@ -351,7 +351,7 @@ PartsError:
 
         UniqueReference = True
 
-        strSelectCmd = "SELECT * FROM Parts WHERE PartCnt <> ? AND Reference = ? ORDER BY Description"
+        strSelectCmd = "SELECT * FROM Inventory WHERE PartCnt <> ? AND Reference = ? ORDER BY Description"
         cConnect = connMain
         ' create connection and command
         cn = New OleDbConnection(cConnect)
@@ -417,7 +417,7 @@ PartsError:
     ''' A current row exists only when Count is at least 1. A null Description leaves the previous
     ''' label text in place.
     ''' </summary>
-    Private Sub bsInventory_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub bsInventory_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsInventory.PositionChanged
         If bsInventory.Count < 1 Then
             lblCurrentRecord.Text = "No Current Record"
         Else

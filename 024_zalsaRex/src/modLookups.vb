@@ -1,7 +1,7 @@
 Imports selveZa
 Imports System.Data.OleDb
 
-Module modLookups
+Public Module modLookups
 
     Public connMain As String = ""
     Public connWork As String = ""

@@ -23,7 +23,7 @@ Public Class clsMail
 				.cboAttachments.SelectedIndex = 0
 			End If
 		End With
-		frmEmail.ShowDialog()
+		If frmEmail.ShowDialog() = Windows.Forms.DialogResult.OK Then frmReturn = 1
 		frmEmail.Dispose()
 		
 		DeleteSetting("MC", "Temp", "Connect")
@@ -39,7 +39,7 @@ Public Class clsMail
 		Call GetMCSet()
 		
 		Dim frmSend As New frmMailAccount
-		frmSend.ShowDialog()
+		If frmSend.ShowDialog() = Windows.Forms.DialogResult.OK Then frmReturn = 1
 		frmSend.Dispose()
 		
 		DeleteSetting("MC", "Temp", "Connect")
@@ -58,7 +58,7 @@ Public Class clsMail
 		Dim isValid As Boolean
 		' The UseOutlook setting loaded by GetMCSet chooses between direct sending and Outlook.
 		If sMail.UseOutlook = False Then
-			isValid = sendEMail(strTo, strSubject, strBody, strAttachments, strCC)
+			isValid = SendRelayMessage(strTo, strSubject, strBody, strAttachments, strCC)
 			If isValid = True Then
 				sendMail = 1
 			Else

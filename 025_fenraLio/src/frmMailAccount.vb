@@ -68,7 +68,7 @@ Public Class frmMailAccount
         Dim bOk As Boolean
 
         ' The test goes to the address just entered, so the account mails itself.
-        bOk = sendEMail(Trim$(Me.txtEmailAddress.Text), eSubject, "Maintenance Coordinator test email message v2.", "", "")
+        bOk = SendRelayMessage(Trim$(Me.txtEmailAddress.Text), eSubject, "Maintenance Coordinator test email message v2.", "", "")
 
         If bOk = True Then
             MessageBox.Show("Test message sent successfully", "Test message", MessageBoxButtons.OK, MessageBoxIcon.Information)

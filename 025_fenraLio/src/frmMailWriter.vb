@@ -94,6 +94,15 @@ Public Class frmMailWriter
         Call AddAttachment()
     End Sub
 
+    Private Sub btnClearAttachment_Click(sender As Object, e As EventArgs) Handles btnClearAttachment.Click
+        cboAttachments.Properties.Items.Clear()
+        cboAttachments.Text = ""
+    End Sub
+
+    Private Sub btnSubject_Click(sender As Object, e As EventArgs) Handles btnSubject.Click
+        txtSubject.Focus()
+    End Sub
+
     Private Sub btnMailTo_Click(sender As Object, e As EventArgs) Handles btnMailTo.Click
         Call AddRecipients()
     End Sub
@@ -113,13 +122,16 @@ Public Class frmMailWriter
     Private Sub btnSend_Click(sender As Object, e As EventArgs) Handles btnSend.Click
         Me.Cursor = Cursors.WaitCursor
         btnSend.Enabled = False
-        ' The account file is opened on every click, before sendEMail runs. Send stays disabled
+        ' The account file is opened on every click, before SendRelayMessage runs. Send stays disabled
         ' until the result box is dismissed, so a second click can't start another send.
         OpenMailAcctFile("Open")
 
         ' The body goes out as HTML. CC is trimmed but Mail To is passed as typed.
-        If sendEMail(txtMailTo.Text, txtSubject.Text, rtfBody.HtmlText, strAttachments(), Trim(txtCC.Text)) = True Then
+        If SendRelayMessage(txtMailTo.Text, txtSubject.Text, rtfBody.HtmlText, strAttachments(), Trim(txtCC.Text)) = True Then
             MessageBox.Show("Your message was sent successfully.", "Send Message", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' The composer closes once its message is sent, and ShowComposer returns 1.
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Hide()
         Else
             MessageBox.Show("There was an problem sending the message.", "Send Message", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If

@@ -33,11 +33,10 @@ Module modWOSupport
 	Public setPMSignLines As Short
 	Public SettingsGuid As Guid
 	''' <summary>
-	''' TaskType and TaskColor are declared without a size. They must be dimensioned to at least 12
-	''' elements before GetTaskTypes runs.
+	''' TaskType and TaskColor hold the 12 work order types (0-11) that GetTaskTypes fills.
 	''' </summary>
-	Public TaskType() As String
-	Public TaskColor() As Integer
+	Public TaskType(11) As String
+	Public TaskColor(11) As Integer
 
 	''' <summary>
 	''' Offsets are 1-based, as in Mid. A blank or all-space string returns "". An offset past the

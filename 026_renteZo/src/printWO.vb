@@ -76,6 +76,7 @@ Public Class printWO
         'This sets the work order task ID for the preview form to get when printing
         SaveSetting("MC", "Temp", "MainConnect", strMainConn)
         SaveSetting("MC", "Temp", "WOConnect", strWOConnect)
+        My.Settings.Reload()    'the settings take the connections just stored
 
         Dim strSQL As String = "SELECT * FROM WorkOrders WHERE UniqueID = " & WO_ID.ToString
         'this will get the various task types to include with the record
@@ -1427,6 +1428,7 @@ Public Class printWO
         ' check, and are not removed in this sub.
         SaveSetting("MC", "Temp", "MainConnect", strMainConn)
         SaveSetting("MC", "Temp", "WOConnect", strWOConnect)
+        My.Settings.Reload()    'the settings take the connections just stored
         If TaskID < 0 Then Exit Sub
         Dim sSQL As String = "SELECT * FROM WorkOrders WHERE UniqueID = " & TaskID.ToString
         Dim rdr As OleDb.OleDbDataReader

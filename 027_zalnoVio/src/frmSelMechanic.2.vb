@@ -147,7 +147,7 @@ Partial Public Class frmSelMechanic
 
 #Region "Navigation Steering"
 
-    Private Sub ckActiveOnly_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ckActiveOnly_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ckActiveOnly.CheckedChanged
 
         If ckActiveOnly.Checked = True Then
 
@@ -161,7 +161,7 @@ Partial Public Class frmSelMechanic
 
     End Sub
 
-    Private Sub ckFilterRow_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ckFilterRow_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ckFilterRow.CheckedChanged
 
         GridView1.OptionsView.ShowAutoFilterRow = ckFilterRow.Checked
 
@@ -183,7 +183,7 @@ Partial Public Class frmSelMechanic
 
     End Sub
 
-    Private Sub rbGridPrint_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbGridPrint_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbGridPrint.ItemClick
 
         If gridEmployees.IsPrintingAvailable = False Then
 
@@ -198,7 +198,7 @@ Partial Public Class frmSelMechanic
 
     End Sub
 
-    Private Sub rbGridReset_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbGridReset_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbGridReset.ItemClick
 
         Dim Msg As String
 
@@ -217,7 +217,7 @@ Partial Public Class frmSelMechanic
 
     End Sub
 
-    Private Sub rbGridSave_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbGridSave_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbGridSave.ItemClick
 
         ' The saved layout goes under regKey, so it applies only where that same key is read back.
         gridEmployees.MainView.SaveLayoutToRegistry(regKey)
@@ -247,7 +247,7 @@ Partial Public Class frmSelMechanic
             MCUpdateDA.DeleteCommand = MCCommandBuilder.GetDeleteCommand()
             MCUpdateDA.InsertCommand = MCCommandBuilder.GetInsertCommand()
 
-            MCUpdateDA.Update(MCMainDataSet, "Employees")
+            MCUpdateDA.Update(MainDemoDataSet, "Employees")
 
         Catch ex As Exception
 
@@ -262,7 +262,7 @@ Partial Public Class frmSelMechanic
 
 #Region "Data Navigation"
 
-    Private Sub bsEmployees_CurrentChanged1(sender As System.Object, e As System.EventArgs)
+    Private Sub bsEmployees_CurrentChanged1(sender As System.Object, e As System.EventArgs) Handles bsEmployees.CurrentChanged
 
         Dim drv As DataRowView
         Dim EmployID, FilDate As String
@@ -310,7 +310,122 @@ Partial Public Class frmSelMechanic
 
 #End Region
 
-    Private Sub lblDBPath_Click(sender As System.Object, e As System.EventArgs)
+#Region "Form Start and Edits"
+
+    ''' <summary>
+    ''' Loads the work orders and the employees (the current employee then filters the schedule)
+    ''' and the job title and crew lists, on the connections in My.Settings.
+    ''' </summary>
+    Private Sub frmSelMechanic_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+
+        MainConnect = My.Settings.MainDemoConnectionString
+        WorkConnect = My.Settings.MCWorkConnectionString
+
+        Try
+            WorkOrdersTableAdapter.Fill(MCWorkDataSet.WorkOrders)
+            taEmployees.Fill(MainDemoDataSet.Employees)
+            bsEmployees.Sort = "Name"
+        Catch ex As Exception
+            MessageBox.Show(ex.Message & vbCrLf & vbCrLf & MainConnect, "Employees Load", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+        FillQuickAssignCombo(cboJobTitle, Employ_Jobs)
+        FillQuickAssignCombo(cboCrew, Employ_Crew)
+
+    End Sub
+
+    ''' <summary>Typing in a detail box marks the employee as changed.</summary>
+    Private Sub txtName_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress, OfficePhoneTextBox.KeyPress, MobilePhoneTextBox.KeyPress, EmailTextBox.KeyPress, PayRateTextBox.KeyPress, EmgContactTextBox.KeyPress
+        HasChanges = True
+    End Sub
+
+    ''' <summary>Select returns the current employee to the caller.</summary>
+    Private Sub btnAccept_Click(sender As Object, e As System.EventArgs) Handles btnAccept.Click
+        DialogResult = Windows.Forms.DialogResult.OK
+        Hide()
+    End Sub
+
+    ''' <summary>The navigator's save button writes the edited employees to the database.</summary>
+    Private Sub dataEmployees_ButtonClick(sender As Object, e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles dataEmployees.ButtonClick
+        If e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.EndEdit Then
+            SaveChanges()
+            HasChanges = False
+        ElseIf e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.CancelEdit Then
+            HasChanges = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' True when no employee other than RecordID has this Reference. A blank reference or a failed
+    ''' open gives False.
+    ''' </summary>
+    Private Function UniqueReference(ByVal IDtoCheck As String, ByVal RecordID As Object, Optional ByVal GiveFeedback As Boolean = True) As Boolean
+
+        If Trim(IDtoCheck) = "" Then Return False
+
+        Dim sqlConn As New OleDbConnection(MainConnect)
+        Try
+            sqlConn.Open()
+        Catch ex As Exception
+            If GiveFeedback Then MessageBox.Show(ex.Message, "Check Reference", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+
+        Dim sqlComm As New OleDbCommand("SELECT EmployID FROM Employees WHERE Reference = ?", sqlConn)
+        sqlComm.Parameters.AddWithValue("@Reference", IDtoCheck)
+        Dim sqlRead As OleDbDataReader = sqlComm.ExecuteReader()
+        UniqueReference = True
+        Do While sqlRead.Read
+            If sqlRead("EmployID").ToString <> RecordID.ToString Then UniqueReference = False
+        Loop
+        sqlRead.Close()
+        sqlConn.Close()
+
+    End Function
+
+    Private Sub btnCheckReference_Click(sender As Object, e As System.EventArgs) Handles btnCheckReference.Click
+
+        If bsEmployees.Count < 1 Then Exit Sub
+        Dim drRecord As DataRowView = bsEmployees.Current
+
+        If Trim(txtReference.Text) = "" Then
+            MessageBox.Show("There is no 'Reference' entered to test against. Action aborted.", "Check Reference", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ElseIf UniqueReference(Trim(txtReference.Text), drRecord.Item("EmployID"), True) Then
+            MessageBox.Show("The 'Reference' is unique. No other matches were found.", "Check Reference", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("WARNING: The 'Reference' is NOT unique. One or more matches were found.", "WARNING", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills Reference with CleanReference of the name plus the first five-digit counter that no
+    ''' other employee uses, e.g. MARY00001.
+    ''' </summary>
+    Private Sub btnAutoReference_Click(sender As Object, e As System.EventArgs) Handles btnAutoReference.Click
+
+        If bsEmployees.Count < 1 Then Exit Sub
+        If Trim(txtReference.Text) <> "" Then
+            If MessageBox.Show("Do you want to overwrite the existing Reference with a new one?", "Replace Reference", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+        End If
+
+        HasChanges = True
+        Dim drRecord As DataRowView = bsEmployees.Current
+        Dim NameString As String = CleanReference(txtName.Text)
+        Dim Counter As Integer = 0
+        Dim NewReference As String
+        Do
+            Counter += 1
+            NewReference = NameString & Format(Counter, "00000")
+        Loop Until UniqueReference(NewReference, drRecord.Item("EmployID"), False) Or Counter > 99999
+
+        drRecord.Item("Reference") = NewReference
+
+    End Sub
+
+#End Region
+
+    Private Sub lblDBPath_Click(sender As System.Object, e As System.EventArgs) Handles lblDBPath.Click
 
         Dim msg As String
 

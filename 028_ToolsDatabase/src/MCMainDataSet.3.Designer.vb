@@ -124,27 +124,27 @@ Partial Public Class MCMainDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ChkCnt As Integer
+        Public Property UniqueID As Integer
             Get
-                Return CType(Me(Me.tableCheckout.ChkCntColumn),Integer)
+                Return CType(Me(Me.tableCheckout.UniqueIDColumn),Integer)
             End Get
             Set
-                Me(Me.tableCheckout.ChkCntColumn) = value
+                Me(Me.tableCheckout.UniqueIDColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ToolCnt As Integer
+        Public Property ToolID As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableCheckout.ToolCntColumn),Integer)
+                    Return CType(Me(Me.tableCheckout.ToolIDColumn),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ToolCnt' in table 'Checkout' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ToolID' in table 'Checkout' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableCheckout.ToolCntColumn) = value
+                Me(Me.tableCheckout.ToolIDColumn) = value
             End Set
         End Property
         
@@ -240,14 +240,14 @@ Partial Public Class MCMainDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsToolCntNull() As Boolean
-            Return Me.IsNull(Me.tableCheckout.ToolCntColumn)
+        Public Function IsToolIDNull() As Boolean
+            Return Me.IsNull(Me.tableCheckout.ToolIDColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetToolCntNull()
-            Me(Me.tableCheckout.ToolCntColumn) = Global.System.Convert.DBNull
+        Public Sub SetToolIDNull()
+            Me(Me.tableCheckout.ToolIDColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -30,9 +30,9 @@ Public Class frmInspectEdit
 
         iResult = lu.ShowQuick(ToolsData.MainConnect(), CType(Tool_Inspect, clsLookups.Quick_Type), "Tool Inspections", False, False)
 
-        ' Any nonzero result counts as a pick, and the chosen text replaces the comments instead
-        ' of being appended.
-        If iResult <> 0 Then
+        ' Only a pick (1) counts, and the chosen text replaces the comments instead of being
+        ' appended.
+        If iResult = 1 Then
             txtComments.Text = lu.qwkText
         End If
 

@@ -430,7 +430,7 @@ Partial Class frmMainTools
         '
         'colParentUID
         '
-        Me.colParentUID.FieldName = "ParentUID"
+        Me.colParentUID.FieldName = "ParentID"
         Me.colParentUID.Name = "colParentUID"
         Me.colParentUID.OptionsColumn.AllowEdit = False
         '

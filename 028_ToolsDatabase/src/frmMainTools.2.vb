@@ -20,6 +20,13 @@ Partial Public Class frmMainTools
 
     Public Sub New()
         InitializeComponent()
+        ' Mono's binding cannot show DBNull as an image: an empty picture column shows a blank
+        ' image, which is read back as DBNull.
+        Dim blank As New Bitmap(1, 1)
+        For Each b As Binding In {picBarCode.DataBindings("Image"), picTool.DataBindings("Image")}
+            AddHandler b.Format, Sub(s, e) If IsDBNull(e.Value) Then e.Value = blank
+            AddHandler b.Parse, Sub(s, e) If e.Value Is blank Then e.Value = DBNull.Value
+        Next
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

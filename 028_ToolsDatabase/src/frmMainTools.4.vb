@@ -271,8 +271,9 @@ Partial Public Class frmMainTools
 
             ' These defaults fill the required fields, and the "New Tool" text is what the row is
             ' found by after the refill.
-            bsTools.AddNew()
-            rdrv = CType(bsTools.Current, DataRowView)
+            ' The new row is the one AddNew returns, and is committed on itself (Mono's binding
+            ' source stays on the old row).
+            rdrv = CType(bsTools.AddNew(), DataRowView)
 
             rdrv("Description") = "New Tool"
             rdrv("IsAvailable") = True
@@ -285,7 +286,7 @@ Partial Public Class frmMainTools
             ' user edits it. Fill then reloads the table with that key.
             pos = bsTools.Position
             ' EndEdit commits the defaults to the DataTable so Update sends them to the database.
-            bsTools.EndEdit()
+            rdrv.EndEdit()
             taTools.Update(MCMainDataSet.Tools)
             taTools.Fill(MCMainDataSet.Tools)
 
@@ -604,9 +605,9 @@ Partial Public Class frmMainTools
         End If
         Dim qli As New clsLookups
         ' Only a return of 1 copies the chosen text into the combo and reloads the combo's list.
-        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.QT_Location, "Locations", False, False) = 1 Then
+        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.Tool_Location, "Locations", False, False) = 1 Then
             cboLocation.Text = qli.qwkText
-            FillQuickCombo(cboLocation, clsLookups.Quick_Type.QT_Location, False)
+            FillQuickCombo(cboLocation, clsLookups.Quick_Type.Tool_Location, False)
         End If
         qli = Nothing
     End Sub
@@ -617,9 +618,9 @@ Partial Public Class frmMainTools
             Exit Sub
         End If
         Dim qli As New clsLookups
-        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.QT_Class, "Classifications", False, False) = 1 Then
+        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.Tool_Class, "Classifications", False, False) = 1 Then
             cboClassification.Text = qli.qwkText
-            FillQuickCombo(cboClassification, clsLookups.Quick_Type.QT_Class, False)
+            FillQuickCombo(cboClassification, clsLookups.Quick_Type.Tool_Class, False)
         End If
         qli = Nothing
     End Sub
@@ -630,9 +631,9 @@ Partial Public Class frmMainTools
             Exit Sub
         End If
         Dim qli As New clsLookups
-        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.QT_Storage_Local, "Storage Locations", False, False) = 1 Then
+        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.Tool_Storage, "Storage Locations", False, False) = 1 Then
             cboStorageLocation.Text = qli.qwkText
-            FillQuickCombo(cboStorageLocation, clsLookups.Quick_Type.QT_Storage_Local, False)
+            FillQuickCombo(cboStorageLocation, clsLookups.Quick_Type.Tool_Storage, False)
         End If
         qli = Nothing
     End Sub
@@ -643,9 +644,9 @@ Partial Public Class frmMainTools
             Exit Sub
         End If
         Dim qli As New clsLookups
-        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.QT_Building, "Buildings", False, False) = 1 Then
+        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.Tool_Building, "Buildings", False, False) = 1 Then
             cboBuilding.Text = qli.qwkText
-            FillQuickCombo(cboBuilding, clsLookups.Quick_Type.QT_Building, False)
+            FillQuickCombo(cboBuilding, clsLookups.Quick_Type.Tool_Building, False)
         End If
         qli = Nothing
     End Sub
@@ -656,9 +657,9 @@ Partial Public Class frmMainTools
             Exit Sub
         End If
         Dim qli As New clsLookups
-        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.QT_Manufacturer, "Manufacturers", False, False) = 1 Then
+        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.Tool_Maker, "Manufacturers", False, False) = 1 Then
             cboManufacturer.Text = qli.qwkText
-            FillQuickCombo(cboManufacturer, clsLookups.Quick_Type.QT_Manufacturer, False)
+            FillQuickCombo(cboManufacturer, clsLookups.Quick_Type.Tool_Maker, False)
         End If
         qli = Nothing
     End Sub
@@ -669,9 +670,9 @@ Partial Public Class frmMainTools
             Exit Sub
         End If
         Dim qli As New clsLookups
-        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.QT_Model_No, "Models", False, False) = 1 Then
+        If qli.ShowQuick(ToolsData.MainConnect(), clsLookups.Quick_Type.Tool_Model, "Models", False, False) = 1 Then
             cboModelNo.Text = qli.qwkText
-            FillQuickCombo(cboModelNo, clsLookups.Quick_Type.QT_Model_No, False)
+            FillQuickCombo(cboModelNo, clsLookups.Quick_Type.Tool_Model, False)
         End If
         qli = Nothing
     End Sub

@@ -68,6 +68,8 @@ Partial Public Class frmMainTools
             Else
                 ckAvailable.Checked = False
             End If
+            ' Mono's binding source does not read bound editors back on EndEdit; the flag is written here.
+            rv("IsAvailable") = ckAvailable.Checked
 
             With frmToolCheckout
                 txtCheckoutName.Text = .txtName.Text
@@ -132,8 +134,9 @@ Partial Public Class frmMainTools
         Dim sDateOut As String = ""
         Dim sDateIn As String = ""
 
-        bsCheckout.AddNew()
-        Dim rv As DataRowView = bsCheckout.Current
+        ' The new row is the one AddNew returns, and is committed on itself (Mono's binding source
+        ' stays on the old row).
+        Dim rv As DataRowView = bsCheckout.AddNew()
 
 
         rv("ToolID") = ToolUid
@@ -153,7 +156,7 @@ Partial Public Class frmMainTools
             If Not Trim(.cboCondition.Text) = "" Then rv("Condition") = Mid(.cboCondition.Text, 1, 30)
             If Not Trim(.txtComments.Text) = "" Then rv("Comments") = Mid(.txtComments.Text, 1, 100)
 
-            bsCheckout.EndEdit()
+            rv.EndEdit()
             Me.taCheckout.Update(Me.MCMainDataSet.Checkout)
         End With
 
@@ -275,9 +278,9 @@ Partial Public Class frmMainTools
             Exit Sub
         End If
 
-        If IsNew Then bsToolInspect.AddNew()
-
-        Dim rv As DataRowView = bsToolInspect.Current
+        ' A new row is the one AddNew returns, and is committed on itself (Mono's binding source
+        ' stays on the old row).
+        Dim rv As DataRowView = If(IsNew, bsToolInspect.AddNew(), bsToolInspect.Current)
 
         If IsNew Then rv("ToolID") = ToolUid
 
@@ -287,7 +290,7 @@ Partial Public Class frmMainTools
         rv("Inspector") = frmInspectEdit.txtInspectedBy.Text
         rv("Comments") = frmInspectEdit.txtComments.Text
 
-        bsToolInspect.EndEdit()
+        rv.EndEdit()
         Me.taToolInspect.Update(Me.MCMainDataSet.ToolInspect)
 
     End Sub
@@ -505,7 +508,7 @@ Partial Public Class frmMainTools
 
     Private Sub rbRptCheckedOut_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptCheckedOut.ItemClick
         ' This lists every tool flagged as not available, sorted by description.
-        Dim sSQL As String = "SELECT * FROM Tools WHERE IsAvailable = 'False' ORDER BY Description"
+        Dim sSQL As String = "SELECT * FROM Tools WHERE IsAvailable = False ORDER BY Description"
         RptCheckedOutList(sSQL, "All Tools Currently Checked Out")
     End Sub
 

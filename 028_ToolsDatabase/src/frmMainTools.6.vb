@@ -59,12 +59,12 @@ Partial Public Class frmMainTools
       Dim sSql, sTitle As String
       Dim drv As DataRowView
 
-      ' Nothing prints while the checkout list is empty.
-      If bsCheckout.Count > 0 Then
+      ' Nothing prints while the inspection list is empty.
+      If bsToolInspect.Count > 0 Then
          drv = bsTools.Current
          sSql = "SELECT * FROM ToolInspect " & _
                 "WHERE ToolID = " & ToolUid.ToString & _
-                " ORDER BY Date"
+                " ORDER BY recDate"
          sTitle = drv("Description") + vbNewLine + "Inspection Log"
          RptInspections(sSql, sTitle)
       End If
@@ -666,7 +666,7 @@ Partial Public Class frmMainTools
    End Sub
 
    Private Sub rbModuleHelp_ItemClick(sender As Object, e As ItemClickEventArgs) Handles rbModuleHelp.ItemClick
-      LaunchApp(AppPath() & "\HelpFiles\Tools Database.pdf")
+      LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Tools Database.pdf"))
    End Sub
 
    Private Sub rbBrowseHelp_ItemClick(sender As Object, e As ItemClickEventArgs) Handles rbBrowseHelp.ItemClick

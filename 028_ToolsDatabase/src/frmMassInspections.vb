@@ -85,7 +85,7 @@ Public Class frmMassInspections
     End Sub
     Private Sub btnComments_Click(sender As System.Object, e As System.EventArgs) Handles btnComments.Click
         Dim lup As New zalsaRex.clsLookups
-        If lup.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.sellezoCustomQuicks, "Tool Inspections", False, False) Then
+        If lup.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Tool_Inspect, "Tool Inspections", False, False) = 1 Then
             Me.txtComments.Text = lup.qwkText
         End If
         lup = Nothing

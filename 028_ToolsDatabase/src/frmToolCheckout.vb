@@ -3,13 +3,12 @@ Imports DevExpress.XtraEditors
 Public Class frmToolCheckout
 
     Private Sub btnSelectEmployee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectEmployee.Click
-        If frmEmployLookup.ShowDialog = Windows.Forms.DialogResult.OK Then
-            txtName.Tag = frmEmployLookup.Tag      'employee id reference
-            txtName.Text = frmEmployLookup.btnAccept.Tag   'name of employeee
-            txtReference.Text = frmEmployLookup.btnCancel.Tag  'id number of employee
+        Dim lu As New zalsaRex.clsLookups
+        If lu.ShowEmployees(ToolsData.MainConnect(), True, True, "") = 1 Then
+            txtName.Tag = lu.recUID      'employee id reference
+            txtName.Text = lu.recName   'name of employeee
+            txtReference.Text = lu.recRef  'id number of employee
         End If
-        ' Read the tags before this; the next Select then builds a fresh default lookup.
-        frmEmployLookup.Dispose()
     End Sub
 
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click

@@ -178,11 +178,11 @@ Module modToolReports
         ' showPreview wins over qwkPrint. qwkPrint only matters when showPreview is False, and if
         ' both are False the document goes to the printer action.
         If showPreview Then
-            PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         ElseIf qwkPrint Then
-            PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.qckPrt, "")
+            PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
         Else
-            PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Printr, "")
+            PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
         End If
         PreviewForm = Nothing
 
@@ -211,7 +211,7 @@ Module modToolReports
         PntInfoRow(table, 9, "Asset Number", "Asset", rdr)
         PntInfoRow(table, 10, "Manufacturer", "Manufacturer", rdr)
         PntInfoRow(table, 11, "Model", "Model", rdr)
-        PntInfoRow(table, 12, "Purchased Price", "Building", rdr)
+        PntInfoRow(table, 12, "Purchased Price", "Cost", rdr)
         rndrInfoRow(table, 13, " ", " ")
 
         Area.Children.Add(ptext)
@@ -328,7 +328,7 @@ Module modToolReports
         doc.Body.Children.Add(Area)
 
         Dim PreviewForm = New DALTATOPreview.daltatoPreview
-        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         PreviewForm = Nothing
 
         ' The reader stays open until the preview call returns.
@@ -414,7 +414,7 @@ Module modToolReports
         doc.Body.Children.Add(Area)
 
         Dim PreviewForm = New DALTATOPreview.daltatoPreview
-        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         PreviewForm = Nothing
 
         rdr.Close()
@@ -498,7 +498,7 @@ Module modToolReports
         doc.Body.Children.Add(Area)
 
         Dim PreviewForm = New DALTATOPreview.daltatoPreview
-        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         PreviewForm = Nothing
 
         rdr.Close()
@@ -574,7 +574,7 @@ Module modToolReports
         doc.Body.Children.Add(Area)
 
         Dim PreviewForm = New DALTATOPreview.daltatoPreview
-        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         PreviewForm = Nothing
 
         rdr.Close()
@@ -628,7 +628,7 @@ Module modToolReports
             arDOT = ""
             arDVS = ""
 
-            If Not IsDBNull(rdr("Date")) Then arCel = FormatDateTime(rdr("Date"), DateFormat.ShortDate)
+            If Not IsDBNull(rdr("recDate")) Then arCel = FormatDateTime(rdr("recDate"), DateFormat.ShortDate)
             If Not IsDBNull(rdr("Inspector")) Then arRef = rdr("Inspector")
             If Not IsDBNull(rdr("Comments")) Then arSer = rdr("Comments")
 
@@ -642,7 +642,7 @@ Module modToolReports
         doc.Body.Children.Add(Area)
 
         Dim PreviewForm = New DALTATOPreview.daltatoPreview
-        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        PreviewForm.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         PreviewForm = Nothing
 
         rdr.Close()

@@ -68,3 +68,19 @@ Namespace My
         End Sub
     End Class
 End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.zalsaRex.My.MySettings
+            Get
+                Return Global.zalsaRex.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Module modDBFunctions
+Public Module modDBFunctions
     ''' <summary>
     ''' adText, adVarWChar and adLongVarWChar share one value, and adInteger shares one with
     ''' adBigInt, so strType cannot tell them apart.

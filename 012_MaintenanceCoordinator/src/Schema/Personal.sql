@@ -1,0 +1,1 @@
+-- Personal.mdb: the tables and columns the parts use, in Jet DDL, before the updates of evlaTia run

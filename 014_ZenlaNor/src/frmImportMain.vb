@@ -1,0 +1,3 @@
+Public Class frmImportMain
+
+End Class

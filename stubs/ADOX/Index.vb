@@ -1,0 +1,10 @@
+' Stand-in for ADOX.Index: an index description (kept until appended to a table's Indexes).
+Namespace ADOX
+
+    Public Class Index
+        Public Property Name As String
+        Public Property PrimaryKey As Boolean
+        Public Property Unique As Boolean
+    End Class
+
+End Namespace

@@ -1,0 +1,10 @@
+' Stands in for DevExpress.Spreadsheet.IWorkbook: the document of a spreadsheet control.
+Namespace DevExpress.Spreadsheet
+
+    Public Interface IWorkbook
+        ReadOnly Property Worksheets As List(Of Worksheet)
+        Sub SaveDocument(fileName As String, format As DocumentFormat)
+        Sub SaveDocument(stream As IO.Stream, format As DocumentFormat)
+    End Interface
+
+End Namespace

@@ -1,0 +1,11 @@
+' Stand-in for DevExpress.Utils.AppearanceOptions: the Use... switches of an appearance.
+Namespace DevExpress.Utils
+    Public Class AppearanceOptions
+        Public Property UseFont As Boolean
+        Public Property UseForeColor As Boolean
+        Public Property UseBackColor As Boolean
+        Public Property UseBorderColor As Boolean
+        Public Property UseTextOptions As Boolean
+        Public Property UseImage As Boolean
+    End Class
+End Namespace

@@ -1,0 +1,104 @@
+' Stand-in for DevExpress.XtraCharts.ChartControl: keeps its series and draws the first one as simple bars or a pie with labels.
+Namespace DevExpress.XtraCharts
+    Public Class ChartControl
+        Inherits System.Windows.Forms.Control
+        Implements System.ComponentModel.ISupportInitialize
+        Private Shared ReadOnly Palette As System.Drawing.Color() = {System.Drawing.Color.SteelBlue, System.Drawing.Color.Orange, System.Drawing.Color.IndianRed, System.Drawing.Color.SeaGreen, System.Drawing.Color.MediumPurple, System.Drawing.Color.Goldenrod, System.Drawing.Color.Teal, System.Drawing.Color.Sienna}
+        Public Sub New()
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+            BackColor = System.Drawing.Color.White
+            Size = New System.Drawing.Size(300, 200)
+        End Sub
+        Public ReadOnly Property Series As New SeriesList(Me)
+        Public ReadOnly Property Titles As New List(Of Object)
+        Public Property AppearanceName As String = ""
+        Public Property PaletteName As String = ""
+        Public Property PaletteBaseColorNumber As Integer
+        Public Property Diagram As Object
+        Public Property Legend As Object
+        Public Property SeriesTemplate As Object
+        Public Property DataSource As Object
+        Public Property BorderOptions As Object
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+        Public Sub RefreshData()
+            Invalidate()
+        End Sub
+        ''' <summary>Draws the chart into an image file of the given format.</summary>
+        Public Sub ExportToImage(fileName As String, format As System.Drawing.Imaging.ImageFormat)
+            Dim w = Math.Max(Width, 400), h = Math.Max(Height, 300)
+            Using bmp As New System.Drawing.Bitmap(w, h)
+                Using g = System.Drawing.Graphics.FromImage(bmp)
+                    g.Clear(System.Drawing.Color.White)
+                    Draw(g, New System.Drawing.Rectangle(0, 0, w, h))
+                End Using
+                bmp.Save(fileName, format)
+            End Using
+        End Sub
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Draw(e.Graphics, ClientRectangle)
+        End Sub
+        Private Sub Draw(g As System.Drawing.Graphics, area As System.Drawing.Rectangle)
+            Dim s = Series.FirstOrDefault(Function(x) x.Visible AndAlso x.Points.Count > 0)
+            If s Is Nothing Then Return
+            g.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.AntiAlias
+            Dim pts = s.Points.ToList()
+            Using f As New System.Drawing.Font("Tahoma", 8)
+                If s.ViewType = ViewType.Pie OrElse s.ViewType = ViewType.Pie3D OrElse s.ViewType = ViewType.Doughnut OrElse s.ViewType = ViewType.Doughnut3D Then
+                    Dim total = pts.Sum(Function(p) Math.Max(0, p.Value))
+                    Dim legendH = pts.Count * 14 + 4
+                    Dim d = Math.Max(10, Math.Min(area.Width, area.Height - legendH) - 10)
+                    Dim pie As New System.Drawing.Rectangle(area.X + (area.Width - d) \ 2, area.Y + 4, d, d)
+                    Dim start As Single = -90
+                    For i = 0 To pts.Count - 1
+                        Dim sweep = If(total > 0, CSng(360 * Math.Max(0, pts(i).Value) / total), 0)
+                        Using b As New System.Drawing.SolidBrush(Palette(i Mod Palette.Length))
+                            If sweep > 0 Then g.FillPie(b, pie, start, sweep)
+                            g.FillRectangle(b, area.X + 4, pie.Bottom + 4 + i * 14, 10, 10)
+                        End Using
+                        g.DrawString(pts(i).Argument & ": " & pts(i).Value.ToString(), f, System.Drawing.Brushes.Black, area.X + 18, pie.Bottom + 2 + i * 14)
+                        start += sweep
+                    Next
+                Else
+                    Dim max = Math.Max(1.0, pts.Max(Function(p) p.Value))
+                    Dim bottom = area.Bottom - 18
+                    Dim slot = Math.Max(4, (area.Width - 8) \ Math.Max(1, pts.Count))
+                    For i = 0 To pts.Count - 1
+                        Dim h = CInt((bottom - area.Y - 16) * Math.Max(0, pts(i).Value) / max)
+                        Dim r As New System.Drawing.Rectangle(area.X + 4 + i * slot + slot \ 6, bottom - h, Math.Max(2, slot * 2 \ 3), h)
+                        Using b As New System.Drawing.SolidBrush(Palette(i Mod Palette.Length))
+                            g.FillRectangle(b, r)
+                        End Using
+                        g.DrawString(pts(i).Value.ToString(), f, System.Drawing.Brushes.Black, r.X, r.Y - 13)
+                        g.DrawString(pts(i).Argument, f, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(area.X + 4 + i * slot, bottom + 2, slot, 16))
+                    Next
+                    g.DrawLine(System.Drawing.Pens.Gray, area.X + 2, bottom, area.Right - 2, bottom)
+                End If
+            End Using
+        End Sub
+    End Class
+    ''' <summary>The series of a chart; changes redraw it.</summary>
+    Public Class SeriesList
+        Inherits System.Collections.ObjectModel.Collection(Of Series)
+        Private ReadOnly _chart As ChartControl
+        Public Sub New(chart As ChartControl)
+            _chart = chart
+        End Sub
+        Public Sub AddRange(items As Series())
+            For Each s In items
+                Add(s)
+            Next
+        End Sub
+        Protected Overrides Sub InsertItem(index As Integer, item As Series)
+            MyBase.InsertItem(index, item)
+            _chart.Invalidate()
+        End Sub
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            _chart.Invalidate()
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,16 @@
+' Stand-in for DevExpress.XtraEditors.Controls.ImageComboBoxItem: one item of an image combo box (caption, value, image index).
+Namespace DevExpress.XtraEditors.Controls
+    Public Class ImageComboBoxItem
+        Public Sub New(description As String, value As Object, imageIndex As Integer)
+            Me.Description = description
+            Me.Value = value
+            Me.ImageIndex = imageIndex
+        End Sub
+        Public Property Description As String
+        Public Property Value As Object
+        Public Property ImageIndex As Integer
+        Public Overrides Function ToString() As String
+            Return Description
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,7 @@
+' Stand-in for the DevExpress.XtraEditors.Repository enums that the callers name.
+Namespace DevExpress.XtraEditors.Repository
+    Public Enum ScrollThumbStyle
+        Rectangle
+        ArrowDownRight
+    End Enum
+End Namespace

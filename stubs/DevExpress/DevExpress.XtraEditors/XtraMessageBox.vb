@@ -1,0 +1,32 @@
+' Stand-in for DevExpress.XtraEditors.XtraMessageBox: hands on to the WinForms MessageBox.
+Namespace DevExpress.XtraEditors
+    Public NotInheritable Class XtraMessageBox
+        Public Shared Function Show(text As String) As DialogResult
+            Return MessageBox.Show(text)
+        End Function
+        Public Shared Function Show(text As String, caption As String) As DialogResult
+            Return MessageBox.Show(text, caption)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(text, caption, buttons)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
+            Return MessageBox.Show(owner, text)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
+            Return MessageBox.Show(owner, text, caption)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons, icon)
+        End Function
+    End Class
+End Namespace

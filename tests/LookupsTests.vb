@@ -1,0 +1,321 @@
+Imports System.Data.OleDb
+Imports System.IO
+Imports System.Reflection
+Imports NUnit.Framework
+Imports zalsaRex
+
+Namespace Tests
+
+    ''' <summary>
+    ''' The pickers of the lookups library (024 zalsaRex), called through clsLookups the way the
+    ''' module programs call them, on a fresh MCMain database in a temp working folder.
+    ''' </summary>
+    <TestFixture, Apartment(Threading.ApartmentState.STA)>
+    Public Class LookupsPickers
+
+        Private WorkDir As String
+        Private OldDir As String
+        Private Conn As String
+
+        <SetUp>
+        Public Sub MakeDatabase()
+            OldDir = Environment.CurrentDirectory
+            WorkDir = Path.Combine(Path.GetTempPath(), "lookups-" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(WorkDir)
+            Environment.CurrentDirectory = WorkDir
+            Dim db As String = Path.Combine(WorkDir, "MCMain.mdb")
+            Using boxes As New Driver("", Nothing)
+                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, "MCMain"), "MCMain schema " & boxes.ToString())
+            End Using
+            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+            ' The library takes its connections from the suite settings once, while connMain is blank.
+            modLookups.connMain = Conn
+            modLookups.GetMCSet()
+        End Sub
+
+        <TearDown>
+        Public Sub LeaveWorkFolder()
+            If Driver.Running IsNot Nothing Then Driver.Running.Dispose()
+            Environment.CurrentDirectory = OldDir
+            Try
+                Directory.Delete(WorkDir, True)
+            Catch
+            End Try
+        End Sub
+
+        Private Sub Exec(ByVal sql As String, ParamArray values() As Object)
+            Using cn As New OleDbConnection(Conn)
+                cn.Open()
+                Dim cmd As New OleDbCommand(sql, cn)
+                For Each v As Object In values
+                    cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, v)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Sub
+
+        ''' <summary>A Friend control or component of a library form.</summary>
+        Private Shared Function Part(ByVal frm As Form, ByVal name As String) As Object
+            Return frm.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm)
+        End Function
+
+        ''' <summary>Moves a form's binding source to the row whose column holds value.</summary>
+        Private Shared Sub GoTo_(ByVal frm As Form, ByVal bs As String, ByVal column As String, ByVal value As Object)
+            Dim b As BindingSource = Part(frm, bs)
+            b.RemoveFilter()
+            b.Position = b.Find(column, value)
+        End Sub
+
+        ''' <summary>
+        ''' Acts on the library dialog named formName once it shows, as the user would. Any other
+        ''' box that shows (an error message) is noted and closed, so a fault never hangs the run.
+        ''' </summary>
+        Private Class Driver
+            Implements IDisposable
+            Private WithEvents Tick As New Timer With {.Interval = 100}
+            Private ReadOnly FormName As String
+            Private ReadOnly Act As Action(Of Form)
+            Private Done As Boolean
+            Public ReadOnly Troubles As New List(Of String)
+            Public Shared Running As Driver
+
+            Public Sub New(ByVal formName As String, ByVal act As Action(Of Form))
+                Me.FormName = formName
+                Me.Act = act
+                Running = Me
+                Tick.Start()
+            End Sub
+
+            Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not f.Visible Then Continue For
+                    If f.GetType().Name = FormName AndAlso Not Done Then
+                        Done = True
+                        Try
+                            Act(f)
+                        Catch ex As Exception
+                            Troubles.Add(ex.ToString())
+                        End Try
+                        If f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                            Troubles.Add(FormName & " left open")
+                            f.DialogResult = DialogResult.Cancel
+                        End If
+                    ElseIf f.Modal Then
+                        Troubles.Add(f.GetType().Name & ": " & f.Text & " " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                        f.DialogResult = DialogResult.Cancel
+                    End If
+                Next
+            End Sub
+
+            Public Overrides Function ToString() As String
+                Return String.Join(vbLf, Troubles)
+            End Function
+
+            Public Sub Dispose() Implements IDisposable.Dispose
+                If Troubles.Count > 0 Then Console.WriteLine(ToString())
+                Tick.Stop()
+                Tick.Dispose()
+            End Sub
+        End Class
+
+        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
+            DirectCast(Part(frm, name), Button).PerformClick()
+        End Sub
+
+        <Test>
+        Public Sub LookupsQuickPicksValueOfItsList()
+            Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Shelf A", 3020)
+            Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Shelf B", 3020)
+            Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Other list", 3030)
+            Dim lk As New clsLookups
+            Dim seen As New List(Of String)
+            Dim registry As String = ""
+            Dim drv As New Driver("frmQuickLook",
+                Sub(f)
+                    Dim bs As BindingSource = Part(f, "bsQuickAssign")
+                    For Each r As DataRowView In bs.List
+                        seen.Add(r("QItem"))
+                    Next
+                    registry = GetSetting("MC", "Temp", "Connect", "")
+                    GoTo_(f, "bsQuickAssign", "QItem", "Shelf B")
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowQuick(Conn, clsLookups.Quick_Type.Parts_Location, "Locations")
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual("Shelf A|Shelf B", String.Join("|", seen))
+            Assert.AreEqual("Shelf B", lk.qwkText)
+            ' The forms read the caller's connection under MC\Temp while the dialog is open.
+            Assert.AreEqual(Conn, registry)
+        End Sub
+
+        <Test>
+        Public Sub LookupsQuickAddsValueToItsList()
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmQuickLook",
+                Sub(f)
+                    DirectCast(Part(f, "txtNewItem"), TextBox).Text = "Loading Dock"
+                    Click(f, "btnAdd")
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowQuick(Conn, clsLookups.Quick_Type.Gen_Location, "Locations")
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual("Loading Dock", lk.qwkText)
+            Dim dt As New DataTable
+            Dim da As New OleDbDataAdapter("SELECT QItem FROM QuickAssign WHERE ItemType = 10", Conn)
+            da.Fill(dt)
+            Assert.AreEqual(1, dt.Rows.Count)
+            Assert.AreEqual("Loading Dock", dt.Rows(0)("QItem"))
+        End Sub
+
+        <Test>
+        Public Sub LookupsPicksEmployee()
+            Exec("INSERT INTO Employees (Name, Reference, Crew, OfficePhone, Inactive) VALUES (?, ?, ?, ?, 0)", "Ann Able", "ABLE", "Day", "555-0101")
+            Exec("INSERT INTO Employees (Name, Reference, Crew, OfficePhone, Inactive) VALUES (?, ?, ?, ?, 0)", "Bob Baker", "BAKE", "Night", "555-0102")
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmEmployLook",
+                Sub(f)
+                    GoTo_(f, "bsEmployees", "Name", "Bob Baker")
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowEmployees(Conn, False, True)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual("Bob Baker", lk.recName)
+            Assert.AreEqual("BAKE", lk.recRef)
+            Assert.AreEqual("Night", lk.recCrew)
+            Assert.Greater(lk.recUID, 0)
+        End Sub
+
+        <Test>
+        Public Sub LookupsPicksAsset()
+            Exec("INSERT INTO Equipment (Description, Reference, Manufacturer, ModelNo, InService) VALUES (?, ?, ?, ?, ?)", "Boiler", "BOIL1", "Acme", "B-200", True)
+            Exec("INSERT INTO Equipment (Description, Reference, Manufacturer, ModelNo, InService) VALUES (?, ?, ?, ?, ?)", "Chiller", "CHIL1", "Cool Co", "C-9", True)
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmAssetsLook",
+                Sub(f)
+                    GoTo_(f, "bsAssets", "Description", "Chiller")
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowAssets(Conn, True, True)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual("Chiller", lk.recDescription)
+            Assert.AreEqual("CHIL1", lk.recRef)
+            Assert.AreEqual("C-9", lk.recModel)
+        End Sub
+
+        <Test>
+        Public Sub LookupsPicksPartWithoutReference()
+            Exec("INSERT INTO Inventory (Description, PartNo, Manufacturer, Discontinue) VALUES (?, ?, ?, ?)", "Belt", "BT-1", "Gates", False)
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmPartsLook",
+                Sub(f)
+                    GoTo_(f, "bsInventory", "Description", "Belt")
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowParts(Conn, True, True)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual("Belt", lk.recDescription)
+            Assert.AreEqual("BT-1", lk.recPartNo)
+            ' A part with no Reference leaves recRef as it was.
+            Assert.AreEqual("", lk.recRef)
+            Assert.Greater(lk.recUID, 0)
+        End Sub
+
+        <Test>
+        Public Sub LookupsAddPartPicksPartForOrder()
+            Exec("INSERT INTO Inventory (Description, PartNo, Manufacturer, Reorder, UnitType, Discontinue) VALUES (?, ?, ?, ?, ?, ?)", "Filter", "F-10", "Brand", 4, "Each", False)
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmAddPart",
+                Sub(f)
+                    GoTo_(f, "bsInventory", "PartNo", "F-10")
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowAddPart(Conn)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.Greater(lk.recUID, 0)
+            Assert.AreEqual(4, lk.recPartQty)
+            Assert.AreEqual("Each", lk.recPartUnitType)
+        End Sub
+
+        <Test>
+        Public Sub LookupsPicksVendor()
+            Exec("INSERT INTO Contacts (Company, ContactName, Address1, City, State, Zip) VALUES (?, ?, ?, ?, ?, ?)", "Ace Supply", "Al", "1 Elm St", "Dayton", "OH", "45402")
+            Exec("INSERT INTO Contacts (Company, ContactName) VALUES (?, ?)", "Best Parts", "Bea")
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmVendors",
+                Sub(f)
+                    GoTo_(f, "bsContacts", "Company", "Ace Supply")
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowVendors(Conn, True, True)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual("Ace Supply", lk.recCompany)
+            Assert.AreEqual("Al", lk.recName)
+            Assert.AreEqual("1 Elm St" & vbCrLf & "Dayton, OH 45402" & vbCrLf, lk.recAddress)
+            Assert.Greater(lk.recUID, 0)
+        End Sub
+
+        <Test>
+        Public Sub LookupsPicksDateRange()
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmDateRange",
+                Sub(f)
+                    CallByName(Part(f, "dateStart"), "EditValue", CallType.Let, New Date(2026, 3, 1))
+                    CallByName(Part(f, "dateEnd"), "EditValue", CallType.Let, New Date(2026, 3, 31))
+                    DirectCast(Part(f, "btnAccept"), Button).PerformClick()
+                End Sub)
+            Dim rc As Short = lk.ShowDateRange(False)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual(New Date(2026, 3, 1), lk.DRStart)
+            Assert.AreEqual(New Date(2026, 3, 31), lk.DREnd)
+        End Sub
+
+        <Test>
+        Public Sub LookupsPicksDate()
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmSelectDate",
+                Sub(f)
+                    DirectCast(Part(f, "MonthCalendar1"), MonthCalendar).SetDate(New Date(2026, 5, 20))
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowSelDate(FormatDateTime(New Date(2026, 5, 1), DateFormat.ShortDate), "Due Date")
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual(New Date(2026, 5, 20), lk.DateSelected)
+        End Sub
+
+        <Test>
+        Public Sub LookupsPicksState()
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmStates",
+                Sub(f)
+                    Dim lst As ListBox = Part(f, "lstStates")
+                    lst.SelectedItem = lst.Items.Cast(Of String)().First(Function(x) x.StartsWith("OH "))
+                    Click(f, "btnAccept")
+                End Sub)
+            Dim rc As Short = lk.ShowStates()
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(1, rc)
+            Assert.AreEqual("OH", lk.recState)
+        End Sub
+
+    End Class
+
+End Namespace

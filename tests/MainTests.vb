@@ -1,0 +1,245 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports System.Data.OleDb
+
+Namespace Tests
+
+    ''' <summary>
+    ''' Handles the modal windows a program shows while a test drives it: a handler gets first go at
+    ''' each new one (True when it dealt with it); the others are closed with OK. Captions are kept.
+    ''' </summary>
+    Friend Class MainDialogs
+        Implements IDisposable
+        Private WithEvents Tick As New System.Windows.Forms.Timer With {.Interval = 100}
+        Private ReadOnly Handler As Func(Of Form, Boolean)
+        Private ReadOnly Seen As New HashSet(Of Form)
+        Public ReadOnly Captions As New List(Of String)
+
+        Public Sub New(ByVal handler As Func(Of Form, Boolean))
+            Me.Handler = handler
+            Tick.Start()
+        End Sub
+
+        Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If f.Modal AndAlso f.Visible AndAlso Seen.Add(f) Then
+                    Captions.Add(f.Text)
+                    Dim frm As Form = f
+                    ' run after this tick, so a window the handler opens gets its own tick
+                    f.BeginInvoke(New MethodInvoker(Sub()
+                                                        If Handler Is Nothing OrElse Not Handler(frm) Then frm.DialogResult = DialogResult.OK
+                                                    End Sub))
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Tick.Stop()
+            Tick.Dispose()
+        End Sub
+
+        ''' <summary>A fresh working folder (the data root is a flat name in it under Mono).</summary>
+        Public Shared Function NewWorkFolder(ByVal prefix As String) As String
+            Dim d As String = Path.Combine(Path.GetTempPath(), prefix & "-" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(d)
+            Environment.CurrentDirectory = d
+            Return d
+        End Function
+
+        ''' <summary>A control or component of a form (Friend to its program).</summary>
+        Public Shared Function Part(ByVal frm As Object, ByVal name As String) As Object
+            Return frm.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm)
+        End Function
+
+        Private Shared ReadOnly MC As Assembly = GetType(Maintenance_Coordinator.frmTileMenu1).Assembly
+
+        ''' <summary>Calls a member of one of the main program's modules (they are Friend to it).</summary>
+        Public Shared Function Call_(ByVal moduleName As String, ByVal name As String, ParamArray args() As Object) As Object
+            Return MC.GetType("Maintenance_Coordinator." & moduleName).GetMethod(name, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(Nothing, args)
+        End Function
+
+        ''' <summary>Reads a field of one of the main program's modules.</summary>
+        Public Shared Function Field(ByVal moduleName As String, ByVal name As String) As Object
+            Return MC.GetType("Maintenance_Coordinator." & moduleName).GetField(name, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing)
+        End Function
+
+        Public Shared Sub SetField(ByVal moduleName As String, ByVal name As String, ByVal value As Object)
+            MC.GetType("Maintenance_Coordinator." & moduleName).GetField(name, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(Nothing, value)
+        End Sub
+
+        ''' <summary>Lets queued window messages run for a while.</summary>
+        Public Shared Sub Pump(ByVal ms As Integer)
+            Dim until = DateTime.Now.AddMilliseconds(ms)
+            While DateTime.Now < until
+                Application.DoEvents()
+                Thread.Sleep(20)
+            End While
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' The main program 012: start to the tile menu in demo mode, module launch, login, password,
+    ''' main settings, through its own start code, forms and handlers.
+    ''' </summary>
+    <TestFixture, Apartment(ApartmentState.STA)>
+    Public Class MainTests
+        Private Const Conn As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Maintenance Coordinator ACC\MCMain.mdb"
+
+        ''' <summary>Starts the program's own way (MainStart) and picks the standard demo in frmDemo.</summary>
+        Private Function StartInStandardDemo() As List(Of String)
+            MainDialogs.NewWorkFolder("main")
+            ' a new start in a new folder reads (and first writes) that folder's settings file
+            MainDialogs.SetField("modGenModules", "connMain", "")
+            Using d As New MainDialogs(Function(f)
+                                           If f.Name = "frmDemo" Then
+                                               CType(MainDialogs.Part(f, "btnStandard"), Control).Select()
+                                               CType(MainDialogs.Part(f, "btnStandard"), Button).PerformClick()
+                                               Return True
+                                           End If
+                                           Return False
+                                       End Function)
+                MainDialogs.Call_("modMCStartup", "MainStart")
+                Return d.Captions
+            End Using
+        End Function
+
+        Private Function ShowMenu() As Maintenance_Coordinator.frmTileMenu1
+            Dim menu As New Maintenance_Coordinator.frmTileMenu1()
+            menu.Show()
+            MainDialogs.Pump(300)
+            Return menu
+        End Function
+
+        <Test>
+        Public Sub StartsToTheTileMenuInStandardDemo()
+            Dim captions = StartInStandardDemo()
+            Assert.AreEqual({"Open Settings", "Demo Version"}, captions.ToArray())
+            Assert.AreEqual("YYYYYYYNNNNNNNNNNNN", CType(MainDialogs.Field("modDemoSecurity", "ActFile"), Object).ModKey1)
+            Dim menu = ShowMenu()
+            Try
+                Dim tiles = CType(MainDialogs.Part(menu, "TileGroup2"), DevExpress.XtraEditors.TileGroup).Items
+                Assert.AreEqual({"Maintenance Scheduler", "Work Requests", "Inventory Management", "Assets Management", "Purchasing and Receiving", "Contacts and Vendors", "Personal Manager", "Exit"}, tiles.Select(Function(t) t.Text).ToArray())
+                Assert.AreEqual("MCMain.mdb | " & MainDialogs.Field("modMCStartup", "UserName"), CType(MainDialogs.Part(menu, "lblDBName"), DevExpress.XtraBars.BarStaticItem).Caption)
+            Finally
+                menu.Dispose()
+            End Try
+        End Sub
+
+        <Test>
+        Public Sub ModuleItemStartsItsProgramWithTheUserIdOnlyWhenPurchased()
+            StartInStandardDemo()
+            ' Scheduler is not in this tree: a stand-in program beside the main program records its arguments.
+            Dim program As String = Path.Combine(Path.GetDirectoryName(GetType(Maintenance_Coordinator.frmTileMenu1).Assembly.Location), "Scheduler.exe")
+            Dim record As String = Path.Combine(Environment.CurrentDirectory, "args.txt")
+            File.WriteAllText(program, "#!/bin/sh" & vbLf & "echo ""$@"" > '" & record & "'" & vbLf)
+            Process.Start("chmod", "+x """ & program & """").WaitForExit()
+            Dim menu = ShowMenu()
+            Try
+                Using d As New MainDialogs(Nothing)
+                    CType(MainDialogs.Part(menu, "mnuSafetyMgr"), DevExpress.XtraBars.BarItem).PerformClick()
+                    Assert.AreEqual({"Run Module"}, d.Captions.ToArray())
+                    CType(MainDialogs.Part(menu, "mnuScheduler"), DevExpress.XtraBars.BarItem).PerformClick()
+                    For i = 1 To 50
+                        If File.Exists(record) Then Exit For
+                        MainDialogs.Pump(100)
+                    Next
+                End Using
+                Assert.AreEqual("05496|" & MainDialogs.Field("modDemoSecurity", "strUserUid"), File.ReadAllText(record).Trim())
+            Finally
+                For Each f In Application.OpenForms.OfType(Of Maintenance_Coordinator.frmRunModule)().ToList()
+                    f.Close()
+                Next
+                menu.Dispose()
+                File.Delete(program)
+            End Try
+        End Sub
+
+        <Test>
+        Public Sub LoginWithUserAndPasswordSetsTheUsersRights()
+            StartInStandardDemo()
+            Dim levels As String = StrDup(20, "1") & StrDup(100, "0")
+            Dim id As Integer = SelveZaTests.AddUser(Conn, MainDialogs.Call_("modDemoSecurity", "DScramble", "MECHANIC"), MainDialogs.Call_("modDemoSecurity", "DScramble", "SECRET"), levels, 2)
+            Dim login As New Maintenance_Coordinator.frmLogin()
+            login.Show()
+            CType(MainDialogs.Part(login, "txtUsername"), TextBox).Text = "mechanic"
+            CType(MainDialogs.Part(login, "txtPassword"), TextBox).Text = "secret"
+            CType(MainDialogs.Part(login, "OK"), Button).PerformClick()
+            Assert.AreEqual(id.ToString(), MainDialogs.Field("modDemoSecurity", "strUserUid"))
+            Assert.AreEqual(levels, MainDialogs.Field("modDemoSecurity", "UserRights"))
+        End Sub
+
+        <Test>
+        Public Sub ChangePasswordStoresTheNewPassword()
+            StartInStandardDemo()
+            Dim id As Integer = SelveZaTests.AddUser(Conn, MainDialogs.Call_("modDemoSecurity", "DScramble", "MECHANIC"), MainDialogs.Call_("modDemoSecurity", "DScramble", "OLD"), StrDup(120, "0"), 2)
+            Dim f As New Maintenance_Coordinator.frmChangePassword()
+            f.Show()
+            Try
+                CType(MainDialogs.Part(f, "txtUserName"), Control).Text = "mechanic"
+                CType(MainDialogs.Part(f, "txtOldPassword"), Control).Text = "old"
+                CType(MainDialogs.Part(f, "txtNewPassword"), Control).Text = "new"
+                CType(MainDialogs.Part(f, "txtConfirmPassword"), Control).Text = "new"
+                Using d As New MainDialogs(Nothing)
+                    CType(MainDialogs.Part(f, "btnSelect"), Button).PerformClick()
+                End Using
+            Finally
+                f.Dispose()
+            End Try
+            Using cn As New OleDbConnection(Conn)
+                cn.Open()
+                Dim cmd As New OleDbCommand("SELECT UPassword FROM Users WHERE UserID = ?", cn)
+                cmd.Parameters.AddWithValue("@UserID", id)
+                Assert.AreEqual(MainDialogs.Call_("modDemoSecurity", "DScramble", "NEW"), cmd.ExecuteScalar())
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub MainSettingsAreCreatedAndSaved()
+            StartInStandardDemo()
+            Dim f As New Maintenance_Coordinator.frmMainSettings()
+            Using d As New MainDialogs(Nothing)
+                f.Show()
+                MainDialogs.Pump(200)
+                Dim company = CType(MainDialogs.Part(f, "txtCoName"), Control)
+                Assert.AreEqual("ABC Maintenance Co", company.Text, String.Join(",", d.Captions))
+                company.Focus()
+                company.Text = "Northwind Plant"
+                CType(MainDialogs.Part(f, "btnOK"), Control).Focus()
+                CType(MainDialogs.Part(f, "btnOK"), Button).PerformClick()
+                f.Dispose()
+                Using cn As New OleDbConnection(Conn)
+                    cn.Open()
+                    Dim r = New OleDbCommand("SELECT Company, FaxNo FROM MainSettings", cn).ExecuteReader()
+                    Assert.IsTrue(r.Read())
+                    Assert.AreEqual("Northwind Plant", r("Company"))
+                    Assert.AreEqual("555-010-0101", r("FaxNo"))
+                    Assert.IsFalse(r.Read())
+                End Using
+                Assert.AreEqual(0, d.Captions.Count, String.Join(",", d.Captions))
+            End Using
+        End Sub
+        <Test>
+        Public Sub DashboardChartCountsTheOpenWorkOrders()
+            StartInStandardDemo()
+            Using cn As New OleDbConnection(Conn.Replace("MCMain", "MCWork"))
+                cn.Open()
+                ' defined, in progress, late, pending, and one closed (status 9) that is not counted
+                For Each wo In {New Object() {0, 5}, New Object() {3, 5}, New Object() {7, -2}, New Object() {7, 5}, New Object() {9, 5}}
+                    Dim cmd As New OleDbCommand("INSERT INTO WorkOrders (StartDate, EndDate, Status) VALUES (?, ?, ?)", cn)
+                    cmd.Parameters.AddWithValue("@StartDate", Today.AddDays(-3))
+                    cmd.Parameters.AddWithValue("@EndDate", Today.AddDays(CInt(wo(1))))
+                    cmd.Parameters.AddWithValue("@Status", CInt(wo(0)))
+                    cmd.ExecuteNonQuery()
+                Next
+            End Using
+            Dim menu = ShowMenu()
+            Try
+                Dim chart = CType(MainDialogs.Part(menu, "grpOpenWOs"), Control).Controls.OfType(Of DevExpress.XtraCharts.ChartControl)().Single()
+                Assert.AreEqual({"Defined:1", "Pending:1", "Late:1", "In Progress:1"}, chart.Series(0).Points.Select(Function(p) p.Argument & ":" & p.Value).ToArray())
+            Finally
+                menu.Dispose()
+            End Try
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,130 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Data.OleDb
+
+Namespace Tests
+
+    ''' <summary>
+    ''' Settings file, connections dialog and rights of 008 selveZa, through clsModules as the programs call it.
+    ''' </summary>
+    <TestFixture, Apartment(ApartmentState.STA)>
+    Public Class SelveZaTests
+
+        Private Const DefaultMain As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Maintenance Coordinator ACC\MCMain.mdb"
+
+        ''' <summary>A fresh working folder holding the default settings file and databases (the first-run box answered).</summary>
+        Friend Shared Function NewDataFolder() As clsModulesSetup
+            MainDialogs.NewWorkFolder("selveza")
+            Using d As New MainDialogs(Nothing)
+                Dim m As New selveZa.clsModules
+                m.GetConnections("")
+                Return New clsModulesSetup With {.Modules = m, .Captions = d.Captions.ToList()}
+            End Using
+        End Function
+
+        Friend Class clsModulesSetup
+            Public Modules As selveZa.clsModules
+            Public Captions As List(Of String)
+        End Class
+
+        <Test>
+        Public Sub ConnectionsAreReadAtStartWithDefaultsOnFirstRun()
+            Dim first = NewDataFolder()
+            Assert.AreEqual(DefaultMain, first.Modules.getMaindb)
+            Assert.AreEqual({"Open Settings"}, first.Captions.ToArray())
+            ' stored scrambled, read back unscrambled by the next start without a message
+            Dim raw As String = File.ReadAllText("C:\Maintenance Coordinator ACC\Mcset.set")
+            Assert.IsTrue(raw.Contains(selveZa.sScramble(DefaultMain)))
+            Using d As New MainDialogs(Nothing)
+                Dim m As New selveZa.clsModules
+                Assert.AreEqual(1, m.GetConnections(""))
+                Assert.AreEqual(DefaultMain.Replace("MCMain", "BellaVel"), m.getSafety)
+                Assert.AreEqual(0, d.Captions.Count)
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub ConnectionsEditedInTheDialogAreSavedAndReadBack()
+            NewDataFolder()
+            Dim edited As String = selveZa.CreateConnection("C:\Maintenance Coordinator ACC\Other.mdb")
+            Using d As New MainDialogs(Function(f)
+                                           If TypeOf f Is selveZa.frmConnections Then
+                                               CType(MainDialogs.Part(f, "txtMainDB"), Control).Text = edited
+                                               CType(MainDialogs.Part(f, "btnAccept"), Button).PerformClick()
+                                               Return True
+                                           End If
+                                           Return False
+                                       End Function)
+                Assert.AreEqual(1, New selveZa.clsModules().ShowConnections(False, ""))
+                Assert.Contains("Changes Made", d.Captions)
+            End Using
+            Dim m As New selveZa.clsModules
+            m.GetConnections("")
+            Assert.AreEqual(edited, m.getMaindb)
+            Assert.AreEqual(DefaultMain.Replace("MCMain", "MCWork"), m.getWOdb)
+        End Sub
+
+        ''' <summary>Adds a user to the main database after the schema updates the programs apply at start.</summary>
+        Friend Shared Function AddUser(ByVal conn As String, ByVal name As String, ByVal password As String, ByVal levels As String, ByVal level As Short) As Integer
+            Dim u As New evlaTia.clsUpdate
+            u.ApplyUpdate(conn, conn.Replace("MCMain", "MCWork"), conn.Replace("MCMain", "ZalroZa"), False, conn.Replace("MCMain", "IxreRix"))
+            Using cn As New OleDbConnection(conn)
+                cn.Open()
+                Dim cmd As New OleDbCommand("INSERT INTO Users (UserName, UPassword, SLevels, ULevel) VALUES (?, ?, ?, ?)", cn)
+                cmd.Parameters.AddWithValue("@UserName", name)
+                cmd.Parameters.AddWithValue("@UPassword", password)
+                cmd.Parameters.AddWithValue("@SLevels", levels)
+                cmd.Parameters.AddWithValue("@ULevel", level)
+                cmd.ExecuteNonQuery()
+                Dim id As New OleDbCommand("SELECT UserID FROM Users WHERE UserName = ?", cn)
+                id.Parameters.AddWithValue("@UserName", name)
+                Return CInt(id.ExecuteScalar())
+            End Using
+        End Function
+
+        <Test>
+        Public Sub ModuleRightsAreReadFromTheUsersLevels()
+            NewDataFolder()
+            ' Inventory is module 3: its 20 rights start at character 60
+            Dim levels As String = StrDup(59, "0") & "01101000000000000000" & StrDup(40, "0")
+            Dim id As Integer = AddUser(DefaultMain, "CLERK", "X", levels, 2)
+            Assert.AreEqual("01101000000000000000", New selveZa.clsModules().GetModuleRights(id.ToString(), selveZa.clsModules.ModuleNo.Inventory, ""))
+        End Sub
+
+        <Test>
+        Public Sub AdministratorLevelGivesAllRights()
+            NewDataFolder()
+            Dim id As Integer = AddUser(DefaultMain, "BOSS", "X", StrDup(120, "N"), 1)
+            Dim m As New selveZa.clsModules
+            Assert.AreEqual(StrDup(20, "Y"), m.GetUserRights(id.ToString(), DefaultMain, 3))
+            Assert.IsTrue(m.isSystemAdmin)
+        End Sub
+
+        <Test>
+        Public Sub PasswordSwitchIsReadFromMainSettings()
+            NewDataFolder()
+            Using cn As New OleDbConnection(DefaultMain)
+                cn.Open()
+                Dim cmd As New OleDbCommand("INSERT INTO MainSettings (Company, PWOn) VALUES (?, ?)", cn)
+                cmd.Parameters.AddWithValue("@Company", "ABC")
+                cmd.Parameters.AddWithValue("@PWOn", True)
+                cmd.ExecuteNonQuery()
+            End Using
+            Assert.IsTrue(New selveZa.clsModules().IsPasswordOn(""))
+        End Sub
+        <Test>
+        Public Sub PartsMovementIsLogged()
+            NewDataFolder()
+            Using d As New MainDialogs(Nothing)
+                Assert.IsTrue(New selveZa.clsModules().PartsMovement(DefaultMain, 42, "Issued", 3, "CLERK", "4100", ""))
+                Assert.AreEqual(0, d.Captions.Count)
+            End Using
+            Using cn As New OleDbConnection(DefaultMain)
+                cn.Open()
+                Dim r = New OleDbCommand("SELECT PartCnt, Qty, ActivityType, UserName, Account FROM Parts_Move", cn).ExecuteReader()
+                Assert.IsTrue(r.Read())
+                Assert.AreEqual({"42", "3", "Issued", "CLERK", "4100"}, Enumerable.Range(0, 5).Select(Function(i) r(i).ToString()).ToArray())
+            End Using
+        End Sub
+    End Class
+End Namespace

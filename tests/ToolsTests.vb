@@ -1,0 +1,504 @@
+Imports System.Data.OleDb
+Imports System.IO
+Imports System.Reflection
+Imports NUnit.Framework
+Imports Tools_Database
+
+Namespace Tests
+
+    ''' <summary>
+    ''' The Tools program (028): its main screen as ToolsDatabase.exe opens it, on a fresh MCMain
+    ''' database (with the start-up updates) in a temp working folder, worked by a timer as a user
+    ''' would through its ribbon, buttons and dialogs.
+    ''' </summary>
+    <TestFixture, Apartment(Threading.ApartmentState.STA)>
+    Public Class ToolsScreen
+
+        Private WorkDir As String
+        Private OldDir As String
+        Private OldConn As String
+        Private Conn As String
+
+        <SetUp>
+        Public Sub MakeDatabase()
+            OldDir = Environment.CurrentDirectory
+            WorkDir = Path.Combine(Path.GetTempPath(), "tools-" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(WorkDir)
+            Environment.CurrentDirectory = WorkDir
+            Dim c As New Dictionary(Of String, String)
+            For Each name As String In {"MCMain", "MCWork", "ZalroZa", "IxreRix"}
+                Dim db As String = Path.Combine(WorkDir, name & ".mdb")
+                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
+                c(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+            Next
+            Conn = c("MCMain")
+            Dim u As New evlaTia.clsUpdate
+            u.ApplyUpdate(Conn, c("MCWork"), c("ZalroZa"), False, c("IxreRix"))
+            ' As a fresh ToolsDatabase.exe after GetMCSet: the settings' main database.
+            OldConn = zalsaRex.modLookups.connMain
+            zalsaRex.modLookups.connMain = Conn
+        End Sub
+
+        <TearDown>
+        Public Sub LeaveWorkFolder()
+            zalsaRex.modLookups.connMain = OldConn
+            Environment.CurrentDirectory = OldDir
+            Try
+                Directory.Delete(WorkDir, True)
+            Catch
+            End Try
+        End Sub
+
+        Private Function Query(ByVal sql As String) As DataTable
+            Dim dt As New DataTable
+            Using da As New OleDbDataAdapter(sql, Conn)
+                da.Fill(dt)
+            End Using
+            Return dt
+        End Function
+
+        Private Function Exec(ByVal sql As String, ParamArray values() As Object) As Integer
+            Using cn As New OleDbConnection(Conn)
+                cn.Open()
+                Dim cmd As New OleDbCommand(sql, cn)
+                For Each v In values
+                    cmd.Parameters.AddWithValue("@p", v)
+                Next
+                cmd.ExecuteNonQuery()
+                Return CInt(New OleDbCommand("SELECT @@IDENTITY", cn).ExecuteScalar())
+            End Using
+        End Function
+
+        Private Function AddTool(ByVal description As String, Optional ByVal reference As String = "") As Integer
+            Return Exec("INSERT INTO Tools (Description, Reference, IsAvailable, Cost) VALUES (?, ?, True, 12.5)", description, reference)
+        End Function
+
+        Private Shared Function Part(ByVal frm As Form, ByVal name As String) As Object
+            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(frm)
+            Return frm.GetType().GetField(name, flags).GetValue(frm)
+        End Function
+
+        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
+            Dim p As Object = Part(frm, name)
+            If TypeOf p Is Button Then DirectCast(p, Button).PerformClick() Else DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
+        End Sub
+
+        ''' <summary>Moves the binding source to the row whose column holds the value.</summary>
+        Private Shared Sub GoTo_(ByVal frm As Form, ByVal bs As String, ByVal column As String, ByVal value As Object)
+            Dim b As BindingSource = Part(frm, bs)
+            b.Position = b.Find(column, value)
+        End Sub
+
+        ''' <summary>Opens the Details tab, and the layout tab of that name below it.</summary>
+        Private Shared Sub Details(ByVal frm As Form, Optional ByVal group As String = "groupCheckout")
+            DirectCast(Part(frm, "tabControl"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = Part(frm, "tabDetails")
+            DirectCast(Part(frm, "TabbedControlGroup1"), DevExpress.XtraLayout.TabbedControlGroup).SelectedTabPage = Part(frm, group)
+        End Sub
+
+        Private Shared Function Current(ByVal frm As Form, ByVal bs As String) As DataRowView
+            Return DirectCast(DirectCast(Part(frm, bs), BindingSource).Current, DataRowView)
+        End Function
+
+        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+        End Function
+
+        ''' <summary>What a box says: Mono's message box draws its text, kept in msgbox_text.</summary>
+        Private Shared Function Says(ByVal f As Form) As String
+            Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+            If fi IsNot Nothing Then Return f.Text & " " & CStr(fi.GetValue(f))
+            Return f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text))
+        End Function
+
+        Private Shared Function Yes() As Action(Of Form)
+            Return Sub(f) f.DialogResult = DialogResult.Yes
+        End Function
+
+        ''' <summary>
+        ''' Runs the steps in turn: each waits for a visible window of its type name and acts on it
+        ''' (posted, so a dialog it opens runs its own loop). A modal window no step names is noted
+        ''' and closed; after the last step, a failed step or nine seconds, the first window closes.
+        ''' </summary>
+        Private Class Driver
+            Implements IDisposable
+            Private WithEvents Tick As New Timer With {.Interval = 150}
+            Private ReadOnly Steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
+            Private NextStep As Integer
+            Private Busy As Boolean
+            Private First As Form
+            Private Waited As Integer
+            Public ReadOnly Troubles As New List(Of String)
+
+            Public Sub [On](ByVal key As String, ByVal act As Action(Of Form))
+                Steps.Add(New KeyValuePair(Of String, Action(Of Form))(key, act))
+                Tick.Start()
+            End Sub
+
+            Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
+                If Busy Then Return
+                Waited += 1
+                If NextStep < Steps.Count AndAlso Waited > 60 Then
+                    Troubles.Add("never showed: " & Steps(NextStep).Key)
+                    NextStep = Steps.Count
+                End If
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not f.Visible Then Continue For
+                    Dim name As String = f.GetType().Name
+                    If NextStep < Steps.Count AndAlso name = Steps(NextStep).Key Then
+                        If First Is Nothing Then First = f
+                        Dim act As Action(Of Form) = Steps(NextStep).Value
+                        NextStep += 1
+                        Waited = 0
+                        Busy = True
+                        f.BeginInvoke(New MethodInvoker(Sub()
+                                                            Busy = False
+                                                            Try
+                                                                act(f)
+                                                            Catch ex As Exception
+                                                                Troubles.Add(ex.ToString())
+                                                                NextStep = Steps.Count
+                                                            End Try
+                                                        End Sub))
+                        Return
+                    ElseIf f.Modal AndAlso f IsNot First AndAlso Not Steps.Any(Function(s) name = s.Key) Then
+                        Troubles.Add(name & ": " & Says(f))
+                        f.DialogResult = DialogResult.Cancel
+                    End If
+                Next
+                If NextStep >= Steps.Count AndAlso First IsNot Nothing AndAlso First.Visible Then First.DialogResult = DialogResult.Cancel
+            End Sub
+
+            Public Overrides Function ToString() As String
+                Return String.Join(vbLf, Troubles)
+            End Function
+
+            Public Sub Dispose() Implements IDisposable.Dispose
+                Tick.Stop()
+                Tick.Dispose()
+            End Sub
+        End Class
+
+        ''' <summary>Opens the main screen modally while the driver works it.</summary>
+        Private Shared Sub Run(ByVal drv As Driver)
+            Using f As New frmMainTools
+                f.ShowDialog()
+            End Using
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+        End Sub
+
+        Private Const Main As String = "frmMainTools"
+
+        <Test>
+        Public Sub ToolsLoadAddEditAndSave()
+            AddTool("Pipe wrench")
+            Dim loaded As Integer = -1
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f)
+                loaded = DirectCast(Part(f, "bsTools"), BindingSource).Count
+                Click(f, "rbDBAddNew")
+            End Sub)
+            drv.On("MessageBoxForm", Yes())
+            Dim before As String = ""
+            drv.On(Main, Sub(f)
+                before = Current(f, "bsTools")("Description") & "@" & DirectCast(Part(f, "bsTools"), BindingSource).Position
+
+                Current(f, "bsTools")("Description") = "Torque wrench"
+                Click(f, "rbSaveChanges")
+            End Sub)
+            Run(drv)
+            Assert.AreEqual(1, loaded)
+            Assert.AreEqual("New Tool@0", before)
+            Dim tools As DataTable = Query("SELECT Description, IsAvailable, UserTitle1 FROM Tools ORDER BY Description")
+            Assert.AreEqual("Pipe wrench|Torque wrench", String.Join("|", tools.Rows.Cast(Of DataRow).Select(Function(r) r("Description"))))
+            Assert.IsTrue(CBool(tools.Rows(1)("IsAvailable")))
+            Assert.AreEqual("User Field 1", tools.Rows(1)("UserTitle1"))
+        End Sub
+        <Test>
+        Public Sub ToolsDeleteRemovesToolAndItsHistory()
+            Dim saw As Integer = AddTool("Saw")
+            AddTool("Pipe wrench")
+            Exec("INSERT INTO Checkout (ToolID, EmployName) VALUES (?, ?)", saw, "Ann Lee")
+            Exec("INSERT INTO ToolInspect (ToolID, Inspector) VALUES (?, ?)", saw, "Bob")
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f)
+                GoTo_(f, "bsTools", "Description", "Saw")
+                Click(f, "rbDBDelete")
+            End Sub)
+            drv.On("MessageBoxForm", Yes())
+            drv.On(Main, Sub(f) Click(f, "rbDBPostChanges"))
+            Run(drv)
+            Assert.AreEqual("Pipe wrench", Query("SELECT Description FROM Tools").Rows.Cast(Of DataRow).Single()(0))
+            Assert.AreEqual(0, Query("SELECT * FROM Checkout").Rows.Count)
+            Assert.AreEqual(0, Query("SELECT * FROM ToolInspect").Rows.Count)
+        End Sub
+
+        <Test>
+        Public Sub ToolsAutoReferenceTakesNextFreeNumber()
+            AddTool("Torque wrench", "TORQ00001")
+            AddTool("Torque set")
+            Dim made As String = ""
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f)
+                GoTo_(f, "bsTools", "Description", "Torque set")
+                Details(f)
+                Click(f, "btnAutoReference")
+                made = DirectCast(Part(f, "txtReference"), Control).Text
+            End Sub)
+            Run(drv)
+            Assert.AreEqual("TORQ00002", made)
+        End Sub
+
+        <Test>
+        Public Sub ToolsQuickListFillsAndPicksLocation()
+            AddTool("Saw")
+            Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Bay 3", 9002)
+            Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Model X", 9012)
+            Dim listed As String = ""
+            Dim picked As String = ""
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f)
+                listed = String.Join("|", DirectCast(Part(f, "cboLocation"), DevExpress.XtraEditors.ComboBoxEdit).Properties.Items.Cast(Of Object))
+                Details(f)
+                Click(f, "btnLocation")
+            End Sub)
+            drv.On("frmQuickLook", Sub(f)
+                GoTo_(f, "bsQuickAssign", "QItem", "Bay 3")
+                Click(f, "btnAccept")
+            End Sub)
+            drv.On(Main, Sub(f) picked = DirectCast(Part(f, "cboLocation"), Control).Text)
+            Run(drv)
+            Assert.AreEqual("Bay 3", listed)
+            Assert.AreEqual("Bay 3", picked)
+        End Sub
+
+        <Test>
+        Public Sub ToolsCheckOutAndInKeepsHistory()
+            AddTool("Pipe wrench")
+            Exec("INSERT INTO Employees (Name, Reference) VALUES (?, ?)", "Ann Lee", "E-7")
+            Dim outState As String = ""
+            Dim history As Integer = -1
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f)
+                Details(f)
+                Click(f, "btnCheckout")
+            End Sub)
+            drv.On("frmToolCheckout", Sub(f) Click(f, "btnSelectEmployee"))
+            drv.On("frmEmployLook", Sub(f)
+                GoTo_(f, "bsEmployees", "Name", "Ann Lee")
+                Click(f, "btnAccept")
+            End Sub)
+            drv.On("frmToolCheckout", Sub(f)
+                DirectCast(Part(f, "DueDate"), DevExpress.XtraEditors.DateEdit).EditValue = Today.AddDays(7)
+                Click(f, "btnAccept")
+            End Sub)
+            drv.On(Main, Sub(f)
+                Click(f, "rbSaveChanges")
+            End Sub)
+            drv.On(Main, Sub(f)
+                Dim t As DataRow = Query("SELECT IsAvailable, EmployName, EmployRef FROM Tools").Rows(0)
+                outState = t(0).ToString & "|" & t(1).ToString & "|" & t(2).ToString
+                Click(f, "btnCheckout")
+            End Sub)
+            drv.On("frmToolCheckout", Sub(f)
+                DirectCast(Part(f, "cboCondition"), Control).Text = "Good"
+                Click(f, "btnAccept")
+            End Sub)
+            drv.On(Main, Sub(f)
+                Click(f, "rbSaveChanges")
+                history = DirectCast(Part(f, "bsCheckout"), BindingSource).Count
+            End Sub)
+            Run(drv)
+            Assert.AreEqual("False|Ann Lee|E-7", outState)
+            Assert.AreEqual(1, history)
+            Dim back As DataRow = Query("SELECT ToolID, EmployName, Condition, DateOut, DateIn FROM Checkout").Rows.Cast(Of DataRow).Single()
+            Assert.AreEqual(1, CInt(back("ToolID")))
+            Assert.AreEqual("Ann Lee", back("EmployName"))
+            Assert.AreEqual("Good", back("Condition"))
+            Assert.AreEqual(Today, CDate(back("DateIn")).Date)
+            Assert.IsTrue(CBool(Query("SELECT IsAvailable FROM Tools").Rows(0)(0)))
+        End Sub
+
+        <Test>
+        Public Sub ToolsHistoryEditAndDeleteRange()
+            Dim saw As Integer = AddTool("Saw")
+            Exec("INSERT INTO Checkout (ToolID, EmployName, DateOut, DateIn) VALUES (?, ?, ?, ?)", saw, "Ann Lee", Today.AddDays(-3), Today.AddDays(-2))
+            Exec("INSERT INTO Checkout (ToolID, EmployName, DateOut, DateIn) VALUES (?, ?, ?, ?)", saw, "Bob Ray", Today.AddDays(-40), Today.AddDays(-30))
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f)
+                GoTo_(f, "bsCheckout", "EmployName", "Ann Lee")
+                Click(f, "rbHistoryEdit")
+            End Sub)
+            drv.On("frmToolCheckout", Sub(f)
+                DirectCast(Part(f, "txtComments"), Control).Text = "Blade dull"
+                Click(f, "btnAccept")
+            End Sub)
+            drv.On(Main, Sub(f)
+                Click(f, "rbSaveChanges")
+                Click(f, "rbHistoryDeleteRange")
+            End Sub)
+            drv.On("frmDateRange", Sub(f)
+                DirectCast(Part(f, "dateStart"), DevExpress.XtraEditors.DateEdit).EditValue = Today.AddDays(-45)
+                DirectCast(Part(f, "dateEnd"), DevExpress.XtraEditors.DateEdit).EditValue = Today.AddDays(-20)
+                Click(f, "btnAccept")
+            End Sub)
+            drv.On("MessageBoxForm", Yes())
+            Run(drv)
+            Dim left As DataRow = Query("SELECT EmployName, Comments FROM Checkout").Rows.Cast(Of DataRow).Single()
+            Assert.AreEqual("Ann Lee", left("EmployName"))
+            Assert.AreEqual("Blade dull", left("Comments"))
+        End Sub
+
+        <Test>
+        Public Sub ToolsInspectionAddedAndLogPrinted()
+            AddTool("Saw")
+            Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Sharpened", 9940)
+            Dim log As String = ""
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f) Click(f, "rbInspectAdd"))
+            drv.On("frmInspectEdit", Sub(f)
+                DirectCast(Part(f, "txtInspectedBy"), Control).Text = "Bob Ray"
+                DirectCast(Part(f, "txtComments"), Control).Text = "Teeth checked"
+                Click(f, "btnComments")
+            End Sub)
+            drv.On("frmQuickLook", Sub(f) Click(f, "btnCancel"))
+            drv.On("frmInspectEdit", Sub(f) Click(f, "btnAccept"))
+            drv.On(Main, Sub(f) Click(f, "rbPrintInspectLog"))
+            drv.On("frmPrintPreview", Sub(f)
+                log = f.Controls(0).Text
+                f.Close()
+            End Sub)
+            Run(drv)
+            Dim insp As DataRow = Query("SELECT ToolID, recDate, Inspector, Comments FROM ToolInspect").Rows.Cast(Of DataRow).Single()
+            Assert.AreEqual("Bob Ray", insp("Inspector"))
+            ' Cancelling the comment list keeps what was typed.
+            Assert.AreEqual("Teeth checked", insp("Comments"))
+            Assert.AreEqual(Today, CDate(insp("recDate")).Date)
+            StringAssert.Contains("Teeth checked", log)
+        End Sub
+
+        <Test>
+        Public Sub ToolsMassInspectionOfSelectedTools()
+            AddTool("Saw")
+            AddTool("Drill")
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f) Click(f, "rbMassInspect"))
+            drv.On("frmMassInspections", Sub(f)
+                Click(f, "rbSelectAll")
+                DirectCast(Part(f, "dateInspection"), DevExpress.XtraEditors.DateEdit).EditValue = Today
+                DirectCast(Part(f, "txtInspectedBy"), Control).Text = "Bob Ray"
+                DirectCast(Part(f, "txtComments"), Control).Text = "Annual"
+                Click(f, "btnAccept")
+                Click(f, "rbClose")
+            End Sub)
+            Run(drv)
+            Dim rows As DataTable = Query("SELECT ToolID, Inspector, Comments FROM ToolInspect ORDER BY ToolID")
+            Assert.AreEqual("1 Bob Ray Annual|2 Bob Ray Annual", String.Join("|", rows.Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & " " & r(1).ToString & " " & r(2).ToString)))
+        End Sub
+
+        <Test>
+        Public Sub ToolsNotesSavedWithTool()
+            AddTool("Saw")
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f) Click(f, "rbToolNotes"))
+            drv.On("frmRichEditor", Sub(f)
+                DirectCast(Part(f, "RichEdit"), Control).Text = "Keep oiled"
+                Click(f, "rbSaveClose")
+            End Sub)
+            drv.On(Main, Sub(f) Click(f, "rbSaveChanges"))
+            Run(drv)
+            StringAssert.Contains("Keep oiled", CStr(Query("SELECT Notes FROM Tools").Rows(0)(0)))
+        End Sub
+
+        <Test>
+        Public Sub ToolsFiltersAndFind()
+            Dim pipe As Integer = AddTool("Pipe wrench", "PIPE00001")
+            AddTool("Saw", "SAW00001")
+            Exec("UPDATE Tools SET IsAvailable = False WHERE ToolID = ?", pipe)
+            Dim counts As New List(Of Integer)
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f)
+                Dim bs As BindingSource = Part(f, "bsTools")
+                Click(f, "rbFilterCheckedOut")
+                counts.Add(bs.Count)
+                Click(f, "rbFilterAll")
+                counts.Add(bs.Count)
+                DirectCast(Part(f, "txtBarcodeFind"), Control).Text = "SAW"
+                counts.Add(bs.Count)
+            End Sub)
+            Run(drv)
+            Assert.AreEqual("1 2 1", String.Join(" ", counts))
+        End Sub
+
+        <Test>
+        Public Sub ToolsBarcodeFromReference()
+            AddTool("Saw", "SAW00001")
+            Dim text As String = ""
+            Dim img As Image = Nothing
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f)
+                Details(f, "LayoutControlGroup3")
+                Click(f, "btnInsertReference")
+                Click(f, "btnBarcodeDesigner")
+            End Sub)
+            drv.On("frmBarcodeDesigner", Sub(f) Click(f, "btnOK"))
+            drv.On(Main, Sub(f)
+                text = DirectCast(Part(f, "txtBarcodeText"), Control).Text
+                img = DirectCast(Part(f, "picBarCode"), PictureBox).Image
+            End Sub)
+            Run(drv)
+            Assert.AreEqual("SAW00001", text)
+            Assert.IsNotNull(img)
+            Assert.Greater(img.Width, 60)
+        End Sub
+
+        <Test>
+        Public Sub ToolsReportsCheckedOutAndDetailSheet()
+            Dim pipe As Integer = AddTool("Pipe wrench")
+            AddTool("Saw")
+            Exec("UPDATE Tools SET IsAvailable = False, Building = ? WHERE ToolID = ?", "North", pipe)
+            Dim listed As String = ""
+            Dim sheet As String = ""
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f) Click(f, "rbRptCheckedOut"))
+            drv.On("frmPrintPreview", Sub(f)
+                listed = f.Controls(0).Text
+                f.Close()
+            End Sub)
+            drv.On(Main, Sub(f)
+                GoTo_(f, "bsTools", "Description", "Pipe wrench")
+                Click(f, "rbPrintPreview")
+            End Sub)
+            drv.On("frmPrintPreview", Sub(f)
+                sheet = f.Controls(0).Text
+                f.Close()
+            End Sub)
+            Run(drv)
+            StringAssert.Contains("Pipe wrench", listed)
+            StringAssert.DoesNotContain("Saw", listed)
+            StringAssert.Contains("12.5", sheet)
+            StringAssert.Contains("North", sheet)
+        End Sub
+
+        <Test>
+        Public Sub ToolsGridLayoutResetAndHelp()
+            AddTool("Saw")
+            Dim help As String = ""
+            Dim drv As New Driver()
+            drv.On(Main, Sub(f) Click(f, "rbGridReset"))
+            drv.On("MessageBoxForm", Yes())
+            drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+            drv.On(Main, Sub(f) Click(f, "rbModuleHelp"))
+            drv.On("MessageBoxForm", Sub(f)
+                help = Says(f)
+                f.DialogResult = DialogResult.OK
+            End Sub)
+            Run(drv)
+            Assert.AreEqual("RESET", GetSetting("Maintenance Coordinator", "Tools", "MainGrid", ""))
+            SaveSetting("Maintenance Coordinator", "Tools", "MainGrid", "RELOAD")
+            StringAssert.Contains(Path.Combine("HelpFiles", "Tools Database.pdf"), help)
+        End Sub
+    End Class
+End Namespace
