@@ -119,7 +119,7 @@ L0:
 		Dim TblName As String = "Benefits"
 		Dim strConn As String = MainConnect()
 		Dim strSelect As String = "SELECT EmployID FROM Benefits " & "WHERE EmployID = " & ParentUid.ToString
-		Dim strDelete As String = "DELETE Benefits WHERE ParentID = @ParentID_del"
+		Dim strDelete As String = "DELETE Benefits WHERE EmployID = @ParentID_del"
 		Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(strSelect, strConn)
 		Dim dt As DataTable = New DataTable(TblName)
 		da.Fill(dt)
@@ -161,7 +161,7 @@ L0:
 		Dim TblName As String = "Dependants"
 		Dim strConn As String = MainConnect()
 		Dim strSelect As String = "SELECT EmployID FROM Dependants " & "WHERE EmployID = " & ParentUid.ToString
-		Dim strDelete As String = "DELETE Dependants WHERE ParentID = @ParentID_del"
+		Dim strDelete As String = "DELETE Dependants WHERE EmployID = @ParentID_del"
 		Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(strSelect, strConn)
 		Dim dt As DataTable = New DataTable(TblName)
 		da.Fill(dt)
@@ -203,7 +203,7 @@ L0:
 		Dim TblName As String = "HRActivities"
 		Dim strConn As String = MainConnect()
 		Dim strSelect As String = "SELECT EmployID FROM HRActivities " & "WHERE EmployID = " & ParentUid.ToString
-		Dim strDelete As String = "DELETE HRActivities WHERE ParentID = @ParentID_del"
+		Dim strDelete As String = "DELETE HRActivities WHERE EmployID = @ParentID_del"
 		Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(strSelect, strConn)
 		Dim dt As DataTable = New DataTable(TblName)
 		da.Fill(dt)
@@ -244,8 +244,8 @@ L0:
 
 		Dim TblName As String = "Training"
 		Dim strConn As String = MainConnect()
-		Dim strSelect As String = "SELECT EmployID FROM Training " & "WHERE EmployID = '" & ParentUid.ToString & "'"
-		Dim strDelete As String = "DELETE Training WHERE ParentID = @ParentID_del"
+		Dim strSelect As String = "SELECT EmployID FROM Training " & "WHERE EmployID = " & ParentUid.ToString
+		Dim strDelete As String = "DELETE Training WHERE EmployID = @ParentID_del"
 		Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(strSelect, strConn)
 		Dim dt As DataTable = New DataTable(TblName)
 		da.Fill(dt)

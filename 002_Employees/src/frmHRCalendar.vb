@@ -209,7 +209,7 @@ Public Class frmHRCalendar
 
             ' The row is added only after OK, so cancelling the dialog leaves no blank row in the
             ' table.
-            If IsNew Then bsHRActivities.AddNew()
+            If IsNew Then bsHRActivities.Position = bsHRActivities.IndexOf(bsHRActivities.AddNew())
 
             Dim iHrRow2 As DataRowView = bsHRActivities.Current
 

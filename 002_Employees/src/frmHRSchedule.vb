@@ -17,7 +17,7 @@ Public Class frmHRSchedule
 
     Private Sub btnSelectComments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectComments.Click
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect(), zalsaRex.clsLookups.Quick_Type.HR_Activity, "Activity", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect(), zalsaRex.clsLookups.Quick_Type.Employ_Schedule, "Activity", False, False) = 1 Then
             ' Replaces any typed comments; without a pick they stay unchanged.
             txtComments.Text = lk.qwkText
         End If
@@ -25,10 +25,10 @@ Public Class frmHRSchedule
     End Sub
 
     Private Sub btnSelectEmployee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectEmployee.Click
-        If frmEmployLookup.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If frmEmployeeLookup.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' This label is bound to the EmployID column.
-            Me.lblEmployGuid.Text = frmEmployLookup.Tag
-            Me.txtEmployee.Text = frmEmployLookup.btnAccept.Tag
+            Me.lblEmployGuid.Text = frmEmployeeLookup.Tag
+            Me.txtEmployee.Text = frmEmployeeLookup.btnAccept.Tag
         End If
     End Sub
     Private Sub ValidateDates()

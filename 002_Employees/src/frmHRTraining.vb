@@ -1,12 +1,12 @@
 Public Class frmHRTraining
 
     Private Sub btnSelectEmployee_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectEmployee.Click
-        If frmEmployLookup.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If frmEmployeeLookup.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The lookup form returns the employee GUID in its Tag and the display name in its
             ' accept button's Tag. The GUID is kept in a label placed outside the client area,
             ' where the user cannot see it.
-            lblEmployGuid.Text = frmEmployLookup.Tag
-            txtEmployee.Text = frmEmployLookup.btnAccept.Tag
+            lblEmployGuid.Text = frmEmployeeLookup.Tag
+            txtEmployee.Text = frmEmployeeLookup.btnAccept.Tag
         End If
 
 
@@ -23,7 +23,7 @@ Public Class frmHRTraining
     Private Sub btnDescription_Click(sender As System.Object, e As System.EventArgs) Handles btnDescription.Click
         Dim myLook As New zalsaRex.clsLookups
         ' Only a return of 1 copies the chosen text. Any other result leaves the field unchanged.
-        If myLook.ShowQuick(HRData.MainConnect(), zalsaRex.clsLookups.Quick_Type.CompanyTrainingTypes, "Training Courses", False, False) = 1 Then
+        If myLook.ShowQuick(HRData.MainConnect(), zalsaRex.clsLookups.Quick_Type.Train_Desc, "Training Courses", False, False) = 1 Then
             txtDescription.Text = myLook.qwkText
         End If
         myLook = Nothing
@@ -31,7 +31,7 @@ Public Class frmHRTraining
 
     Private Sub btnCertificate_Click(sender As System.Object, e As System.EventArgs) Handles btnCertificate.Click
         Dim myLook As New zalsaRex.clsLookups
-        If myLook.ShowQuick(HRData.MainConnect(), zalsaRex.clsLookups.Quick_Type.CompanyCerts, "Certificates", False, False) = 1 Then
+        If myLook.ShowQuick(HRData.MainConnect(), zalsaRex.clsLookups.Quick_Type.Train_Cert, "Certificates", False, False) = 1 Then
             txtCertificate.Text = myLook.qwkText
         End If
         myLook = Nothing
@@ -39,7 +39,7 @@ Public Class frmHRTraining
 
     Private Sub btnInsititution_Click(sender As System.Object, e As System.EventArgs) Handles btnInsititution.Click
         Dim myLook As New zalsaRex.clsLookups
-        If myLook.ShowQuick(HRData.MainConnect(), zalsaRex.clsLookups.Quick_Type.CompanyTrainingLocations, "Training Location", False, False) = 1 Then
+        If myLook.ShowQuick(HRData.MainConnect(), zalsaRex.clsLookups.Quick_Type.Train_Loc, "Training Location", False, False) = 1 Then
             txtInsititution.Text = myLook.qwkText
         End If
         myLook = Nothing
@@ -62,7 +62,7 @@ Public Class frmHRTraining
         End With
 
         If frmHRSchedule.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            bsHRActivities.AddNew()
+            bsHRActivities.Position = bsHRActivities.IndexOf(bsHRActivities.AddNew())
             With CType(bsHRActivities.Current, System.Data.DataRowView)
                 .Item("EmployID") = lblEmployGuid.Text
                 ' An invalid date leaves the column at its default.

@@ -194,15 +194,14 @@ Partial Public Class frmMainHR
             Exit Sub
         End If
         Try
-            bsEmployees.AddNew()
-
-            drvN = bsEmployees.Current
+            drvN = bsEmployees.AddNew()
             drvN.Item("Name") = SomeString
             drvN.Item("IsMechanic") = False
             drvN.Item("Inactive") = False
             drvN.Item("Rehire") = False
             drvN.Item("CitizenProof") = False
             drvN.Item("EMail") = " "
+            drvN.EndEdit()
             iPos = bsEmployees.Position
             bsEmployees.EndEdit()
             ' The row is saved and the table refilled so the new row carries the EmployID assigned
@@ -330,7 +329,7 @@ Partial Public Class frmMainHR
             Exit Sub
         End If
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect(), PensionPlan, "Pension Plans", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect(), Employ_Pension, "Pension Plans", False, False) = 1 Then
             txtPensionPlan.Text = lk.qwkText
         End If
         lk = Nothing
@@ -378,7 +377,7 @@ Partial Public Class frmMainHR
         End If
 
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect(), JobTitle, "Job Titles", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect(), Employ_Jobs, "Job Titles", False, False) = 1 Then
             cboJobTitle.Text = lk.qwkText
         End If
         lk = Nothing
@@ -391,7 +390,7 @@ Partial Public Class frmMainHR
         End If
 
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect(), Crew, "Crew", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect(), Employ_Crew, "Crew", False, False) = 1 Then
             cboCrew.Text = lk.qwkText
         End If
         lk = Nothing
@@ -405,7 +404,7 @@ Partial Public Class frmMainHR
         End If
 
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect(), Department, "Departments", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect(), Employ_Dept, "Departments", False, False) = 1 Then
             cboDepartment.Text = lk.qwkText
         End If
         lk = Nothing
@@ -418,7 +417,7 @@ Partial Public Class frmMainHR
         End If
 
         Dim lk As New zalsaRex.clsLookups
-        If lk.ShowQuick(MainConnect(), EmgRelation, "Relationship", False, False) = 1 Then
+        If lk.ShowQuick(MainConnect(), Employ_Relation, "Relationship", False, False) = 1 Then
             cboEmgRelation.Text = lk.qwkText
         End If
         lk = Nothing

@@ -12,7 +12,7 @@ Partial Public Class frmMainHR
         Dim LU As New zalsaRex.clsLookups
         ' A result of 1 means the user picked an entry; any other result leaves the field as it
         ' was.
-        If LU.ShowQuick(MainConnect, Quick_Type.SecuirtyClearance, "Secuirty Clearance", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_Clearance, "Secuirty Clearance", False, False) = 1 Then
             cboSecuirtyClearance.Text = LU.qwkText
         End If
         ' This only drops the reference to the lookup object.
@@ -22,7 +22,7 @@ Partial Public Class frmMainHR
     Private Sub btnSecurityLevel_Click(sender As System.Object, e As System.EventArgs) Handles btnSecurityLevel.Click
         If Rt_Edit = False Then Call NotAllowed() : Exit Sub
         Dim LU As New zalsaRex.clsLookups
-        If LU.ShowQuick(MainConnect, Quick_Type.SecuirtyLevel, "Secuirty Level", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_Level, "Secuirty Level", False, False) = 1 Then
             cboSecuirityLevel.Text = LU.qwkText
         End If
         LU = Nothing
@@ -31,7 +31,7 @@ Partial Public Class frmMainHR
     Private Sub txt401Plan_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txt401Plan.ButtonClick
         If Rt_Edit = False Then Call NotAllowed() : Exit Sub
         Dim LU As New zalsaRex.clsLookups
-        If LU.ShowQuick(MainConnect, Quick_Type.K401Plans, "401K Plans", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_FourK, "401K Plans", False, False) = 1 Then
             txt401Plan.Text = LU.qwkText
         End If
         LU = Nothing
@@ -40,7 +40,7 @@ Partial Public Class frmMainHR
     Private Sub txtCreditPlan_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtCreditPlan.ButtonClick
         If Rt_Edit = False Then Call NotAllowed() : Exit Sub
         Dim LU As New zalsaRex.clsLookups
-        If LU.ShowQuick(MainConnect, Quick_Type.CreditPlans, "Credit Plans", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_Credit, "Credit Plans", False, False) = 1 Then
             txtCreditPlan.Text = LU.qwkText
         End If
         LU = Nothing
@@ -49,7 +49,7 @@ Partial Public Class frmMainHR
     Private Sub txtOtherPlan_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtOtherPlan.ButtonClick
         If Rt_Edit = False Then Call NotAllowed() : Exit Sub
         Dim LU As New zalsaRex.clsLookups
-        If LU.ShowQuick(MainConnect, Quick_Type.OtherPlans, "Other Plans", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_Other, "Other Plans", False, False) = 1 Then
             txtOtherPlan.Text = LU.qwkText
         End If
         LU = Nothing
@@ -58,7 +58,7 @@ Partial Public Class frmMainHR
     Private Sub txtLifePlan_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtLifePlan.ButtonClick
         If Rt_Edit = False Then Call NotAllowed() : Exit Sub
         Dim LU As New zalsaRex.clsLookups
-        If LU.ShowQuick(MainConnect, Quick_Type.LifeInsurance, "Life Insurance", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_Life, "Life Insurance", False, False) = 1 Then
             txtLifePlan.Text = LU.qwkText
         End If
         LU = Nothing
@@ -67,7 +67,7 @@ Partial Public Class frmMainHR
     Private Sub txtMedSelfPlan_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtMedSelfPlan.ButtonClick
         If Rt_Edit = False Then Call NotAllowed() : Exit Sub
         Dim LU As New zalsaRex.clsLookups
-        If LU.ShowQuick(MainConnect, Quick_Type.MedicalSelf, "Medical Plans - Self", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_Medical, "Medical Plans - Self", False, False) = 1 Then
             txtMedSelfPlan.Text = LU.qwkText
         End If
         LU = Nothing
@@ -76,7 +76,7 @@ Partial Public Class frmMainHR
     Private Sub txtMedDepPlan_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtMedDepPlan.ButtonClick
         If Rt_Edit = False Then Call NotAllowed() : Exit Sub
         Dim LU As New zalsaRex.clsLookups
-        If LU.ShowQuick(MainConnect, Quick_Type.MedicalDeps, "Medical Plans - Dependents", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_MedDep, "Medical Plans - Dependents", False, False) = 1 Then
             txtMedDepPlan.Text = LU.qwkText
         End If
         LU = Nothing
@@ -85,7 +85,7 @@ Partial Public Class frmMainHR
     Private Sub txtOtherInsPlan_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtOtherInsPlan.ButtonClick
         If Rt_Edit = False Then Call NotAllowed() : Exit Sub
         Dim LU As New zalsaRex.clsLookups
-        If LU.ShowQuick(MainConnect, Quick_Type.InsOther, "Other Insurance", False, False) = 1 Then
+        If LU.ShowQuick(MainConnect, Quick_Type.Employ_InsOther, "Other Insurance", False, False) = 1 Then
             txtOtherInsPlan.Text = LU.qwkText
         End If
         LU = Nothing
@@ -132,7 +132,7 @@ Partial Public Class frmMainHR
         If frmHRSchedule.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' AddNew must run before Current is read so that aRow is the new row; for an edit,
             ' Current is still the row that was shown in the dialog.
-            If IsNew Then bsHRActivities.AddNew()
+            If IsNew Then bsHRActivities.Position = bsHRActivities.IndexOf(bsHRActivities.AddNew())
             aRow = bsHRActivities.Current
             ' Only a new row gets the owner's ID; an edited row keeps the employee it already
             ' belongs to.
@@ -222,7 +222,7 @@ Partial Public Class frmMainHR
             End If
         End With
         If frmHRTraining.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If IsNew Then bsTraining.AddNew()
+            If IsNew Then bsTraining.Position = bsTraining.IndexOf(bsTraining.AddNew())
             aRow = bsTraining.Current
             If IsNew Then aRow("EmployID") = EmployUid
             If IsDate(frmHRTraining.dateDate.EditValue) = True Then aRow("Date") = frmHRTraining.dateDate.EditValue
@@ -348,7 +348,7 @@ Partial Public Class frmMainHR
             End If
         End With
         If frmDependants.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If IsNew = True Then bsDependants.AddNew()
+            If IsNew = True Then bsDependants.Position = bsDependants.IndexOf(bsDependants.AddNew())
             aRow = bsDependants.Current
             ' A new dependent is tied to the current employee through EmployUid.
             If IsNew = True Then aRow("EmployID") = EmployUid
@@ -375,12 +375,12 @@ Partial Public Class frmMainHR
     End Sub
 
     Sub HRLookup()
-        If frmEmployLookup.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If frmEmployeeLookup.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The lookup form hands back the chosen EmployID in its Tag; Find returns -1 when no
             ' row has that ID.
-            bsEmployees.Position = bsEmployees.Find("EmployID", frmEmployLookup.Tag)
+            bsEmployees.Position = bsEmployees.Find("EmployID", frmEmployeeLookup.Tag)
         End If
-        frmEmployLookup.Dispose()
+        frmEmployeeLookup.Dispose()
     End Sub
 
     Private Sub rbHRLookup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHRLookup.ItemClick

@@ -209,9 +209,7 @@ Partial Public Class frmMainHR
         Dim Sql As String
         If frmDateRange.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Sql = "SELECT * FROM HRActivities WHERE AppType = 'General' "
-            ' Here the picked dates are inserted as quoted text in their default string form. The
-            ' Renewals and Training reports use MM/dd/yyyy inside # delimiters instead.
-            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format("AND StartDate >= '{0}' AND StartDate <= '{1}' ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
+            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
             Sql &= "ORDER BY AppType, StartDate"
             HRScheduleReport(Sql, "General Items Report")
         End If
@@ -394,7 +392,7 @@ Partial Public Class frmMainHR
         ReassignUserField(lblUser7)
     End Sub
 
-    Private Sub lblUser8_Disposed(sender As Object, e As EventArgs) Handles lblUser8.Disposed
+    Private Sub lblUser8_DoubleClick(sender As Object, e As EventArgs) Handles lblUser8.DoubleClick
         ReassignUserField(lblUser8)
     End Sub
 
@@ -402,8 +400,8 @@ Partial Public Class frmMainHR
     Private Sub rbSpecialLists_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSpecialLists.ItemClick
         If Rt_Edit = False Then NotAllowed() : Exit Sub
         If Rt_Setup = False Then NotAllowed() : Exit Sub
-        frmSpecialFields.ShowDialog()
-        frmSpecialFields.Dispose()
+        Dim docs As New clsDocs
+        docs.ShowSpecialList(MainConnect(), clsDocs.mods.Employees)
     End Sub
 
     Private Sub nbEmloyeeLookup_LinkClicked(sender As System.Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles nbEmloyeeLookup.LinkClicked
@@ -462,7 +460,7 @@ Partial Public Class frmMainHR
         Dim sl As clsLookups
         sl = New clsLookups
         ' A result of 1 means a value was picked; any other result leaves the field as it is.
-        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.lkUser1, lblUser1.Text, True, False) = 1 Then
+        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.Employ_User1, lblUser1.Text, True, False) = 1 Then
             txtUser1.Text = sl.qwkText
         End If
         sl = Nothing
@@ -473,7 +471,7 @@ Partial Public Class frmMainHR
 
         Dim sl As clsLookups
         sl = New clsLookups
-        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.lkUser2, lblUser2.Text, True, False) = 1 Then
+        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.Employ_User2, lblUser2.Text, True, False) = 1 Then
             txtUser2.Text = sl.qwkText
         End If
         sl = Nothing
@@ -484,7 +482,7 @@ Partial Public Class frmMainHR
 
         Dim sl As clsLookups
         sl = New clsLookups
-        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.lkUser3, lblUser3.Text, True, False) = 1 Then
+        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.Employ_User3, lblUser3.Text, True, False) = 1 Then
             txtUser3.Text = sl.qwkText
         End If
         sl = Nothing
@@ -495,7 +493,7 @@ Partial Public Class frmMainHR
 
         Dim sl As clsLookups
         sl = New clsLookups
-        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.lkUser4, lblUser4.Text, True, False) = 1 Then
+        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.Employ_User4, lblUser4.Text, True, False) = 1 Then
             txtUser4.Text = sl.qwkText
         End If
         sl = Nothing
@@ -506,7 +504,7 @@ Partial Public Class frmMainHR
 
         Dim sl As clsLookups
         sl = New clsLookups
-        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.lkUser5, lblUser5.Text, True, False) = 1 Then
+        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.Employ_User5, lblUser5.Text, True, False) = 1 Then
             txtUser5.Text = sl.qwkText
         End If
         sl = Nothing
@@ -517,7 +515,7 @@ Partial Public Class frmMainHR
 
         Dim sl As clsLookups
         sl = New clsLookups
-        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.lkUser6, lblUser6.Text, True, False) = 1 Then
+        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.Employ_User6, lblUser6.Text, True, False) = 1 Then
             txtUser6.Text = sl.qwkText
         End If
         sl = Nothing
@@ -528,7 +526,7 @@ Partial Public Class frmMainHR
 
         Dim sl As clsLookups
         sl = New clsLookups
-        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.lkUser7, lblUser7.Text, True, False) = 1 Then
+        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.Employ_User7, lblUser7.Text, True, False) = 1 Then
             txtUser7.Text = sl.qwkText
         End If
         sl = Nothing
@@ -539,7 +537,7 @@ Partial Public Class frmMainHR
 
         Dim sl As clsLookups
         sl = New clsLookups
-        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.lkUser8, lblUser8.Text, True, False) = 1 Then
+        If sl.ShowQuick(HRData.MainConnect, clsLookups.Quick_Type.Employ_User8, lblUser8.Text, True, False) = 1 Then
             txtUser8.Text = sl.qwkText
         End If
         sl = Nothing

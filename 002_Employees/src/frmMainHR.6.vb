@@ -104,7 +104,7 @@ Partial Public Class frmMainHR
     Private Sub TabControl1_SelectedPageChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles TabControl1.SelectedPageChanged
         'If the benefits tab has no record create one or fix error
         If bsBenefits.Count = 0 And bsEmployees.Count > 0 Then
-            bsBenefits.AddNew()
+            bsBenefits.Position = bsBenefits.IndexOf(bsBenefits.AddNew())
             Dim drBene As DataRowView = bsBenefits.Current
             ' A UniqueID of -1 marks a row the database has not yet keyed.
             drBene("UniqueID") = -1

@@ -10,7 +10,7 @@ Public Class frmRptTraining
     Dim obj As New zalsaRex.clsLookups, ans As Integer
 
     ' Only a result of 1 copies the picked course.
-    ans = obj.ShowQuick(HRData.MainConnect(), zalsaRex.clsLookups.Quick_Type.Training, "Training Courses", False, False)
+    ans = obj.ShowQuick(HRData.MainConnect(), zalsaRex.clsLookups.Quick_Type.Train_Desc, "Training Courses", False, False)
     If ans = 1 Then
       Me.txtDescription.Text = obj.qwkText
     End If

@@ -101,8 +101,8 @@ Public Class ProjectDesigner
         With SS1.ActiveSheet
             .SetText(1, 2, SDate)
             .SetText(1, 3, EDate)
-            .SetText(1, 4, "6:00 AM")
-            .SetText(1, 5, "5:00 PM")
+            .SetText(1, 4, " 6:00 AM")
+            .SetText(1, 5, " 5:00 PM")
             .SetText(1, 6, 2)
             .SetText(1, 8, "New Project")
             .SetText(1, 9, "")
@@ -146,18 +146,18 @@ Public Class ProjectDesigner
                 SS1.ActiveSheet.Cells(0, c, SS1.ActiveSheet.RowCount - 1, c).BackColor = Color.Cornsilk
                 If DType = 3 Then SS1.ActiveSheet.SetColumnVisible(c, False)
             End If
-            If Day(SDate) = 15 Then SS1.ActiveSheet.SetText(0, c, MonthYear)
-            If Day(SDate) > 15 And Day(SDate) > 15 And c = HeaderStartCol Then
+            If DateAndTime.Day(SDate) = 15 Then SS1.ActiveSheet.SetText(0, c, MonthYear)
+            If DateAndTime.Day(SDate) > 15 And DateAndTime.Day(SDate) > 15 And c = HeaderStartCol Then
                 SS1.ActiveSheet.ColumnHeader.Cells(0, c).Text = MonthYear
-            ElseIf Day(SDate) = 1 And c > HeaderStartCol Then
+            ElseIf DateAndTime.Day(SDate) = 1 And c > HeaderStartCol Then
                 Dim T1 As Int32 = c - HeaderStartCol
                 SS1.ActiveSheet.AddColumnHeaderSpanCell(0, HeaderStartCol, 1, T1)
                 SS1.ActiveSheet.ColumnHeader.Cells(0, c).Text = MonthYear
                 HeaderStartCol = c
-            ElseIf c = T + 18 And Day(SDate) < 24 Then
+            ElseIf c = T + 18 And DateAndTime.Day(SDate) < 24 Then
                 Dim T1 As Int32 = SS1.ActiveSheet.ColumnCount - HeaderStartCol + 1
                 SS1.ActiveSheet.AddColumnHeaderSpanCell(0, HeaderStartCol, 1, T1)
-            ElseIf c = 20 And Day(SDate) < 24 Then
+            ElseIf c = 20 And DateAndTime.Day(SDate) < 24 Then
                 Dim T1 As Int32 = SS1.ActiveSheet.ColumnCount - HeaderStartCol + 1
                 SS1.ActiveSheet.AddColumnHeaderSpanCell(0, HeaderStartCol, 1, T1)
                 SS1.ActiveSheet.ColumnHeader.Cells(0, c).Text = MonthYear
@@ -332,8 +332,8 @@ Public Class ProjectDesigner
         ImgT.TransparencyTolerance = 20
 
         If PrjType = 1 Then
-            SDate = Format(TimeValue(PFile.StartTime), "H:mm")
-            EDate = Format(TimeValue(PFile.EndTime), "H:mm")
+            SDate = Format(TimeValue(PFile.StartTime), "HH:mm")
+            EDate = Format(TimeValue(PFile.EndTime), "HH:mm")
         Else
             SDate = FormatDateTime(PFile.StartDate, DateFormat.ShortDate)
             EDate = FormatDateTime(PFile.EndDate, DateFormat.ShortDate)
@@ -348,7 +348,7 @@ Public Class ProjectDesigner
         If R > 4 Then
             ' Clears the bar row and its spacer from column 20 and restores the background from
             ' row 4, so a shortened or moved bar leaves nothing behind.
-            SS1.ActiveSheet.ClearRange(R, 20, 2, StartPicCol - 20, False)
+            SS1.ActiveSheet.ClearRange(R, 20, 2, StartPicCol - 19, False)
         End If
 
         For C = 20 To StartPicCol
@@ -580,9 +580,11 @@ Public Class ProjectDesigner
     ''' </summary>
     Private Sub NewDateRangeSelected()
         Dim FName As String = AppPath() & "\TempFile.ppr"
+        Dim OldName As String = sbFileName.Caption
         SaveTheFile(FName)
         LoadFromFile(FName)
         Kill(FName)
+        sbFileName.Caption = OldName
     End Sub
 
     Private Sub rbNewProject_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbNewProject.ItemClick
@@ -831,7 +833,7 @@ L1:
     Private Sub ShowTheProject()
         Dim StartDate1 As Date
         Dim EndDate1 As Date
-        Dim PrjType As Int16 = Val(SS1.ActiveSheet.GetText(1, 6))
+        PrjType = Val(SS1.ActiveSheet.GetText(1, 6))
         If PrjType = 1 Then
 
             StartDate1 = SS1.ActiveSheet.GetText(1, 4)
@@ -1151,7 +1153,8 @@ L1:
         If Trim(Pinfo.Header) = "" Then Pinfo.Header = Header
         Pinfo.Footer = "This is Page /p/nof /pc Pages"
 
-        SS1.ShowPageSetup(SS1.ActiveSheet, True, True)
+        frmPageSetup.ShowDialog()
+        frmPageSetup.Dispose()
     End Sub
 
     Private Sub SS1_CellDoubleClick1(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles SS1.CellDoubleClick
@@ -1257,13 +1260,13 @@ L1:
     End Sub
 
     Private Sub rbHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        LaunchApp(AppPath() & "\HelpFiles\Project Planner.pdf")
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Project Planner.pdf"))
     End Sub
 
     Private Sub rbBrowseHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenDialog
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
             .FilterIndex = 2

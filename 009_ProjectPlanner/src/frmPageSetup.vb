@@ -54,6 +54,7 @@ Public Class frmPageSetup
     End Sub
 
     Private Sub btnAccept_Click(sender As Object, e As EventArgs) Handles btnAccept.Click
-
+        ApplySettings()
+        Me.DialogResult = DialogResult.OK
     End Sub
 End Class

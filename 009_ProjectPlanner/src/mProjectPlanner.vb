@@ -56,10 +56,10 @@ Module mProjectPlanner
 
         i = Len(aPath)
 
-        ' Scan back to the last backslash and cut there, so "C:\App\Planner.exe" gives "C:\App"
-        ' with no trailing backslash. With no backslash, the full location is returned.
+        ' Scan back to the last directory separator and cut there, so "C:\App\Planner.exe" gives
+        ' "C:\App" with no trailing separator. With no separator, the full location is returned.
         While i >= 1
-            If Mid(aPath, i, 1) = "\" Then
+            If Mid(aPath, i, 1) = IO.Path.DirectorySeparatorChar Then
                 aPath = Mid(aPath, 1, i - 1)
                 Exit While
             Else

@@ -615,7 +615,7 @@ Partial Class frmSpecialGroups
     End Sub
     Friend WithEvents tabDetails As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents txtField2 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents bsSpecial As System.Windows.Forms.BindingSource
+    Public WithEvents bsSpecial As System.Windows.Forms.BindingSource
     Friend WithEvents MCMainDataSet As drabeRex.MCMainDataSet
     Friend WithEvents txtGroupTitle As DevExpress.XtraEditors.TextEdit
     Friend WithEvents lblField1 As DevExpress.XtraEditors.LabelControl

@@ -25,6 +25,33 @@ Public Class clsBarcodes
         Return 2
     End Function
 
+    ''' <summary>Label options the label window accepted last.</summary>
+    Public LabelType As String = "10per"
+    Public labelFirst As Short = 1
+    Public labelAllSame As Boolean = False
+    Public labelAll As Boolean = False
+    Public labelClearSelected As Boolean = False
+
+    ''' <summary>
+    ''' Shows the label printing options with the current barcode image. Returns 1 when the user
+    ''' accepts (LabelType "10per"/"30per", labelFirst, labelAllSame, labelAll, labelClearSelected
+    ''' then hold the choice), 2 when cancelled.
+    ''' </summary>
+    Public Function ShowLabels(Optional ByVal LabelImage As Image = Nothing) As Integer
+        Using frm As New frmLabelOptions
+            frm.picLabel.Image = LabelImage
+            If frm.ShowDialog() = DialogResult.OK Then
+                LabelType = If(frm.rb30per.Checked, "30per", "10per")
+                labelFirst = CShort(frm.numFirst.Value)
+                labelAllSame = frm.ckAllSame.Checked
+                labelAll = frm.ckAll.Checked
+                labelClearSelected = frm.ckClearSelected.Checked
+                Return 1
+            End If
+        End Using
+        Return 2
+    End Function
+
     ''' <summary>Draws BarcodeText as a Code 39 image; Nothing when a character cannot be coded.</summary>
     Public Shared Function DrawCode39(ByVal BarcodeText As String) As Image
         Try

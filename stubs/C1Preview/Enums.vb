@@ -26,4 +26,11 @@ Namespace C1.C1Preview
         Cm
         Mm
     End Enum
+
+    Public Enum BreakEnum
+        None
+        Line
+        Column
+        Page
+    End Enum
 End Namespace

@@ -4,6 +4,7 @@ Namespace C1.C1Preview
     Public Class RenderObject
         Public ReadOnly Property Style As New Style
         Public ReadOnly Property Children As New RenderObjectCollection
+        Public Property BreakAfter As BreakEnum = BreakEnum.None
 
         Friend Overridable Sub AddLines(ByVal lines As List(Of String))
             For Each child As RenderObject In Children

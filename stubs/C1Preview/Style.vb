@@ -1,6 +1,7 @@
 ' Stands in for C1.C1Preview.Style: the look of a render object or table cell.
 Namespace C1.C1Preview
     Public Class Style
+        Public Property TextAngle As Single
         Public Property Font As Font = New Font(FontFamily.GenericSansSerif, 10)
         Public Property TextAlignHorz As AlignHorzEnum = AlignHorzEnum.Left
         Public Property TextAlignVert As AlignVertEnum = AlignVertEnum.Top

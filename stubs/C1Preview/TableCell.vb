@@ -6,5 +6,6 @@ Namespace C1.C1Preview
         Public Property SpanCols As Integer = 1
         Public Property SpanRows As Integer = 1
         Public ReadOnly Property Style As New Style
+        Public ReadOnly Property CellStyle As New Style
     End Class
 End Namespace

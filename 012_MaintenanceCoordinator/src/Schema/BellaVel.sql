@@ -44,6 +44,7 @@ CREATE TABLE [Compensation] (
     [DateOpen] DATETIME,
     [DateReported] DATETIME,
     [Doctor] TEXT(255),
+    [DoctorID] LONG,
     [EmployID] LONG,
     [IncReference] TEXT(255),
     [Injuries] TEXT(255),

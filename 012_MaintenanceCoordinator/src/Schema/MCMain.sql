@@ -24,6 +24,17 @@ CREATE TABLE [Asset_Parts] (
     [PartID] LONG,
     [AssetID] LONG
 );
+CREATE TABLE [AltContacts] (
+    [UniqueID] COUNTER PRIMARY KEY,
+    [ContactID] LONG,
+    [AltName] TEXT(40),
+    [AltTitle] TEXT(40),
+    [AltEmail] TEXT(40),
+    [AltPhone] TEXT(15),
+    [AltExt] TEXT(5),
+    [AltMobile] TEXT(15),
+    [AltFax] TEXT(15)
+);
 CREATE TABLE [Attachments] (
     [AttachCnt] COUNTER PRIMARY KEY,
     [ModuleNo] SHORT,

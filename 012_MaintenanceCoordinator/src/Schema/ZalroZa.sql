@@ -13,7 +13,7 @@ CREATE TABLE [Attachments] (
 );
 CREATE TABLE [BlanketPO] (
     [BlanketCnt] COUNTER PRIMARY KEY,
-    [PONum] LONG,
+    [PONum] TEXT(20),
     [Amount] CURRENCY,
     [Balance] CURRENCY,
     [BlanketID] LONG,
@@ -99,8 +99,8 @@ CREATE TABLE [POSetup] (
     [ISOPOs] TEXT(255),
     [ISOReqs] TEXT(255),
     [POComments] TEXT(255),
-    [PrintAcctInfo] TEXT(255),
-    [PrintUnits] TEXT(255),
+    [PrintAcctInfo] YESNO,
+    [PrintUnits] YESNO,
     [ReqComments] TEXT(255),
     [ShipTo] TEXT(255),
     [UseISO] YESNO,

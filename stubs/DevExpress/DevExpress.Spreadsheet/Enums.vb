@@ -41,4 +41,19 @@ Namespace DevExpress.Spreadsheet
         OpenXml
     End Enum
 
+    <Flags()>
+    Public Enum SpreadsheetFontStyle
+        Regular = 0
+        Bold = 1
+        Italic = 2
+        BoldItalic = 3
+    End Enum
+
+    <Flags()>
+    Public Enum ReferenceElement
+        ColumnAbsolute = 1
+        RowAbsolute = 2
+        IncludeSheetName = 4
+    End Enum
+
 End Namespace

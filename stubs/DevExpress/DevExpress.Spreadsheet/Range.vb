@@ -16,6 +16,13 @@ Namespace DevExpress.Spreadsheet
             BottomRowIndex = Math.Max(topRow, bottomRow)
         End Sub
 
+        ' The R1C1 reference of the block, e.g. R2C3 or R2C3:R5C6.
+        Public Function GetReferenceR1C1(elements As ReferenceElement, relativeTo As Cell) As String
+            Dim s As String = "R" & (TopRowIndex + 1) & "C" & (LeftColumnIndex + 1)
+            If TopRowIndex <> BottomRowIndex OrElse LeftColumnIndex <> RightColumnIndex Then s &= ":R" & (BottomRowIndex + 1) & "C" & (RightColumnIndex + 1)
+            Return s
+        End Function
+
         Friend ReadOnly Property IsSingleCell As Boolean
             Get
                 Return TypeOf Me Is Cell

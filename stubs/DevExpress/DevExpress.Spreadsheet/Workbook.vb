@@ -5,7 +5,7 @@ Imports ClosedXML.Excel
 Namespace DevExpress.Spreadsheet
 
     Public Class Workbook
-        Implements IWorkbook
+        Implements IWorkbook, DevExpress.XtraPrinting.IPrintable
 
         Public ReadOnly Property Worksheets As New List(Of Worksheet) From {New Worksheet("Sheet1")} Implements IWorkbook.Worksheets
 
@@ -20,6 +20,69 @@ Namespace DevExpress.Spreadsheet
                 xl.SaveAs(stream)
             End Using
         End Sub
+
+        Public Sub CreateNewDocument() Implements IWorkbook.CreateNewDocument
+            Worksheets.Clear()
+            Worksheets.Add(New Worksheet("Sheet1"))
+        End Sub
+
+        ' Reads an .xlsx workbook: each sheet's cell values, bold and column widths.
+        Public Sub LoadDocument(stream As IO.Stream, format As DocumentFormat) Implements IWorkbook.LoadDocument
+            Worksheets.Clear()
+            Using xl As New XLWorkbook(stream)
+                For Each xs As IXLWorksheet In xl.Worksheets
+                    Dim ws As New Worksheet(xs.Name) With {.Index = Worksheets.Count}
+                    For Each xc As IXLCell In xs.CellsUsed()
+                        Dim c As Cell = ws(xc.Address.RowNumber - 1, xc.Address.ColumnNumber - 1)
+                        c.Value = xc.GetFormattedString()
+                        c.Font.Bold = xc.Style.Font.Bold
+                    Next
+                    For Each col As IXLColumn In xs.ColumnsUsed()
+                        ws.ColumnWidths(col.ColumnNumber - 1) = (col.Width * 7 + 5) * 300 / 96
+                    Next
+                    Worksheets.Add(ws)
+                Next
+            End Using
+            If Worksheets.Count = 0 Then Worksheets.Add(New Worksheet("Sheet1"))
+        End Sub
+
+        ' Writes the first sheet as plain text lines, one row a line, cells separated by tabs.
+        Public Sub ExportToPdf(stream As IO.Stream) Implements IWorkbook.ExportToPdf
+            Dim w As New IO.StreamWriter(stream)
+            For Each r As String() In RowsOf(Worksheets(0))
+                w.WriteLine(String.Join(vbTab, r))
+            Next
+            w.Flush()
+        End Sub
+
+        ' Writes one sheet as an HTML table.
+        Public Sub ExportToHtml(stream As IO.Stream, sheetIndex As Integer) Implements IWorkbook.ExportToHtml
+            Dim w As New IO.StreamWriter(stream)
+            w.WriteLine("<html><body><table border=""1"">")
+            For Each r As String() In RowsOf(Worksheets(sheetIndex))
+                w.WriteLine("<tr>" & String.Concat(r.Select(Function(t) "<td>" & System.Net.WebUtility.HtmlEncode(t) & "</td>")) & "</tr>")
+            Next
+            w.WriteLine("</table></body></html>")
+            w.Flush()
+        End Sub
+
+        Private Shared Function RowsOf(ws As Worksheet) As List(Of String())
+            Dim size As Size = ws.UsedSize()
+            Dim rows As New List(Of String())
+            For r As Integer = 0 To size.Height - 1
+                Dim cells(size.Width - 1) As String
+                For c As Integer = 0 To size.Width - 1
+                    Dim cell As Cell = ws.CellOrNothing(r, c)
+                    cells(c) = If(cell Is Nothing OrElse cell.Value Is Nothing, "", cell.Text)
+                Next
+                rows.Add(cells)
+            Next
+            Return rows
+        End Function
+
+        Public Function CreatePrintDocument() As System.Drawing.Printing.PrintDocument Implements DevExpress.XtraPrinting.IPrintable.CreatePrintDocument
+            Return New DevExpress.XtraSpreadsheet.SpreadsheetControl.WorksheetPrinter(Worksheets(0))
+        End Function
 
         Private Function ToClosedXml() As XLWorkbook
             Dim xl As New XLWorkbook()

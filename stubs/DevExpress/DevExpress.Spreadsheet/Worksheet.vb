@@ -16,6 +16,19 @@ Namespace DevExpress.Spreadsheet
         End Sub
 
         Public Property Name As String
+        Public Property Index As Integer
+        Friend ReadOnly SelectedRanges As New List(Of Range)
+
+        ' The blocks selected in the control showing this sheet.
+        Public Function GetSelectedRanges() As IList(Of Range)
+            Return SelectedRanges
+        End Function
+
+        Public ReadOnly Property Columns(index As Integer) As Column
+            Get
+                Return New Column(Me, index)
+            End Get
+        End Property
         Public ReadOnly Property ActiveView As New WorksheetView
         Public ReadOnly Property PrintOptions As New WorksheetPrintOptions
         Public ReadOnly Property HeaderFooterOptions As New WorksheetHeaderFooterOptions

@@ -4,6 +4,7 @@ Namespace DevExpress.Spreadsheet
     Public Class WorksheetView
         Public Property Orientation As PageOrientation = PageOrientation.Portrait
         Public Property ShowHeadings As Boolean = True
+        Public Property Zoom As Integer = 100
     End Class
 
 End Namespace

@@ -64,4 +64,14 @@ Namespace DevExpress.Utils
         Left = 3
         Right = 4
     End Enum
+    Public Enum GroupElementLocation
+        [Default]
+        BeforeText
+        AfterText
+    End Enum
+    Public Enum TextCollapseStyle
+        [Default]
+        Cut
+        Ellipsis
+    End Enum
 End Namespace

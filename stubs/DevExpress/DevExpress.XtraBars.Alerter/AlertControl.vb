@@ -21,7 +21,10 @@ Namespace DevExpress.XtraBars.Alerter
             Show(owner, info.Caption, info.Text, info.Image)
         End Sub
         Public Sub Show(owner As System.Windows.Forms.Form, caption As String, text As String)
-            Show(owner, caption, text, Nothing)
+            Show(owner, caption, text, CType(Nothing, System.Drawing.Image))
+        End Sub
+        Public Sub Show(owner As System.Windows.Forms.Form, caption As String, text As String, hotTrackedText As String)
+            Show(owner, caption, If(String.IsNullOrEmpty(hotTrackedText), text, text & vbCrLf & hotTrackedText), CType(Nothing, System.Drawing.Image))
         End Sub
         Public Sub Show(owner As System.Windows.Forms.Form, caption As String, text As String, image As System.Drawing.Image)
             Dim f As New System.Windows.Forms.Form() With {.Text = caption, .FormBorderStyle = FormBorderStyle.FixedToolWindow, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual, .Size = New System.Drawing.Size(300, 120), .TopMost = True}

@@ -10,10 +10,15 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowItemText As Boolean
         Public Property ItemCheckMode As Integer
         Public Property Images As Object
+        Public Property ShowGroupCaption As Boolean = True
+        Public Property ItemImageLocation As DevExpress.Utils.Locations
+        Public Property ItemImageLayout As DevExpress.Utils.Drawing.ImageLayoutMode
+        Public Property ItemImagePadding As DevExpress.Skins.SkinPaddingEdges
+        Public Property ItemTextPadding As DevExpress.Skins.SkinPaddingEdges
         Public Property DrawImageBackground As Boolean
         Public Property FixedImageSize As Boolean
         Public Property ImageSrcSize As Integer
-        Public ReadOnly Property Appearance As New Object()
+        Public ReadOnly Property Appearance As New GalleryAppearances()
         Public Event ItemClick As EventHandler
     End Class
     ''' <summary>The groups of a gallery.</summary>

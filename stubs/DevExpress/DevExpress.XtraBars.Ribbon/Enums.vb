@@ -47,4 +47,12 @@ Namespace DevExpress.XtraBars.Ribbon
         [Single] = 0
         UntilAvailable = 1
     End Enum
+    <Flags()>
+    Public Enum RibbonItemStyles
+        [Default] = 0
+        Large = 1
+        SmallWithText = 2
+        SmallWithoutText = 4
+        All = 7
+    End Enum
 End Namespace

@@ -17,6 +17,7 @@ Namespace DevExpress.XtraBars
         End Sub
         Public Property ButtonStyle As BarButtonStyle
         Public Property ActAsDropDown As Boolean
+        Public Property ShortcutKeyDisplayString As String
         Public Property DropDownControl As System.ComponentModel.Component
         Public Property DropDownEnabled As Boolean = True
         Public Property AllowAllUp As Boolean

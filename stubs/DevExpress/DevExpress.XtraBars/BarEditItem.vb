@@ -9,6 +9,7 @@ Namespace DevExpress.XtraBars
         Public Property EditHeight As Integer
         Public Property EditWidth As Integer
         Public Property CanOpenEdit As Boolean = True
+        Public Property CaptionAlignment As DevExpress.Utils.HorzAlignment
         Public Property EditValue As Object
             Get
                 Return _editValue

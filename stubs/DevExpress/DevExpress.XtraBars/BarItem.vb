@@ -14,6 +14,7 @@ Namespace DevExpress.XtraBars
         Public Event ItemDoubleClick As ItemClickEventHandler
         Public Sub New()
         End Sub
+        Public Property CausesValidation As Boolean
         Public Property Caption As String
             Get
                 Return _caption

@@ -12,6 +12,11 @@ Namespace DevExpress.XtraBars
             l.BeginGroup = beginGroup
             Return l
         End Function
+        Public Shadows Function Add(item As BarItem, beginGroup As Boolean, keyTip As String, dropDownKeyTip As String, visible As Boolean) As BarItemLink
+            Dim l = Add(item, beginGroup)
+            l.Visible = visible
+            Return l
+        End Function
         Public Sub AddRange(items As BarItem())
             For Each i In items
                 Add(i)

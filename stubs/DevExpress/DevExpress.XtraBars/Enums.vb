@@ -63,6 +63,7 @@ Namespace DevExpress.XtraBars
         FullMenu = 1
         SmallImagesText = 2
         LargeImagesText = 3
+        LargeImagesTextDescription = 4
     End Enum
     Public Enum CheckBoxVisibility
         None = 0

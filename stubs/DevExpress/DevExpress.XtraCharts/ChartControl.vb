@@ -16,13 +16,75 @@ Namespace DevExpress.XtraCharts
         Public Property PaletteBaseColorNumber As Integer
         Public Property Diagram As Object
         Public Property Legend As Object
-        Public Property SeriesTemplate As Object
+        Public Property SeriesTemplate As Object = New Series()
         Public Property DataSource As Object
         Public Property BorderOptions As Object
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
+        ''' <summary>The series the designer sets in one go.</summary>
+        Public Property SeriesSerializable As Series()
+            Get
+                Return Series.ToArray()
+            End Get
+            Set(value As Series())
+                Series.Clear()
+                If value IsNot Nothing Then Series.AddRange(value)
+            End Set
+        End Property
+        Public ReadOnly Property IsPrintingAvailable As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+        Private Function CreatePrintDocument() As System.Drawing.Printing.PrintDocument
+            Dim doc As New System.Drawing.Printing.PrintDocument()
+            AddHandler doc.PrintPage, Sub(s, e) Draw(e.Graphics, e.MarginBounds)
+            Return doc
+        End Function
+        Public Sub ShowPrintPreview()
+            Using dlg As New System.Windows.Forms.PrintPreviewDialog() With {.Document = CreatePrintDocument()}
+                dlg.ShowDialog()
+            End Using
+        End Sub
+        Public Sub Print()
+            CreatePrintDocument().Print()
+        End Sub
+        ''' <summary>Writes the series and their points as text lines (series|name|kind, point|argument|value).</summary>
+        Public Sub SaveToFile(fileName As String)
+            System.IO.File.WriteAllLines(fileName, DataLines("|"))
+        End Sub
+        Public Sub LoadFromFile(fileName As String)
+            Series.Clear()
+            Dim cur As Series = Nothing
+            For Each line In System.IO.File.ReadAllLines(fileName)
+                Dim f = line.Split("|"c)
+                If f(0) = "series" AndAlso f.Length >= 3 Then
+                    cur = New Series(f(1), CType([Enum].Parse(GetType(ViewType), f(2)), ViewType))
+                    Series.Add(cur)
+                ElseIf f(0) = "point" AndAlso cur IsNot Nothing AndAlso f.Length >= 3 Then
+                    cur.Points.Add(New SeriesPoint(f(1), Val(f(2))))
+                End If
+            Next
+            Invalidate()
+        End Sub
+        Public Sub ExportToPdf(fileName As String)
+            System.IO.File.WriteAllLines(fileName, DataLines(vbTab))
+        End Sub
+        Public Sub ExportToXls(fileName As String)
+            System.IO.File.WriteAllLines(fileName, DataLines(vbTab))
+        End Sub
+        Private Function DataLines(sep As String) As List(Of String)
+            Dim lines As New List(Of String)
+            For Each s In Series
+                lines.Add("series" & sep & s.Name & sep & s.ViewType.ToString())
+                For Each p In s.Points
+                    lines.Add("point" & sep & p.Argument & sep & p.Value.ToString(System.Globalization.CultureInfo.InvariantCulture))
+                Next
+            Next
+            Return lines
+        End Function
         Public Sub RefreshData()
             Invalidate()
         End Sub

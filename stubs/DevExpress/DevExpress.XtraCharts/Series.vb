@@ -1,6 +1,11 @@
 ' Stand-in for DevExpress.XtraCharts.Series: a named list of points and its chart kind.
 Namespace DevExpress.XtraCharts
     Public Class Series
+        Implements System.ComponentModel.ISupportInitialize
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
         Public Sub New()
         End Sub
         Public Sub New(name As String, view As ViewType)
@@ -10,6 +15,7 @@ Namespace DevExpress.XtraCharts
         Public Property Name As String = ""
         Public Property ViewType As ViewType
         Public Property Visible As Boolean = True
+        Public Property SynchronizePointOptions As Boolean = True
         Public Property ShowInLegend As Boolean = True
         Public Property ArgumentDataMember As String = ""
         Public Property Label As Object

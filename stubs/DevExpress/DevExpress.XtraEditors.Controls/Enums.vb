@@ -66,4 +66,17 @@ Namespace DevExpress.XtraEditors.Controls
         [Default]
         Buffered
     End Enum
+    Public Enum ColorText
+        None = 0
+        Native = 1
+        [Integer] = 2
+        [Default] = 3
+    End Enum
+    Public Enum PopupBorderStyles
+        [Default]
+        Simple
+        Flat
+        Style3D
+        NoBorder
+    End Enum
 End Namespace

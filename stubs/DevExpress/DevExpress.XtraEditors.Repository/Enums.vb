@@ -4,4 +4,9 @@ Namespace DevExpress.XtraEditors.Repository
         Rectangle
         ArrowDownRight
     End Enum
+    Public Enum ExportMode
+        [Default]
+        Value
+        DisplayText
+    End Enum
 End Namespace

@@ -10,6 +10,8 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
         Public ReadOnly Property Buttons As New DevExpress.XtraEditors.Controls.EditorButtonCollection()
         Public Property ButtonsStyle As DevExpress.XtraEditors.Controls.BorderStyles
+        Public Property CloseUpKey As DevExpress.Utils.KeyShortcut
+        Public Property PopupBorderStyle As DevExpress.XtraEditors.Controls.PopupBorderStyles
         Public Property TextEditStyle As DevExpress.XtraEditors.Controls.TextEditStyles
             Get
                 Return _textEditStyle

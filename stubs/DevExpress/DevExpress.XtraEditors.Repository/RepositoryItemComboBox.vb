@@ -10,6 +10,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Sorted As Boolean
         Public Property CaseSensitiveSearch As Boolean
         Public Property ImmediatePopup As Boolean
+        Public Property EditValueChangedFiringMode As DevExpress.XtraEditors.Controls.EditValueChangedFiringMode
         Public Property HighlightedItemStyle As Integer
         Public Property UseCtrlScroll As Boolean
         Public Property CycleOnDblClick As Boolean = True

@@ -5,6 +5,13 @@ Namespace DevExpress.XtraEditors
         Public Event SelectedIndexChanged As EventHandler
         Public Event SelectedValueChanged As EventHandler
         Private _lastIndex As Integer = -1
+        Public Sub New()
+            ' An empty column bound to SelectedIndex shows no choice (-1) instead of failing the binding.
+            AddHandler DataBindings.CollectionChanged, Sub(s, e)
+                                                           Dim b = TryCast(e.Element, System.Windows.Forms.Binding)
+                                                           If b IsNot Nothing AndAlso b.PropertyName = "SelectedIndex" AndAlso b.NullValue Is Nothing Then b.NullValue = -1
+                                                       End Sub
+        End Sub
         Protected Overrides Function CreateRepositoryItem() As DevExpress.XtraEditors.Repository.RepositoryItem
             Return New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
         End Function

@@ -80,7 +80,7 @@ Namespace DevExpress.XtraEditors
                 Case DevExpress.XtraEditors.NavigatorButtonType.Last : s.MoveLast()
                 Case DevExpress.XtraEditors.NavigatorButtonType.PrevPage : s.Position = Math.Max(0, s.Position - 10)
                 Case DevExpress.XtraEditors.NavigatorButtonType.NextPage : s.Position = Math.Min(s.Count - 1, s.Position + 10)
-                Case DevExpress.XtraEditors.NavigatorButtonType.Append : s.AddNew()
+                Case DevExpress.XtraEditors.NavigatorButtonType.Append : s.Position = s.IndexOf(s.AddNew()) ' the new row becomes current, as on Windows
                 Case DevExpress.XtraEditors.NavigatorButtonType.Remove : If s.Count > 0 Then s.RemoveCurrent()
                 Case DevExpress.XtraEditors.NavigatorButtonType.EndEdit : s.EndEdit()
                 Case DevExpress.XtraEditors.NavigatorButtonType.CancelEdit : s.CancelEdit()

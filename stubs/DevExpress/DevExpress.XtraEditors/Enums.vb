@@ -31,4 +31,14 @@ Namespace DevExpress.XtraEditors
         Horizontal = 1
         Vertical = 2
     End Enum
+    Public Enum FormBorderEffect
+        [Default]
+        None
+        Shadow
+        Glow
+    End Enum
+    Public Enum ButtonPaintStyle
+        [Default]
+        Flat
+    End Enum
 End Namespace

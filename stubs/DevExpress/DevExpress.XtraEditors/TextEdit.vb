@@ -155,5 +155,13 @@ Namespace DevExpress.XtraEditors
                 Return Box.Lines
             End Get
         End Property
+        Public ReadOnly Property CanUndo As Boolean
+            Get
+                Return Box IsNot Nothing AndAlso Box.CanUndo
+            End Get
+        End Property
+        Public Sub Undo()
+            If Box IsNot Nothing Then Box.Undo()
+        End Sub
     End Class
 End Namespace

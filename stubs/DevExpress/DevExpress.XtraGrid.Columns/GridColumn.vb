@@ -10,6 +10,7 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property Caption As String = ""
         Public Property Width As Integer = 75
         Public Property Tag As Object
+        Public Property SortMode As DevExpress.XtraGrid.ColumnSortMode
         Public Property ColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
         Public Property ImageIndex As Integer = -1
         Public Property ImageAlignment As System.Drawing.StringAlignment

@@ -218,6 +218,9 @@ Namespace DevExpress.XtraGrid
         Public Sub ShowPrintPreview()
             MessageBox.Show("Print preview is not available for this grid.", "Print", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Sub
+        Public Sub ShowRibbonPrintPreview()
+            ShowPrintPreview()
+        End Sub
     End Class
     ''' <summary>The views of a grid.</summary>
     Public Class ViewCollectionList

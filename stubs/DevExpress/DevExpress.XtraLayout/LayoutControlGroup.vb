@@ -6,9 +6,27 @@ Namespace DevExpress.XtraLayout
             Items = New LayoutItemCollection(Me)
         End Sub
         Public ReadOnly Property Items As LayoutItemCollection
+        Public Property AllowCustomizeChildren As Boolean = True
         Public Property GroupBordersVisible As Boolean = True
         Public Property EnableIndentsWithoutBorders As DevExpress.Utils.DefaultBoolean
         Public Property ExpandButtonVisible As Boolean
+        Public Property ExpandButtonLocation As DevExpress.Utils.GroupElementLocation
+        Public Property ButtonPaintStyle As DevExpress.XtraEditors.ButtonPaintStyle
+        Public Property TextCollapseStyle As DevExpress.Utils.TextCollapseStyle
+        Private _enabled As Boolean = True
+        ' Enabled: enables or disables the controls of the group's items.
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value
+                For Each it As BaseLayoutItem In Items
+                    If TypeOf it Is LayoutControlItem AndAlso CType(it, LayoutControlItem).Control IsNot Nothing Then CType(it, LayoutControlItem).Control.Enabled = value
+                    If TypeOf it Is LayoutControlGroup Then CType(it, LayoutControlGroup).Enabled = value
+                Next
+            End Set
+        End Property
         Public Property Expanded As Boolean = True
         Public Property AllowHide As Boolean = True
         Public Property DefaultLayoutType As Integer

@@ -16,6 +16,10 @@ Namespace DevExpress.XtraLayout
         Public Property TextAlignMode As TextAlignModeItem
         Public Property ControlAlignment As System.Drawing.ContentAlignment
         Public Property ImageOptions As Object
+        ''' <summary>Redraws the item (its caption may have changed).</summary>
+        Public Sub Update()
+            If Control IsNot Nothing Then Control.Invalidate()
+        End Sub
         ' The caption can be bound to a data source (e.g. Text to a column of a BindingSource).
         Private _bindings As System.Windows.Forms.ControlBindingsCollection
         Private _bindingContext As System.Windows.Forms.BindingContext

@@ -22,6 +22,7 @@ Namespace DevExpress.XtraNavBar
         Public Property View As Object
         Public Property PaintStyleName As String = ""
         Public Property StoreDefaultPaintStyleName As Boolean
+        Public Property PaintStyleKind As NavBarViewKind
         Public Property ActiveGroup As NavBarGroup
             Get
                 Return If(_active, Groups.FirstOrDefault())
@@ -112,6 +113,7 @@ Namespace DevExpress.XtraNavBar
         Public Property ExpandedWidth As Integer
         Public Property ShowOverflowButton As Boolean = True
         Public Property ShowOverflowPanel As Boolean = True
+        Public Property ShowExpandButton As Boolean = True
         Public Property NavPaneState As Integer
     End Class
 End Namespace

@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress.XtraNavBar.NavBarGroup: a captioned group of item links in a navigation bar.
 Namespace DevExpress.XtraNavBar
     Public Class NavBarGroup
-        Inherits System.ComponentModel.Component
+        Inherits ComponentCollectionItem
         Public Sub New()
             ItemLinks = New NavBarItemLinkCollection(Me)
         End Sub
@@ -10,7 +10,6 @@ Namespace DevExpress.XtraNavBar
             Me.Caption = caption
         End Sub
         Public Property Caption As String = ""
-        Public Property Name As String = ""
         Public Property Expanded As Boolean
         Public Property Visible As Boolean = True
         Public Property Hint As String = ""

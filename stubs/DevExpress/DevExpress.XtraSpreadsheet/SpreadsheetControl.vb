@@ -8,6 +8,7 @@ Namespace DevExpress.XtraSpreadsheet
 
     Public Class SpreadsheetControl
         Inherits UserControl
+        Implements ISpreadsheetControl
 
         Private ReadOnly grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False,
             .AllowUserToDeleteRows = False, .BackgroundColor = Color.White, .RowHeadersWidth = 50}
@@ -15,15 +16,50 @@ Namespace DevExpress.XtraSpreadsheet
 
         Private shown As Worksheet
 
-        Public ReadOnly Property Document As IWorkbook = New Workbook
+        Public ReadOnly Property Document As IWorkbook = New Workbook Implements ISpreadsheetControl.Document
         Public ReadOnly Property WorksheetDisplayArea As New WorksheetDisplayArea
 
         Public Sub New()
             tools.Items.Add("Save As...", Nothing, AddressOf SaveAsClick)
             tools.Items.Add("Print Preview", Nothing, Sub() ShowRibbonPrintPreview())
             AddHandler grid.CellPainting, AddressOf PaintCell
+            AddHandler grid.SelectionChanged, AddressOf KeepSelection
+            AddHandler refresher.Tick, AddressOf RefreshWhenChanged
+            refresher.Start()
             Controls.Add(grid)
             Controls.Add(tools)
+        End Sub
+
+        ' The code writes cells straight into the document, so the shown sheet is compared with it
+        ' twice a second and shown again when its cells changed.
+        Private ReadOnly refresher As New Timer With {.Interval = 500}
+        Private shownSignature As String = ""
+
+        Private Function Signature(ws As Worksheet) As String
+            Dim sb As New System.Text.StringBuilder()
+            For Each c As Cell In ws.UsedCells
+                sb.Append(c.RowIndex).Append(","c).Append(c.ColumnIndex).Append("="c).Append(c.Text).Append(If(c.Font.Bold, "b", "")).Append(ChrW(1))
+            Next
+            Return sb.ToString()
+        End Function
+
+        Private Sub RefreshWhenChanged(sender As Object, e As EventArgs)
+            If Not Visible OrElse Document.Worksheets.Count = 0 Then Return
+            Dim ws As Worksheet = Document.Worksheets(0)
+            If ws IsNot shown OrElse Signature(ws) <> shownSignature Then ShowSheet()
+        End Sub
+
+        ' The grid's selection, as one block, is the worksheet's selected range.
+        Private Sub KeepSelection(sender As Object, e As EventArgs)
+            If shown Is Nothing OrElse grid.SelectedCells.Count = 0 Then Return
+            Dim cells = grid.SelectedCells.Cast(Of DataGridViewCell)()
+            shown.SelectedRanges.Clear()
+            shown.SelectedRanges.Add(shown.Range.FromLTRB(cells.Min(Function(c) c.ColumnIndex), cells.Min(Function(c) c.RowIndex), cells.Max(Function(c) c.ColumnIndex), cells.Max(Function(c) c.RowIndex)))
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then refresher.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
 
         ''' <summary>Paints a grid cell with its borders; each cell of a merged block paints its slice of the block's fill and text.</summary>
@@ -65,6 +101,7 @@ Namespace DevExpress.XtraSpreadsheet
         Private Sub ShowSheet()
             Dim ws As Worksheet = Document.Worksheets(0)
             shown = ws
+            shownSignature = Signature(ws)
             Dim area As Size = WorksheetDisplayArea.SizeOf(ws.Name)
             If area.IsEmpty Then area = ws.UsedSize()
             grid.Rows.Clear()
@@ -154,7 +191,7 @@ Namespace DevExpress.XtraSpreadsheet
         End Class
 
         ''' <summary>The print document of one worksheet: its rows in pages scaled to the page width, with the first page's header and footer.</summary>
-        Private Class WorksheetPrinter
+        Friend Class WorksheetPrinter
             Inherits PrintDocument
 
             Private ReadOnly ws As Worksheet

@@ -1,0 +1,9 @@
+' Stand-in for DevExpress.Snap.Extensions.SnapBarController: joins the designer ribbon items to the designer.
+Namespace DevExpress.Snap.Extensions
+    Public Class SnapBarController
+        Inherits DevExpress.XtraBars.Commands.ControlCommandBarControllerBase(Of DevExpress.XtraRichEdit.RichEditControl, DevExpress.XtraRichEdit.Commands.RichEditCommandId)
+        Public ReadOnly Property ContextPageCategories As New System.Collections.ObjectModel.Collection(Of DevExpress.Snap.Extensions.UI.ContextRibbonPageCategoryItem)
+        Public Property RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+        Public Property SnapDockManager As SnapDockManager
+    End Class
+End Namespace

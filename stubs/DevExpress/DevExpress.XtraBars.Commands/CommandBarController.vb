@@ -1,0 +1,12 @@
+' Stand-in for DevExpress.XtraBars.Commands.CommandBarController: joins ribbon items to the control they command; keeps both, runs no commands.
+Namespace DevExpress.XtraBars.Commands
+    Public Class CommandBarController
+        Inherits System.ComponentModel.Component
+        Implements System.ComponentModel.ISupportInitialize
+        Public ReadOnly Property BarItems As New List(Of DevExpress.XtraBars.BarItem)
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+End Namespace

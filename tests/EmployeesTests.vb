@@ -1,0 +1,447 @@
+Imports System.Data.OleDb
+Imports System.IO
+Imports System.Reflection
+Imports NUnit.Framework
+
+Namespace Tests
+
+    ''' <summary>
+    ''' The Human Resources module (002 Employees): its main screen on a fresh MCMain database in a
+    ''' temp working folder, worked through its own ribbon items, buttons and navigators. Dialogs are
+    ''' answered by a timer as a user would.
+    ''' </summary>
+    <TestFixture, Apartment(Threading.ApartmentState.STA)>
+    Public Class EmployeesModule
+
+        Private WorkDir As String
+        Private OldDir As String
+        Private Conn As String
+        Private Shared ReadOnly Prog As Assembly = GetType(Employees.frmMainHR).Assembly
+
+        <SetUp>
+        Public Sub MakeDatabase()
+            OldDir = Environment.CurrentDirectory
+            WorkDir = Path.Combine(Path.GetTempPath(), "hr-" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(WorkDir)
+            Environment.CurrentDirectory = WorkDir
+            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCMain.mdb"), "MCMain"))
+            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCMain.mdb")
+            ' The two columns evlaTia's start-up update adds to Employees.
+            Exec("ALTER TABLE Employees ADD COLUMN Department TEXT(30)")
+            Exec("ALTER TABLE Employees ADD COLUMN recMemo MEMO")
+            ' The program's own settings and the lookups library take the main database as GetMCSet leaves it.
+            zalsaRex.modLookups.connMain = Conn
+            Dim settings As Object = Prog.GetType("Employees.My.MySettings").GetProperty("Default").GetValue(Nothing)
+            settings.GetType().GetProperty("Item", {GetType(String)}).SetValue(settings, Conn, {"MCMainConnectionString"})
+            Exec("INSERT INTO Employees (Name, City, Inactive) VALUES (?, ?, ?)", "Ann Archer", "Leeds", 0)
+            Exec("INSERT INTO Employees (Name, City, Inactive) VALUES (?, ?, ?)", "Bob Baker", "York", 1)
+        End Sub
+
+        <TearDown>
+        Public Sub LeaveWorkFolder()
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                f.Dispose()
+            Next
+            Environment.CurrentDirectory = OldDir
+            Try
+                Directory.Delete(WorkDir, True)
+            Catch
+            End Try
+        End Sub
+
+        Private Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+            Using cn As New OleDbConnection(Conn), cm As New OleDbCommand(sql, cn)
+                For Each v As Object In values
+                    cm.Parameters.AddWithValue("p", v)
+                Next
+                cn.Open()
+                cm.ExecuteNonQuery()
+            End Using
+        End Sub
+
+        Private Function Query(ByVal sql As String) As DataTable
+            Dim dt As New DataTable
+            Using da As New OleDbDataAdapter(sql, Conn)
+                da.Fill(dt)
+            End Using
+            Return dt
+        End Function
+
+        ''' <summary>The main screen, shown and loaded as the program starts it.</summary>
+        Private Shared Function OpenMain() As Employees.frmMainHR
+            Dim frm As New Employees.frmMainHR()
+            frm.Show()
+            Application.DoEvents()
+            Return frm
+        End Function
+
+        Private Shared Function Part(ByVal frm As Object, ByVal name As String) As Object
+            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(frm)
+            Return frm.GetType().GetField(name, flags).GetValue(frm)
+        End Function
+
+        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
+            Dim p As Object = Part(frm, name)
+            If TypeOf p Is Button Then
+                ' As a click on the button, also on a tab page that is not in front.
+                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
+            Else
+                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
+            End If
+        End Sub
+
+        Private Shared Function Source(ByVal frm As Form, ByVal name As String) As BindingSource
+            Return DirectCast(Part(frm, name), BindingSource)
+        End Function
+
+        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+        End Function
+
+        ''' <summary>Types into a bound field and leaves it, which writes the text to its row.</summary>
+        Private Shared Sub TypeInto(ByVal box As Control, ByVal text As String)
+            box.Text = text
+            For Each b As Binding In box.DataBindings
+                b.WriteValue()
+            Next
+        End Sub
+
+        ''' <summary>The type name of the window InputBox shows under Mono.</summary>
+        Private Const InputBox As String = "Form"
+
+        Private Shared Sub Answer(ByVal f As Form, ByVal text As String)
+            AllControls(f).OfType(Of TextBox)().First().Text = text
+            f.DialogResult = DialogResult.OK
+        End Sub
+
+        ''' <summary>
+        ''' Answers windows in turn: each step waits for a visible window whose type name is its key
+        ''' and acts on it. Any other modal window is noted and closed; a step missing for nine
+        ''' seconds is noted and the run ends.
+        ''' </summary>
+        Private Class Driver
+            Implements IDisposable
+            Private WithEvents Tick As New Timer With {.Interval = 150}
+            Private ReadOnly Steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
+            Private NextStep As Integer
+            Private Busy As Boolean
+            Private Waited As Integer
+            Public ReadOnly Troubles As New List(Of String)
+
+            Public Sub [On](ByVal key As String, ByVal act As Action(Of Form))
+                Steps.Add(New KeyValuePair(Of String, Action(Of Form))(key, act))
+                Tick.Start()
+            End Sub
+
+            Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
+                If Busy Then Return
+                Waited += 1
+                If NextStep < Steps.Count AndAlso Waited > 60 Then
+                    Troubles.Add("never showed: " & Steps(NextStep).Key)
+                    NextStep = Steps.Count
+                End If
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not f.Visible OrElse Not f.Modal Then Continue For
+                    Dim name As String = f.GetType().Name
+                    If NextStep < Steps.Count AndAlso name = Steps(NextStep).Key Then
+                        Dim act As Action(Of Form) = Steps(NextStep).Value
+                        NextStep += 1
+                        Waited = 0
+                        Busy = True
+                        f.BeginInvoke(New MethodInvoker(Sub()
+                                                            Busy = False
+                                                            Try
+                                                                act(f)
+                                                            Catch ex As Exception
+                                                                Troubles.Add(ex.ToString())
+                                                                f.DialogResult = DialogResult.Cancel
+                                                            End Try
+                                                        End Sub))
+                        Return
+                    Else
+                        Dim said As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                        Troubles.Add(name & ": " & f.Text & " " & If(said IsNot Nothing, CStr(said.GetValue(f)), String.Join(" ", AllControls(f).Select(Function(c) c.Text))))
+                        f.DialogResult = DialogResult.Cancel
+                    End If
+                Next
+            End Sub
+
+            Public Overrides Function ToString() As String
+                Return String.Join(vbLf, Troubles)
+            End Function
+
+            Public Sub Dispose() Implements IDisposable.Dispose
+                Tick.Stop()
+                Tick.Dispose()
+            End Sub
+        End Class
+
+        Private Shared Function Row(ByVal bs As BindingSource) As DataRowView
+            Return DirectCast(bs.Current, DataRowView)
+        End Function
+
+        Private Shared Sub Navigate(ByVal frm As Form, ByVal navigator As String, ByVal button As String)
+            Dim nav = DirectCast(Part(frm, navigator), DevExpress.XtraEditors.DataNavigator)
+            nav.PerformClick(DirectCast(Part(nav.Buttons, button), DevExpress.XtraEditors.NavigatorButtonBase))
+        End Sub
+
+        ''' <summary>Runs a menu item whose report opens in the preview window, and returns the report text.</summary>
+        Private Shared Function ReportOf(ByVal frm As Form, ByVal item As String, Optional ByVal before As Action(Of Driver) = Nothing) As String
+            Dim text As String = Nothing
+            Using drv As New Driver()
+                If before IsNot Nothing Then before(drv)
+                drv.On("frmPrintPreview", Sub(f)
+                                              Dim doc As Object = Part(f, "C1PrintDocument1")
+                                              text = CStr(doc.GetType().GetMethod("BodyText", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(doc, Nothing))
+                                              f.Close()
+                                          End Sub)
+                Click(frm, item)
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Return text
+        End Function
+
+        Private Shared Sub SelectEmployee(ByVal frm As Form, ByVal name As String)
+            Dim bs = Source(frm, "bsEmployees")
+            bs.Position = bs.List.Cast(Of DataRowView)().ToList().FindIndex(Function(r) r("Name").Equals(name))
+            Application.DoEvents()
+        End Sub
+
+        <Test>
+        Public Sub EmployeesStartLoadsEmployeesAndTheirChildRows()
+            Exec("INSERT INTO Dependants (EmployID, Name) VALUES (?, ?)", 1, "Cleo Archer")
+            Dim frm = OpenMain()
+            Assert.AreEqual(2, Source(frm, "bsEmployees").Count)
+            SelectEmployee(frm, "Ann Archer")
+            Assert.AreEqual(1, Source(frm, "bsDependants").Count)
+            Assert.AreEqual("Cleo Archer", Row(Source(frm, "bsDependants"))("Name"))
+            SelectEmployee(frm, "Bob Baker")
+            Assert.AreEqual(0, Source(frm, "bsDependants").Count)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesDeleteRemovesChildRowsAndSaveTheEmployee()
+            Exec("INSERT INTO Dependants (EmployID, Name) VALUES (?, ?)", 1, "Cleo Archer")
+            Exec("INSERT INTO Training (EmployID, Description) VALUES (?, ?)", 1, "First Aid")
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Using drv As New Driver()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                Click(frm, "rbDBDelete")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual(0, Query("SELECT * FROM Dependants").Rows.Count)
+            Assert.AreEqual(0, Query("SELECT * FROM Training").Rows.Count)
+            Click(frm, "rbSaveChanges")
+            Assert.AreEqual("Bob Baker", String.Join("|", Query("SELECT Name FROM Employees ORDER BY Name").Rows.Cast(Of DataRow)().Select(Function(r) r(0))))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesAddressListReportsEveryEmployee()
+            Exec("UPDATE Employees SET Address1 = ? WHERE Name = ?", "1 Kirk Gate", "Ann Archer")
+            Dim frm = OpenMain()
+            Dim text = ReportOf(frm, "rbRptAddress")
+            StringAssert.Contains("1 Kirk Gate", text)
+            StringAssert.Contains("Bob Baker", text)
+        End Sub
+
+        ''' <summary>The General Items report compares StartDate with the picked dates as dates.</summary>
+        <Test>
+        Public Sub EmployeesGeneralItemsReportKeepsActivitiesInTheDateRange()
+            Exec("INSERT INTO HRActivities (EmployID, AppType, StartDate, EndDate, Comments) VALUES (?, ?, ?, ?, ?)", 1, "General", #12/10/2026#, #12/10/2026#, "Inside")
+            Exec("INSERT INTO HRActivities (EmployID, AppType, StartDate, EndDate, Comments) VALUES (?, ?, ?, ?, ?)", 2, "General", #3/1/2025#, #3/1/2025#, "Outside")
+            Dim frm = OpenMain()
+            Dim text = ReportOf(frm, "rbRptGeneral", Sub(drv) drv.On("frmDateRange", Sub(f)
+                                                                                        DirectCast(Part(f, "dateStart"), DevExpress.XtraEditors.DateEdit).EditValue = #12/1/2026#
+                                                                                        DirectCast(Part(f, "dateEnd"), DevExpress.XtraEditors.DateEdit).EditValue = #12/31/2026#
+                                                                                        Click(f, "btnAccept")
+                                                                                    End Sub))
+            StringAssert.Contains("Inside", text)
+            StringAssert.DoesNotContain("Outside", text)
+        End Sub
+
+        ''' <summary>User field 8 is renamed by a double click, as fields 1-7 are.</summary>
+        <Test>
+        Public Sub EmployeesUserField8IsRenamedByDoubleClick()
+            Exec("INSERT INTO Special (ModuleNo, ParentID, Title8) VALUES (?, ?, ?)", 8000, 1, "Shoe size")
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Dim lbl = Part(frm, "lblUser8")
+            Using drv As New Driver()
+                drv.On(InputBox, Sub(f) Answer(f, "Boot size"))
+                GetType(DevExpress.XtraLayout.BaseLayoutItem).GetMethod("RaiseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lbl, {True})
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("Boot size", DirectCast(lbl, DevExpress.XtraLayout.LayoutControlItem).Text)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesAddIsSavedAsANewRow()
+            Dim frm = OpenMain()
+            Using drv As New Driver()
+                drv.On(InputBox, Sub(f) Answer(f, "Cara Cole"))
+                Click(frm, "rbAddNew")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("Ann Archer|Bob Baker|Cara Cole", String.Join("|", Query("SELECT Name FROM Employees ORDER BY Name").Rows.Cast(Of DataRow)().Select(Function(r) r(0))))
+            Assert.AreEqual("Cara Cole", Row(Source(frm, "bsEmployees"))("Name"))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesFindMovesToThePickedEmployee()
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Using drv As New Driver()
+                drv.On("frmEmployeeLookup", Sub(f)
+                                                SelectEmployee(f, "Bob Baker")
+                                                Click(f, "btnAccept")
+                                            End Sub)
+                Click(frm, "rbHRLookup")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("Bob Baker", Row(Source(frm, "bsEmployees"))("Name"))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesAutoReferenceIsBuiltFromTheName()
+            Exec("UPDATE Employees SET Reference = ? WHERE Name = ?", zalsaRex.modLookups.CleanReference("Ann Archer") & "00001", "Bob Baker")
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Click(frm, "btnAutoReference")
+            Assert.AreEqual(zalsaRex.modLookups.CleanReference("Ann Archer") & "00002", DirectCast(Part(frm, "txtReference"), Control).Text)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesDependantIsAddedAndSaved()
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Using drv As New Driver()
+                drv.On("frmDependants", Sub(f)
+                                            DirectCast(Part(f, "txtDepName"), Control).Text = "Dora Archer"
+                                            DirectCast(Part(f, "cboGender"), Control).Text = "Female"
+                                            Click(f, "btnAccept")
+                                        End Sub)
+                Navigate(frm, "dataDependants", "Append")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Navigate(frm, "dataDependants", "EndEdit")
+            Assert.AreEqual("1|Dora Archer|Female", String.Join("|", Query("SELECT EmployID, Name, Gender FROM Dependants").Rows(0).ItemArray))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesBenefitsRowIsMadeOnTheBenefitsTab()
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Bob Baker")
+            Dim tabs = DirectCast(Part(frm, "TabControl1"), DevExpress.XtraTab.XtraTabControl)
+            tabs.SelectedTabPage = DirectCast(Part(frm, "tabBenifits"), DevExpress.XtraTab.XtraTabPage)
+            Application.DoEvents()
+            Assert.AreEqual("2", String.Join("|", Query("SELECT EmployID FROM Benefits").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString)))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesPrintPreviewShowsTheEmployee()
+            Exec("UPDATE Employees SET JobTitle = ? WHERE Name = ?", "Fitter", "Ann Archer")
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Dim text = ReportOf(frm, "rbPrintPreview")
+            StringAssert.Contains("Ann Archer", text)
+            StringAssert.Contains("Fitter", text)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesComprehensiveReportHasTheTickedSections()
+            Exec("INSERT INTO Training (EmployID, Description) VALUES (?, ?)", 1, "First Aid")
+            Exec("INSERT INTO Dependants (EmployID, Name) VALUES (?, ?)", 1, "Cleo Archer")
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Dim text = ReportOf(frm, "rbComprehensive", Sub(drv) drv.On("frmRptComplete", Sub(f)
+                                                                                              DirectCast(Part(f, "ckTraining"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                              Click(f, "btnAccept")
+                                                                                          End Sub))
+            StringAssert.Contains("First Aid", text)
+            StringAssert.DoesNotContain("Cleo Archer", text)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesCalendarShowsTheActivities()
+            Exec("INSERT INTO HRActivities (EmployID, AppType, StartDate, EndDate, StartTime, EndTime) VALUES (?, ?, ?, ?, ?, ?)", 2, "Leave", Date.Today, Date.Today, "8:00 AM", "4:00 PM")
+            Dim frm = OpenMain()
+            Dim subjects As String = Nothing
+            Using drv As New Driver()
+                drv.On("frmHRCalendar", Sub(f)
+                                            Dim sc = DirectCast(Part(f, "SchedulerControl1"), DevExpress.XtraScheduler.SchedulerControl)
+                                            subjects = String.Join("|", sc.Storage.Appointments.Select(Function(a) a.Subject))
+                                            f.Close()
+                                        End Sub)
+                Click(frm, "rbHRCalendar")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("Bob Baker-Leave", subjects)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesFiltersShowActiveAndInactive()
+            Dim frm = OpenMain()
+            Click(frm, "rbFilterInactive")
+            Assert.AreEqual(1, Source(frm, "bsEmployees").Count)
+            Assert.AreEqual("Bob Baker", Row(Source(frm, "bsEmployees"))("Name"))
+            Click(frm, "rbFilterActive")
+            Assert.AreEqual("Ann Archer", Row(Source(frm, "bsEmployees"))("Name"))
+            Click(frm, "rbDefaultFilter")
+            Assert.AreEqual(2, Source(frm, "bsEmployees").Count)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesJobTitleComesFromItsQuickList()
+            Exec("INSERT INTO QuickAssign (ItemType, QItem) VALUES (?, ?)", 8010, "Fitter")
+            Dim frm = OpenMain()
+            Using drv As New Driver()
+                drv.On("frmQuickLook", Sub(f) Click(f, "btnAccept"))
+                Click(frm, "btnJobTitle")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("Fitter", DirectCast(Part(frm, "cboJobTitle"), Control).Text)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesActivityIsAddedAndSaved()
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Using drv As New Driver()
+                drv.On("frmHRSchedule", Sub(f)
+                                            DirectCast(Part(f, "cboActivityType"), Control).Text = "Vacation"
+                                            DirectCast(Part(f, "txtComments"), Control).Text = "Beach"
+                                            Click(f, "btnOK")
+                                        End Sub)
+                Navigate(frm, "dataActivities", "Append")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Navigate(frm, "dataActivities", "EndEdit")
+            Dim dt = Query("SELECT EmployID, AppType, Comments, StartTime FROM HRActivities")
+            Assert.AreEqual(1, dt.Rows.Count)
+            Assert.AreEqual("1|Vacation|Beach|8:00 AM", String.Join("|", dt.Rows(0).ItemArray))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesTrainingIsSavedAtOnce()
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Bob Baker")
+            Using drv As New Driver()
+                drv.On("frmHRTraining", Sub(f)
+                                            DirectCast(Part(f, "dateDate"), DevExpress.XtraEditors.DateEdit).EditValue = #3/2/2026#
+                                            DirectCast(Part(f, "txtDescription"), Control).Text = "First Aid"
+                                            DirectCast(Part(f, "txtCertificate"), Control).Text = "FA-1"
+                                            Click(f, "btnOK")
+                                        End Sub)
+                Navigate(frm, "dataTraining", "Append")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Dim dt = Query("SELECT EmployID, Description, Certificate FROM Training")
+            Assert.AreEqual(1, dt.Rows.Count)
+            Assert.AreEqual("2|First Aid|FA-1", String.Join("|", dt.Rows(0).ItemArray))
+        End Sub
+
+    End Class
+End Namespace
