@@ -18,7 +18,7 @@ Partial Public Class frmMainContacts
         Me.taContacts.Fill(Me.MCMainDataSet.Contacts)
         Me.taContacts.Fill(Me.MCMainDataSet.Contacts)
 
-        modGeneralFunctions.GetMCSet() 'Read current settings
+        GetMCSet() 'Read current settings
         RefreshData()
 
         'Set default skin
@@ -192,17 +192,20 @@ ErrorHandler:
         ' Cancel, or a name of only spaces, returns without adding a row.
         If Trim(sCompany) = "" Then Exit Sub
         Try
-            bsContacts.AddNew()
-            drnCurrent = bsContacts.Current
+            ' Under Mono AddNew leaves the position where it was, so the new row is taken from AddNew.
+            drnCurrent = bsContacts.AddNew()
             drnCurrent("Company") = sCompany
             drnCurrent("Inactive") = False
             drnCurrent("ContactType") = 0
-            bsContacts.EndEdit()
+            drnCurrent.EndEdit()
 
             ' The update writes the new row, and Fill then reloads the table so the row shows the
             ' ContactCnt the database gave it.
             taContacts.Update(Me.MCMainDataSet.Contacts)
             taContacts.Fill(Me.MCMainDataSet.Contacts)
+            ' Under Mono the refilled list stays at position -1 and its grid empty (as in RefreshData).
+            If bsContacts.Position < 0 AndAlso bsContacts.Count > 0 Then bsContacts.Position = 0
+            bsContacts.ResetBindings(False)
             drnCurrent = bsContacts.Current
 
             ' Fill can leave a different row current, so the new row is found again by company
@@ -263,36 +266,36 @@ ErrorHandler:
 
     End Sub
 
-    Private Sub rbDBMoveFirst_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDBMoveFirst_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBMoveFirst.ItemClick
         bsContacts.MoveFirst()
     End Sub
 
-    Private Sub rbDBMovePrevious_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDBMovePrevious_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBMovePrevious.ItemClick
         bsContacts.MovePrevious()
     End Sub
 
-    Private Sub rbDBMoveNext_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDBMoveNext_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBMoveNext.ItemClick
         bsContacts.MoveNext()
     End Sub
 
-    Private Sub rbDBMoveLast_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDBMoveLast_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBMoveLast.ItemClick
         bsContacts.MoveLast()
     End Sub
 
-    Private Sub rbDBAddNew_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDBAddNew_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBAddNew.ItemClick
         dataActions("AddNew")
     End Sub
 
-    Private Sub rbDBDeleteRecord_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDBDeleteRecord_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBDeleteRecord.ItemClick
         dataActions("Remove")
     End Sub
 
 
-    Private Sub rbDBPostChanges_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDBPostChanges_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBPostChanges.ItemClick
         dataActions("EndEdit")
     End Sub
 
-    Private Sub rbDBCancelChanges_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub rbDBCancelChanges_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBCancelChanges.ItemClick
         dataActions("CancelEdit")
     End Sub
 
@@ -332,6 +335,9 @@ ErrorHandler:
         ' Adding a child row takes two steps. AddingNew sets AddingRecord, and the position change
         ' that follows, when the new row becomes current, lands here to fill that row.
         If AddingRecord = False Then Exit Sub
+        ' The flag is cleared before the dialog, whether or not it returns OK, so the position
+        ' changes that EndEdit and later moves cause do not reopen the dialog.
+        AddingRecord = False
 
         Dim clsAttach As New clsDocs
         If clsAttach.ShowLinks("New", "") = MsgBoxResult.Ok Then
@@ -350,10 +356,6 @@ ErrorHandler:
 
         End If
         clsAttach = Nothing
-
-        ' The flag is cleared whether or not the dialog returned OK, so later position changes do
-        ' not reopen the dialog.
-        AddingRecord = False
 
     End Sub
 
@@ -468,6 +470,9 @@ ErrorHandler:
         Dim sContact As String
         Dim drcCurrent As System.Data.DataRowView
         If AddingRecord = False Then Exit Sub
+        ' The flag is cleared before the prompt, so the current-row change EndEdit causes cannot
+        ' call this method again.
+        AddingRecord = False
         ' A Contactuid below 0 means there is no contact to attach the new person to.
         If Contactuid < 0 Then Exit Sub
 
@@ -486,8 +491,6 @@ ErrorHandler:
             MessageBox.Show(ex.Message, "Add Alt Contact Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-
-        AddingRecord = False
 
     End Sub
 
@@ -694,11 +697,11 @@ ErrorHandler:
 
     End Sub
 
-    Private Sub bsLinks_AddingNew(sender As System.Object, e As System.ComponentModel.AddingNewEventArgs)
+    Private Sub bsLinks_AddingNew(sender As System.Object, e As System.ComponentModel.AddingNewEventArgs) Handles bsLinks.AddingNew
         AddingRecord = True
     End Sub
 
-    Private Sub bsLinks_CurrentChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub bsLinks_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles bsLinks.CurrentChanged
 
         If AddingRecord = True Then
             AddLinkedContact()

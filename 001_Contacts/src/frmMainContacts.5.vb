@@ -151,7 +151,7 @@ Partial Public Class frmMainContacts
 
 #Region "Lookup List"
 
-  Private Sub rbContactLookup_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbContactLookup_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbContactLookup.ItemClick
     If frmContactsLook.ShowDialog = Windows.Forms.DialogResult.OK Then
       ' The lookup form returns the chosen contact's ContactCnt in its Tag. That value is used to
       ' move to the matching row.
@@ -165,7 +165,7 @@ Partial Public Class frmMainContacts
   Public Sub OpenDocuments()
     ShowDocuments()
   End Sub
-  Private Sub rbDocuments_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbDocuments_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDocuments.ItemClick
     ShowDocuments()
   End Sub
 
@@ -185,12 +185,12 @@ Partial Public Class frmMainContacts
     bsContacts.Filter = "ContactType >= 0"
   End Sub
 
-  Private Sub rbFilterVendors_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbFilterVendors_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFilterVendors.ItemClick
     ' ContactType 0, 1 and 2 select the vendor, contractor and general filters.
     bsContacts.Filter = "ContactType = 0"
   End Sub
 
-  Private Sub rbFilterContractors_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbFilterContractors_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFilterContractors.ItemClick
     bsContacts.Filter = "ContactType = 1"
   End Sub
 
@@ -256,7 +256,7 @@ Partial Public Class frmMainContacts
       If Trim(CopyRec(5)) <> "" Then CRow("Address2") = CopyRec(5)
       If Trim(CopyRec(6)) <> "" Then CRow("City") = CopyRec(6)
       If Trim(CopyRec(7)) <> "" Then CRow("State") = CopyRec(7)
-      If Trim(CopyRec(8)) <> "" Then CRow("Postal") = CopyRec(8)
+      If Trim(CopyRec(8)) <> "" Then CRow("Zip") = CopyRec(8)
       If Trim(CopyRec(9)) <> "" Then CRow("Country") = CopyRec(9)
       If Trim(CopyRec(10)) <> "" Then CRow("ContactName") = CopyRec(10)
       If Trim(CopyRec(11)) <> "" Then CRow("ContactTitle") = CopyRec(11)
@@ -270,7 +270,7 @@ Partial Public Class frmMainContacts
 #End Region
 
 #Region "Ribbon Actions - Notes"
-  Private Sub rbContactNotes_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbContactNotes_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbContactNotes.ItemClick
     If bsContacts.Count > 0 Then
       Me.Cursor = Cursors.WaitCursor
       Dim bRow As DataRowView = bsContacts.Current
@@ -297,15 +297,15 @@ Partial Public Class frmMainContacts
 
     PrintContact(Contactuid, True, False)
   End Sub
-  Private Sub rbPrintPreview_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbPrintPreview_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbPrintPreview.ItemClick
     PrintContact(Contactuid, True, False)
   End Sub
 
-  Private Sub rbPrintContact_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbPrintContact_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbPrintContact.ItemClick
     PrintContact(Contactuid, False, False)
   End Sub
 
-  Private Sub rbQuickPrint_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbQuickPrint_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbQuickPrint.ItemClick
 
     PrintContact(Contactuid, False, True)
 
@@ -381,7 +381,7 @@ Partial Public Class frmMainContacts
       ' ContactCnt is aliased as Contactuid, and Company is repeated explicitly alongside
       ' Contacts.*.
       tSql &= "Contacts.ContactCnt as Contactuid FROM Contacts_Assign INNER JOIN Contacts ON Contacts_Assign.ContactCnt = "
-      tSql &= "Contacts.ContactCnt WHERE GroupID = " & wrkGroup.ToString & " ORDER BY Contacts.Company"
+      tSql &= "Contacts.ContactCnt WHERE Contacts_Assign.GroupCnt = " & wrkGroup.ToString & " ORDER BY Contacts.Company"
       Me.Cursor = Cursors.WaitCursor
       RptContactList(tSql, wrkTitle)
       Me.Cursor = Cursors.Default
@@ -398,7 +398,7 @@ Partial Public Class frmMainContacts
       Dim wrkTitle As Object = "Group: " + frmContactGroups.Tag
       Dim tSql As String = "SELECT Contacts_Assign.*, Contacts.*, Contacts.Company as Company,"
       tSql &= "Contacts.ContactCnt as Contactuid FROM Contacts_Assign INNER JOIN Contacts ON Contacts_Assign.ContactCnt = "
-      tSql &= "Contacts.ContactCnt WHERE GroupID = " & wrkGroup.ToString & " ORDER BY Contacts.Company"
+      tSql &= "Contacts.ContactCnt WHERE Contacts_Assign.GroupCnt = " & wrkGroup.ToString & " ORDER BY Contacts.Company"
       Me.Cursor = Cursors.WaitCursor
       RptPhoneList(tSql, wrkTitle)
       Me.Cursor = Cursors.Default
@@ -426,7 +426,7 @@ Partial Public Class frmMainContacts
 #End Region
 
 #Region "Ribbon Actions - Exit"
-  Private Sub rbExit_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbExit_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbExit.ItemClick
     ' With Resume Next, an error raised during SaveChanges does not stop the form from closing.
     On Error Resume Next
     Dim Msg As String = "Would like to save any changes prior to existing?"
@@ -508,16 +508,16 @@ Partial Public Class frmMainContacts
 
 #Region "Open Special Fields"
 
-  Private Sub rbSpecialFieldsList_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbSpecialFieldsList_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSpecialFieldsList.ItemClick
     Dim tDocs As New drabeRex.clsDocs
     tDocs.ShowSpecialList(MainConnect, 6000)
     tDocs = Nothing
   End Sub
 
-  Private Sub rbSpecialFieldsCurrent_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+  Private Sub rbSpecialFieldsCurrent_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSpecialFieldsCurrent.ItemClick
     If bsSpecial.Count > 0 Then
       Dim uRow As DataRowView = bsSpecial.Current
-      Dim wrkUID As Integer = uRow("ContactCnt")
+      Dim wrkUID As Integer = uRow("ParentID")
       Dim tDocs As New drabeRex.clsDocs
       If tDocs.SpecialFieldsCurrent(MainConnect, wrkUID) = DialogResult.OK Then
         RefreshSpecial()

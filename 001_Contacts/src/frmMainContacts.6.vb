@@ -56,13 +56,13 @@ Partial Public Class frmMainContacts
 
     ''' <summary>
     ''' All eight custom-field buttons work the same way. The lookup is titled with the field's
-    ''' caption, and the text changes only when ShowQuick returns True, so a cancelled lookup keeps
+    ''' caption, and the text changes only when ShowQuick returns 1 (picked), so a cancelled lookup keeps
     ''' the current value.
     ''' </summary>
     Private Sub txtUser1_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUser1.ButtonClick
         Dim lk As New zalsaRex.clsLookups
 
-        If lk.ShowQuick(MainConnect, Contact_User1, lblUser1.Text, True, False) Then
+        If lk.ShowQuick(MainConnect, Contact_User1, lblUser1.Text, True, False) = 1 Then
             txtUser1.Text = lk.qwkText
         End If
         lk = Nothing
@@ -71,7 +71,7 @@ Partial Public Class frmMainContacts
     Private Sub txtUser2_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUser2.ButtonClick
         Dim lk As New zalsaRex.clsLookups
 
-        If lk.ShowQuick(MainConnect, Contact_User2, lblUser2.Text, True, False) Then
+        If lk.ShowQuick(MainConnect, Contact_User2, lblUser2.Text, True, False) = 1 Then
             txtUser2.Text = lk.qwkText
         End If
         lk = Nothing
@@ -80,7 +80,7 @@ Partial Public Class frmMainContacts
     Private Sub txtUser3_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUser3.ButtonClick
         Dim lk As New zalsaRex.clsLookups
 
-        If lk.ShowQuick(MainConnect, Contact_User3, lblUser3.Text, True, False) Then
+        If lk.ShowQuick(MainConnect, Contact_User3, lblUser3.Text, True, False) = 1 Then
             txtUser3.Text = lk.qwkText
         End If
         lk = Nothing
@@ -90,7 +90,7 @@ Partial Public Class frmMainContacts
     Private Sub txtUser4_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUser4.ButtonClick
         Dim lk As New zalsaRex.clsLookups
 
-        If lk.ShowQuick(MainConnect, Contact_User4, lblUser4.Text, True, False) Then
+        If lk.ShowQuick(MainConnect, Contact_User4, lblUser4.Text, True, False) = 1 Then
             txtUser4.Text = lk.qwkText
         End If
         lk = Nothing
@@ -100,7 +100,7 @@ Partial Public Class frmMainContacts
     Private Sub txtUser5_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUser5.ButtonClick
         Dim lk As New zalsaRex.clsLookups
 
-        If lk.ShowQuick(MainConnect, Contact_User5, lblUser5.Text, True, False) Then
+        If lk.ShowQuick(MainConnect, Contact_User5, lblUser5.Text, True, False) = 1 Then
             txtUser5.Text = lk.qwkText
         End If
         lk = Nothing
@@ -110,7 +110,7 @@ Partial Public Class frmMainContacts
     Private Sub txtUser6_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUser6.ButtonClick
         Dim lk As New zalsaRex.clsLookups
 
-        If lk.ShowQuick(MainConnect, Contact_User6, lblUser6.Text, True, False) Then
+        If lk.ShowQuick(MainConnect, Contact_User6, lblUser6.Text, True, False) = 1 Then
             txtUser6.Text = lk.qwkText
         End If
         lk = Nothing
@@ -120,7 +120,7 @@ Partial Public Class frmMainContacts
     Private Sub txtUser7_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUser7.ButtonClick
         Dim lk As New zalsaRex.clsLookups
 
-        If lk.ShowQuick(MainConnect, Contact_User7, lblUser7.Text, True, False) Then
+        If lk.ShowQuick(MainConnect, Contact_User7, lblUser7.Text, True, False) = 1 Then
             txtUser7.Text = lk.qwkText
         End If
         lk = Nothing
@@ -130,7 +130,7 @@ Partial Public Class frmMainContacts
     Private Sub txtUser8_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtUser8.ButtonClick
         Dim lk As New zalsaRex.clsLookups
 
-        If lk.ShowQuick(MainConnect, Contact_User8, lblUser8.Text, True, False) Then
+        If lk.ShowQuick(MainConnect, Contact_User8, lblUser8.Text, True, False) = 1 Then
             txtUser8.Text = lk.qwkText
         End If
         lk = Nothing
@@ -403,7 +403,7 @@ Fend_off:
             ' This runs after the filters are set, so it sees the new contact.
             ShowAssignedGroups()
 
-            lblCurrentRecord.Caption = drv.Item("Company")
+            lblCurrentRecord.Caption = drv.Item("Company").ToString
         Else
             lblCurrentRecord.Caption = "No current record"
         End If

@@ -6,7 +6,7 @@ Imports System.Data.OleDb
 Module modContacts
     Public ModuleID As Short = 6000
     Public DemoMode As Boolean = False
-    Public strUserUid As Integer
+    Public strUserUid As String = ""
     Public UserModRights As String
     Public AllowUpdate As Boolean = True
 
@@ -54,7 +54,7 @@ Module modContacts
             ' Check the length of the key
             If Len(KeyWord) > 6 Then
                 Dim sUid As String = Trim(Mid(KeyWord, 7, Len(KeyWord)))
-                If IsNumeric(sUid) Then strUserUid = CInt(sUid)
+                strUserUid = sUid
 
                 ' Check the presence of a valid UserUid. In case of demo module.
                 If Trim(sUid) <> "" Then

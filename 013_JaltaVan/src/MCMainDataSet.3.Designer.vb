@@ -481,7 +481,7 @@ Partial Public Class MCMainDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddEquipLogRow(ByVal row As EquipLogRow)
+        Public Overloads Sub AddEquipLogRow(ByVal row As EquipLogRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -67,11 +67,11 @@ Partial Public Class frmMainAssets
             NotAllowed()
         Else
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtSpecialFields, "Special Fields", False, False) = 1 Then
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Special, "Special Fields", False, False) = 1 Then
                 cboSpecialField.Text = look.qwkText
                 ' The combo list is reloaded from the same quick list after the chosen text is
                 ' set.
-                FillQuickCombo(cboSpecialField, zalsaRex.clsLookups.Quick_Type.qtSpecialFields, False)
+                FillQuickCombo(cboSpecialField, zalsaRex.clsLookups.Quick_Type.Asset_Special, False)
             End If
 
             look = Nothing
@@ -86,7 +86,7 @@ Partial Public Class frmMainAssets
             ' disables these boxes under the same condition.
             If bsSpecial.Count < 1 Then Exit Sub
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtAssetUserOne, lblUser1.Text, True, False) = 1 Then txtUser1.Text = look.qwkText
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Use1, lblUser1.Text, True, False) = 1 Then txtUser1.Text = look.qwkText
             look = Nothing
         End If
     End Sub
@@ -97,7 +97,7 @@ Partial Public Class frmMainAssets
         Else
             If bsSpecial.Count < 1 Then Exit Sub
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtAssetUserTwo, lblUser2.Text, True, False) = 1 Then txtUser2.Text = look.qwkText
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Use2, lblUser2.Text, True, False) = 1 Then txtUser2.Text = look.qwkText
             look = Nothing
         End If
     End Sub
@@ -108,7 +108,7 @@ Partial Public Class frmMainAssets
         Else
             If bsSpecial.Count < 1 Then Exit Sub
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtAssetUserThree, lblUser3.Text, False, False) = 1 Then txtUser3.Text = look.qwkText
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Use3, lblUser3.Text, False, False) = 1 Then txtUser3.Text = look.qwkText
             look = Nothing
         End If
     End Sub
@@ -119,7 +119,7 @@ Partial Public Class frmMainAssets
         Else
             If bsSpecial.Count < 1 Then Exit Sub
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtAssetUserFour, lblUser4.Text, True, False) = 1 Then txtUser4.Text = look.qwkText
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Use4, lblUser4.Text, True, False) = 1 Then txtUser4.Text = look.qwkText
             look = Nothing
         End If
     End Sub
@@ -130,7 +130,7 @@ Partial Public Class frmMainAssets
         Else
             If bsSpecial.Count < 1 Then Exit Sub
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtAssetUserFive, lblUser5.Text, True, False) = 1 Then txtUser5.Text = look.qwkText
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Use5, lblUser5.Text, True, False) = 1 Then txtUser5.Text = look.qwkText
             look = Nothing
         End If
     End Sub
@@ -141,7 +141,7 @@ Partial Public Class frmMainAssets
         Else
             If bsSpecial.Count < 1 Then Exit Sub
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtAssetUserSix, lblUser6.Text, True, False) = 1 Then txtUser6.Text = look.qwkText
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Use6, lblUser6.Text, True, False) = 1 Then txtUser6.Text = look.qwkText
             look = Nothing
         End If
     End Sub
@@ -152,7 +152,7 @@ Partial Public Class frmMainAssets
         Else
             If bsSpecial.Count < 1 Then Exit Sub
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtAssetUserSeven, lblUser7.Text, True, False) = 1 Then txtUser7.Text = look.qwkText
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Use7, lblUser7.Text, True, False) = 1 Then txtUser7.Text = look.qwkText
             look = Nothing
         End If
     End Sub
@@ -163,7 +163,7 @@ Partial Public Class frmMainAssets
         Else
             If bsSpecial.Count < 1 Then Exit Sub
             Dim look As New zalsaRex.clsLookups
-            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.qtAssetUserEight, lblUser8.Text, True, False) = 1 Then txtUser8.Text = look.qwkText
+            If look.ShowQuick(MainConnect, zalsaRex.clsLookups.Quick_Type.Asset_Use8, lblUser8.Text, True, False) = 1 Then txtUser8.Text = look.qwkText
             look = Nothing
         End If
     End Sub

@@ -139,7 +139,7 @@ Partial Class frmMainAssets
         'txtPurchaseVendor
         '
         Me.txtPurchaseVendor.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsAssets, "BuyVendor", True))
-        Me.txtPurchaseVendor.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.bsAssets, "VendorID", True))
+        Me.txtPurchaseVendor.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.bsAssets, "BuyVendorID", True))
         Me.txtPurchaseVendor.Location = New System.Drawing.Point(137, 357)
         Me.txtPurchaseVendor.MenuManager = Me.RibbonControl1
         Me.txtPurchaseVendor.Name = "txtPurchaseVendor"
@@ -462,7 +462,7 @@ Partial Class frmMainAssets
         'picBarcode
         '
         Me.picBarcode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.picBarcode.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.bsAssets, "Barcode", True))
+        Me.picBarcode.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.bsAssets, "Barcode", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         Me.picBarcode.Location = New System.Drawing.Point(49, 283)
         Me.picBarcode.Name = "picBarcode"
         Me.picBarcode.Size = New System.Drawing.Size(669, 158)

@@ -72,7 +72,7 @@ Partial Public Class frmMainAssets
     Private Sub AddNewAsset()
         Dim rowView As DataRowView
         Try
-            bsAssets.AddNew()
+            bsAssets.Position = bsAssets.IndexOf(bsAssets.AddNew())
             Dim TempPosition As Integer
             rowView = bsAssets.Current
             ' The flag columns get explicit values so the inserted row does not carry nulls for
@@ -325,7 +325,7 @@ Partial Public Class frmMainAssets
         Dim cLook As New zalsaRex.clsLookups
         ' A result of 1 means the user picked an entry; only then is the text replaced and the
         ' list reloaded.
-        If cLook.ShowQuick(MainConnect(), Quick_Type.BM_MANUFACTURER, "Manufacturers", False, Rt_LookEdit) = 1 Then
+        If cLook.ShowQuick(MainConnect(), Quick_Type.Asset_Maker, "Manufacturers", False, Rt_LookEdit) = 1 Then
             cboManufacturer.Text = cLook.qwkText
             FillQuickCombo(cboManufacturer, 6602, False)
         End If
@@ -334,7 +334,7 @@ Partial Public Class frmMainAssets
 
     Private Sub btnClassification_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClassification.Click
         Dim cLook As New zalsaRex.clsLookups
-        If cLook.ShowQuick(MainConnect(), Quick_Type.MC_CLASS, "Classifications", False, Rt_LookEdit) = 1 Then
+        If cLook.ShowQuick(MainConnect(), Quick_Type.Gen_Class, "Classifications", False, Rt_LookEdit) = 1 Then
             cboClassification.Text = cLook.qwkText
             FillQuickCombo(cboClassification, 20, False)
         End If
@@ -343,7 +343,7 @@ Partial Public Class frmMainAssets
 
     Private Sub btnLeaseCompany_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLeaseCompany.Click
         Dim cLook As New zalsaRex.clsLookups
-        If cLook.ShowQuick(MainConnect(), Quick_Type.BM_LEASE_COMPANY, "Lease Companies", False, Rt_LookEdit) = 1 Then
+        If cLook.ShowQuick(MainConnect(), Quick_Type.Asset_LeaseCo, "Lease Companies", False, Rt_LookEdit) = 1 Then
             cboLeaseCompany.Text = cLook.qwkText
             FillQuickCombo(cboLeaseCompany, 4034, False)
         End If
@@ -352,7 +352,7 @@ Partial Public Class frmMainAssets
 
     Private Sub btnLocation_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLocation.Click
         Dim cLook As New zalsaRex.clsLookups
-        If cLook.ShowQuick(MainConnect(), Quick_Type.MC_LOCATION, "Locations", False, Rt_LookEdit) = 1 Then
+        If cLook.ShowQuick(MainConnect(), Quick_Type.Gen_Location, "Locations", False, Rt_LookEdit) = 1 Then
             cboLocation.Text = cLook.qwkText
             FillQuickCombo(cboLocation, 10, False)
         End If
@@ -361,7 +361,7 @@ Partial Public Class frmMainAssets
 
     Private Sub btnBuilding_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnBuilding.Click
         Dim cLook As New zalsaRex.clsLookups
-        If cLook.ShowQuick(MainConnect(), Quick_Type.BM_BUILDING, "Buildings", False, Rt_LookEdit) = 1 Then
+        If cLook.ShowQuick(MainConnect(), Quick_Type.Asset_Building, "Buildings", False, Rt_LookEdit) = 1 Then
             cboBuilding.Text = cLook.qwkText
             FillQuickCombo(cboBuilding, 4014, False)
         End If
@@ -370,7 +370,7 @@ Partial Public Class frmMainAssets
 
     Private Sub btnRoom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRoom.Click
         Dim cLook As New zalsaRex.clsLookups
-        If cLook.ShowQuick(MainConnect(), Quick_Type.BM_ROOM, "Rooms", False, Rt_LookEdit) = 1 Then
+        If cLook.ShowQuick(MainConnect(), Quick_Type.Asset_Room, "Rooms", False, Rt_LookEdit) = 1 Then
             cboRoom.Text = cLook.qwkText
             FillQuickCombo(cboRoom, 4016, False)
         End If
@@ -379,7 +379,7 @@ Partial Public Class frmMainAssets
 
     Private Sub btnAccount_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAccount.Click
         Dim cLook As New zalsaRex.clsLookups
-        If cLook.ShowQuick(MainConnect(), Quick_Type.bm_accounts, "Accounts", False, Rt_LookEdit) = 1 Then
+        If cLook.ShowQuick(MainConnect(), Quick_Type.Asset_Account, "Accounts", False, Rt_LookEdit) = 1 Then
             cboAccount.Text = cLook.qwkText
             FillQuickCombo(cboAccount, 4008, False)
         End If

@@ -390,7 +390,7 @@ Partial Public Class frmMainAssets
                 Try
                     Dim R As DataRowView = bsLinks.Current
                     ' The stored description is cut to its first 50 characters.
-                    R("Description") = Mid(frmLook.recDescription, 1, 50)
+                    R("Description") = Mid(Descrip, 1, 50)
                     R("ParentID") = AssetUID
                     R("ChildID") = frmLook.recUID
                     R("ModuleNo") = ModuleID

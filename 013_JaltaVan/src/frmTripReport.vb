@@ -66,8 +66,8 @@ Public Class frmTripReport
 
         ' The text decides whether a filter applies. A Tag left over from an earlier lookup is
         ' ignored after "Use All" restores the text.
-        If txtAssetName.Text <> "Use All" Then mySql &= " AND AssetID = " & txtAssetName.Tag.ToString
-        If txtEmployee.Text <> "Use All" Then mySql &= " AND EmployeeID = " & txtEmployee.Tag.ToString
+        If txtAssetName.Text <> "Use All" Then mySql &= " AND AssetUID = " & txtAssetName.Tag.ToString
+        If txtEmployee.Text <> "Use All" Then mySql &= " AND EmployeeUID = " & txtEmployee.Tag.ToString
         ' Single quotes are doubled so a name like O'Brien becomes 'O''Brien' and stays inside the
         ' literal.
         If txtDesignation.Text <> "Use All" Then mySql &= " AND Designation = '" & Replace(txtDesignation.Text, "'", "''") & "'"

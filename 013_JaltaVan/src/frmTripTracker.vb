@@ -32,7 +32,7 @@ Public Class frmTripTracker
 
             'Create new record
             drv = frmMainAssets.bsAssets.Current
-            bsTripTracker.AddNew()
+            bsTripTracker.Position = bsTripTracker.IndexOf(bsTripTracker.AddNew())
             'Set up initial values - computer date & time
             drvA = bsTripTracker.Current
             ' Both the row and the bound editors get today's short date, so the new row and the

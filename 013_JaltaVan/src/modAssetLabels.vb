@@ -149,7 +149,7 @@ Module modAssetLabels
     End Sub
 
     Public Sub Label30(ByVal LabelNo As Short, Optional ByVal PrintAll As Boolean = False)
-        Dim daltatoPrtPrev As daltatoPreview
+        Dim daltatoPrtPrev As DALTATOPreview.daltatoPreview
         Dim doc As New C1PrintDocument
         Dim rptArea As New RenderArea
         Dim rt As New RenderTable
@@ -171,13 +171,13 @@ Module modAssetLabels
         rptArea.Children.Add(rt)
         doc.Body.Children.Add(rptArea)
 
-        daltatoPrtPrev = New daltatoPreview
-        daltatoPrtPrev.ShowDocument(doc, daltatoPreview.pntAction.PrintMe, "")
+        daltatoPrtPrev = New DALTATOPreview.daltatoPreview
+        daltatoPrtPrev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
         daltatoPrtPrev = Nothing
     End Sub
 
     Public Sub Label10(ByVal LabelNo As Short, Optional ByVal PrintAll As Boolean = False, Optional ByVal LabelText As String = "")
-        Dim daltatoPrtPrev As daltatoPreview
+        Dim daltatoPrtPrev As DALTATOPreview.daltatoPreview
         Dim doc As New C1PrintDocument
         Dim rptArea As New RenderArea
         Dim rt As New RenderTable
@@ -197,8 +197,8 @@ Module modAssetLabels
         rptArea.Children.Add(rt)
         doc.Body.Children.Add(rptArea)
 
-        daltatoPrtPrev = New daltatoPreview
-        daltatoPrtPrev.ShowDocument(doc, daltatoPreview.pntAction.PrintMe, "")
+        daltatoPrtPrev = New DALTATOPreview.daltatoPreview
+        daltatoPrtPrev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
         daltatoPrtPrev = Nothing
     End Sub
 
@@ -243,7 +243,7 @@ Module modAssetLabels
     Private Sub PrintLikeLabels(ByVal LabelCount As Short, ByVal FirstLabel As Short, ByVal PrintAll As Boolean)
         Dim strSQL As String
         Dim strLabelText As String = ""
-        Dim daltatoPrtPrev As daltatoPreview
+        Dim daltatoPrtPrev As DALTATOPreview.daltatoPreview
         Dim doc As C1PrintDocument
         Dim rptArea As RenderArea
         Dim rt As RenderTable
@@ -272,7 +272,7 @@ Module modAssetLabels
             strLabelText = strLabelText + bAssets!AssetNo
         End If
 
-        strSQL = "SELECT Barcode, EquipID FROM Equipment WHERE EquipID = '" & bAssets!EquipID.ToString & "'"
+        strSQL = "SELECT Barcode, EquipID FROM Equipment WHERE EquipID = " & bAssets!EquipID.ToString
         LabelImage = GetDBImage(strSQL, "Equipment", "Barcode", AssetsData.MainConnect)
 
         doc = New C1PrintDocument
@@ -306,8 +306,8 @@ Module modAssetLabels
         rptArea.Children.Add(rt)
         doc.Body.Children.Add(rptArea)
 
-        daltatoPrtPrev = New daltatoPreview
-        daltatoPrtPrev.ShowDocument(doc, daltatoPreview.pntAction.PrintMe, "")
+        daltatoPrtPrev = New DALTATOPreview.daltatoPreview
+        daltatoPrtPrev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
         daltatoPrtPrev = Nothing
     End Sub
 
@@ -320,7 +320,7 @@ Module modAssetLabels
         ' partly used sheet stay blank.
         Dim iCurLbl As Short = FirstLabel - 1
         Dim strLabel As String
-        Dim daltatoPrtPrev As daltatoPreview
+        Dim daltatoPrtPrev As DALTATOPreview.daltatoPreview
         Dim doc As C1PrintDocument
         Dim rptArea As RenderArea
         Dim rt As RenderTable
@@ -370,8 +370,8 @@ Module modAssetLabels
         rptArea.Children.Add(rt)
         doc.Body.Children.Add(rptArea)
 
-        daltatoPrtPrev = New daltatoPreview
-        daltatoPrtPrev.ShowDocument(doc, daltatoPreview.pntAction.PrintMe, "")
+        daltatoPrtPrev = New DALTATOPreview.daltatoPreview
+        daltatoPrtPrev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
         daltatoPrtPrev = Nothing
     End Sub
 

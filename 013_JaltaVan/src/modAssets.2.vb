@@ -237,8 +237,8 @@ Module modAssets
             Dep = Format(Financial.DDB(intCost, intSalvage, intLife, intYear), strPrecision)
             cbo.SelectedIndex = 1
         Else
-            'sum-of-years' digits method
-            Dep = Format(Financial.SYD(intCost, intSalvage, intLife, intYear), strPrecision)
+            'straight-line method
+            Dep = Format(Financial.SLN(intCost, intSalvage, intLife), strPrecision)
             cbo.SelectedIndex = 0
         End If
         ret = (intCost - Dep)

@@ -323,8 +323,6 @@ Module modWorkFunctions
         Dim drTrial As DataRow
         drTrial = dsTrial.Tables("WOSettings").NewRow
         drTrial.BeginEdit()
-        ' This is a fixed key, so every newly created settings row has the same SettingsID.
-        drTrial("SettingsID") = New System.Guid("2AAAAAAA-BBBB-CCCC-DDDD-1EEEEEEEEEEE")
         drTrial("NextWO") = 1
         drTrial("DaysAdvance") = 30
         drTrial("PMOpts") = "11111111100000000000"
@@ -839,7 +837,7 @@ Module modWorkFunctions
                 End If
                 logMemo += vbNewLine
                 If Not IsDBNull(rs("ActualDownTime")) Then
-                    logMemo += "Recorded Down Time: " & TimeToString(CInt(rs("ActualDownTime"))) & vbNewLine
+                    logMemo += "Recorded Down Time: " & (New renteZo.printWO).TimeToString(CInt(rs("ActualDownTime"))) & vbNewLine
                 End If
                 ' Only actual hours are logged, and the line is omitted when they total 0.
                 prevHr = GetActualManHours(WorkUid)

@@ -12,32 +12,32 @@ Module modXLSAssetReports
     Private Sub ShowAssetRow(ByRef ws As Worksheet, ByRef rdr As OleDbDataReader, ByVal cRow As Integer, Optional IsHeader As Boolean = False)
         Dim xlsDet As New talviRio.clsRpts
         If IsHeader = False Then
-            xlsDet.DoCell(ws, cRow, 0, xlsDet.SSFormatVal(rdr, "Description"), False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Left, 0, 2, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 3, xlsDet.SSFormatVal(rdr, "Reference"), False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Left, 0, 1, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 5, xlsDet.SSFormatVal(rdr, "Manufacturer"), False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Left, 0, 1, talviRio.clsRpts.cVAlign.Top)
+            xlsDet.DoCell(ws, cRow, 0, xlsDet.SSFormatVal(rdr, "Description"), False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cLeft, 0, 2, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 3, xlsDet.SSFormatVal(rdr, "Reference"), False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cLeft, 0, 1, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 5, xlsDet.SSFormatVal(rdr, "Manufacturer"), False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cLeft, 0, 1, talviRio.clsRpts.cVAlign.cTop)
             ' CStr throws on DBNull, so a null serial number is written as an empty cell instead.
             If IsDBNull(rdr.Item("SerialNo")) = False Then
-                xlsDet.DoCell(ws, cRow, 7, CStr(rdr.Item("SerialNo")), False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Left, 0, 1, talviRio.clsRpts.cVAlign.Top)
+                xlsDet.DoCell(ws, cRow, 7, CStr(rdr.Item("SerialNo")), False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cLeft, 0, 1, talviRio.clsRpts.cVAlign.cTop)
             Else
-                xlsDet.DoCell(ws, cRow, 7, "", False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Left, 0, 1, talviRio.clsRpts.cVAlign.Top)
+                xlsDet.DoCell(ws, cRow, 7, "", False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cLeft, 0, 1, talviRio.clsRpts.cVAlign.cTop)
             End If
-            xlsDet.DoCell(ws, cRow, 9, xlsDet.SSFormatVal(rdr, "ModelNo"), False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Left, 0, 1, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 11, xlsDet.SSFormatVal(rdr, "Location"), False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Left, 0, 1, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 13, xlsDet.SSFormatVal(rdr, "AppraisedValue"), False, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Right, 0, 0, talviRio.clsRpts.cVAlign.Top)
+            xlsDet.DoCell(ws, cRow, 9, xlsDet.SSFormatVal(rdr, "ModelNo"), False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cLeft, 0, 1, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 11, xlsDet.SSFormatVal(rdr, "Location"), False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cLeft, 0, 1, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 13, xlsDet.SSFormatVal(rdr, "AppraisedValue"), False, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cRght, 0, 0, talviRio.clsRpts.cVAlign.cTop)
             If rdr.Item("Inservice") = True Then
-                xlsDet.DoCell(ws, cRow, 14, "Yes", False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Right, 0, 0, talviRio.clsRpts.cVAlign.Top)
+                xlsDet.DoCell(ws, cRow, 14, "Yes", False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cRght, 0, 0, talviRio.clsRpts.cVAlign.cTop)
             Else
-                xlsDet.DoCell(ws, cRow, 14, "No", False, 8, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Right, 0, 0, talviRio.clsRpts.cVAlign.Top)
+                xlsDet.DoCell(ws, cRow, 14, "No", False, 8, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cRght, 0, 0, talviRio.clsRpts.cVAlign.cTop)
             End If
         Else
-            xlsDet.DoCell(ws, cRow, 0, "Description", True, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Center, 0, 2, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 3, "Reference", True, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Center, 0, 1, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 5, "Manufacturer", True, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Center, 0, 1, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 7, "Serial No", True, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Center, 0, 1, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 9, "Model No", True, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Center, 0, 1, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 11, "Location", True, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Center, 0, 1, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 13, "Value", True, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Center, 0, 0, talviRio.clsRpts.cVAlign.Top)
-            xlsDet.DoCell(ws, cRow, 14, "In Service", True, 10, talviRio.clsRpts.cColor.Black, talviRio.clsRpts.cAlign.Center, 0, 0, talviRio.clsRpts.cVAlign.Top)
+            xlsDet.DoCell(ws, cRow, 0, "Description", True, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cCntr, 0, 2, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 3, "Reference", True, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cCntr, 0, 1, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 5, "Manufacturer", True, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cCntr, 0, 1, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 7, "Serial No", True, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cCntr, 0, 1, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 9, "Model No", True, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cCntr, 0, 1, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 11, "Location", True, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cCntr, 0, 1, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 13, "Value", True, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cCntr, 0, 0, talviRio.clsRpts.cVAlign.cTop)
+            xlsDet.DoCell(ws, cRow, 14, "In Service", True, 10, talviRio.clsRpts.cColor.cBlack, talviRio.clsRpts.cAlign.cCntr, 0, 0, talviRio.clsRpts.cVAlign.cTop)
         End If
     End Sub
 
@@ -74,7 +74,7 @@ Module modXLSAssetReports
                 ' only once a row has been read, and it never reads the record.
                 If RowCount = 2 Then
                     ShowAssetRow(SS1, rdr, RowCount, True)
-                    xlsDet.DoRangeBorderBG(SS1, RowCount, 0, RowCount, 14, talviRio.clsRpts.bgColor.LightGray, talviRio.clsRpts.BordPos.Border_All, talviRio.clsRpts.BrdStyle.Single, talviRio.clsRpts.BrdColor.Black)
+                    xlsDet.DoRangeBorderBG(SS1, RowCount, 0, RowCount, 14, talviRio.clsRpts.bgColor.bgLightGray, talviRio.clsRpts.BordPos.bdAll, talviRio.clsRpts.BrdStyle.bdSoildThin, talviRio.clsRpts.BrdColor.cBlack)
                 End If
                 RowCount += 1
                 ShowAssetRow(SS1, rdr, RowCount)
@@ -82,7 +82,7 @@ Module modXLSAssetReports
         End If
         ' Outlines rows 2 to RowCount across columns 0 to 14, covering the header and all records.
         ' With 5 records, that is rows 2 to 7.
-        xlsDet.DoRangeBorderBG(SS1, 2, 0, RowCount, 14, talviRio.clsRpts.bgColor.White, talviRio.clsRpts.BordPos.Border_Outside, talviRio.clsRpts.BrdStyle.Single, talviRio.clsRpts.BrdColor.Black)
+        xlsDet.DoRangeBorderBG(SS1, 2, 0, RowCount, 14, talviRio.clsRpts.bgColor.bgWhite, talviRio.clsRpts.BordPos.bdOutside, talviRio.clsRpts.BrdStyle.bdSoildThin, talviRio.clsRpts.BrdColor.cBlack)
         ' Passes 15 columns (0 to 14) and RowCount plus 2 rows, so 9 with 5 records.
         xlsDet.DoRowColumnCount(SS1, RowCount + 2, 15)
         ' The reader holds the connection, so it is closed first.

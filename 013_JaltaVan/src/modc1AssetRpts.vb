@@ -222,11 +222,11 @@ Module modc1AssetRpts
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
 
         If showPreview Then
-            Actions = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+            Actions = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         ElseIf qwkPrint Then
-            Actions = scrPreview.ShowDocument(MyDoc, pntAction.prvPrint, "")
+            Actions = scrPreview.ShowDocument(MyDoc, pntAction.pNoDialog, "")
         Else
-            Actions = scrPreview.ShowDocument(MyDoc, pntAction.prvPDF, "")
+            Actions = scrPreview.ShowDocument(MyDoc, pntAction.pExport, "")
         End If
 
         scrPreview = Nothing
@@ -530,11 +530,11 @@ Module modc1AssetRpts
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
 
         If showPreview Then
-            Actions = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+            Actions = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         ElseIf qwkPrint Then
-            Actions = scrPreview.ShowDocument(MyDoc, pntAction.prvPrint, "")
+            Actions = scrPreview.ShowDocument(MyDoc, pntAction.pNoDialog, "")
         Else
-            Actions = scrPreview.ShowDocument(MyDoc, pntAction.prvPDF, "")
+            Actions = scrPreview.ShowDocument(MyDoc, pntAction.pExport, "")
         End If
 
         scrPreview = Nothing
@@ -772,7 +772,7 @@ Flush:
         cn.Close()
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         scrPreview = Nothing
 
     End Sub
@@ -966,7 +966,7 @@ Flush:
         rdr2.Close()
         rdr.Close()
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         scrPreview = Nothing
 
     End Sub
@@ -1285,7 +1285,7 @@ Flush:
         rdr2.Close()
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         scrPreview = Nothing
 
     End Sub
@@ -1372,7 +1372,7 @@ Flush:
         rdr2.Close()
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         scrPreview = Nothing
 
     End Sub
@@ -1414,7 +1414,7 @@ Flush:
         rdr.Close()
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         scrPreview = Nothing
 
     End Sub
@@ -1495,7 +1495,7 @@ Flush:
                 tCnt += 1
                 PartID = rdr("PartID")
                 CompletionDate = rdr("CompletionDate")
-                If Not (IsDBNull(rdr("TaskID"))) Then cWOName = rdr("PName")
+                If Not (IsDBNull(rdr("PName"))) Then cWOName = rdr("PName")
 
                 ' A row is printed only when this record has the same PartID as the record read
                 ' just before it, so RptSql must return each part's records next to each other.
@@ -1510,6 +1510,7 @@ Flush:
                     PredictiveRow(MyDoc, tbl, tCnt, cWOName, FormatDateTime(LastCompletionDate, vbShortDate), FormatDateTime(CompletionDate, vbShortDate), FormatNumber(dDiff, 1), FormatNumber(mDiff, 1))
                 End If
                 WhatPartID = PartID
+                LastCompletionDate = CompletionDate
                 lWOName = cWOName
             End While
 
@@ -1520,7 +1521,7 @@ Flush:
         rdr.Close()
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         scrPreview = Nothing
 
     End Sub
@@ -1609,7 +1610,7 @@ Flush:
         MyDoc.Body.Children.Add(renArea)
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         scrPreview = Nothing
 
     End Sub
@@ -1674,7 +1675,7 @@ Flush:
         PropertyInfo(PropID, MyDoc)
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
 
     End Sub
     Public Sub FuelUsageReport(ByVal rptSql As String, Optional ByVal rptTitle As String = "Fuel Usage Report")
@@ -1712,16 +1713,16 @@ Flush:
 
             While rdr.Read()
 
-                ' Records with a null AssetID are skipped completely, so they are neither printed
+                ' Records with a null AssetUID are skipped completely, so they are neither printed
                 ' nor added to the totals.
-                If Not (IsDBNull(rdr("AssetID"))) Then
+                If Not (IsDBNull(rdr("AssetUID"))) Then
 
                     tCnt += 1
-                    If Not (IsDBNull(rdr("Date"))) Then RndrCell(tFuel, tCnt, 0, FormatDateTime(rdr("LogDate"), vbShortDate), 8, False, "Left", "All")
+                    If Not (IsDBNull(rdr("Date"))) Then RndrCell(tFuel, tCnt, 0, FormatDateTime(rdr("Date"), vbShortDate), 8, False, "Left", "All")
 
-                    RndrCell(tFuel, tCnt, 1, AssetName(rdr("AssetID")), 8, False, "Left", "All")
+                    RndrCell(tFuel, tCnt, 1, AssetName(rdr("AssetUID")), 8, False, "Left", "All")
                     tFuel.Cells(tCnt, 1).SpanCols = 3
-                    RndrCell(tFuel, tCnt, 4, AssetReference(rdr("AssetID")), 8, False, "Left", "All")
+                    RndrCell(tFuel, tCnt, 4, AssetReference(rdr("AssetUID")), 8, False, "Left", "All")
                     tFuel.Cells(tCnt, 4).SpanCols = 2
 
                     If Not (IsDBNull(rdr("Meter"))) Then _
@@ -1759,7 +1760,7 @@ Flush:
         MyDoc.Body.Children.Add(renFuel)
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
         scrPreview = Nothing
 
     End Sub
@@ -1868,7 +1869,7 @@ Flush:
         MyDoc.Body.Children.Add(renFuel)
 
         Dim scrPreview As New DALTATOPreview.daltatoPreview()
-        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.prvPreview, "")
+        Dim Actions As Boolean = scrPreview.ShowDocument(MyDoc, pntAction.pPreview, "")
 
     End Sub
 

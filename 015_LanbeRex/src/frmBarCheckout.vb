@@ -29,6 +29,8 @@ Public Class frmBarCheckout
             ' Doubling single quotes keeps the filter expression valid for references such as
             ' O'Ring, which becomes 'O''Ring'.
             bsParts.Filter = "Reference = '" & Replace(Part, "'", "''") & "'"
+            ' Under Mono a list that was empty keeps position -1 when the filter finds rows.
+            If bsParts.Count > 0 Then bsParts.Position = 0
         Else
             bsParts.Filter = "Reference = '" & Part & "'"
             memoDetails.Text = ""

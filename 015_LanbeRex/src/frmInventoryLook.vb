@@ -78,7 +78,7 @@ Public Class frmInventoryLook
         tl.Columns(2).VisibleIndex = 2
         tl.Columns.Add()
         tl.Columns(3).Caption = "Part No"
-        tl.Columns(3).VisibleIndex = 2
+        tl.Columns(3).VisibleIndex = 3
         tl.EndUpdate()
 
         TreeList1.Columns(2).Tag = "LLL"
@@ -111,6 +111,8 @@ Public Class frmInventoryLook
     Private Sub bsInventory_PositionChanged(sender As Object, e As System.EventArgs) Handles bsInventory.PositionChanged
         Dim drv As DataRowView
 
+        ' Mono raises PositionChanged while the designer binds the still empty list.
+        If bsInventory.Count < 1 Then Exit Sub
         drv = bsInventory.Current
         If Not IsDBNull(drv.Item("PartCnt")) Then
             SelectedID = drv.Item("PartCnt")
@@ -123,13 +125,10 @@ Public Class frmInventoryLook
     Private Sub btnAccept_Click(sender As System.Object, e As System.EventArgs) Handles btnAccept.Click
         Dim drv As DataRowView
 
-        ' Tag, PartName and PartRef are set here only in group view.
-        If ckViewPartGroups.Checked = True Then
-            drv = bsInventory.Current
-            Me.Tag = drv.Item("PartCnt")
-            PartName = drv.Item("Description")
-            PartRef = drv.Item("Reference")
-        End If
+        drv = bsInventory.Current
+        Me.Tag = drv.Item("PartCnt")
+        PartName = drv.Item("Description")
+        PartRef = drv.Item("Reference")
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' The form is hidden rather than closed, so the caller can still read Tag, PartName and
         ' PartRef.

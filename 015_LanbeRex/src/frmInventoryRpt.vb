@@ -86,7 +86,7 @@ Public Class frmInventoryRpt
         SQLstring = "SELECT * FROM Inventory WHERE PartCnt <> -1 "
         ' The row filter starts with a condition of its own, like the query's WHERE, so every
         ' optional clause below can begin with "AND".
-        PartFilter = "UniqueID <> '" & System.Guid.Empty.ToString & "' "
+        PartFilter = "PartCnt <> -1 "
 
 
         '================================================================

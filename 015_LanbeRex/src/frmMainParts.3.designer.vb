@@ -167,6 +167,7 @@ Partial Class frmMainParts
         Me.colDescription3.OptionsColumn.AllowEdit = False
         Me.colDescription3.Visible = True
         Me.colDescription3.VisibleIndex = 0
+        Me.txtUser4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsSpecial, "Field4", True))
         Me.txtUser4.Location = New System.Drawing.Point(363, 288)
         Me.txtUser4.MenuManager = Me.RibbonControl1
         Me.txtUser4.Name = "txtUser4"
@@ -333,7 +334,7 @@ Partial Class frmMainParts
         Me.btnSaveBarcode.TabIndex = 43
         Me.btnSaveBarcode.Text = "Export"
         Me.picBarCode.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.picBarCode.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.bsInventory, "Barcode", True))
+        Me.picBarCode.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.bsInventory, "Barcode", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         Me.picBarCode.Image = CType(resources.GetObject("picBarCode.Image"), System.Drawing.Image)
         Me.picBarCode.InitialImage = CType(resources.GetObject("picBarCode.InitialImage"), System.Drawing.Image)
         Me.picBarCode.Location = New System.Drawing.Point(85, 358)

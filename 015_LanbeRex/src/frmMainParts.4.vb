@@ -119,7 +119,7 @@ Partial Public Class frmMainParts
             Dim drv As DataRowView
 
             drv = bsInventory.Current
-            bsParts_Move.Filter = "ParentID = " & drv("PartCnt").ToString
+            bsParts_Move.Filter = "PartCnt = " & drv("PartCnt").ToString
 
         End If
     End Sub

@@ -141,7 +141,7 @@ SearchError:
 
         ' Add the new record
         Try
-            bsInventory.AddNew()
+            bsInventory.Position = bsInventory.IndexOf(bsInventory.AddNew())
             Dim recID As Integer = -1
             Dim aView As DataRowView = bsInventory.Current
             aView("Description") = sDescription
@@ -388,9 +388,9 @@ SearchError:
         Else
             Dim newQuick As New clsLookups
             If bsInventory.Count > 0 Then
-                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.MfgTypes, "Storage Assignments", False, False) = DialogResult.OK Then
+                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.Parts_Maker, "Storage Assignments", False, False) = DialogResult.OK Then
                     cboManufacturer.Text = newQuick.qwkText
-                    FillQuickCombo(cboManufacturer, clsLookups.Quick_Type.MfgTypes, False)
+                    FillQuickCombo(cboManufacturer, clsLookups.Quick_Type.Parts_Maker, False)
                     HasChanges = True
                 End If
             End If
@@ -403,8 +403,8 @@ SearchError:
         Else
             Dim newQuick As New clsLookups
             If bsInventory.Count > 0 Then
-                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.LocationTypes, "Locations", False, False) = DialogResult.OK Then
-                    FillQuickCombo(cboLocation, clsLookups.Quick_Type.LocationTypes, True)
+                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.Parts_Location, "Locations", False, False) = DialogResult.OK Then
+                    FillQuickCombo(cboLocation, clsLookups.Quick_Type.Parts_Location, True)
                     cboLocation.Text = newQuick.qwkText
                     HasChanges = True
                 End If
@@ -419,8 +419,8 @@ SearchError:
         Else
             Dim newQuick As New clsLookups
             If bsInventory.Count > 0 Then
-                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.StorageTypes, "Storage Assignments", False, False) = DialogResult.OK Then
-                    FillQuickCombo(cboStorage, clsLookups.Quick_Type.StorageTypes, False)
+                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.Parts_Storage, "Storage Assignments", False, False) = DialogResult.OK Then
+                    FillQuickCombo(cboStorage, clsLookups.Quick_Type.Parts_Storage, False)
                     cboStorage.Text = newQuick.qwkText
                     HasChanges = True
                 End If
@@ -434,9 +434,9 @@ SearchError:
         Else
             Dim newQuick As New clsLookups
             If bsInventory.Count > 0 Then
-                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.ClassTypes, "Classification Assignments", False, False) = DialogResult.OK Then
+                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.Parts_Class, "Classification Assignments", False, False) = DialogResult.OK Then
                     cboClassification.Text = newQuick.qwkText
-                    FillQuickCombo(cboClassification, clsLookups.Quick_Type.ClassTypes, True)
+                    FillQuickCombo(cboClassification, clsLookups.Quick_Type.Parts_Class, True)
                     HasChanges = True
                 End If
             End If
@@ -449,9 +449,9 @@ SearchError:
         Else
             Dim newQuick As New clsLookups
             If bsInventory.Count > 0 Then
-                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.AccountTypes, "Account Assignments", False, False) = DialogResult.OK Then
+                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.Parts_Account, "Account Assignments", False, False) = DialogResult.OK Then
                     cboAccount.Text = newQuick.qwkText
-                    FillQuickCombo(cboAccount, clsLookups.Quick_Type.AccountTypes, True)
+                    FillQuickCombo(cboAccount, clsLookups.Quick_Type.Parts_Account, True)
                     HasChanges = True
                 End If
             End If
@@ -464,8 +464,8 @@ SearchError:
         Else
             Dim newQuick As New clsLookups
             If bsInventory.Count > 0 Then
-                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.UnitTypes, "Unit Types", False, False) = DialogResult.OK Then
-                    FillQuickCombo(cboUnitType, clsLookups.Quick_Type.UnitTypes, False)
+                If newQuick.ShowQuick(MainConnect, clsLookups.Quick_Type.Parts_UnitType, "Unit Types", False, False) = DialogResult.OK Then
+                    FillQuickCombo(cboUnitType, clsLookups.Quick_Type.Parts_UnitType, False)
                     cboUnitType.Text = newQuick.qwkText
                     HasChanges = True
                 End If
@@ -545,6 +545,8 @@ SearchError:
         ' is handled once. It fills the attachment row that is already current rather than
         ' creating one.
         If Not AddingRecord Then Exit Sub
+        ' Cleared at once as well: under Mono the edits below move the position again.
+        AddingRecord = False
         If bsAttachments.Count > 0 Then
             Dim newDoc As New clsDocs
             Dim curView As DataRowView = bsAttachments.Current

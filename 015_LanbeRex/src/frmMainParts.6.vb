@@ -238,6 +238,8 @@ Partial Public Class frmMainParts
 
     Private Sub AddSubPart()
         If AddingRecord = False Then Exit Sub
+        ' Cleared at once as well: under Mono the edits below move the position again.
+        AddingRecord = False
 
         Dim intPartID As Integer
 
@@ -473,7 +475,7 @@ Partial Public Class frmMainParts
     Private Sub rbSortLocation_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSortLocation.ItemClick
         Dim NewLookup As New zalsaRex.clsLookups
 
-        If NewLookup.ShowQuick(PartsData.MainConnect(), Quick_Type.Locations, "Locations", False, False) = vbOK Then
+        If NewLookup.ShowQuick(PartsData.MainConnect(), Quick_Type.Parts_Location, "Locations", False, False) = vbOK Then
             ' Single quotes are doubled so a name such as O'Brien becomes 'O''Brien' and still
             ' parses as a filter expression.
             bsInventory.Filter = "Location = '" & Replace(NewLookup.qwkText, "'", "''") & "'"
@@ -485,7 +487,7 @@ Partial Public Class frmMainParts
     Private Sub rbSortClassifications_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSortClassifications.ItemClick
         Dim NewLookup As New zalsaRex.clsLookups
 
-        If NewLookup.ShowQuick(PartsData.MainConnect(), Quick_Type.Classifications, "Classifications", False, False) = vbOK Then
+        If NewLookup.ShowQuick(PartsData.MainConnect(), Quick_Type.Parts_Class, "Classifications", False, False) = vbOK Then
             bsInventory.Filter = "Classification = '" & Replace(NewLookup.qwkText, "'", "''") & "'"
         End If
 

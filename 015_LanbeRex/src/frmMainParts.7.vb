@@ -120,7 +120,7 @@ Partial Public Class frmMainParts
             Try
                 ' AddNew makes the new row current, and it is then filled in. EndEdit commits the
                 ' row to the table and Update writes it immediately.
-                bsParts_Assets.AddNew()
+                bsParts_Assets.Position = bsParts_Assets.IndexOf(bsParts_Assets.AddNew())
                 Dim drv As DataRowView = bsParts_Assets.Current
                 ' ParentID ties the equipment link to the part currently shown.
                 drv("ParentID") = PartID
@@ -191,7 +191,7 @@ Partial Public Class frmMainParts
 
             If cLook.ShowVendors(My.Settings.MCMainConnectionString, False, False) = 1 Then
                 Try
-                    bsPartsVendors.AddNew()
+                    bsPartsVendors.Position = bsPartsVendors.IndexOf(bsPartsVendors.AddNew())
                     Dim drv As DataRowView = bsPartsVendors.Current
                     drv("ParentID") = PartID
                     drv("ContactID") = cLook.recUID
@@ -380,7 +380,7 @@ Partial Public Class frmMainParts
     Private Sub lblUser3_DoubleClick(sender As Object, e As EventArgs) Handles lblUser3.DoubleClick
         ReassignUserField(Me.lblUser3)
     End Sub
-    Private Sub lblUser4_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lblUser4_DoubleClick(sender As Object, e As EventArgs) Handles lblUser4.DoubleClick
         ReassignUserField(Me.lblUser4)
     End Sub
     Private Sub lblUser5_DoubleClick(sender As Object, e As EventArgs) Handles lblUser5.DoubleClick
@@ -480,7 +480,7 @@ Partial Public Class frmMainParts
 
         If bsInventory.Count > 0 Then
             ' Only a result of 1 copies the picked text into the field.
-            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.User01, lblUser1.Text, False, False) = 1 Then
+            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.Parts_User1, lblUser1.Text, False, False) = 1 Then
                 txtUser1.Text = cLook.qwkText
                 ' The lookup writes straight into the text box, so the form is flagged as changed
                 ' here.
@@ -497,7 +497,7 @@ Partial Public Class frmMainParts
         Dim cLook As New clsLookups
 
         If bsInventory.Count > 0 Then
-            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.User02, lblUser2.Text, False, False) = 1 Then
+            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.Parts_User2, lblUser2.Text, False, False) = 1 Then
                 txtUser2.Text = cLook.qwkText
                 Me.HasChanges = True
             End If
@@ -512,7 +512,7 @@ Partial Public Class frmMainParts
         Dim cLook As New clsLookups
 
         If bsInventory.Count > 0 Then
-            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.User03, lblUser3.Text, False, False) = 1 Then
+            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.Parts_User3, lblUser3.Text, False, False) = 1 Then
                 txtUser3.Text = cLook.qwkText
                 Me.HasChanges = True
             End If
@@ -527,7 +527,7 @@ Partial Public Class frmMainParts
         Dim cLook As New clsLookups
 
         If bsInventory.Count > 0 Then
-            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.User04, lblUser4.Text, False, False) = 1 Then
+            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.Parts_User4, lblUser4.Text, False, False) = 1 Then
                 txtUser4.Text = cLook.qwkText
                 Me.HasChanges = True
             End If
@@ -542,7 +542,7 @@ Partial Public Class frmMainParts
         Dim cLook As New clsLookups
 
         If bsInventory.Count > 0 Then
-            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.User05, lblUser5.Text, False, False) = 1 Then
+            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.Parts_User5, lblUser5.Text, False, False) = 1 Then
                 txtUser5.Text = cLook.qwkText
                 Me.HasChanges = True
             End If
@@ -557,7 +557,7 @@ Partial Public Class frmMainParts
         Dim cLook As New clsLookups
 
         If bsInventory.Count > 0 Then
-            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.User06, lblUser6.Text, False, False) = 1 Then
+            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.Parts_User6, lblUser6.Text, False, False) = 1 Then
                 txtUser6.Text = cLook.qwkText
                 Me.HasChanges = True
             End If
@@ -572,7 +572,7 @@ Partial Public Class frmMainParts
         Dim cLook As New clsLookups
 
         If bsInventory.Count > 0 Then
-            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.User07, lblUser7.Text, False, False) = 1 Then
+            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.Parts_User7, lblUser7.Text, False, False) = 1 Then
                 txtUser7.Text = cLook.qwkText
                 Me.HasChanges = True
             End If
@@ -587,7 +587,7 @@ Partial Public Class frmMainParts
         Dim cLook As New clsLookups
 
         If bsInventory.Count > 0 Then
-            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.User08, lblUser8.Text, False, False) = 1 Then
+            If cLook.ShowQuick(PartsData.MainConnect, clsLookups.Quick_Type.Parts_User8, lblUser8.Text, False, False) = 1 Then
                 txtUser8.Text = cLook.qwkText
                 Me.HasChanges = True
             End If

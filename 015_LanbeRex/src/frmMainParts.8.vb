@@ -172,9 +172,9 @@ ErrorHandler:
             R = bsParts_Costs.Current()
             If MessageBox.Show("Do you want to delete the selected record?", "Delete Costs Record", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 ' R is read before RemoveCurrent because Current then moves to another row. The
-                ' CostID still comes from the removed record.
+                ' CostCnt still comes from the removed record.
                 bsParts_Costs.RemoveCurrent()
-                If DeletePartsCost(R("CostID")) Then
+                If DeletePartsCost(R("CostCnt")) Then
                     RefreshPartsCosts()
                 End If
             End If
@@ -450,7 +450,7 @@ ErrorHandler:
             If Not IsDBNull(rstOrderInfo("DateOrdered")) Then InfoMsg = InfoMsg & FormatDateTime(rstOrderInfo("DateOrdered"), DateFormat.ShortDate)
             If Not IsDBNull(rstOrderInfo("DatePromised")) Then
                 InfoMsg = InfoMsg & vbCrLf & vbCrLf & "Date Promised: "
-                If Not IsDBNull(rstOrderInfo("DateOrdered")) Then InfoMsg = InfoMsg & FormatDateTime(rstOrderInfo("DatePromised"), DateFormat.ShortDate)
+                If Not IsDBNull(rstOrderInfo("DatePromised")) Then InfoMsg = InfoMsg & FormatDateTime(rstOrderInfo("DatePromised"), DateFormat.ShortDate)
             End If
             InfoMsg = InfoMsg & vbCrLf & vbCrLf & vbCrLf & "Quantity Ordered: "
             If Not IsDBNull(rstOrderInfo("Qty")) Then InfoMsg = InfoMsg & FormatNumber(rstOrderInfo("Qty"), 2)

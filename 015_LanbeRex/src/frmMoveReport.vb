@@ -33,9 +33,9 @@ Public Class frmMoveReport
 
         ''Item part number
         If txtPart.Text <> "Use All" Then
-            ' Filters on the UniqueID held in Tag, not the displayed description; Tag is set only
+            ' Filters on the PartCnt held in Tag, not the displayed description; Tag is set only
             ' by btnSelPart.
-            strSelect += "AND UniqueID = '" & txtPart.Tag.ToString.Replace("'", "''") & "' "
+            strSelect += "AND Inventory.PartCnt = " & Val(txtPart.Tag.ToString) & " "
         End If
 
         ''Account

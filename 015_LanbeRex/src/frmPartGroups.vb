@@ -10,6 +10,8 @@ Public Class frmPartGroups
     '*************************************************************************
     Private Sub frmPartGroups_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.taPartsGroups.Fill(Me.MCMainDataSet.Parts_Groups)
+        ' Under Mono a list that was empty keeps position -1 when the fill adds rows.
+        If bsPartGroups.Count > 0 Then bsPartGroups.Position = 0
     End Sub
 
     '****************************************************************************
@@ -111,7 +113,7 @@ Public Class frmPartGroups
         Dim dr As DataRowView = CType(bsPartGroups.Current, DataRowView)
         Dim My_Group As String = dr("GroupID")
         Dim My_Desc As String = dr("Description")
-        Dim message As String = "Do you really want to delete the selected item?" + vbCrLf + vbCrLf + My_Group
+        Dim message As String = "Do you really want to delete the selected item?" + vbCrLf + vbCrLf + My_Desc
         Dim Ans As Windows.Forms.DialogResult
 
         Try
@@ -137,7 +139,7 @@ Public Class frmPartGroups
 
         Dim Connect_String As String = PartsData.MainConnect()
         Dim sqlDelete As String
-        Dim sqlSELECT As String = "SELECT GroupID FROM Part_Groups WHERE GroupID = ?"
+        Dim sqlSELECT As String = "SELECT GroupID FROM Parts_Groups WHERE GroupID = ?"
         Dim DA As OleDbDataAdapter
         Dim Dr As DataRow
         ' Quick-assign entries for the group are deleted directly in the database with their own

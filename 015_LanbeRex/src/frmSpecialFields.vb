@@ -114,10 +114,10 @@ ErrorExit:
                     msg = "There is already a group named " & NewGroup & " in the database. Do you want to overwrite it?"
                     If MessageBox.Show(msg, "Add Group", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation) <> Windows.Forms.DialogResult.Yes Then Exit Sub
                 Else
-                    bsSpecial.AddNew()
+                    bsSpecial.Position = bsSpecial.IndexOf(bsSpecial.AddNew())
                 End If
             Else
-                bsSpecial.AddNew()
+                bsSpecial.Position = bsSpecial.IndexOf(bsSpecial.AddNew())
             End If
         End If
 

@@ -109,9 +109,9 @@ Public Class frmTransfer
             If Not IsDBNull(r("UnitType")) Then
                 txtRemUnitType.Text = r("UnitType")
             End If
-            ' The remote UniqueID kept here is what btnPerformTransfer passes to UpdateRemote as
+            ' The remote PartCnt kept here is what btnPerformTransfer passes to UpdateRemote as
             ' the record key.
-            txtRemDecription.Tag = r("UniqueID")
+            txtRemDecription.Tag = r("PartCnt")
 
             If Not IsDBNull(r("Location")) Then
                 ' Only the first 30 characters of the location are kept.
@@ -393,7 +393,7 @@ Public Class frmTransfer
     Private Function RecordMovement(ByVal strConn As String, ByVal Part_ID As Integer, ByVal ActType As String, ByVal ActQty As Integer, Optional ByVal UserName As String = "", Optional ByVal Account As String = "", Optional ByVal DocID As String = "") As Boolean
         Dim rowALC As DataRow
         Dim SQLString As String
-        SQLString = "SELECT * FROM Parts_Move WHERE ParentID = " & Part_ID.ToString
+        SQLString = "SELECT * FROM Parts_Move WHERE PartCnt = " & Part_ID.ToString
         Dim AUAAdapter As New OleDb.OleDbDataAdapter(SQLString, strConn)
         Dim AUADSet As New DataSet("Parts_Move")
         'Fill the data set
@@ -405,11 +405,11 @@ Public Class frmTransfer
         rowALC.BeginEdit()
 
         With rowALC
-            .Item("ParentID") = Part_ID
+            .Item("PartCnt") = Part_ID
             .Item("ActivityType") = ActType
             .Item("UserName") = UserName
             ' Stored as a short-date string in the current culture's format.
-            .Item("Date") = FormatDateTime(Now, DateFormat.ShortDate)
+            .Item("ActDate") = FormatDateTime(Now, DateFormat.ShortDate)
             ' A non-blank DocID must be a GUID string, or New Guid throws.
             If Trim(DocID) <> "" Then .Item("DocumentID") = New Guid(DocID)
             .Item("Account") = Account
@@ -423,6 +423,7 @@ Public Class frmTransfer
         AUAAdapter.UpdateCommand = AUABuilder.GetUpdateCommand
         AUAAdapter.Update(AUADSet, "Parts_Move")
         AUADSet.AcceptChanges()
+        AUAWorked = True
 
         Return AUAWorked
     End Function

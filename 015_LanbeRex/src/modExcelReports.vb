@@ -58,7 +58,7 @@ Module modExcelReports
                 ' the header is written once.
                 If cRow = 2 Then
                     ShowPartRow(SS1, rdr, cRow, True)
-                    myReport.DoRangeBorderBG(SS1, cRow, 0, cRow, 16, bgColor.clr_LightGrey, BordPos.brd_Box, BrdStyle.brdS_Thin, BrdColor.brdC_Black)
+                    myReport.DoRangeBorderBG(SS1, cRow, 0, cRow, 16, bgColor.bgLightGray, BordPos.bdOutside, BrdStyle.bdSoildThin, BrdColor.cBlack)
                 End If
                 cRow += 1
                 ShowPartRow(SS1, rdr, cRow, False)
@@ -66,7 +66,7 @@ Module modExcelReports
         End If
 
         ' The side and bottom frame runs from the header row to the last data row.
-        myReport.DoRangeBorderBG(SS1, 2, 0, cRow, 16, bgColor.clr_None, BordPos.brd_LBR, BrdStyle.brdS_Thin, BrdColor.brdC_Black)
+        myReport.DoRangeBorderBG(SS1, 2, 0, cRow, 16, bgColor.bgNone, BordPos.bdLeftBottomRight, BrdStyle.bdSoildThin, BrdColor.cBlack)
         myReport.DoRowColumnCount(SS1, cRow + 2, 18)
         rdr.Close()
         cn.Close()
@@ -82,39 +82,39 @@ Module modExcelReports
     Private Sub ShowPartRow(ByRef ws As Worksheet, ByRef rdr As OleDbDataReader, cRow As Integer, Optional IsHeader As Boolean = False)
         Dim myReport As New talviRio.clsRpts
         If Not IsHeader Then
-            myReport.DoCell(ws, cRow, 0, myReport.SSFormatVal(rdr, "Reference"), False, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 2, myReport.SSFormatVal(rdr, "Description"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 3, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 6, myReport.SSFormatVal(rdr, "PartNo"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 8, myReport.SSFormatVal(rdr, "InStockQty"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 9, myReport.SSFormatVal(rdr, "MaxLevel"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 10, myReport.SSFormatVal(rdr, "MinLevel"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 11, myReport.SSFormatVal(rdr, "Reorder"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 12, myReport.SSFormatVal(rdr, "UnitPrice"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
+            myReport.DoCell(ws, cRow, 0, myReport.SSFormatVal(rdr, "Reference"), False, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 2, myReport.SSFormatVal(rdr, "Description"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 3, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 6, myReport.SSFormatVal(rdr, "PartNo"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 8, myReport.SSFormatVal(rdr, "InStockQty"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 9, myReport.SSFormatVal(rdr, "MaxLevel"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 10, myReport.SSFormatVal(rdr, "MinLevel"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 11, myReport.SSFormatVal(rdr, "Reorder"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 12, myReport.SSFormatVal(rdr, "UnitPrice"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
             ' Extended cost is only computed when both values are present. For example, 12 on hand
             ' at 2.50 gives 30, formatted by FormatNumber. A null value, or a product that fails
             ' to convert, shows "0".
             If Not IsDBNull(rdr("InstockQty")) And Not IsDBNull(rdr("UnitPrice")) Then
                 Try
                     Dim eCost As Double = CDbl(rdr("InstockQty") * rdr("UnitPrice"))
-                    myReport.DoCell(ws, cRow, 13, FormatNumber(eCost), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 1, cVAlign.Top)
+                    myReport.DoCell(ws, cRow, 13, FormatNumber(eCost), False, 10, cColor.cBlack, cAlign.cRght, 0, 1, cVAlign.cTop)
                 Catch ex As Exception
-                    myReport.DoCell(ws, cRow, 13, "0", False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 1, cVAlign.Top)
+                    myReport.DoCell(ws, cRow, 13, "0", False, 10, cColor.cBlack, cAlign.cRght, 0, 1, cVAlign.cTop)
                 End Try
             Else
-                myReport.DoCell(ws, cRow, 13, "0", False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 1, cVAlign.Top)
+                myReport.DoCell(ws, cRow, 13, "0", False, 10, cColor.cBlack, cAlign.cRght, 0, 1, cVAlign.cTop)
             End If
-            myReport.DoCell(ws, cRow, 15, myReport.SSFormatVal(rdr, "StorageLocation"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 1, cVAlign.Top)
+            myReport.DoCell(ws, cRow, 15, myReport.SSFormatVal(rdr, "StorageLocation"), False, 10, cColor.cBlack, cAlign.cRght, 0, 1, cVAlign.cTop)
         Else
-            myReport.DoCell(ws, cRow, 0, "Reference", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 2, "Description", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 3, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 6, "Part No", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 8, "On Hand", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 9, "Max Level", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 10, "Min Level", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 11, "Order Qty", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 12, "Unit Cost", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 13, "Extended Cost", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 15, "Location", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
+            myReport.DoCell(ws, cRow, 0, "Reference", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 2, "Description", True, 10, cColor.cBlack, cAlign.cCntr, 0, 3, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 6, "Part No", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 8, "On Hand", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 9, "Max Level", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 10, "Min Level", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 11, "Order Qty", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 12, "Unit Cost", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 13, "Extended Cost", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 15, "Location", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
         End If
     End Sub
 
@@ -174,7 +174,7 @@ Module modExcelReports
                 ' equalling that marker.
                 If Not LastGroup = "Fenlemex" Then
                     ' Close off frame of previous group
-                    myReport.DoRangeBorderBG(SS1, FirstCol, 0, cRow, 12, bgColor.clr_None, BordPos.brd_LBR, BrdStyle.brdS_Thin, BrdColor.brdC_Black)
+                    myReport.DoRangeBorderBG(SS1, FirstCol, 0, cRow, 12, bgColor.bgNone, BordPos.bdLeftBottomRight, BrdStyle.bdSoildThin, BrdColor.cBlack)
                     ' This moves past the last detail row of the old group. The new label goes
                     ' directly below it.
                     cRow += 1
@@ -183,7 +183,7 @@ Module modExcelReports
                 ' Each group takes three rows before any details: the label at cRow, the header at
                 ' cRow + 1, and the first detail at cRow + 2. For example, the first group uses
                 ' row 1 for the label, row 2 for the header and row 3 for the first detail.
-                myReport.DoCell(SS1, cRow, 0, ThisGroup, True, 12, cColor.cel_DarkGreen, cAlign.cell_Right, 0, 2, cVAlign.Middle)
+                myReport.DoCell(SS1, cRow, 0, ThisGroup, True, 12, cColor.cDarkGreen, cAlign.cRght, 0, 2, cVAlign.cCenter)
                 cRow += 1
                 FirstCol = cRow
                 If DoSummary Then
@@ -204,7 +204,7 @@ Module modExcelReports
 
         ' This closes the frame of the last group. It always runs because the reader is known to
         ' have rows.
-        myReport.DoRangeBorderBG(SS1, FirstCol, 0, cRow, 12, bgColor.clr_None, BordPos.brd_LBR, BrdStyle.brdS_Thin, BrdColor.brdC_Black)
+        myReport.DoRangeBorderBG(SS1, FirstCol, 0, cRow, 12, bgColor.bgNone, BordPos.bdLeftBottomRight, BrdStyle.bdSoildThin, BrdColor.cBlack)
         myReport.DoRowColumnCount(SS1, cRow + 2, 13)
         rdr.Close()
         cn.Close()
@@ -220,22 +220,22 @@ Module modExcelReports
     Private Sub ShowMoveRow(ByRef ws As Worksheet, ByRef rdr As OleDbDataReader, cRow As Integer, Optional IsHeader As Boolean = False)
         Dim myReport As New talviRio.clsRpts
         If Not IsHeader Then
-            myReport.DoCell(ws, cRow, 0, myReport.SSFormatVal(rdr, "ActDate"), False, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 1, myReport.SSFormatVal(rdr, "Description"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 2, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 4, myReport.SSFormatVal(rdr, "Reference"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 6, myReport.SSFormatVal(rdr, "Qty"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 7, myReport.SSFormatVal(rdr, "UserName"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 9, myReport.SSFormatVal(rdr, "Account"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 11, myReport.SSFormatVal(rdr, "ActivityType"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 1, cVAlign.Top)
+            myReport.DoCell(ws, cRow, 0, myReport.SSFormatVal(rdr, "ActDate"), False, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 1, myReport.SSFormatVal(rdr, "Description"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 2, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 4, myReport.SSFormatVal(rdr, "Reference"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 6, myReport.SSFormatVal(rdr, "Qty"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 7, myReport.SSFormatVal(rdr, "UserName"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 9, myReport.SSFormatVal(rdr, "Account"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 11, myReport.SSFormatVal(rdr, "ActivityType"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 1, cVAlign.cTop)
         Else
-            myReport.DoCell(ws, cRow, 0, "Date", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 1, "Description", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 2, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 4, "Reference", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 6, "Quantity", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 7, "Checked Out By", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 9, "Account", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 11, "Activity", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoRangeBorderBG(SS1, cRow, 0, cRow, 12, bgColor.clr_LightGrey, BordPos.brd_Box, BrdStyle.brdS_Thin, BrdColor.brdC_Black)
+            myReport.DoCell(ws, cRow, 0, "Date", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 1, "Description", True, 10, cColor.cBlack, cAlign.cCntr, 0, 2, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 4, "Reference", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 6, "Quantity", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 7, "Checked Out By", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 9, "Account", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 11, "Activity", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoRangeBorderBG(SS1, cRow, 0, cRow, 12, bgColor.bgLightGray, BordPos.bdOutside, BrdStyle.bdSoildThin, BrdColor.cBlack)
         End If
     End Sub
 
@@ -246,26 +246,26 @@ Module modExcelReports
     Private Sub MoveRowMinMax(ByRef ws As Worksheet, ByRef rdr As OleDbDataReader, cRow As Integer, Optional IsHeader As Boolean = False)
         Dim myReport As New talviRio.clsRpts
         If Not IsHeader Then
-            myReport.DoCell(ws, cRow, 0, myReport.SSFormatVal(rdr, "ActDate"), False, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 1, myReport.SSFormatVal(rdr, "Description"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 2, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 4, myReport.SSFormatVal(rdr, "PartNo"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 6, myReport.SSFormatVal(rdr, "ActivityType"), False, 10, cColor.cel_Black, cAlign.cell_Left, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 8, myReport.SSFormatVal(rdr, "Qty"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 9, myReport.SSFormatVal(rdr, "InStockQty"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 10, myReport.SSFormatVal(rdr, "MaxLevel"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 11, myReport.SSFormatVal(rdr, "MinLevel"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 12, myReport.SSFormatVal(rdr, "Reorder"), False, 10, cColor.cel_Black, cAlign.cell_Right, 0, 0, cVAlign.Top)
+            myReport.DoCell(ws, cRow, 0, myReport.SSFormatVal(rdr, "ActDate"), False, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 1, myReport.SSFormatVal(rdr, "Description"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 2, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 4, myReport.SSFormatVal(rdr, "PartNo"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 6, myReport.SSFormatVal(rdr, "ActivityType"), False, 10, cColor.cBlack, cAlign.cLeft, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 8, myReport.SSFormatVal(rdr, "Qty"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 9, myReport.SSFormatVal(rdr, "InStockQty"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 10, myReport.SSFormatVal(rdr, "MaxLevel"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 11, myReport.SSFormatVal(rdr, "MinLevel"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 12, myReport.SSFormatVal(rdr, "Reorder"), False, 10, cColor.cBlack, cAlign.cRght, 0, 0, cVAlign.cTop)
         Else
-            myReport.DoCell(ws, cRow, 0, "Date", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 1, "Description", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 2, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 4, "Part No", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 6, "Activity", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 1, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 8, "Qty Out", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 9, "On Hand", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 10, "Max Level", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 11, "Min Level", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoCell(ws, cRow, 12, "Order Qty", True, 10, cColor.cel_Black, cAlign.cell_Center, 0, 0, cVAlign.Top)
-            myReport.DoRangeBorderBG(SS1, cRow, 0, cRow, 12, bgColor.clr_LightGrey, BordPos.brd_Box, BrdStyle.brdS_Thin, BrdColor.brdC_Black)
+            myReport.DoCell(ws, cRow, 0, "Date", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 1, "Description", True, 10, cColor.cBlack, cAlign.cCntr, 0, 2, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 4, "Part No", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 6, "Activity", True, 10, cColor.cBlack, cAlign.cCntr, 0, 1, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 8, "Qty Out", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 9, "On Hand", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 10, "Max Level", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 11, "Min Level", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoCell(ws, cRow, 12, "Order Qty", True, 10, cColor.cBlack, cAlign.cCntr, 0, 0, cVAlign.cTop)
+            myReport.DoRangeBorderBG(SS1, cRow, 0, cRow, 12, bgColor.bgLightGray, BordPos.bdOutside, BrdStyle.bdSoildThin, BrdColor.cBlack)
         End If
     End Sub
 

@@ -155,7 +155,7 @@ Module modLabels
         doc.Body.Children.Add(rng)
 
         prev = New DALTATOPreview.daltatoPreview()
-        prev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.daltatoPrint, "")
+        prev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
 
     End Sub
 
@@ -181,7 +181,7 @@ Module modLabels
         doc.Body.Children.Add(rng)
 
         prev = New DALTATOPreview.daltatoPreview()
-        prev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.daltatoPrint, "")
+        prev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
 
     End Sub
 
@@ -300,7 +300,7 @@ Module modLabels
         doc.Body.Children.Add(rng)
 
         prev = New DALTATOPreview.daltatoPreview()
-        prev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.daltatoPrint, "")
+        prev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
 
     End Sub
 
@@ -351,7 +351,7 @@ Module modLabels
                     Do30Label(rt, x)
                 End If
                 If ClearList Then
-                    ClearSelected(rdr.Item("UniqueID"))
+                    ClearSelected(rdr.Item("PartCnt"))
                 End If
             Loop
         End If
@@ -360,7 +360,7 @@ Module modLabels
         doc.Body.Children.Add(rng)
 
         prev = New DALTATOPreview.daltatoPreview()
-        prev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.daltatoPrint, "")
+        prev.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
 
     End Sub
 
@@ -403,7 +403,7 @@ Module modLabels
     ''' </summary>
     Private Sub ClearSelected(ByVal UID As Integer)
 
-        Dim SQL As String = "SELECT * FROM Inventory WHERE UniqueID = '" & UID.ToString & "'"
+        Dim SQL As String = "SELECT * FROM Inventory WHERE PartCnt = " & UID.ToString
         Dim d As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter(SQL, PartsData.MainConnect)
         Dim ds As MCMainDataSet = New MCMainDataSet()
         Dim dr As DataRow

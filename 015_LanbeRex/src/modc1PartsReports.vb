@@ -154,11 +154,11 @@ Module modc1PartsReports
 
     Dim test As New DALTATOPreview.daltatoPreview()
     If showPreview = True Then
-      test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+      test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
     ElseIf qwkPrint = True Then
-      test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.DirectPrint, "")
+      test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
     Else
-      test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.SkipPreview, "")
+      test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
     End If
         test = Nothing
     End Sub
@@ -528,7 +528,7 @@ Module modc1PartsReports
 
     Dim test As New DALTATOPreview.daltatoPreview()
 
-    test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+    test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
 
 
   End Sub
@@ -572,7 +572,7 @@ Module modc1PartsReports
 
     Dim test As New DALTATOPreview.daltatoPreview()
 
-    test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+    test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
 
 
   End Sub
@@ -707,7 +707,7 @@ Module modc1PartsReports
                 End If
                 tbl.Cells(tRow, 15).SpanCols = 2
 
-                If rdr("OnOrder") = tRow Then
+                If rdr("OnOrder") = True Then
                     RndrCell(tbl, tRow, 17, "Yes", 8, False, "Left")
                 Else
                     RndrCell(tbl, tRow, 17, " ", 8, False, "Left")
@@ -761,7 +761,7 @@ Module modc1PartsReports
     End If
     rdr.Close()
     Dim test As New DALTATOPreview.daltatoPreview()
-    test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+    test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
   End Sub
   ''' <summary>
   ''' Spans are passed through RndrCell's cSpan: Date 0, Description 1-3, Activity 4-5, Quantity 6,
@@ -1003,7 +1003,7 @@ Module modc1PartsReports
     End If
     rdr.Close()
     Dim test As New DALTATOPreview.daltatoPreview()
-    test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+    test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
   End Sub
   Public Sub GroupsReport(ByVal rptSQL As String, Optional ByVal rptTitle As String = "Parts Group Report")
     Dim rdr As System.Data.OleDb.OleDbDataReader
@@ -1045,7 +1045,7 @@ Module modc1PartsReports
 
     Dim test As New DALTATOPreview.daltatoPreview()
 
-    Dim result As Boolean = test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+    Dim result As Boolean = test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
 
   End Sub
 
@@ -1133,8 +1133,8 @@ Module modc1PartsReports
     ''' other value swaps the labels so the left column reads "To". PreviewOnly False exports to a
     ''' spreadsheet at ExportFile instead of previewing.
     ''' </summary>
-    Public Sub TransferReport(ByVal PartID As System.Guid, ByVal RemoteConn As String, ByVal TransType As Short, ByVal TransAmt As Integer, ByVal PreviewOnly As Boolean, Optional ByVal ExportFile As String = "")
-        Dim sSQL As String = "SELECT * FROM Inventory WHERE UniqueID = " & PartID.ToString
+    Public Sub TransferReport(ByVal PartID As Integer, ByVal RemoteConn As String, ByVal TransType As Short, ByVal TransAmt As Integer, ByVal PreviewOnly As Boolean, Optional ByVal ExportFile As String = "")
+        Dim sSQL As String = "SELECT * FROM Inventory WHERE PartCnt = " & PartID.ToString
         Dim cnn As OleDbConnection
         Try
             cnn = New OleDbConnection(PartsData.MainConnect)
@@ -1230,9 +1230,9 @@ Module modc1PartsReports
         Dim test As New DALTATOPreview.daltatoPreview()
 
         If PreviewOnly = True Then
-            Dim result As Boolean = test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            Dim result As Boolean = test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         Else
-            Dim result As Boolean = test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.ExportXls, ExportFile)
+            Dim result As Boolean = test.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pSaveTo, ExportFile)
         End If
         test = Nothing
 

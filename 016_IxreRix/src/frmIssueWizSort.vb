@@ -108,8 +108,8 @@ Public Class frmIssueWizSort
         strAdhoc = "IssueType = " & IssuesType.ToString() & " "
 
         If txtLine.Text <> "Use All" Then
-            strSQL = strSQL & "AND Line = " & txtLine.Text & " "
-            strAdhoc = strAdhoc & "AND Line = " & txtLine.Text & " "
+            strSQL = strSQL & "AND Line = '" & Replace(txtLine.Text, "'", "''") & "' "
+            strAdhoc = strAdhoc & "AND Line = '" & Replace(txtLine.Text, "'", "''") & "' "
         End If
         If txtAsset.Text <> "Use All" Then
             strSQL = strSQL & "AND AssetID = " & txtAsset.Tag.ToString & " "

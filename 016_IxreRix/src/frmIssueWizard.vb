@@ -70,7 +70,8 @@ Public Class frmIssueWizard
         Dim iPos As Integer
 
         Try
-            bsIssues.AddNew()
+            ' Mono does not move the position to the row AddNew makes.
+            bsIssues.Position = bsIssues.IndexOf(bsIssues.AddNew())
             IssueUid = -1
 
             Dim I As Integer = IssueUid
@@ -138,7 +139,9 @@ Public Class frmIssueWizard
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' This is the counterpart of the NewIssueID(False) call in AddNewRecord, made with True
-        ' when the wizard is abandoned.
+        ' when the wizard is abandoned; the issue row written when the wizard opened goes too.
+        bsIssues.RemoveCurrent()
+        taIssues.Update(ObmeRelDataSet.Issues)
         NewIssueID(True)
         DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Hide()

@@ -68,6 +68,8 @@ Partial Public Class frmMainIssues
         ' For example, IssuesType 2 gives "IssueType = 2". The whole table is filled, and only the
         ' matching type is shown.
         bsIssues.Filter = "IssueType = " & IssuesType.ToString
+        ' Mono leaves the position at -1 after the filter; the list starts at its first row.
+        bsIssues.MoveFirst()
     End Sub
 
 #Region "MOVE"

@@ -18,7 +18,8 @@ Partial Public Class frmMainIssues
         Try
             'gets the next autonumber identity to use for the essential
             'details of the Issue parent record
-            bsIssues.AddNew()
+            ' Mono does not move the position to the row AddNew makes.
+            bsIssues.Position = bsIssues.IndexOf(bsIssues.AddNew())
             ' IssueUid is -1 until the row has been saved and refilled, so anything reading it
             ' while the record is being built sees -1, not the previous record's ID.
             IssueUid = -1
@@ -68,7 +69,8 @@ Partial Public Class frmMainIssues
             TabControl.SelectedTabPage = tabDetails
 
             'Now, set the defaults to be displayed
-            cboStatus.SelectedIndex = 0
+            ' Item 2, "Needs Attention", is the status the new row was given above.
+            cboStatus.SelectedIndex = 2
             lblCurrentRecord.Caption = iReason
 
         Catch ex As Exception
@@ -242,7 +244,7 @@ Partial Public Class frmMainIssues
     Private Sub txtAsset_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtAsset.TextChanged
         ' The issue list is narrowed to the selected asset's UID held in Tag. A blank Tag leaves
         ' the list as it was.
-        If Trim(txtAsset.Tag.ToString) <> "" Then
+        If Trim(CStr(txtAsset.Tag)) <> "" Then
             FillIssuesCombo(cboIssue, 1408, False, txtAsset.Tag.ToString)
         End If
     End Sub

@@ -336,7 +336,7 @@ Partial Public Class frmMainIssues
         If MessageBox.Show(strMsg, "Reset Grid", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
             ' This only writes a RESET marker to the registry; the grid on screen keeps its
             ' current layout.
-            SaveSetting(appname:="Maintenance Coordinator", section:="Parts", key:="MainGrid", setting:="RESET")
+            SaveSetting(appname:="Maintenance Coordinator", section:="Issues", key:="MainGrid", setting:="RESET")
             MessageBox.Show("The default layout will be restored the next time the module is started. Be sure to save it after it loads.", "Restore Lookup Grid", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End If

@@ -185,15 +185,15 @@ Module modIssueRpts
         'begin printing stuff
         Dim docPreview As New DALTATOPreview.daltatoPreview
         If showPreview Then
-            docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+            docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         Else
             If Trim(SaveToFile) <> "" Then
-                docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntSaveToFile, SaveToFile)
+                docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pSaveTo, SaveToFile)
             Else
                 If qwkPrint Then
-                    docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntQuickPrint)
+                    docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog)
                 Else
-                    docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPrintSetup)
+                    docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog)
                 End If
             End If
         End If
@@ -516,9 +516,9 @@ Module modIssueRpts
         'begin printing stuff
         Dim docPreview As New DALTATOPreview.daltatoPreview
         If Trim(SaveToFile) = "" Then
-            docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+            docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         Else
-            docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntSaveToFile, SaveToFile)
+            docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pSaveTo, SaveToFile)
         End If
         docPreview = Nothing
     End Sub
@@ -756,7 +756,7 @@ Module modIssueRpts
         PortraitIssues(doc, rptSql)
         'begin printing stuff
         Dim docPreview As New DALTATOPreview.daltatoPreview
-        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         docPreview = Nothing
     End Sub
 #End Region
@@ -916,7 +916,7 @@ Module modIssueRpts
 
             'begin printing stuff
             Dim docPreview As New DALTATOPreview.daltatoPreview
-            docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+            docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
             docPreview = Nothing
 
         End If
@@ -1029,7 +1029,7 @@ Module modIssueRpts
 
         'begin printing stuff
         Dim docPreview As New DALTATOPreview.daltatoPreview
-        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         docPreview = Nothing
     End Sub
 #End Region
@@ -1194,7 +1194,7 @@ Module modIssueRpts
 
         'begin printing stuff
         Dim docPreview As New DALTATOPreview.daltatoPreview
-        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         docPreview = Nothing
     End Sub
 #End Region
@@ -1210,7 +1210,7 @@ Module modIssueRpts
         IssueParts(doc, SQLRpt, False)
         'begin printing stuff
         Dim docPreview As New DALTATOPreview.daltatoPreview
-        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         docPreview = Nothing
     End Sub
 #End Region
@@ -1433,7 +1433,7 @@ Module modIssueRpts
         doc.Body.Children.Add(ra)
         'begin printing stuff
         Dim docPreview As New DALTATOPreview.daltatoPreview
-        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         docPreview = Nothing
         ' Disposing releases the file held open by Image.FromFile, so the next chart export can
         ' overwrite Default.png.
@@ -1569,7 +1569,7 @@ Module modIssueRpts
 
         'begin printing stuff
         Dim docPreview As New DALTATOPreview.daltatoPreview
-        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         docPreview = Nothing
         myImg.Dispose()
     End Sub
@@ -1682,7 +1682,7 @@ Module modIssueRpts
         doc.Body.Children.Add(ra)
         rdr.Close()
         Dim docPreview As New DALTATOPreview.daltatoPreview
-        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pntPreview)
+        docPreview.ShowDocument(doc, DALTATOPreview.daltatoPreview.pntAction.pPreview)
         docPreview = Nothing
     End Sub
 

@@ -236,16 +236,16 @@ Module modIssues
                     Dtr.Close()
                     Return NewNo
                 End If
-            Else
-                Dtr.Read()
-                pkey = Dtr.Item("SettingsID")
-                If RowBack Then
-                    newserial = Dtr.Item("NextNo") - 1
-                Else
-                    newserial = Dtr.Item("NextNo") + 1
-                End If
-                NewNo = Format(Now, "yyMM") & "-" & Trim(Dtr.Item("NextNo").ToString)
             End If
+            ' A settings row made just now is read the same way as one that was there.
+            Dtr.Read()
+            pkey = Dtr.Item("SettingsID")
+            If RowBack Then
+                newserial = Dtr.Item("NextNo") - 1
+            Else
+                newserial = Dtr.Item("NextNo") + 1
+            End If
+            NewNo = Format(Now, "yyMM") & "-" & Trim(Dtr.Item("NextNo").ToString)
         Catch ex As Exception
             NewNo = "Error"
             MessageBox.Show(ex.Message, "New Issue ID (Read)", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -25,7 +25,7 @@ Public Class frmBlanketPOs
         Dim newID As String = NewPOID(False)
 
         Try
-            bsBlanketPO.AddNew()            'New record goes to end of list & current record
+            bsBlanketPO.Position = bsBlanketPO.IndexOf(bsBlanketPO.AddNew())            'New record goes to end of list & current record
             Dim rec As DataRowView = CType(bsBlanketPO.Current, DataRowView)
 
             rec("DateOpened") = FormatDateTime(Now(), DateFormat.ShortDate)
@@ -190,6 +190,8 @@ Public Class frmBlanketPOs
     End Sub
 
     Private Sub bsBlanketPO_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsBlanketPO.PositionChanged
+        ' Mono raises PositionChanged on the empty list while the form is built.
+        If bsBlanketPO.Current Is Nothing Then Exit Sub
         Dim rec As DataRowView = CType(bsBlanketPO.Current, DataRowView)
         ' Unlike GetParentUID this has no DBNull check, so the current row must already carry a
         ' BlanketCnt when the position moves.

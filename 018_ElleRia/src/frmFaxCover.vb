@@ -141,11 +141,11 @@ Public Class frmFaxCover
         ' Preview wins over qwkPrint. With both False the print dialog is shown, which is what the
         ' Print button gets.
         If showPreview Then
-            myDALTATO.ShowDocument(cPrint, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            myDALTATO.ShowDocument(cPrint, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         ElseIf qwkPrint Then
-            myDALTATO.ShowDocument(cPrint, DALTATOPreview.daltatoPreview.pntAction.Print, "")
+            myDALTATO.ShowDocument(cPrint, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
         Else
-            myDALTATO.ShowDocument(cPrint, DALTATOPreview.daltatoPreview.pntAction.Dialog, "")
+            myDALTATO.ShowDocument(cPrint, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
         End If
         myDALTATO = Nothing
 

@@ -298,7 +298,7 @@ Partial Public Class frmMainPurchase
         Try
             ' use BS TO avoid RowEnter Event
 
-            bsPurchase.AddNew()
+            bsPurchase.Position = bsPurchase.IndexOf(bsPurchase.AddNew())
 
             Dim recUID As Integer = -1
 
@@ -309,6 +309,7 @@ Partial Public Class frmMainPurchase
             drv("PODate") = FormatDateTime(Now, DateFormat.ShortDate)
             drv("DocType") = 0
             drv("Status") = 0
+            drv("Priority") = 2
             drv("PONum") = newPONum
 
             ' boolean
@@ -356,6 +357,7 @@ Partial Public Class frmMainPurchase
             ' its PONum.
             If drv("PONum") <> newPONum Then
                 bsPurchase.Position = bsPurchase.Find("PONum", newPONum)
+                drv = CType(bsPurchase.Current, DataRowView)
             End If
 
             If IsDBNull(drv("UniqueID")) = False Then
@@ -606,7 +608,7 @@ Partial Public Class frmMainPurchase
             Try
                 ' use BS TO avoid RowEnter Event
 
-                bsPOItems.AddNew()
+                bsPOItems.Position = bsPOItems.IndexOf(bsPOItems.AddNew())
                 Dim recUID As Integer = -1
 
                 Dim drv As DataRowView = CType(bsPOItems.Current, DataRowView)
@@ -616,7 +618,7 @@ Partial Public Class frmMainPurchase
                 drv("PartID") = addPart.recUID
                 drv("PODate") = FormatDateTime(Now, DateFormat.ShortDate)
                 drv("Completed") = False
-                drv("QtyReceived") = 1
+                drv("QtyReceived") = 0
                 drv("ItemNo") = newItemno
 
                 '*** LOAD FROM ADD PART

@@ -28,7 +28,7 @@ Partial Public Class frmMainPurchase
         Dim RecNum As Integer = bsPOItems.Count + 1
 
         Try
-            bsPOItems.AddNew()
+            bsPOItems.Position = bsPOItems.IndexOf(bsPOItems.AddNew())
             Dim rView2 As DataRowView = bsPOItems.Current
 
             ' PartID -1 marks a non-stock line. Receiving skips stock updates for it, and the
@@ -228,7 +228,7 @@ Partial Public Class frmMainPurchase
         Me.Cursor = Cursors.WaitCursor
         Try
             bsPurchase.Filter = strFilter
-            bsPurchase.Sort = "PODate, PONum"
+            bsPurchase.Sort = SortBy
             ' MoveFirst runs only when more than one row matches.
             If bsPurchase.Count > 1 Then bsPurchase.MoveFirst()
         Catch ex As Exception

@@ -802,6 +802,8 @@ Partial Class frmMainPurchase
         Me.DockPanel1.ResumeLayout(False)
         Me.DockPanel1_Container.ResumeLayout(False)
         CType(Me.NavBar, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Set after the EndInits: Mono's BindingSource finds no columns to sort on before them.
+        Me.bsPurchase.Sort = "PONum"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -757,7 +757,6 @@ Partial Class frmMainPurchase
         '
         Me.bsPurchase.DataMember = "Purchase"
         Me.bsPurchase.DataSource = Me.ZalroZaDataSet
-        Me.bsPurchase.Sort = "PONum"
         '
         'ZalroZaDataSet
         '

@@ -445,7 +445,7 @@ Partial Public Class frmMainPurchase
             End If
 
             Try
-                If AddRec Then bsSpecial.AddNew()
+                If AddRec Then bsSpecial.Position = bsSpecial.IndexOf(bsSpecial.AddNew())
                 Dim drvSpecial As DataRowView = bsSpecial.Current
                 If AddRec Then
                     drvSpecial.Item("ParentID") = RecID
@@ -478,7 +478,7 @@ Partial Public Class frmMainPurchase
             Me.Cursor = Cursors.Default
 
         End If
-        frmSpecialFields.Dispose()
+        frmSpecialGroups.Dispose()
     End Sub
 
     Private Sub btnManageUserFields_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManageUserFields.Click

@@ -140,7 +140,7 @@ Partial Public Class frmMainPurchase
         Dim qk As New clsLookups
         ' A result of 1 means an account was picked. Any other result leaves the item's account as
         ' it was.
-        If qk.ShowQuick(POData.MainConnect, clsLookups.Quick_Type.PurchasingAccounts, "QuickAssign Selection", False, False) = 1 Then
+        If qk.ShowQuick(POData.MainConnect, clsLookups.Quick_Type.Parts_Account, "QuickAssign Selection", False, False) = 1 Then
             Dim dr As System.Data.DataRowView = Me.bsPOItems.Current
             dr.Item("Account") = qk.qwkText
             FillAccounts()

@@ -110,7 +110,7 @@ Public Class frmNewPOWizard
         Dim savePosition As Integer
         POuid = -1
         Try
-            bsPurchase.AddNew()
+            bsPurchase.Position = bsPurchase.IndexOf(bsPurchase.AddNew())
 
             Dim keyPos As Integer = -1
             Dim dvCurrent As DataRowView
@@ -250,7 +250,7 @@ Public Class frmNewPOWizard
         Dim newNum As Integer = bsPOItems.Count + 1
         Try
 
-            bsPOItems.AddNew()
+            bsPOItems.Position = bsPOItems.IndexOf(bsPOItems.AddNew())
 
             Dim keyPos As Integer = -1
             Dim dvCurrent As DataRowView
@@ -282,7 +282,7 @@ Public Class frmNewPOWizard
     Private Sub btnRemovePart_Click(sender As Object, e As EventArgs) Handles btnRemovePart.Click
         If bsPOItems.Count < 1 Then Exit Sub
         Dim dvCurrent As DataRowView = CType(bsPOItems.Current, DataRowView)
-        Dim itemsID As Integer = CInt(dvCurrent("ItemID"))
+        Dim itemsID As Integer = CInt(dvCurrent("PartID"))
         Dim Description As String = CStr(dvCurrent("Description"))
         Dim ErrMessage As String = "Do you really want to remove the selected inventory item?" & vbNewLine & vbNewLine
         ErrMessage &= Description
@@ -405,7 +405,7 @@ Public Class frmNewPOWizard
             End If
             Dim newNum As Integer = bsPOItems.Count + 1
             Try
-                bsPOItems.AddNew()
+                bsPOItems.Position = bsPOItems.IndexOf(bsPOItems.AddNew())
 
                 Dim dvCurrent As DataRowView
                 dvCurrent = CType(bsPOItems.Current, DataRowView)

@@ -296,8 +296,6 @@ Module modBuyReports
                 Else
                     bGroup = rdr("VendorReference")
                 End If
-
-                bGroup = rdr("VendorReference")
             End If
 
         ElseIf GrpBy = 3 Then
@@ -884,7 +882,6 @@ Module modBuyReports
 
                     If Not IsDBNull(rdr("PartNo")) Then
                         RndrCell(rt, myRow, 3, rdr("PartNo"), 8, False, "Left", "All")
-                        bQty = rdr("Qty")
                     Else
                         RndrCell(rt, myRow, 3, " ", 8, False, "Left", "All")
                     End If

@@ -511,7 +511,7 @@ ContinueHere:
             While OleRead2.Read
 
                 Dim NewRow As DataRow
-                NewRow = NewDataSet.Tables("Attachments").NewRow
+                NewRow = NewDataSet.Tables("Special").NewRow
                 NewRow.BeginEdit()
                 ' The copied rows are re-parented to the new order.
                 NewRow("ParentID") = CInt(NewRec)
@@ -545,7 +545,7 @@ ContinueHere:
                 NewRow.EndEdit()
 
                 'Add the row
-                NewDataSet.Tables("Attachments").Rows.Add(NewRow)
+                NewDataSet.Tables("Special").Rows.Add(NewRow)
 
             End While
         End If
@@ -557,7 +557,7 @@ ContinueHere:
         Try
             cb1 = New OleDb.OleDbCommandBuilder(Adapter1)
             Adapter1.UpdateCommand = cb1.GetUpdateCommand
-            Adapter1.Update(NewDataSet, "Attachments")
+            Adapter1.Update(NewDataSet, "Special")
             NewDataSet.AcceptChanges()
             success = True
         Catch ex As Exception

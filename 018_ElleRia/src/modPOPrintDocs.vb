@@ -275,21 +275,21 @@ Module modPOPrintDocs
         ' save-as-PDF when a file name is given, and finally a normal print.
         If ExportOnly = False Then
             If showPreview = True Then
-                psPreview.ShowDocument(PurchaseOrder, pntAction.Preview, "")
+                psPreview.ShowDocument(PurchaseOrder, pntAction.pPreview, "")
             Else
                 If qwkPrint = True Then
-                    psPreview.ShowDocument(PurchaseOrder, pntAction.QwkPrint, "")
+                    psPreview.ShowDocument(PurchaseOrder, pntAction.pNoDialog, "")
                 Else
                     If Trim(strFileName) <> "" Then
-                        psPreview.ShowDocument(PurchaseOrder, pntAction.SavePDF, _
+                        psPreview.ShowDocument(PurchaseOrder, pntAction.pSaveTo, _
                             strFileName)
                     Else
-                        psPreview.ShowDocument(PurchaseOrder, pntAction.Print, "")
+                        psPreview.ShowDocument(PurchaseOrder, pntAction.pPrintDialog, "")
                     End If
                 End If
             End If
         Else
-            psPreview.ShowDocument(PurchaseOrder, pntAction.ExportPDF, strFileName)
+            psPreview.ShowDocument(PurchaseOrder, pntAction.pSaveTo, strFileName)
         End If
 
     End Sub
@@ -383,21 +383,21 @@ Module modPOPrintDocs
 
         If ExportOnly = False Then
             If showPreview = True Then
-                psPreview.ShowDocument(Requisition, pntAction.Preview, "")
+                psPreview.ShowDocument(Requisition, pntAction.pPreview, "")
             Else
                 If qwkPrint = True Then
-                    psPreview.ShowDocument(Requisition, pntAction.QwkPrint, "")
+                    psPreview.ShowDocument(Requisition, pntAction.pNoDialog, "")
                 Else
                     If Trim(strFileName) <> "" Then
-                        psPreview.ShowDocument(Requisition, pntAction.SavePDF, _
+                        psPreview.ShowDocument(Requisition, pntAction.pSaveTo, _
                             strFileName)
                     Else
-                        psPreview.ShowDocument(Requisition, pntAction.Print, "")
+                        psPreview.ShowDocument(Requisition, pntAction.pPrintDialog, "")
                     End If
                 End If
             End If
         Else
-            psPreview.ShowDocument(Requisition, pntAction.ExportPDF, strFileName)
+            psPreview.ShowDocument(Requisition, pntAction.pSaveTo, strFileName)
         End If
 
     End Sub
@@ -1352,21 +1352,21 @@ Module modPOPrintDocs
 
         If ExportOnly = False Then
             If showPreview = True Then
-                psPreview.ShowDocument(RequestItems, pntAction.Preview, "")
+                psPreview.ShowDocument(RequestItems, pntAction.pPreview, "")
             Else
                 If qwkPrint = True Then
-                    psPreview.ShowDocument(RequestItems, pntAction.QwkPrint, "")
+                    psPreview.ShowDocument(RequestItems, pntAction.pNoDialog, "")
                 Else
                     If Trim(strFileName) <> "" Then
-                        psPreview.ShowDocument(RequestItems, pntAction.SavePDF, _
+                        psPreview.ShowDocument(RequestItems, pntAction.pSaveTo, _
                             strFileName)
                     Else
-                        psPreview.ShowDocument(RequestItems, pntAction.Print, "")
+                        psPreview.ShowDocument(RequestItems, pntAction.pPrintDialog, "")
                     End If
                 End If
             End If
         Else
-            psPreview.ShowDocument(RequestItems, pntAction.ExportPDF, strFileName)
+            psPreview.ShowDocument(RequestItems, pntAction.pSaveTo, strFileName)
         End If
 
     End Sub

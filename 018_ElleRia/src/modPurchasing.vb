@@ -405,7 +405,6 @@ Module modPurchasing
 
     Public Function VendorInfomation(ByVal Recuid As Integer, Optional ByVal IncludeContact As Boolean = False, Optional ByVal OmitReference As Boolean = False) As String
         Dim tstr As String = "SELECT * FROM Contacts WHERE ContactCnt = " + Recuid.ToString()
-        IncludeContact = True
         Dim tok As String = ""
 
         If Recuid < 0 Then Return tok

@@ -108,7 +108,7 @@ Module SafeData
         Dim ConnStr As String
         ConnStr = SafeConnect()
         Sql = "SELECT ParentID FROM Attachments WHERE ParentID = " & ParentUid.ToString
-        delSql = "DELETE Attachments WHERE ParentID = @ParentID_del"
+        delSql = "DELETE FROM Attachments WHERE ParentID = @ParentID_del"
         ada = New OleDb.OleDbDataAdapter(Sql, ConnStr)
         Ds = New DataTable("Attachments")
         ada.Fill(Ds)
@@ -158,7 +158,7 @@ Module SafeData
         Dim ConnStr As String
         ConnStr = SafeConnect()
         Sql = "SELECT IncidentID FROM Witness WHERE IncidentID = '" & ParentUid.ToString & "'"
-        delSql = "DELETE Witness WHERE IncidentID = @ParentID_del"
+        delSql = "DELETE FROM Witness WHERE IncidentID = @ParentID_del"
         ada = New OleDb.OleDbDataAdapter(Sql, ConnStr)
         Ds = New DataTable("Witness")
         ada.Fill(Ds)
@@ -204,7 +204,7 @@ Module SafeData
         Dim ConnStr As String
         ConnStr = SafeConnect()
         Sql = "SELECT IncidentID FROM Associate WHERE IncidentID = " & ParentUid.ToString
-        delSql = "DELETE Associate WHERE IncidentID = @ParentID_del"
+        delSql = "DELETE FROM Associate WHERE IncidentID = @ParentID_del"
         ada = New OleDb.OleDbDataAdapter(Sql, ConnStr)
         Ds = New DataTable("Associate")
         ada.Fill(Ds)
@@ -265,7 +265,7 @@ Module SafeData
         Dim ConnStr As String
         ConnStr = SafeConnect()
         Sql = "SELECT ClaimID FROM CompCosts WHERE ClaimID = " & ParentUid.ToString
-        delSql = "DELETE CompCosts WHERE ClaimID = @ParentID_del"
+        delSql = "DELETE FROM CompCosts WHERE ClaimID = @ParentID_del"
         ada = New OleDb.OleDbDataAdapter(Sql, ConnStr)
         Ds = New DataTable("CompCosts")
         ada.Fill(Ds)
@@ -312,7 +312,7 @@ Module SafeData
         Dim ConnStr As String
         ConnStr = SafeConnect()
         Sql = "SELECT GroupID FROM InspectItems WHERE GroupID = " & ParentUid.ToString
-        delSql = "DELETE InspectItems WHERE GroupID = @ParentID_del"
+        delSql = "DELETE FROM InspectItems WHERE GroupID = @ParentID_del"
         ada = New OleDb.OleDbDataAdapter(Sql, ConnStr)
         Ds = New DataTable("InspectItems")
         ada.Fill(Ds)
@@ -348,7 +348,15 @@ Module SafeData
     ''' Deletes an inspection group. Its items are removed before the group rows themselves.
     ''' </summary>
     Public Function DelALL_InspectGroups(ByVal ParentUid As Integer) As Boolean
-        Dim delOK As Boolean = oleDeleteRecs(SafeConnect, "InspectGroups", "GroupID", ParentUid)
+        ' ParentUid is the checklist (ListID): the items of its groups go first, then the groups.
+        Dim gRdr As OleDb.OleDbDataReader = SafeDataReader("SELECT GroupID FROM InspectGroups WHERE ListID = " & ParentUid.ToString)
+        If gRdr IsNot Nothing Then
+            While gRdr.Read()
+                DelALL_InspectItems(CInt(gRdr("GroupID")))
+            End While
+            gRdr.Close()
+        End If
+        Dim delOK As Boolean = oleDeleteRecs(SafeConnect, "InspectGroups", "ListID", ParentUid)
         DelALL_InspectGroups = delOK
         If delOK Then Exit Function
 
@@ -362,7 +370,7 @@ Module SafeData
         Dim iRdr As OleDb.OleDbDataReader
         ConnStr = SafeConnect()
         '///// search inspection groups
-        Sql = "SELECT ListID FROM InspectGroups WHERE GroupID = " & ParentUid.ToString
+        Sql = "SELECT GroupID FROM InspectGroups WHERE ListID = " & ParentUid.ToString
         iRdr = SafeDataReader(Sql)
         ' When the group has no rows, the result is True and nothing is deleted.
         If Not iRdr.HasRows Then
@@ -373,7 +381,7 @@ Module SafeData
         DelALL_InspectItems(iRdr("GroupID"))
         iRdr.Close()
         '/// delete groups
-        delSql = "DELETE InspectGroups WHERE GroupID = @ParentID_del"
+        delSql = "DELETE FROM InspectGroups WHERE ListID = @ParentID_del"
         ada = New OleDb.OleDbDataAdapter(Sql, ConnStr)
         Ds = New DataTable("InspectGroups")
         ada.Fill(Ds)
@@ -416,11 +424,11 @@ Module SafeData
 
         ' Only the date part of delEnding is used, and the comparison is strict. With delEnding on
         ' day D, a task completed on D-1 is deleted and one completed on D is kept.
-        Dim sSql As String = "SELECT * FROM TasksList WHERE Completed = True and CompletionDate < #" & delEnding.ToShortDateString & "#"
-        Dim delStr As String = "DELETE TasksList WHERE Completed = True and CompletionDate < #" & delEnding.ToShortDateString & "#"
+        Dim sSql As String = "SELECT * FROM SafetyTasks WHERE Completed = True and CompletionDate < #" & delEnding.ToShortDateString & "#"
+        Dim delStr As String = "DELETE FROM SafetyTasks WHERE Completed = True and CompletionDate < #" & delEnding.ToShortDateString & "#"
         '/// prepare to write to databases
         Dim ada As New OleDb.OleDbDataAdapter(sSql, ConnStr)
-        Dim Ds As New DataTable("TasksList")
+        Dim Ds As New DataTable("SafetyTasks")
         ada.Fill(Ds)
         Dim conn As New OleDb.OleDbConnection(ConnStr)
         conn.Open()
@@ -464,11 +472,11 @@ Module SafeData
         Dim ConnStr As String = SafeConnect()
 
         Dim sSql As String = "SELECT * FROM Inspections WHERE (Status = 2 OR Status = 3) AND DateInspected < #" & delEnding.ToShortDateString & "#"
-        Dim delStr As String = "DELETE Inspections WHERE (Status = 2 OR Status = 3) AND DateInspected < #" & delEnding.ToShortDateString & "#"
+        Dim delStr As String = "DELETE FROM Inspections WHERE (Status = 2 OR Status = 3) AND DateInspected < #" & delEnding.ToShortDateString & "#"
 
         ' This replaces the statement above. The delete that actually runs matches every Status of
         ' 2 or more, while the row check below uses only 2 and 3.
-        delStr = "DELETE Inspections WHERE Status >= 2  AND DateInspected < #" & delEnding.ToShortDateString & "#"
+        delStr = "DELETE FROM Inspections WHERE Status >= 2  AND DateInspected < #" & delEnding.ToShortDateString & "#"
         '/// prepare to write to databases
         Dim ada As New OleDb.OleDbDataAdapter(sSql, ConnStr)
         Dim Ds As New DataTable("Inspections")

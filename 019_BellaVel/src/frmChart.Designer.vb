@@ -304,5 +304,5 @@ Partial Class frmChart
     Friend WithEvents RibbonStatusBar1 As DevExpress.XtraBars.Ribbon.RibbonStatusBar
     Friend WithEvents OpenDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveDialog As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents Chart1 As DevExpress.XtraCharts.ChartControl
+    Public WithEvents Chart1 As DevExpress.XtraCharts.ChartControl
 End Class

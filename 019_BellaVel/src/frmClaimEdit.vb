@@ -78,7 +78,7 @@ Public Class frmClaimEdit
 
             rsIncident.Read()
 
-            bsCompensation.AddNew()
+            bsCompensation.Position = bsCompensation.IndexOf(bsCompensation.AddNew())
             ClaimUid = -1
 
             Dim drv As DataRowView = CType(bsCompensation.Current, DataRowView)
@@ -215,7 +215,7 @@ Public Class frmClaimEdit
         Dim drv As DataRowView = CType(bsCompCosts.Current, DataRowView)
         Dim ClaimID As Integer = drv("ClaimID")
         ' Only the first 100 characters are shown in the prompt.
-        Dim Memo As String = Mid(drv("Memo"), 1, 100)
+        Dim Memo As String = Mid(drv("recMemo"), 1, 100)
         Dim Msg As String = "Do you really want to delete the selected payment?" & vbCrLf & vbCrLf & Memo
 
         Try

@@ -51,13 +51,14 @@ Public Class frmIncidentWiz
         Try
             IncGuid = -1
             ' The new row stays pending until EndEdit in btnAccept_Click.
-            bsIncidents.AddNew()
+            bsIncidents.Position = bsIncidents.IndexOf(bsIncidents.AddNew())
             Dim rowView As DataRowView = CType(bsIncidents.Current(), DataRowView)
             ' -1 keys the row until the database assigns the real ID.
             rowView.Item("IncidentID") = IncGuid
             rowView.Item("IncDate") = Now
             ' These columns are bound to combo SelectedIndex, so 0 selects each list's first item.
             ' Reordering combo items changes what stored values mean.
+            rowView.Item("IncType") = 0
             rowView.Item("TreatmentType") = 0
             rowView.Item("WorkStatus") = 0
             rowView.Item("JobProcedures") = 0

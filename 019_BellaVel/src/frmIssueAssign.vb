@@ -97,7 +97,7 @@ Public Class frmIssueAssign
             Exit Sub
         End If
         Try
-            bsIssueAssign.AddNew()
+            bsIssueAssign.Position = bsIssueAssign.IndexOf(bsIssueAssign.AddNew())
             Dim cDRV As DataRowView = bsIssueAssign.Current
             ' -1 holds the key column until Update writes the row. The reload below then shows the
             ' rows as the adapter returns them.
@@ -156,8 +156,8 @@ Public Class frmIssueAssign
 
         Me.Cursor = Cursors.WaitCursor
         Dim St As String = SafeData.SafeConnect()
-        Dim SqlSelect As String = "SELECT AssignID FROM IssueAssign WHERE AssignID = ?"
-        Dim SqlDelete As String = "DELETE IssueAssign WHERE AssignID = @ItemID_del"
+        Dim SqlSelect As String = "SELECT AssignID FROM QuickAssign WHERE AssignID = ?"
+        Dim SqlDelete As String = "DELETE FROM QuickAssign WHERE AssignID = @ItemID_del"
 
         Dim taSel As New OleDb.OleDbDataAdapter(SqlSelect, St)
         ' OleDb binds parameters by position, so these names need not match the SQL text.

@@ -70,7 +70,7 @@ Public Class frmOrganizations
         End Try
     End Sub
     Private Sub AddRecord()
-        bsOrganizations.AddNew()
+        bsOrganizations.Position = bsOrganizations.IndexOf(bsOrganizations.AddNew())
         Dim cView As DataRowView = bsOrganizations.Current
         ' -1 marks a row that has not yet been saved.
         cView("UniqueID") = -1

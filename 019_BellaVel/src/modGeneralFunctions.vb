@@ -16,7 +16,7 @@ Imports System.Net.Mail
 Imports System.IO
 Imports selveZa.clsModules
 #End Region
-Module modGeneralFunctions
+Public Module modGeneralFunctions
     ''' <summary>
     ''' Connection strings and settings shared across the application. They stay blank, and DemoMode
     ''' stays True, until GetMCSet loads them.

@@ -363,12 +363,12 @@ Module modRptIncidents
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
         If showPreview = True Then
-            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         Else
             If qwkPrint = True Then
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.QuickPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
             Else
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.ShowPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
             End If
         End If
         rptPreview = Nothing
@@ -485,7 +485,7 @@ Module modRptIncidents
 
         RndrCell(rTable, 0, 0, "Investigated By:", 10, False, "Left", "Bottom")
         rTable.Cells(0, 0).SpanCols = 3
-        RndrCell(rTable, 0, 3, dataString(rdr, "InvestigatedBy"), 10, False, "Left", "Bottom")
+        RndrCell(rTable, 0, 3, dataString(rdr, "InvestigateBy"), 10, False, "Left", "Bottom")
         rTable.Cells(0, 3).SpanCols = 3
         RndrCell(rTable, 0, 6, "Date", 10, False, "Left", "Bottom")
         RndrCell(rTable, 0, 7, dataString(rdr, "InvestDate"), 10, False, "Left", "Bottom")
@@ -568,12 +568,12 @@ Module modRptIncidents
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
         If showPreview = True Then
-            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         Else
             If qwkPrint = True Then
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.QuickPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
             Else
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.ShowPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
             End If
         End If
         rptPreview = Nothing
@@ -659,12 +659,12 @@ Module modRptIncidents
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
         If showPreview = True Then
-            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         Else
             If qwkPrint = True Then
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.QuickPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
             Else
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.ShowPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
             End If
         End If
         rptPreview = Nothing
@@ -808,12 +808,12 @@ Module modRptIncidents
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
         If showPreview = True Then
-            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         Else
             If qwkPrint = True Then
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.QuickPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
             Else
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.ShowPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
             End If
         End If
         rptPreview = Nothing
@@ -961,11 +961,11 @@ Module modRptIncidents
         Dim nPos As Integer
         While rdr.Read
             ' Rows missing either the date or the amount are skipped rather than counted as zero.
-            If Not IsDBNull(rdr("Date")) And Not IsDBNull(rdr("Amount")) Then
+            If Not IsDBNull(rdr("RecDate")) And Not IsDBNull(rdr("Amount")) Then
                 ' A row's bucket is its month offset from startDate. Example: with a January
                 ' start, a late-January row goes to 0 and an early-February row to 1. Rows must
                 ' lie inside the dialog's range, or the index falls outside the array.
-                nPos = DateDiff(DateInterval.Month, startDate, rdr("Date"))
+                nPos = DateDiff(DateInterval.Month, startDate, rdr("RecDate"))
                 seriesPoints(nPos) += rdr("Amount")
             End If
 
@@ -1071,7 +1071,7 @@ Module modRptIncidents
 
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
-        rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         rptPreview = Nothing
         ' The preview has finished with the document here, so the image that holds Default.png
         ' open can be released.
@@ -1079,7 +1079,7 @@ Module modRptIncidents
 
     End Sub
     ''' <summary>
-    ''' ByOpen True filters and sorts on DateOpened; False uses DateClosed and changes the title.
+    ''' ByOpen True filters and sorts on DateOpen; False uses DateClosed and changes the title.
     ''' </summary>
     Public Sub RptCompensation(ByVal ByOpen As Boolean)
         frmDateRange.ckUseAllDates.Visible = False
@@ -1097,8 +1097,8 @@ Module modRptIncidents
 
         Dim strTitle As String
         strTitle = "Opened Workers Compensation Claims"
-        Dim sSql = "SELECT * FROM Compensation WHERE DateOpened >= #" & startDate.ToString & "# AND " _
-        & "DateOpened <= #" & endDate.ToString & "# ORDER BY DateOpened"
+        Dim sSql = "SELECT * FROM Compensation WHERE DateOpen >= #" & startDate.ToString & "# AND " _
+        & "DateOpen <= #" & endDate.ToString & "# ORDER BY DateOpen"
         If ByOpen = False Then
             strTitle = "Closed Workers Compensation Claims"
             sSql = "SELECT * FROM Compensation WHERE DateClosed >= #" & startDate.ToString & "# AND " _
@@ -1125,7 +1125,7 @@ Module modRptIncidents
         End While
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
-        rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         rptPreview = Nothing
 
     End Sub
@@ -1159,8 +1159,8 @@ Module modRptIncidents
         RndrCell(rTable, 0, 1, rString, 10, False, "Left", "All")
         RndrCell(rTable, 0, 2, "Date Opened", 8, False, "Left", "All")
         rString = ""
-        If Not IsDBNull(rdr("DateOpened")) Then
-            rString = FormatDateTime(rdr("DateOpened"), vbShortDate)
+        If Not IsDBNull(rdr("DateOpen")) Then
+            rString = FormatDateTime(rdr("DateOpen"), vbShortDate)
         End If
         RndrCell(rTable, 0, 3, rString, 10, False, "Left", "All")
 
@@ -1236,7 +1236,7 @@ Module modRptIncidents
                 monCnt = DateDiff(DateInterval.Month, startDate, endDate) + 1
             Case 1 'Group by Types
                 strTitle = "Incidents by Types"
-                monCnt = 6
+                monCnt = 7
             Case 2 'Group by Work Status
                 strTitle = "Incidents by Work Status"
                 monCnt = 2
@@ -1390,7 +1390,7 @@ Module modRptIncidents
         prtDoc.Body.Children.Add(rTable)
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
-        rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         rptPreview = Nothing
         jImage.Dispose()
 
@@ -1597,7 +1597,7 @@ Module modRptIncidents
         prtDoc.Body.Children.Add(rTable)
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
-        rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         rptPreview = Nothing
         jImage.Dispose()
 
@@ -1654,12 +1654,12 @@ Module modRptIncidents
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
         If showPreview = True Then
-            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         Else
             If qwkPrint = True Then
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.QuickPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
             Else
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.ShowPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
             End If
         End If
         ' Both readers stay open until the document has been previewed or printed.
@@ -1787,7 +1787,7 @@ Module modRptIncidents
         rdr.Close()
 
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
-        rptPreview.ShowDocument(PrtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+        rptPreview.ShowDocument(PrtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         rptPreview = Nothing
 
 
@@ -1811,11 +1811,11 @@ Module modRptIncidents
         RndrCell(rtble, 0, 0, "Scheduled Start", 8, False, "Left", "All")
         RndrCell(rtble, 0, 1, GetString(rdr, "StartDate", False), 10, False, "Left", "All")
         RndrCell(rtble, 0, 2, "Inspection Date", 8, False, "Left", "All")
-        RndrCell(rtble, 0, 3, GetString(rdr, "InspectedDate", False), 10, False, "Left", "All")
+        RndrCell(rtble, 0, 3, GetString(rdr, "DateInspected", False), 10, False, "Left", "All")
         RndrCell(rtble, 1, 0, "Inspectors", 8, False, "Left", "All")
-        RndrCell(rtble, 1, 1, GetString(rdr, "InspectBy1", False), 10, False, "Left", "All")
-        RndrCell(rtble, 1, 2, GetString(rdr, "InspectBy2", False), 10, False, "Left", "All")
-        RndrCell(rtble, 1, 3, GetString(rdr, "InspectBy3", False), 10, False, "Left", "All")
+        RndrCell(rtble, 1, 1, GetString(rdr, "Inspector1", False), 10, False, "Left", "All")
+        RndrCell(rtble, 1, 2, GetString(rdr, "Inspector2", False), 10, False, "Left", "All")
+        RndrCell(rtble, 1, 3, GetString(rdr, "Inspector3", False), 10, False, "Left", "All")
 
         rtArea.Children.Add(rPara)
         rtArea.Children.Add(rtble)
@@ -1858,12 +1858,12 @@ Module modRptIncidents
         TaskInformation(prtDoc, rdr)
         Dim rptPreview As New DALTATOPreview.daltatoPreview()
         If showPreview = True Then
-            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.Preview, "")
+            rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPreview, "")
         Else
             If qwkPrint = True Then
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.QuickPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pNoDialog, "")
             Else
-                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.ShowPrint, "")
+                rptPreview.ShowDocument(prtDoc, DALTATOPreview.daltatoPreview.pntAction.pPrintDialog, "")
             End If
         End If
         rdr.Close()

@@ -308,7 +308,7 @@ Module modSafety
     Public Function IncReference(ByVal IncUid As Integer) As Object
         Dim sRtn As Object = " "
         Dim mSQL As String = "SELECT * FROM Incidents WHERE IncidentID = " & IncUid.ToString & " ORDER BY IncidentID"
-        Dim drB As OleDbDataReader = zalsaRex.SafeData.SafeDataReader(mSQL)
+        Dim drB As OleDbDataReader = SafeData.SafeDataReader(mSQL)
         If drB.HasRows Then
             drB.Read()
             If Not IsDBNull(drB.Item("Reference")) Then
@@ -333,7 +333,7 @@ Module modSafety
             mSql = "SELECT * FROM QuicKAssign Where ItemType = " & QuicKAssignType.ToString & " AND AssetID = " & fAsset & " ORDER BY QItem"
         End If
 
-        Dim strConn As String = zalsaRex.SafeData.SafeConnect()
+        Dim strConn As String = SafeData.SafeConnect()
         Dim cnNW As New OleDbConnection(strConn)
 
         Try

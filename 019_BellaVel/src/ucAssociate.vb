@@ -143,7 +143,7 @@ Public Class ucAssociate
                 Dim NewRecID As String = NewIncidentID(False, False)
 
                 ' The new row exists only in the dataset until a save sends it with Update.
-                bsAssociate.AddNew()
+                bsAssociate.Position = bsAssociate.IndexOf(bsAssociate.AddNew())
                 Dim newView As Data.DataRowView = CType(bsAssociate.Current, Data.DataRowView)
                 ' Until the row is saved, UniqueID stays -1.
                 newView.Item("UniqueID") = -1

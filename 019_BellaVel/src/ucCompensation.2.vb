@@ -118,8 +118,8 @@ Partial Public Class ucCompensation
             Dim drv As DataRowView = CType(bsCompCosts.Current, DataRowView)
             drv("CostID") = -1
             drv("ClaimID") = ClaimUid
-            drv("Date") = Now
-            drv("Memo") = newMemo
+            drv("RecDate") = Now
+            drv("recMemo") = newMemo
             drv("Amount") = Val(newAmount)
             bsCompCosts.EndEdit()
             taCompCosts.Update(ObmeRelDataSet.CompCosts)

@@ -353,7 +353,7 @@ Partial Class ucIncidents
         '
         'colInvestigatedBy
         '
-        Me.colInvestigatedBy.FieldName = "InvestigatedBy"
+        Me.colInvestigatedBy.FieldName = "InvestigateBy"
         Me.colInvestigatedBy.Name = "colInvestigatedBy"
         Me.colInvestigatedBy.OptionsColumn.AllowEdit = False
         '

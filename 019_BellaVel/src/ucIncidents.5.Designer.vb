@@ -24,7 +24,7 @@ Partial Class ucIncidents
         '
         'txtInvestigated
         '
-        Me.txtInvestigated.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsIncidents, "InvestigatedBy", True))
+        Me.txtInvestigated.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsIncidents, "InvestigateBy", True))
         Me.txtInvestigated.Location = New System.Drawing.Point(193, 36)
         Me.txtInvestigated.MenuManager = Me.RibbonControl1
         Me.txtInvestigated.Name = "txtInvestigated"

@@ -898,7 +898,7 @@ Partial Class ucInspections
         '
         'txtInspect3
         '
-        Me.txtInspect3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsInspections, "InspectBy3", True))
+        Me.txtInspect3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsInspections, "Inspector3", True))
         Me.txtInspect3.Location = New System.Drawing.Point(666, 257)
         Me.txtInspect3.MenuManager = Me.RibbonControl1
         Me.txtInspect3.Name = "txtInspect3"
@@ -908,7 +908,7 @@ Partial Class ucInspections
         '
         'txtInspect2
         '
-        Me.txtInspect2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsInspections, "InspectBy2", True))
+        Me.txtInspect2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsInspections, "Inspector2", True))
         Me.txtInspect2.Location = New System.Drawing.Point(666, 231)
         Me.txtInspect2.MenuManager = Me.RibbonControl1
         Me.txtInspect2.Name = "txtInspect2"
@@ -929,7 +929,7 @@ Partial Class ucInspections
         '
         'txtInspect1
         '
-        Me.txtInspect1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsInspections, "InspectBy1", True))
+        Me.txtInspect1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsInspections, "Inspector1", True))
         Me.txtInspect1.Location = New System.Drawing.Point(666, 205)
         Me.txtInspect1.MenuManager = Me.RibbonControl1
         Me.txtInspect1.Name = "txtInspect1"
@@ -939,7 +939,7 @@ Partial Class ucInspections
         '
         'dateInspected
         '
-        Me.dateInspected.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.bsInspections, "InspectedDate", True))
+        Me.dateInspected.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.bsInspections, "DateInspected", True))
         Me.dateInspected.EditValue = Nothing
         Me.dateInspected.Location = New System.Drawing.Point(399, 177)
         Me.dateInspected.MenuManager = Me.RibbonControl1

@@ -208,7 +208,7 @@ Partial Public Class ucInspections
 
         If nResult = Windows.Forms.DialogResult.Yes Then
             Try
-                Me.bsInspections.AddNew()
+                Me.bsInspections.Position = Me.bsInspections.IndexOf(Me.bsInspections.AddNew())
 
                 ' -1 is a placeholder key for the unsaved row. InspectGuid is set to the same
                 ' value so it matches the row until the reload below.

@@ -173,7 +173,7 @@ Public Class ucTasksList
         If bsSafetyTasks.Count > 0 Then
             Cursor = Cursors.WaitCursor
             Dim dv As DataRowView = bsSafetyTasks.Current
-            TaskUid = dv.Item("TaskID")
+            TaskUid = dv.Item("TaskCnt")
             PrintTask(TaskUid, False, False)
             Cursor = Cursors.Default
         End If

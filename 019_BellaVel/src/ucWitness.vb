@@ -240,7 +240,7 @@ Public Class ucWitness
         If A = DialogResult.Yes Then
             Try
                 ' AddNew makes the new row current, so dRec below is that new row.
-                Me.bsWitness.AddNew()
+                Me.bsWitness.Position = Me.bsWitness.IndexOf(Me.bsWitness.AddNew())
                 Dim dRec As DataRowView = Me.bsWitness.Current
                 ' New rows take ParentUid, not the value given to FilterByParent, so callers must
                 ' keep the two equal or a new row falls outside the filter and vanishes from view.

@@ -42,7 +42,7 @@ Partial Public Class ExcelReports
         End If
 
         With SaveDialog
-            .CheckFileExists = True
+            .CheckFileExists = False
             .FileName = Filename
             .AddExtension = True
             .Filter = "Adobe Portable Document Format (pdf)|*.pdf"
@@ -247,6 +247,7 @@ Partial Public Class ExcelReports
     ''' Builds one bar series for each selected column after the first and shows them in frmChart.
     ''' </summary>
     Private Sub DoChart()
+        Dim frmChart As New BellaVel.frmChart()
 
         Dim Values() As Double
         Dim Series1() As DevExpress.XtraCharts.Series
@@ -357,13 +358,13 @@ Partial Public Class ExcelReports
     End Sub
 
     Private Sub rbHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        LaunchApp(AppPath() & "\HelpFiles\Reports and Graphics.pdf")
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Reports and Graphics.pdf"))
     End Sub
 
     Private Sub rbBrowseHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenDialog
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
             ' FilterIndex starts at 1, so 2 preselects the PDF filter.

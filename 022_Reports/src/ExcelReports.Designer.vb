@@ -63,4 +63,62 @@ Partial Public Class ExcelReports
     Friend WithEvents sbFileName As DevExpress.XtraBars.BarStaticItem
     Private WithEvents StylesRibbonPageGroup1 As StylesRibbonPageGroup
     Friend WithEvents rmExport As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents rpReports As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgReport As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgHelp As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rbNewReport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbSaveSetup As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbLoadSetup As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbSaveReport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbOpenReport As DevExpress.XtraBars.BarButtonItem
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.SS1 = New DevExpress.XtraSpreadsheet.SpreadsheetControl()
+        Me.OpenDialog = New System.Windows.Forms.OpenFileDialog()
+        Me.SaveDialog = New System.Windows.Forms.SaveFileDialog()
+        Me.RibbonControl1 = New DevExpress.XtraBars.Ribbon.RibbonControl()
+        Me.rpReports = New DevExpress.XtraBars.Ribbon.RibbonPage("Reports")
+        Me.rgReport = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Report")
+        Me.rgPrintExport = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Print and Export")
+        Me.rgZoom = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Zoom")
+        Me.rgChart = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Chart")
+        Me.rgHelp = New DevExpress.XtraBars.Ribbon.RibbonPageGroup("Help")
+        Me.rbNewReport = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "New Report"}
+        Me.rbSaveSetup = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Save Setup"}
+        Me.rbLoadSetup = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Open Setup"}
+        Me.rbSaveReport = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Save Report"}
+        Me.rbOpenReport = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Open Report"}
+        Me.rbSaveAs = New DevExpress.XtraSpreadsheet.UI.SpreadsheetCommandBarButtonItem() With {.Caption = "Save As", .CommandName = "FileSaveAs", .SpreadsheetControl = Me.SS1}
+        Me.rbPageSetup = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Print Setup"}
+        Me.rmExport = New DevExpress.XtraBars.BarSubItem() With {.Caption = "Export"}
+        Me.rbExportExcel = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Excel"}
+        Me.rbExportHTML = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "HTML"}
+        Me.rbExportPDF = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "PDF"}
+        Me.rbZoomIn = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Zoom In"}
+        Me.rbZoomOut = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Zoom Out"}
+        Me.rbCreateChart = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Create Chart"}
+        Me.rmHelp = New DevExpress.XtraBars.BarSubItem() With {.Caption = "Help"}
+        Me.rbHelp = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Help"}
+        Me.rbBrowseHelp = New DevExpress.XtraBars.BarButtonItem() With {.Caption = "Browse Help Files"}
+        Me.sbFileName = New DevExpress.XtraBars.BarStaticItem()
+        Me.SuspendLayout()
+        Me.RibbonControl1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.rbNewReport, Me.rbSaveSetup, Me.rbLoadSetup, Me.rbSaveReport, Me.rbOpenReport, Me.rbSaveAs, Me.rbPageSetup, Me.rmExport, Me.rbExportExcel, Me.rbExportHTML, Me.rbExportPDF, Me.rbZoomIn, Me.rbZoomOut, Me.rbCreateChart, Me.rmHelp, Me.rbHelp, Me.rbBrowseHelp, Me.sbFileName})
+        Me.RibbonControl1.Pages.Add(Me.rpReports)
+        Me.rpReports.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.rgReport, Me.rgPrintExport, Me.rgZoom, Me.rgChart, Me.rgHelp})
+        Me.rgReport.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.rbNewReport, Me.rbSaveSetup, Me.rbLoadSetup, Me.rbSaveReport, Me.rbOpenReport, Me.rbSaveAs, Me.sbFileName})
+        Me.rmExport.AddItems(New DevExpress.XtraBars.BarItem() {Me.rbExportExcel, Me.rbExportHTML, Me.rbExportPDF})
+        Me.rgPrintExport.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.rbPageSetup, Me.rmExport})
+        Me.rgZoom.ItemLinks.AddRange(New DevExpress.XtraBars.BarItem() {Me.rbZoomIn, Me.rbZoomOut})
+        Me.rgChart.ItemLinks.Add(Me.rbCreateChart)
+        Me.rmHelp.AddItems(New DevExpress.XtraBars.BarItem() {Me.rbHelp, Me.rbBrowseHelp})
+        Me.rgHelp.ItemLinks.Add(Me.rmHelp)
+        Me.SS1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Controls.Add(Me.SS1)
+        Me.Controls.Add(Me.RibbonControl1)
+        Me.Name = "ExcelReports"
+        Me.Size = New System.Drawing.Size(900, 600)
+        Me.ResumeLayout(False)
+    End Sub
 End Class

@@ -79,9 +79,9 @@ Public Class frmMCReports
             End Try
             ShowControl(Me.ucSnap, "Designer 'Snap' Reports")
         ElseIf Item = "barCharts" Then
-            ' A new chart view is built on every switch to this group.
-            Dim u As New ucCharts()
-            ShowControl(u, "Chart Designer")
+            ' A new chart view is built on every switch to this group; the chart links act on it.
+            Me.ucCharts = New ucCharts()
+            ShowControl(Me.ucCharts, "Chart Designer")
         End If
         Cursor = Cursors.Default
     End Sub
@@ -111,14 +111,15 @@ Public Class frmMCReports
     End Sub
 
     Private Sub nbSnapExport_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles nbSnapExport.LinkClicked
-        ' Runs the Snap control's own command button.
-        Me.ucSnap.CommandBarItem1.PerformClick()
+        ' Runs the Snap control's own Save As command, whose file types are the export formats.
+        Me.ucSnap.FileSaveAsItem1.PerformClick()
     End Sub
 
     Private Sub nbSnapSaveAs_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles nbSnapSaveAs.LinkClicked
+        Me.ucSnap.FileSaveAsItem1.PerformClick()
     End Sub
 
     Private Sub nbSnapDataSource_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles nbSnapDataSource.LinkClicked
-
+        Me.ucSnap.NewDataset()
     End Sub
 End Class

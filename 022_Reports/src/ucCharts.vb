@@ -175,14 +175,14 @@ Public Class ucCharts
     End Sub
 
     Private Sub rbHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        ' The help file path is built from AppPath(); a missing file is left to LaunchApp.
-        LaunchApp(AppPath() + "\HelpFiles\Reports and Graphics.pdf")
+        ' The help file is looked for in HelpFiles beside the program; a missing file is left to LaunchApp.
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Reports and Graphics.pdf"))
     End Sub
 
     Private Sub rbBrowseHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenDialog
             .CheckPathExists = True
-            .InitialDirectory = AppPath() + "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
             ' FilterIndex is 1-based, so 2 selects the PDF filter.

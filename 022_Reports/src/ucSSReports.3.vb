@@ -24,15 +24,15 @@ Partial Public Class ucSSReports
         Select Case lsSkinName
             Case "Coffee"
                 FarPoint.Win.Spread.DefaultSpreadSkins.Newspaper.Apply(lsView)
-            Case InStr(lsSkinName, "Blue")
+            Case If(InStr(lsSkinName, "Blue") > 0, lsSkinName, "")
                 FarPoint.Win.Spread.DefaultSpreadSkins.Default.Apply(lsView)
             Case "Caramel"
                 FarPoint.Win.Spread.DefaultSpreadSkins.Newspaper.Apply(lsView)
             Case "Money Twins", "Liquid Sky", "Glass Oceans"
                 FarPoint.Win.Spread.DefaultSpreadSkins.ArcticSea.Apply(lsView)
-            Case "The Asphalt World", "iMaginary", InStr(lsSkinName, "Black"), "Black", "McSkin", "Foggy", "High Contrast", "Office 2007 Black", "Office 2010 Black"
+            Case "The Asphalt World", "iMaginary", If(InStr(lsSkinName, "Black") > 0, lsSkinName, ""), "Black", "McSkin", "Foggy", "High Contrast", "Office 2007 Black", "Office 2010 Black"
                 FarPoint.Win.Spread.DefaultSpreadSkins.Metallic.Apply(lsView)
-            Case InStr(lsSkinName, "Gray"), "London Liquid Sky", "Pumpkin", "Dark Side", "Darkroom", "Sharp Plus", "Sharp"
+            Case If(InStr(lsSkinName, "Gray") > 0, lsSkinName, ""), "London Liquid Sky", "Pumpkin", "Dark Side", "Darkroom", "Sharp Plus", "Sharp"
                 FarPoint.Win.Spread.DefaultSpreadSkins.Grayscale.Apply(lsView)
             Case "Valentine", "Office 2007 Pink"
                 FarPoint.Win.Spread.DefaultSpreadSkins.Rose.Apply(lsView)

@@ -197,7 +197,7 @@ Partial Public Class ucSSReports
     Public Sub SetPrintInfo(ByVal pntPreview As Boolean, Optional ByVal pntColor As Boolean = True,
                             Optional ByVal PrintPDF As Boolean = False)
         'Get the current zoom factor
-        Dim PreviousZoom As Integer = fp1.ActiveSheet.ZoomFactor
+        Dim PreviousZoom As Single = fp1.ActiveSheet.ZoomFactor
 
         'Set the zoom to 1 for printing the sheet
         fp1.ActiveSheet.ZoomFactor = 1
@@ -514,6 +514,7 @@ Partial Public Class ucSSReports
 
 
     Private Sub DoChart()
+        Dim frmChart As New BellaVel.frmChart()
         Dim R2, R1, C1, C2 As Long
         GetCellRange(C1, C2, R1, R2)
 

@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.frmBellaVel
+            Me.MainForm = Global.BellaVel.frmBellaVel
         End Sub
     End Class
 End Namespace

@@ -86,4 +86,17 @@ Namespace My
             Me.Item("MCWorkConnectionString") = connWork
         End Sub
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.BellaVel.My.MySettings
+            Get
+                Return Global.BellaVel.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

@@ -147,6 +147,11 @@ Namespace DevExpress.XtraSpreadsheet
             Return CType(1 << (v * 4 + h), DataGridViewContentAlignment)
         End Function
 
+        ' The Save As command: asks for a file name and saves the document as a workbook.
+        Public Sub SaveDocumentAs()
+            SaveAsClick(Me, EventArgs.Empty)
+        End Sub
+
         Private Sub SaveAsClick(sender As Object, e As EventArgs)
             Using dlg As New SaveFileDialog With {.Filter = "Excel Workbook (*.xlsx)|*.xlsx", .DefaultExt = "xlsx"}
                 If dlg.ShowDialog(Me) = DialogResult.OK Then Document.SaveDocument(dlg.FileName, DevExpress.Spreadsheet.DocumentFormat.OpenXml)

@@ -1,0 +1,12 @@
+Namespace My
+Partial Class MyApplication
+    ''' <summary>
+    ''' Startup fires before the main form is created, so setup runs first.
+    ''' </summary>
+    Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+        MainStartup()
+
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,41 @@
+Imports System.Data.OleDb
+
+Namespace MCMainDataSetTableAdapters
+
+    ''' <summary>
+    ''' Fills and saves the Asset_Parts table of MCMainDataSet (connection from My.Settings.MCMainConnectionString1). Inserts, updates and
+    ''' deletes come from a command builder.
+    ''' </summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"), Global.System.ComponentModel.ToolboxItem(True)>
+    Partial Public Class Asset_PartsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Private _adapter As OleDbDataAdapter
+
+        Public Property ClearBeforeFill As Boolean = True
+
+        Friend ReadOnly Property Adapter() As OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me._adapter = New OleDbDataAdapter("SELECT * FROM Asset_Parts", New OleDbConnection(My.MySettings.Default.MCMainConnectionString1))
+                    Dim builder As New OleDbCommandBuilder(Me._adapter)
+                    Me._adapter.InsertCommand = builder.GetInsertCommand()
+                    Me._adapter.UpdateCommand = builder.GetUpdateCommand()
+                    Me._adapter.DeleteCommand = builder.GetDeleteCommand()
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+
+        Public Overridable Function Fill(ByVal dataTable As MCMainDataSet.Asset_PartsDataTable) As Integer
+            If (Me.ClearBeforeFill = True) Then
+                dataTable.Clear()
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+
+        Public Overridable Function Update(ByVal dataTable As MCMainDataSet.Asset_PartsDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,10 @@
+''' <summary>
+''' The Reports program's splash screen, named by the main form's splash screen manager.
+''' </summary>
+Public Class SplashScreen1
+    Inherits DevExpress.XtraSplashScreen.SplashScreen
+
+    Public Sub New()
+        Text = "Reports and Graphics"
+    End Sub
+End Class

@@ -1,0 +1,561 @@
+Imports System.Data.OleDb
+Imports System.IO
+Imports System.Reflection
+Imports NUnit.Framework
+
+Namespace Tests
+
+    ''' <summary>
+    ''' The Purchasing program (018 ElleRia): its main screen as ElleRia.exe opens it, on fresh
+    ''' MCMain and ZalroZa databases (with the start-up updates) in a temp working folder, worked
+    ''' through its own ribbon items, buttons and dialogs; modal windows are answered by a timer.
+    ''' </summary>
+    <TestFixture, Apartment(Threading.ApartmentState.STA)>
+    Public Class PurchasingScreen
+
+        Private WorkDir As String
+        Private OldDir As String
+        Private Main As String
+        Private Buy As String
+
+        <SetUp>
+        Public Sub MakeDatabases()
+            OldDir = Environment.CurrentDirectory
+            WorkDir = Path.Combine(Path.GetTempPath(), "buy-" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(WorkDir)
+            Environment.CurrentDirectory = WorkDir
+            Dim c As New Dictionary(Of String, String)
+            For Each name As String In {"MCMain", "MCWork", "ZalroZa", "IxreRix"}
+                Dim db As String = Path.Combine(WorkDir, name & ".mdb")
+                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
+                c(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+            Next
+            Main = c("MCMain")
+            Buy = c("ZalroZa")
+            Dim u As New evlaTia.clsUpdate
+            u.ApplyUpdate(Main, c("MCWork"), Buy, False, c("IxreRix"))
+            u.ApplyBuyUpdates(Buy)
+            ' As ElleRia.exe after GetMCSet: the settings' main and purchase databases.
+            BellaVel.modGeneralFunctions.connMain = Main
+            BellaVel.modGeneralFunctions.connBuy = Buy
+            zalsaRex.modLookups.connMain = Main
+        End Sub
+
+        <TearDown>
+        Public Sub LeaveWorkFolder()
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                f.Dispose()
+            Next
+            BellaVel.modGeneralFunctions.connMain = ""
+            BellaVel.modGeneralFunctions.connBuy = ""
+            zalsaRex.modLookups.connMain = ""
+            Environment.CurrentDirectory = OldDir
+            Try
+                Directory.Delete(WorkDir, True)
+            Catch
+            End Try
+        End Sub
+
+        Private Function Exec(ByVal conn As String, ByVal sql As String, ParamArray values() As Object) As Integer
+            Using cn As New OleDbConnection(conn)
+                cn.Open()
+                Dim cmd As New OleDbCommand(sql, cn)
+                For Each v In values
+                    cmd.Parameters.AddWithValue("@p", v)
+                Next
+                cmd.ExecuteNonQuery()
+                Return CInt(New OleDbCommand("SELECT @@IDENTITY", cn).ExecuteScalar())
+            End Using
+        End Function
+
+        Private Function Query(ByVal conn As String, ByVal sql As String) As DataTable
+            Dim dt As New DataTable
+            Using da As New OleDbDataAdapter(sql, conn)
+                da.Fill(dt)
+            End Using
+            Return dt
+        End Function
+
+        Private Function AddPO(ByVal PONum As String, ByVal DocType As Short, Optional ByVal Status As Short = 1) As Integer
+            Return Exec(Buy, "INSERT INTO Purchase (PONum, PODate, DocType, Status, Supplier, BlanketCnt) VALUES (?, ?, ?, ?, ?, -1)", PONum, Today, DocType, Status, "Acme")
+        End Function
+
+        Private Shared Function Part(ByVal frm As Object, ByVal name As String) As Object
+            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(frm)
+            Return frm.GetType().GetField(name, flags).GetValue(frm)
+        End Function
+
+        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
+            Dim p As Object = Part(frm, name)
+            If TypeOf p Is Button Then
+                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
+            Else
+                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
+            End If
+        End Sub
+
+        Private Shared Function Source(ByVal frm As Form, ByVal name As String) As BindingSource
+            Return DirectCast(Part(frm, name), BindingSource)
+        End Function
+
+        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+        End Function
+
+        Private Shared Function OpenMain() As ElleRia.frmMainPurchase
+            Dim frm As New ElleRia.frmMainPurchase()
+            frm.Show()
+            Application.DoEvents()
+            Return frm
+        End Function
+
+        ''' <summary>
+        ''' Answers windows in turn: each step waits for a visible modal window whose type name is
+        ''' its key and acts on it. Any other modal window is noted and closed; a step missing for
+        ''' nine seconds is noted and the run ends.
+        ''' </summary>
+        Private Class Driver
+            Implements IDisposable
+            Private WithEvents Tick As New Timer With {.Interval = 150}
+            Private ReadOnly Steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
+            Private NextStep As Integer
+            Private Busy As Boolean
+            Private Waited As Integer
+            Public ReadOnly Troubles As New List(Of String)
+
+            Public Sub New()
+                Tick.Start()
+            End Sub
+
+            Public Sub [On](ByVal key As String, ByVal act As Action(Of Form))
+                Steps.Add(New KeyValuePair(Of String, Action(Of Form))(key, act))
+            End Sub
+
+            Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
+                If Busy Then Return
+                Waited += 1
+                If NextStep < Steps.Count AndAlso Waited > 60 Then
+                    Troubles.Add("never showed: " & Steps(NextStep).Key)
+                    NextStep = Steps.Count
+                End If
+                ' Only the modal window in front is answered: one behind it waits for its own step.
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso x.Modal).Reverse().Take(1).ToList()
+                    Dim name As String = f.GetType().Name
+                    If NextStep < Steps.Count AndAlso name = Steps(NextStep).Key Then
+                        Dim act As Action(Of Form) = Steps(NextStep).Value
+                        NextStep += 1
+                        Waited = 0
+                        Busy = True
+                        f.BeginInvoke(New MethodInvoker(Sub()
+                                                            Busy = False
+                                                            Try
+                                                                act(f)
+                                                            Catch ex As Exception
+                                                                Troubles.Add(ex.ToString())
+                                                                f.DialogResult = DialogResult.Cancel
+                                                            End Try
+                                                        End Sub))
+                        Return
+                    Else
+                        Troubles.Add(name & ": " & f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text)))
+                        f.DialogResult = DialogResult.Cancel
+                    End If
+                Next
+            End Sub
+
+            Public Overrides Function ToString() As String
+                Return String.Join(vbLf, Troubles)
+            End Function
+
+            Public Sub Dispose() Implements IDisposable.Dispose
+                Tick.Stop()
+                Tick.Dispose()
+            End Sub
+        End Class
+
+        ''' <summary>Closes a message box (a Form under Mono) with its first button that has the text.</summary>
+        Private Shared Sub Press(ByVal f As Form, ByVal text As String)
+            Dim b = AllControls(f).OfType(Of Button)().First(Function(x) x.Text.Replace("&", "") = text)
+            b.PerformClick()
+        End Sub
+
+        <Test>
+        Public Sub PurchasingStartLoadsOpenDocuments()
+            AddPO("PO-1", 1)
+            AddPO("RQ-2", 0)
+            AddPO("PO-OLD", 1, 3)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                Assert.AreEqual(2, Source(frm, "bsPurchase").Count, drv.ToString())
+                Assert.AreEqual("PO-1", DirectCast(Source(frm, "bsPurchase").Current, DataRowView)("PONum"))
+                Assert.AreEqual("", drv.ToString())
+            End Using
+        End Sub
+
+
+        <Test>
+        Public Sub PurchasingFiltersOpenOrdersAndKeepsTheWizardSort()
+            AddPO("PO-B", 1)
+            AddPO("RQ-A", 0)
+            AddPO("PO-A", 1)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                Click(frm, "rbFilterOpenPOs")
+                Dim bs = Source(frm, "bsPurchase")
+                Assert.AreEqual(2, bs.Count)
+                drv.On("frmPOWizard", Sub(f)
+                                          DirectCast(Part(f, "cboPOTypes"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 2
+                                          DirectCast(Part(f, "cboSortBy"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 0
+                                          Click(f, "btnOK")
+                                      End Sub)
+                Click(frm, "rbFilterWizard")
+                Assert.AreEqual(3, bs.Count, drv.ToString())
+                Assert.AreEqual("PONum", bs.Sort)
+                Assert.AreEqual("PO-A", DirectCast(bs.Current, DataRowView)("PONum"))
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub PurchasingAddsEditsAndDeletesADocument()
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.No)
+                Click(frm, "rbDBAddNew")
+                Dim added = Query(Buy, "SELECT * FROM Purchase")
+                Assert.AreEqual(1, added.Rows.Count, drv.ToString())
+                Dim bs = Source(frm, "bsPurchase")
+                Dim cur = DirectCast(bs.Current, DataRowView)
+                Assert.AreEqual(added.Rows(0)("UniqueID"), cur("UniqueID"))
+                cur("Supplier") = "Bolt Supply"
+                Click(frm, "rbDBPostChanges")
+                Assert.AreEqual("Bolt Supply", Query(Buy, "SELECT Supplier FROM Purchase").Rows(0)(0))
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                Click(frm, "rbDBDelete")
+                Assert.AreEqual(0, Query(Buy, "SELECT * FROM Purchase").Rows.Count, drv.ToString())
+                Assert.AreEqual("", drv.ToString())
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub PurchasingDuplicatesADocumentWithItsLinesAndSpecialFields()
+            Dim id = AddPO("PO-7", 1)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID) VALUES (?, ?, ?, ?, ?)", id, "Filter", 3, 2.5, -1)
+            Exec(Buy, "INSERT INTO Special (ParentID, ModuleNo, GroupName, Title1, Field1) VALUES (?, ?, ?, ?, ?)", id, 5000, "Site", "Dock", "B")
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Click(frm, "rbDuplicatePO")
+                Dim docs = Query(Buy, "SELECT UniqueID FROM Purchase WHERE UniqueID <> " & id)
+                Assert.AreEqual(1, docs.Rows.Count, drv.ToString())
+                Dim newId = CInt(docs.Rows(0)(0))
+                Assert.AreEqual(1, Query(Buy, "SELECT * FROM POItems WHERE PO_ID = " & newId).Rows.Count)
+                Assert.AreEqual("B", Query(Buy, "SELECT Field1 FROM Special WHERE ParentID = " & newId).Rows(0)(0), drv.ToString())
+            End Using
+        End Sub
+
+
+        ''' <summary>Closes the InputBox window (a Form under Mono) with the text typed into it.</summary>
+        Private Shared Sub Answer(ByVal f As Form, ByVal text As String)
+            AllControls(f).OfType(Of TextBox)().First().Text = text
+            f.DialogResult = DialogResult.OK
+        End Sub
+
+        <Test>
+        Public Sub PurchasingAddsANonStockLineAndTotalsTheDocument()
+            Dim id = AddPO("PO-9", 1)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo) VALUES (?, ?, ?, ?, ?, ?)", id, "Belt", 2, 10, -1, 1)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("Form", Sub(f) Answer(f, "Gasket"))
+                Click(frm, "btnAddNonStock")
+                Dim line = Query(Buy, "SELECT * FROM POItems WHERE Description = 'Gasket'")
+                Assert.AreEqual(1, line.Rows.Count, drv.ToString())
+                Assert.AreEqual(id, CInt(line.Rows(0)("PO_ID")))
+                Assert.AreEqual(0, CInt(line.Rows(0)("QtyReceived")))
+                Assert.AreEqual(2, CInt(line.Rows(0)("ItemNo")))
+                Exec(Buy, "UPDATE POItems SET UnitPrice = 4 WHERE Description = 'Gasket'")
+                Click(frm, "btnCalculateTotal")
+                Click(frm, "rbSaveChanges")
+                Assert.AreEqual(24D, CDec(Query(Buy, "SELECT CostTotal FROM Purchase").Rows(0)(0)), drv.ToString())
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub PurchasingReceivesAStockedLineIntoInventory()
+            Dim partId = Exec(Main, "INSERT INTO Inventory (PartNo, Description, InStockQty, OnOrder, UnitPrice) VALUES (?, ?, ?, True, ?)", "V-1", "Valve", 3, 7)
+            Dim id = AddPO("PO-R", 1)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, QtyReceived, UnitPrice, PartID, ItemNo, Completed) VALUES (?, ?, ?, 0, ?, ?, 1, False)", id, "Valve", 5, 7, partId)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmReceiveItem", Sub(f)
+                                             DirectCast(Part(f, "spinReceiving"), DevExpress.XtraEditors.BaseEdit).EditValue = 5
+                                             Click(f, "btnAccept")
+                                         End Sub)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                Click(frm, "rbReceiveAllItems")
+                Click(frm, "rbSaveChanges")
+                Dim inv = Query(Main, "SELECT InStockQty, OnOrder FROM Inventory").Rows(0)
+                Assert.AreEqual(8, CInt(inv("InStockQty")), drv.ToString())
+                Assert.IsFalse(CBool(inv("OnOrder")))
+                Assert.AreEqual(1, Query(Main, "SELECT * FROM Parts_Move WHERE PartCnt = " & partId).Rows.Count)
+                Assert.IsTrue(CBool(Query(Buy, "SELECT Completed FROM POItems").Rows(0)(0)))
+                Assert.AreEqual(3, CInt(Query(Buy, "SELECT Status FROM Purchase").Rows(0)(0)), drv.ToString())
+            End Using
+        End Sub
+
+
+        Private Shared Function PreviewText(ByVal f As Form) As String
+            Dim doc = Part(f, "C1PrintDocument1")
+            Return CStr(doc.GetType().GetMethod("BodyText", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(doc, Nothing))
+        End Function
+
+        <Test>
+        Public Sub PurchasingPreviewsThePurchaseOrderWithItsLines()
+            Dim id = AddPO("PO-P", 1)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo) VALUES (?, ?, ?, ?, ?, ?)", id, "Hose clamp", 4, 1.5, -1, 1)
+            Dim text As String = ""
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmPrintPreview", Sub(f)
+                                              text = PreviewText(f)
+                                              f.DialogResult = DialogResult.Cancel
+                                          End Sub)
+                Click(frm, "rbPrintPreviewCurrent")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            StringAssert.Contains("PO-P", text)
+            StringAssert.Contains("Hose clamp", text)
+        End Sub
+
+        <Test>
+        Public Sub PurchasingExportsTheDocumentToTheChosenFile()
+            Dim id = AddPO("RQ-E", 0)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo) VALUES (?, ?, ?, ?, ?, ?)", id, "Fan belt", 1, 9, -1, 1)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                ' The save dialog offers the document number, here in the working folder; Save takes it.
+                DirectCast(Part(frm, "SaveDialog"), SaveFileDialog).InitialDirectory = WorkDir
+                drv.On("DialogForm", Sub(f) Press(f, "Save"))
+                Click(frm, "rbExportCurrent")
+                Dim written = Directory.GetFiles(WorkDir, "RQ-E*")
+                Assert.AreEqual(1, written.Length, drv.ToString())
+                StringAssert.Contains("Fan belt", File.ReadAllText(written(0)))
+            End Using
+        End Sub
+
+
+
+        <Test>
+        Public Sub PurchasingSetupSavesTheTaxRate()
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmPOSetup", Sub(f)
+                                         DirectCast(Source(f, "bsPOSetup").Current, DataRowView)("TaxRate") = "7.5"
+                                         Click(f, "btnOK")
+                                     End Sub)
+                Click(frm, "rbPurchasingSetup")
+                Assert.AreEqual("7.5", CStr(Query(Buy, "SELECT TaxRate FROM POSetup").Rows(0)(0)), drv.ToString())
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub PurchasingAddsABlanketOrder()
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmBlanketPOs", Sub(f)
+                                            f.GetType().GetMethod("AddNewRecord", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing)
+                                            f.DialogResult = DialogResult.Cancel
+                                        End Sub)
+                Click(frm, "rbBlanketPOs")
+                Dim rows = Query(Buy, "SELECT PONum, Status FROM BlanketPO")
+                Assert.AreEqual(1, rows.Rows.Count, drv.ToString())
+                Assert.AreEqual("", drv.ToString())
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub PurchasingTurnsUnderStockPartsIntoARequisition()
+            Dim low = Exec(Main, "INSERT INTO Inventory (PartNo, Description, InStockQty, MinLevel, Reorder, OnOrder) VALUES (?, ?, 1, 5, 10, False)", "L-1", "Lamp")
+            Exec(Main, "INSERT INTO Inventory (PartNo, Description, InStockQty, MinLevel, Reorder, OnOrder) VALUES (?, ?, 9, 5, 10, False)", "F-1", "Fuse")
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmUnderStock", Sub(f)
+                                            Assert.AreEqual(1, Source(f, "bsInventory").Count)
+                                            Click(f, "rbSelectAll")
+                                            Click(f, "rbCreateRequistion")
+                                            f.DialogResult = DialogResult.Cancel
+                                        End Sub)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                Click(frm, "rbUnderStock")
+                Dim req = Query(Buy, "SELECT UniqueID, DocType FROM Purchase")
+                Assert.AreEqual(1, req.Rows.Count, drv.ToString())
+                Assert.AreEqual(0, CInt(req.Rows(0)("DocType")))
+                Dim line = Query(Buy, "SELECT PartID, Qty FROM POItems WHERE PO_ID = " & req.Rows(0)("UniqueID").ToString)
+                Assert.AreEqual(1, line.Rows.Count, drv.ToString())
+                Assert.AreEqual(low, CInt(line.Rows(0)("PartID")))
+                Assert.AreEqual(10, CInt(line.Rows(0)("Qty")))
+                Assert.IsTrue(CBool(Query(Main, "SELECT OnOrder FROM Inventory WHERE PartCnt = " & low).Rows(0)(0)))
+            End Using
+        End Sub
+
+
+        <Test>
+        Public Sub PurchasingWizardCreatesADocument()
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("frmNewPOWizard", Sub(f)
+                                             DirectCast(Source(f, "bsPurchase").Current, DataRowView)("Supplier") = "Wizard Parts"
+                                             Click(f, "btnAccept")
+                                         End Sub)
+                Click(frm, "rbDBAddNew")
+                Dim docs = Query(Buy, "SELECT UniqueID, Supplier FROM Purchase")
+                Assert.AreEqual(1, docs.Rows.Count, drv.ToString())
+                Assert.AreEqual("Wizard Parts", docs.Rows(0)("Supplier"))
+                Assert.AreEqual(docs.Rows(0)("UniqueID"), DirectCast(Source(frm, "bsPurchase").Current, DataRowView)("UniqueID"))
+                Assert.AreEqual("", drv.ToString())
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub PurchasingKeepsCommentsOnTheDocument()
+            AddPO("PO-C", 1)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmComments", Sub(f)
+                                          DirectCast(Part(f, "txtComments"), Control).Text = "Deliver to gate 3"
+                                          Click(f, "btnAccept")
+                                      End Sub)
+                Click(frm, "rbPOComments")
+                Click(frm, "rbSaveChanges")
+                Assert.AreEqual("Deliver to gate 3", Query(Buy, "SELECT Comments FROM Purchase").Rows(0)(0), drv.ToString())
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub PurchasingAgingReportListsOpenOrders()
+            Dim id = AddPO("PO-AGE", 1)
+            Exec(Buy, "UPDATE Purchase SET DateOrdered = ?, VendorReference = ? WHERE UniqueID = ?", Today.AddDays(-40), "ACME", id)
+            Dim text As String = ""
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmPrintPreview", Sub(f)
+                                              text = PreviewText(f)
+                                              f.DialogResult = DialogResult.Cancel
+                                          End Sub)
+                Click(frm, "rbRptAging30")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            StringAssert.Contains("PO-AGE", text)
+        End Sub
+
+
+        <Test>
+        Public Sub PurchasingWritesTheDocumentToTheAssetHistory()
+            Dim id = AddPO("PO-H", 1)
+            Exec(Buy, "UPDATE Purchase SET AssetID = 12 WHERE UniqueID = ?", id)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo) VALUES (?, ?, ?, ?, ?, ?)", id, "Bearing", 2, 3, -1, 1)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Click(frm, "rbAssetHistory")
+                Dim log = Query(Main, "SELECT * FROM EquipLog WHERE EquipID = 12")
+                Assert.AreEqual(1, log.Rows.Count, drv.ToString())
+                StringAssert.Contains("PO-H", CStr(log.Rows(0)("Entry")))
+                StringAssert.Contains("Bearing", CStr(log.Rows(0)("Details")))
+                Assert.AreEqual("", drv.ToString())
+            End Using
+        End Sub
+
+
+
+
+        <Test>
+        Public Sub PurchasingMailsTheApprovalNoticeToTheLocalSink()
+            AddPO("PO-M", 1)
+            Using sink As New SmtpSink(60), drv As New Driver()
+                Exec(Main, "INSERT INTO MailAccts (UserName, UserEmail, SmtpServer, SmtpPort, SmtpUseSPA, SSLType, SPAUser, SPAPass) VALUES (?, ?, ?, ?, ?, ?, ?, ?)",
+                     "Buyer", "buyer@plant.example", "127.0.0.1", sink.Port, False, "None", "", "")
+                Exec(Main, "INSERT INTO MainSettings (Company, UseOutlook) VALUES (?, ?)", "Test Co", False)
+                SaveSetting("Maintenance Coordinator", "Purchasing", "Approval Email", "boss@plant.example")
+                Try
+                    Dim frm = OpenMain()
+                    Click(frm, "rbSendApprovalEmail")
+                Finally
+                    DeleteSetting("Maintenance Coordinator", "Purchasing", "Approval Email")
+                End Try
+                Assert.AreEqual(1, sink.Messages.Count, drv.ToString())
+                Assert.AreEqual("boss@plant.example", sink.Messages(0).Recipients(0).Trim("<"c, ">"c))
+                StringAssert.Contains("Document No: PO-M", SmtpSink.Decoded(sink.Messages(0)))
+            End Using
+        End Sub
+
+
+        <Test>
+        Public Sub PurchasingGridResetSkipsTheSavedLayoutOnce()
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Click(frm, "rbGridReset")
+                Assert.AreEqual("RESET", GetSetting("Maintenance Coordinator", "Purchase", "MainGrid", ""), drv.ToString())
+                OpenMain()
+                Assert.AreEqual("RELOAD", GetSetting("Maintenance Coordinator", "Purchase", "MainGrid", ""))
+            End Using
+        End Sub
+
+
+        <Test>
+        Public Sub PurchasingPreviewsAFaxCoverSheet()
+            Dim text As String = ""
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmFaxCover", Sub(f)
+                                          DirectCast(Part(f, "txtTo"), Control).Text = "Jo Supplier"
+                                          DirectCast(Part(f, "txtFaxNumber"), Control).Text = "555-0100"
+                                          Click(f, "btnPreview")
+                                          f.DialogResult = DialogResult.Cancel
+                                      End Sub)
+                drv.On("frmPrintPreview", Sub(f)
+                                              text = PreviewText(f)
+                                              f.DialogResult = DialogResult.Cancel
+                                          End Sub)
+                Click(frm, "rbFaxCoverSheet")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            StringAssert.Contains("Jo Supplier", text)
+            StringAssert.Contains("555-0100", text)
+        End Sub
+
+
+        <Test>
+        Public Sub PurchasingItemsReportGroupsTheLinesOfThePeriod()
+            Dim id = AddPO("PO-I", 1)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo, PODate, Account) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", id, "Drive chain", 2, 30, -1, 1, Today, "MRO")
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo, PODate, Account) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", id, "Old belt", 1, 5, -1, 2, Today.AddYears(-2), "MRO")
+            Dim text As String = ""
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmPOItemsRpt", Sub(f)
+                                            DirectCast(Part(f, "cboGroupBy"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 2
+                                            Click(f, "btnOK")
+                                        End Sub)
+                drv.On("frmPrintPreview", Sub(f)
+                                              text = PreviewText(f)
+                                              f.DialogResult = DialogResult.Cancel
+                                          End Sub)
+                Click(frm, "rbPurchaseItemsReport")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            StringAssert.Contains("Drive chain", text)
+            StringAssert.Contains("MRO", text)
+            StringAssert.DoesNotContain("Old belt", text)
+        End Sub
+
+    End Class
+End Namespace
