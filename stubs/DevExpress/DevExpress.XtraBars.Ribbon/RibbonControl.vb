@@ -1,9 +1,10 @@
-' Stand-in for DevExpress.XtraBars.Ribbon.RibbonControl: shows its pages as WinForms tabs, each with a tool strip of its groups' items; items raise ItemClick.
+' Stand-in for DevExpress.XtraBars.Ribbon.RibbonControl: shows its pages as WinForms tabs, each with a tool strip of its groups' items; items raise ItemClick; the page header items stand at the right of the tabs.
 Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonControl
         Inherits System.Windows.Forms.Control
         Implements System.ComponentModel.ISupportInitialize
         Private ReadOnly _tabs As New System.Windows.Forms.TabControl() With {.Dock = System.Windows.Forms.DockStyle.Fill}
+        Private ReadOnly _header As New System.Windows.Forms.ToolStrip() With {.Dock = System.Windows.Forms.DockStyle.None, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = True, .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
         Private _built As Boolean
         Private _selectedPage As RibbonPage
         Public Event ItemClick As DevExpress.XtraBars.ItemClickEventHandler
@@ -13,6 +14,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Items = New DevExpress.XtraBars.BarManagerItems(Me)
             Dock = System.Windows.Forms.DockStyle.Top
             Height = 100
+            Controls.Add(_header)
             Controls.Add(_tabs)
             Items.Add(ExpandCollapseItem)
             AddHandler _tabs.SelectedIndexChanged, Sub()
@@ -97,6 +99,15 @@ Namespace DevExpress.XtraBars.Ribbon
                 p.Tab = tp
                 _tabs.TabPages.Add(tp)
             Next
+            ' The page header items stand at the right of the page tabs.
+            _header.Items.Clear()
+            _header.ImageList = imgs
+            For Each l In PageHeaderItemLinks
+                If l.Visible Then _header.Items.Add(l.Item.CreateStripItem(False, imgs))
+            Next
+            _header.Visible = _header.Items.Count > 0
+            _header.Location = New System.Drawing.Point(Width - _header.PreferredSize.Width, 0)
+            _header.BringToFront()
             If _selectedPage IsNot Nothing AndAlso _selectedPage.Tab IsNot Nothing Then
                 _tabs.SelectedTab = _selectedPage.Tab
             ElseIf _tabs.TabPages.Count > 1 AndAlso app IsNot Nothing Then
@@ -104,7 +115,7 @@ Namespace DevExpress.XtraBars.Ribbon
             End If
         End Sub
         Private Function MakeStrip(links As IEnumerable(Of DevExpress.XtraBars.BarItemLink), imgs As System.Windows.Forms.ImageList) As System.Windows.Forms.ToolStrip
-            Dim strip As New System.Windows.Forms.ToolStrip() With {.Dock = System.Windows.Forms.DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .ImageList = imgs}
+            Dim strip As New System.Windows.Forms.ToolStrip() With {.Dock = System.Windows.Forms.DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .ImageList = imgs, .LayoutStyle = ToolStripLayoutStyle.Flow}
             For Each l In links
                 If Not l.Visible Then Continue For
                 If l.BeginGroup AndAlso strip.Items.Count > 0 Then strip.Items.Add(New System.Windows.Forms.ToolStripSeparator())

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress.XtraEditors.TileControl: shows its groups' tiles as buttons in a scrolling flow panel; clicks raise ItemClick.
+' Stand-in for DevExpress.XtraEditors.TileControl: shows its groups' tiles as buttons in a scrolling flow panel; clicks raise ItemClick, double clicks ItemDoubleClick.
 Namespace DevExpress.XtraEditors
     Public Class TileControl
         Inherits System.Windows.Forms.FlowLayoutPanel
@@ -61,9 +61,17 @@ Namespace DevExpress.XtraEditors
                     b.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
                     Dim item = it
                     AddHandler b.Click, Sub() item.PerformClick()
-                    AddHandler b.DoubleClick, Sub() item.PerformDoubleClick()
+                    Dim lastUp = Date.MinValue
                     AddHandler b.MouseUp, Sub(s, e)
                                               If e.Button = MouseButtons.Right Then RaiseEvent RightItemClick(Me, New TileItemEventArgs(item))
+                                              ' A Button raises no DoubleClick: two left clicks within the double-click time make one.
+                                              If e.Button <> MouseButtons.Left Then Return
+                                              If (Date.Now - lastUp).TotalMilliseconds <= SystemInformation.DoubleClickTime Then
+                                                  lastUp = Date.MinValue
+                                                  item.PerformDoubleClick()
+                                              Else
+                                                  lastUp = Date.Now
+                                              End If
                                           End Sub
                     it.Button = b
                     Controls.Add(b)
