@@ -32,7 +32,7 @@ Partial Class frmSpecialFields
         Me.grpSavedGroups = New DevExpress.XtraEditors.GroupControl()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
         Me.bsSpecial = New System.Windows.Forms.BindingSource(Me.components)
-        Me.MCMainDataSet = New JaltaVan.MCMainDataSet()
+        Me.MCMainDataSet = New MCMainDataSet()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colUniqueID = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colParentID = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -81,7 +81,7 @@ Partial Class frmSpecialFields
         Me.Label1 = New System.Windows.Forms.Label()
         Me.largeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnAccept = New DevExpress.XtraEditors.SimpleButton()
-        Me.taSpecial = New JaltaVan.MCMainDataSetTableAdapters.SpecialTableAdapter()
+        Me.taSpecial = New MCMainDataSetTableAdapters.SpecialTableAdapter()
         CType(Me.XtraTabControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.XtraTabControl1.SuspendLayout()
         Me.tabLookup.SuspendLayout()
@@ -691,5 +691,5 @@ Partial Class frmSpecialFields
     Friend WithEvents largeImages As System.Windows.Forms.ImageList
     Friend WithEvents btnAccept As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents MCMainDataSet As MCMainDataSet
-    Friend WithEvents taSpecial As JaltaVan.MCMainDataSetTableAdapters.SpecialTableAdapter
+    Friend WithEvents taSpecial As MCMainDataSetTableAdapters.SpecialTableAdapter
 End Class

@@ -44,8 +44,8 @@ Partial Class frmUserFields
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
         Me.btnOK = New DevExpress.XtraEditors.SimpleButton()
-        Me.MCMainDataSet = New Tools_Database.MCMainDataSet()
-        Me.taSpecial = New Tools_Database.MCMainDataSetTableAdapters.SpecialTableAdapter()
+        Me.MCMainDataSet = New MCMainDataSet()
+        Me.taSpecial = New MCMainDataSetTableAdapters.SpecialTableAdapter()
         CType(Me.GroupControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupControl1.SuspendLayout()
         CType(Me.txtUser3.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -344,6 +344,6 @@ Partial Class frmUserFields
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnOK As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents MCMainDataSet As Tools_Database.MCMainDataSet
-    Friend WithEvents taSpecial As Tools_Database.MCMainDataSetTableAdapters.SpecialTableAdapter
+    Friend WithEvents MCMainDataSet As MCMainDataSet
+    Friend WithEvents taSpecial As MCMainDataSetTableAdapters.SpecialTableAdapter
 End Class
