@@ -150,7 +150,8 @@ Namespace Tests
                                                             End Try
                                                         End Sub))
                         Return
-                    Else
+                    ElseIf Not Steps.Skip(NextStep).Any(Function(s) s.Key = name) Then
+                        ' A window a later step waits for (the owner of a nested dialog) stays open.
                         Troubles.Add(name & ": " & f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text)) & String.Join("|", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))))
                         f.DialogResult = DialogResult.Cancel
                     End If
@@ -375,6 +376,112 @@ Namespace Tests
             Assert.AreEqual("/tmp/prices.pdf", row("Path"))
             Assert.AreEqual(1, row("ParentID"))
             Assert.AreEqual(6000, row("ModuleNo"))
+        End Sub
+
+        <Test>
+        Public Sub ContactsLinkedContactIsAddedAndOpened()
+            Dim frm = OpenMain()
+            Dim nav = DirectCast(Part(frm, "dataLinks"), DevExpress.XtraEditors.DataNavigator)
+            Using drv As New Driver
+                drv.On("frmVendors", Sub(f)
+                                         Dim bs = Source(f, "bsContacts")
+                                         bs.Position = bs.Find("Company", "Brick Works")
+                                         Click(f, "btnAccept")
+                                     End Sub)
+                nav.PerformClick(nav.Buttons.Append)
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Dim links = Query("SELECT ParentID, ChildID, ModuleNo, Description FROM Rec_Links")
+            Assert.AreEqual(1, links.Rows.Count)
+            Assert.AreEqual("1|2|6000|Brick Works", String.Join("|", links.Rows(0).ItemArray))
+            Assert.AreEqual(1, DirectCast(Part(frm, "gridLinked"), DevExpress.XtraGrid.GridControl).Table.Rows.Count, "rows shown in the links grid")
+            Click(frm, "btnOpenLink")
+            Assert.AreEqual("Brick Works", DirectCast(Part(frm, "txtCompany"), Control).Text)
+        End Sub
+
+        <Test>
+        Public Sub ContactsNotesAreSavedWithTheContact()
+            Dim frm = OpenMain()
+            Using drv As New Driver
+                drv.On("frmRichEditor", Sub(f)
+                                            DirectCast(Part(f, "RichEdit"), RichTextBox).Text = "Ask for Jane"
+                                            Click(f, "rbSaveClose")
+                                        End Sub)
+                Click(frm, "rbContactNotes")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Click(frm, "rvSaveChanges")
+            StringAssert.Contains("Ask for Jane", CStr(Query("SELECT Notes FROM Contacts WHERE ContactCnt = 1").Rows(0)(0)))
+        End Sub
+
+        <Test>
+        Public Sub ContactsDocumentsOpenTheContactsLibrary()
+            Dim frm = OpenMain()
+            Using drv As New Driver
+                drv.On("frmDocuments", Sub(f) Click(f, "rbAddTopFolder"))
+                drv.On(InputBox, Sub(f) Answer(f, "Price lists"))
+                drv.On("frmDocuments", Sub(f) f.Close())
+                Click(frm, "rbDocuments")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual(1, Query("SELECT * FROM DocFolders WHERE Description = 'Price lists' AND ModuleID = 6000").Rows.Count)
+        End Sub
+
+        <Test>
+        Public Sub ContactsSpecialFieldsAreAddedAndEdited()
+            Exec("INSERT INTO Special (ModuleNo, GroupName, Title1) VALUES (?, ?, ?)", 6000, "Trade", "Licence")
+            Dim frm = OpenMain()
+            Dim nav = DirectCast(Part(frm, "dataSpecial"), DevExpress.XtraEditors.DataNavigator)
+            Using drv As New Driver
+                drv.On("frmSpecialGroups", Sub(f) Click(f, "btnAccept"))
+                nav.PerformClick(nav.Buttons.Append)
+                drv.On("frmSpecialFields", Sub(f)
+                                               DirectCast(Part(f, "txtUser1"), Control).Text = "Gas licence"
+                                               f.ValidateChildren()
+                                               Click(f, "btnOK")
+                                           End Sub)
+                Click(frm, "rbSpecialFieldsCurrent")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual(1, Source(frm, "bsSpecial").Count, "the contact's fields are shown")
+            Assert.AreEqual("Gas licence", Query("SELECT Title1 FROM Special WHERE ModuleNo = 6000 AND ParentID = 1").Rows(0)(0))
+        End Sub
+
+        <Test>
+        Public Sub ContactsGridOptionsShowTheFilterRowAndResetTheLayout()
+            Dim before As String = GetSetting("Maintenance Coordinator", "Contacts", "MainGrid", "RELOAD")
+            Dim frm = OpenMain()
+            DirectCast(Part(frm, "ckFilterRow"), DevExpress.XtraEditors.CheckEdit).Checked = True
+            Assert.IsTrue(DirectCast(Part(frm, "GridView3"), DevExpress.XtraGrid.Views.Grid.GridView).OptionsView.ShowAutoFilterRow)
+            Using drv As New Driver
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Click(frm, "rbResetGrid")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("RESET", GetSetting("Maintenance Coordinator", "Contacts", "MainGrid", ""))
+            SaveSetting("Maintenance Coordinator", "Contacts", "MainGrid", before)
+        End Sub
+
+        ''' <summary>No desktop launcher is installed here, so the launcher's error names what it was handed.</summary>
+        <Test>
+        Public Sub ContactsWebSiteAndHelpAreHandedToTheLauncher()
+            Dim said As New List(Of String)
+            Dim frm = OpenMain()
+            DirectCast(Part(frm, "txtWebSite"), Control).Text = "http://localhost/catalogue"
+            Using drv As New Driver
+                For i As Integer = 1 To 2
+                    drv.On("MessageBoxForm", Sub(f)
+                                                 said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                                 f.DialogResult = DialogResult.OK
+                                             End Sub)
+                Next
+                Click(frm, "btnOpenWebSite")
+                Click(frm, "rbHelp")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            StringAssert.Contains("http://localhost/catalogue", said(0))
+            StringAssert.Contains(Path.Combine(Path.GetDirectoryName(GetType(drabeRex.clsDocs).Assembly.Location), "HelpFiles", "Contacts and Vendors.pdf"), said(1))
         End Sub
     End Class
 End Namespace

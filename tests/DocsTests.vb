@@ -17,6 +17,7 @@ Namespace Tests
         Private WorkDir As String
         Private OldDir As String
         Private Conn As String
+        Private OldConn As String
 
         <SetUp>
         Public Sub MakeDatabase()
@@ -27,10 +28,18 @@ Namespace Tests
             Dim db As String = Path.Combine(WorkDir, "MCMain.mdb")
             Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, "MCMain"), "MCMain schema")
             Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+            ' The module programs read their main database from the settings (GetMCSet).
+            OldConn = zalsaRex.modLookups.connMain
+            zalsaRex.modLookups.connMain = Conn
         End Sub
 
         <TearDown>
         Public Sub LeaveWorkFolder()
+            ' Notes a module shows for some seconds (028's) are closed with the test.
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                f.Dispose()
+            Next
+            zalsaRex.modLookups.connMain = OldConn
             Environment.CurrentDirectory = OldDir
             Try
                 Directory.Delete(WorkDir, True)
@@ -113,7 +122,7 @@ Namespace Tests
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If Not f.Visible Then Continue For
                     Dim name As String = f.GetType().Name
-                    If NextStep < Steps.Count AndAlso name = Steps(NextStep).Key Then
+                    If NextStep < Steps.Count AndAlso name = Steps(NextStep).Key AndAlso (name <> InputBox OrElse f.Modal) Then
                         If First Is Nothing Then First = f
                         Dim act As Action(Of Form) = Steps(NextStep).Value
                         NextStep += 1
@@ -186,11 +195,17 @@ Namespace Tests
                 Click(f, "btnMovetoFolder")
             End Sub)
             drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
-            Dim docs As New clsDocs
-            docs.ShowDocs(Conn, clsDocs.mods.Assets, "", False, "", "")
+            drv.On("frmDocuments", Sub(f) Click(f, "rbClose"))
+            ' Contacts (001): its Documents ribbon item opens the library for module 6000.
+            Using main As New Contacts.frmMainContacts()
+                main.Show()
+                Application.DoEvents()
+                Click(main, "rbDocuments")
+                Assert.IsTrue(main.Enabled, "Contacts is usable again after Close Documents")
+            End Using
             drv.Dispose()
             Assert.AreEqual("", drv.ToString())
-            Dim folders As DataTable = Query("SELECT FolderID, Description, ParentID, IsParent FROM DocFolders WHERE ModuleID = 4000 ORDER BY FolderID")
+            Dim folders As DataTable = Query("SELECT FolderID, Description, ParentID, IsParent FROM DocFolders WHERE ModuleID = 6000 ORDER BY FolderID")
             Assert.AreEqual("Manuals|Archive", String.Join("|", folders.Rows.Cast(Of DataRow).Select(Function(r) r("Description"))))
             Assert.AreEqual(-1, CInt(folders.Rows(1)("ParentID")))
             Dim doc As DataTable = Query("SELECT Description, DocType, DocLink, FolderID FROM Documents")
@@ -229,39 +244,51 @@ Namespace Tests
 
         <Test>
         Public Sub DocsSpecialGroupAddedToRecordAndEdited()
-            Dim docs As New clsDocs
+            ' Tools (028): a group made in the special lists, added to a tool by the navigator, its field renamed.
+            Dim c As New Dictionary(Of String, String)
+            For Each name As String In {"MCWork", "ZalroZa", "IxreRix"}
+                Dim db As String = Path.Combine(WorkDir, name & ".mdb")
+                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
+                c(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+            Next
+            Call New evlaTia.clsUpdate().ApplyUpdate(Conn, c("MCWork"), c("ZalroZa"), False, c("IxreRix"))
+            Using cn As New OleDbConnection(Conn), cm As New OleDbCommand("INSERT INTO Tools (Description, IsAvailable) VALUES ('Saw', True)", cn)
+                cn.Open()
+                cm.ExecuteNonQuery()
+            End Using
+            Dim shown As String = ""
             Dim drv As New Driver()
+            drv.On("frmMainTools", Sub(f) Click(f, "rbSpecialCurrent"))
             drv.On("frmSpecialGroups", Sub(f) Click(f, "btnAddNew"))
             drv.On(InputBox, Sub(f) Answer(f, "Motor data"))
-            docs.ShowSpecialList(Conn, clsDocs.mods.Assets)
-            drv.Dispose()
-            Assert.AreEqual("", drv.ToString())
-            Dim groups As DataTable = Query("SELECT GroupName, ModuleNo, Title1 FROM Special")
-            Assert.AreEqual(1, groups.Rows.Count)
-            Assert.AreEqual("Motor data", groups.Rows(0)("GroupName"))
-            Assert.AreEqual(4000, CInt(groups.Rows(0)("ModuleNo")))
-
-            drv = New Driver()
+            drv.On("frmSpecialGroups", Sub(f) Click(f, "btnCancel"))
+            drv.On("frmMainTools", Sub(f)
+                Dim nav As DevExpress.XtraEditors.DataNavigator = Part(f, "dataSpecial")
+                nav.PerformClick(nav.Buttons.Append)
+            End Sub)
             drv.On("frmSpecialGroups", Sub(f) Click(f, "btnAccept"))
-            Assert.AreEqual(1, docs.ShowAddSpecial(Conn, clsDocs.mods.Assets, 17))
-            drv.Dispose()
-            Assert.AreEqual("", drv.ToString())
-            Dim added As DataTable = Query("SELECT UniqueID, GroupName, Title1 FROM Special WHERE ParentID = 17")
-            Assert.AreEqual(1, added.Rows.Count)
-            Assert.AreEqual("Motor data", added.Rows(0)("GroupName"))
-            Assert.AreEqual("User Field 1", added.Rows(0)("Title1"))
-
-            drv = New Driver()
+            drv.On("frmMainTools", Sub(f) Click(f, "rbSpecialLists"))
             drv.On("frmSpecialFields", Sub(f)
                 DirectCast(Part(f, "txtUser1"), Control).Text = "Voltage"
                 ' Leaving the box for the button validates it, which writes the binding.
                 f.ValidateChildren()
                 Click(f, "btnOK")
             End Sub)
-            Assert.AreEqual(1, docs.SpecialFieldsCurrent(Conn, CInt(added.Rows(0)("UniqueID"))))
+            drv.On("frmMainTools", Sub(f)
+                Dim bs As BindingSource = Part(f, "bsSpecial")
+                shown = bs.Count & " " & DirectCast(bs.Current, DataRowView)("Title1").ToString
+            End Sub)
+            Using main As New Tools_Database.frmMainTools()
+                main.ShowDialog()
+            End Using
             drv.Dispose()
             Assert.AreEqual("", drv.ToString())
-            Assert.AreEqual("Voltage", Query("SELECT Title1 FROM Special WHERE ParentID = 17").Rows(0)(0))
+            Assert.AreEqual("1 Voltage", shown)
+            ' The tool's own row is filed under the module number the module reads and deletes by.
+            Dim added As DataTable = Query("SELECT GroupName, Title1 FROM Special WHERE ParentID = 1 AND ModuleNo = 6000")
+            Assert.AreEqual(1, added.Rows.Count)
+            Assert.AreEqual("Motor data", added.Rows(0)("GroupName"))
+            Assert.AreEqual("Voltage", added.Rows(0)("Title1"))
         End Sub
 
         <Test>

@@ -160,7 +160,8 @@ Namespace Tests
                                                             End Try
                                                         End Sub))
                         Return
-                    Else
+                    ElseIf Not Steps.Skip(NextStep).Any(Function(s) s.Key = name) Then
+                        ' A window a later step waits for (the owner of a nested dialog) stays open.
                         Dim said As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                         Troubles.Add(name & ": " & f.Text & " " & If(said IsNot Nothing, CStr(said.GetValue(f)), String.Join(" ", AllControls(f).Select(Function(c) c.Text))))
                         f.DialogResult = DialogResult.Cancel
@@ -214,6 +215,7 @@ Namespace Tests
             Exec("INSERT INTO Dependants (EmployID, Name) VALUES (?, ?)", 1, "Cleo Archer")
             Dim frm = OpenMain()
             Assert.AreEqual(2, Source(frm, "bsEmployees").Count)
+            Assert.AreEqual(2, DirectCast(Part(frm, "GridControl1"), DevExpress.XtraGrid.GridControl).Table.Rows.Count, "rows shown in the lookup grid")
             SelectEmployee(frm, "Ann Archer")
             Assert.AreEqual(1, Source(frm, "bsDependants").Count)
             Assert.AreEqual("Cleo Archer", Row(Source(frm, "bsDependants"))("Name"))
@@ -441,6 +443,125 @@ Namespace Tests
             Dim dt = Query("SELECT EmployID, Description, Certificate FROM Training")
             Assert.AreEqual(1, dt.Rows.Count)
             Assert.AreEqual("2|First Aid|FA-1", String.Join("|", dt.Rows(0).ItemArray))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesNotesAreSavedWithTheEmployee()
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Ann Archer")
+            Using drv As New Driver()
+                drv.On("frmRichEditor", Sub(f)
+                                            DirectCast(Part(f, "RichEdit"), RichTextBox).Text = "Prefers night shifts"
+                                            Click(f, "rbSaveClose")
+                                        End Sub)
+                Click(frm, "rbNotes")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Click(frm, "rbSaveChanges")
+            StringAssert.Contains("Prefers night shifts", CStr(Query("SELECT Notes FROM Employees WHERE Name = 'Ann Archer'").Rows(0)(0)))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesDocumentsAreFiledForHRAndForTheEmployee()
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Bob Baker")
+            Using drv As New Driver()
+                drv.On("frmDocuments", Sub(f) Click(f, "rbAddTopFolder"))
+                drv.On(InputBox, Sub(f) Answer(f, "Policies"))
+                drv.On("frmDocuments", Sub(f) f.Close())
+                Click(frm, "rbGeneralDocs")
+                drv.On("frmSingleEmployee", Sub(f) Navigate(f, "dataDocs", "Append"))
+                drv.On("frmNewDoc", Sub(f)
+                                        DirectCast(Part(f, "txtDocName"), Control).Text = "Contract"
+                                        DirectCast(Part(f, "RadioGroup1"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 2
+                                        Click(f, "btnSelect")
+                                    End Sub)
+                drv.On("frmAttachments", Sub(f)
+                                             DirectCast(Part(f, "txtAttachPath"), Control).Text = "/tmp/contract.pdf"
+                                             Click(f, "btnOK")
+                                         End Sub)
+                drv.On("frmSingleEmployee", Sub(f) f.Close())
+                Click(frm, "rbCurrentDocs")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual(1, Query("SELECT * FROM DocFolders WHERE Description = 'Policies' AND ModuleID = 8000").Rows.Count)
+            Assert.AreEqual("Contract|850|2|/tmp/contract.pdf", String.Join("|", Query("SELECT Description, GrpCnt, FolderID, DocLink FROM Documents").Rows(0).ItemArray))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesSpecialFieldsAreAddedFromAGroup()
+            Exec("INSERT INTO Special (ModuleNo, GroupName, Title1) VALUES (?, ?, ?)", 8000, "Licences", "Licence no.")
+            Dim frm = OpenMain()
+            SelectEmployee(frm, "Bob Baker")
+            Using drv As New Driver()
+                drv.On("frmSpecialGroups", Sub(f) Click(f, "btnAccept"))
+                Navigate(frm, "dataSpecial", "Append")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual(1, Source(frm, "bsSpecial").Count, "the employee's fields are shown")
+            Assert.AreEqual("Licence no.", DirectCast(Part(frm, "lblUser1"), DevExpress.XtraLayout.LayoutControlItem).Text)
+            Assert.AreEqual(1, Query("SELECT * FROM Special WHERE ModuleNo = 8000 AND ParentID = 2").Rows.Count)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesPhoneListReportsThePhones()
+            Exec("UPDATE Employees SET MobilePhone = ? WHERE Name = ?", "07700 900123", "Bob Baker")
+            Dim frm = OpenMain()
+            StringAssert.Contains("07700 900123", ReportOf(frm, "rbRptPhoneList"))
+        End Sub
+
+        <Test>
+        Public Sub EmployeesTrainingReportKeepsTheChosenCourse()
+            Exec("INSERT INTO Training (EmployID, Description, [Date]) VALUES (?, ?, ?)", 1, "First Aid", #3/2/2026#)
+            Exec("INSERT INTO Training (EmployID, Description, [Date]) VALUES (?, ?, ?)", 2, "Forklift", #3/2/2026#)
+            Dim frm = OpenMain()
+            Dim text = ReportOf(frm, "rbRptTraining", Sub(drv) drv.On("frmRptTraining", Sub(f)
+                                                                                            DirectCast(Part(f, "txtReportTitle"), Control).Text = "Courses"
+                                                                                            DirectCast(Part(f, "ckUasAllDates"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                            DirectCast(Part(f, "ckUseAllDescriptions"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                                                                                            DirectCast(Part(f, "txtDescription"), Control).Text = "First Aid"
+                                                                                            Click(f, "btnAccept")
+                                                                                        End Sub))
+            StringAssert.Contains("First Aid", text)
+            StringAssert.DoesNotContain("Forklift", text)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesGridOptionsShowTheFilterRowAndResetTheLayout()
+            Dim before As String = GetSetting("Maintenance Coordinator", "HR", "MainGrid", "RELOAD")
+            Dim frm = OpenMain()
+            DirectCast(Part(frm, "ckFilterRow"), DevExpress.XtraEditors.CheckEdit).Checked = True
+            Assert.IsTrue(DirectCast(Part(frm, "GridView4"), DevExpress.XtraGrid.Views.Grid.GridView).OptionsView.ShowAutoFilterRow)
+            Using drv As New Driver()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Click(frm, "rbGridReset")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("RESET", GetSetting("Maintenance Coordinator", "HR", "MainGrid", ""))
+            SaveSetting("Maintenance Coordinator", "HR", "MainGrid", before)
+        End Sub
+
+        <Test>
+        Public Sub EmployeesHelpAndAboutLookBesideTheProgram()
+            Dim said As New List(Of String)
+            Dim frm = OpenMain()
+            Using drv As New Driver()
+                drv.On("MessageBoxForm", Sub(f)
+                                             said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                             f.DialogResult = DialogResult.OK
+                                         End Sub)
+                drv.On("MessageBoxForm", Sub(f)
+                                             said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                             f.DialogResult = DialogResult.OK
+                                         End Sub)
+                Click(frm, "rbHelp")
+                Click(frm, "mnuAbout")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Dim dir As String = Path.GetDirectoryName(Prog.Location)
+            StringAssert.Contains(Path.Combine(dir, "HelpFiles", "Human Resources.pdf"), said(0))
+            StringAssert.Contains("Last Build", said(1))
         End Sub
 
     End Class

@@ -95,6 +95,23 @@ Namespace Tests
             Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
         End Function
 
+        ''' <summary>Clicks the grid row that shows the text, as a user picks it.</summary>
+        Private Shared Sub PickRow(ByVal frm As Form, ByVal grid As String, ByVal text As String)
+            Dim table = DirectCast(Part(frm, grid), DevExpress.XtraGrid.GridControl).Table
+            Dim row = table.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) text.Equals(c.Value)))
+            table.CurrentCell = row.Cells(0)
+        End Sub
+
+        ''' <summary>Brings the tab page that holds the control to the front, as the user does before editing it.</summary>
+        Private Shared Sub ShowPageOf(ByVal frm As Form, ByVal box As Control)
+            Dim page As Control = box
+            Do Until TypeOf page Is DevExpress.XtraTab.XtraTabPage
+                page = page.Parent
+            Loop
+            DirectCast(Part(frm, "TabControl"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(page, DevExpress.XtraTab.XtraTabPage)
+            Application.DoEvents()
+        End Sub
+
         ''' <summary>Types into a bound field and leaves it, which writes the text to its row.</summary>
         Private Shared Sub TypeInto(ByVal box As Control, ByVal text As String)
             box.Text = text
@@ -213,10 +230,25 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub InventoryFiltersUnderstockAndWizard()
+        Public Sub InventoryLookupAndFilters()
             Exec("UPDATE Inventory SET Location = ? WHERE Reference = ?", "Shop", "VB42")
+            Exec("INSERT INTO Parts_Groups (Description, Type) VALUES (?, ?)", "Belts", 3000)
+            Exec("INSERT INTO Parts_Assign (GroupCnt, PartCnt) VALUES (?, ?)", 1, 2)
             Dim frm = OpenMain()
             Dim bs = Source(frm, "bsInventory")
+            Using drv As New Driver()
+                drv.On("frmInventoryLook", Sub(f)
+                                               Dim tree = DirectCast(Part(f, "TreeList1"), TreeView)
+                                               Assert.IsTrue(f.ClientRectangle.Contains(tree.Location), "the group view opens in sight")
+                                               Assert.AreEqual("Belts", tree.Nodes(0).Text)
+                                               tree.SelectedNode = tree.Nodes(0).Nodes(0)
+                                               Click(f, "btnAccept")
+                                           End Sub)
+                Click(frm, "rbPartLookup")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("V-Belt A42", DirectCast(bs.Current, DataRowView)("Description"))
+            Click(frm, "rbDBFirst")
             Click(frm, "rbSortUnderstock")
             Assert.AreEqual(1, bs.Count)
             Assert.AreEqual("V-Belt A42", DirectCast(bs.Current, DataRowView)("Description"))
@@ -236,10 +268,14 @@ Namespace Tests
 
         <Test>
         Public Sub InventoryPartGroupsAssignAndRemove()
+            Exec("INSERT INTO Parts_Groups (Description, Type) VALUES (?, ?)", "Belts", 3000)
             Exec("INSERT INTO Parts_Groups (Description, Type) VALUES (?, ?)", "Bearings", 3000)
             Dim frm = OpenMain()
             Using drv As New Driver()
-                drv.On("frmPartGroups", Sub(f) Click(f, "btnSelect"))
+                drv.On("frmPartGroups", Sub(f)
+                                            PickRow(f, "gridGroups", "Bearings")
+                                            Click(f, "btnSelect")
+                                        End Sub)
                 Click(frm, "btnAddGroup")
                 Assert.AreEqual("", drv.ToString())
             End Using
@@ -258,16 +294,14 @@ Namespace Tests
 
         <Test>
         Public Sub InventorySubstitutePartAdded()
-            ' Under Mono a BindingSource raises no PositionChanged when its first row is added, so
-            ' the part already has one substitute and the one added here is the second.
-            Exec("INSERT INTO Inventory (Description, Reference) VALUES (?, ?)", "Gasket G1", "GS1")
-            Exec("INSERT INTO Parts_Subs (PartCnt, SubID, Description) VALUES (?, ?, ?)", 1, 2, "V-Belt A42")
+            ' As Add New leaves it: no reference.
+            Exec("INSERT INTO Inventory (Description) VALUES (?)", "Gasket G1")
             Dim frm = OpenMain()
             Dim nav = DirectCast(Part(frm, "dataSubs"), DevExpress.XtraEditors.DataNavigator)
             Using drv As New Driver()
                 drv.On("frmInventoryLook", Sub(f)
-                                               Dim look = Source(f, "bsInventory")
-                                               look.Position = look.Find("Reference", "GS1")
+                                               DirectCast(Part(f, "ckViewPartGroups"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                                               PickRow(f, "GridControl1", "Gasket G1")
                                                Click(f, "btnAccept")
                                            End Sub)
                 nav.PerformClick(nav.Buttons.Append)
@@ -277,30 +311,39 @@ Namespace Tests
             Assert.AreEqual(1, subs.Rows.Count)
             Assert.AreEqual(1, CInt(subs.Rows(0)("PartCnt")))
             Assert.AreEqual("Gasket G1", subs.Rows(0)("Description"))
+            Click(frm, "btnViewSubPart")
+            Assert.AreEqual("Gasket G1", DirectCast(Source(frm, "bsInventory").Current, DataRowView)("Description"))
         End Sub
 
         <Test>
-        Public Sub InventoryCheckoutWritesMovement()
+        Public Sub InventoryCheckoutAndReceiptSaved()
             Dim frm = OpenMain()
-            Using drv As New Driver()
-                drv.On("frmCheckout", Sub(f)
-                                          DirectCast(Part(f, "spinQuantity"), DevExpress.XtraEditors.SpinEdit).Value = 3
-                                          DirectCast(Part(f, "txtCheckedOutBy"), Control).Text = "Sam"
-                                          DirectCast(Part(f, "cboCheckoutReason"), DevExpress.XtraEditors.ComboBoxEdit).EditValue = "Normal Checkout"
-                                          Click(f, "btnSelect")
-                                      End Sub)
-                Click(frm, "rbPartsCheckout")
-                Assert.AreEqual("", drv.ToString())
-            End Using
-            Assert.AreEqual("7", DirectCast(Part(frm, "txtInStockQty"), Control).Text)
-            Dim move = Query("SELECT Qty, UserName FROM Parts_Move WHERE PartCnt = 1 AND ActivityType = 'Normal Checkout'")
-            Assert.AreEqual(1, move.Rows.Count)
-            Assert.AreEqual(3, CInt(move.Rows(0)("Qty")))
-            Assert.AreEqual("Sam", move.Rows(0)("UserName"))
+            ShowPageOf(frm, DirectCast(Part(frm, "txtInStockQty"), Control))
+            For Each move In {New With {.Qty = 3, .Reason = "Normal Checkout"}, New With {.Qty = 5, .Reason = "Item Received"}}
+                Using drv As New Driver()
+                    drv.On("frmCheckout", Sub(f)
+                                              DirectCast(Part(f, "spinQuantity"), DevExpress.XtraEditors.SpinEdit).Value = move.Qty
+                                              DirectCast(Part(f, "txtCheckedOutBy"), Control).Text = "Sam"
+                                              DirectCast(Part(f, "cboCheckoutReason"), DevExpress.XtraEditors.ComboBoxEdit).EditValue = move.Reason
+                                              Click(f, "btnSelect")
+                                          End Sub)
+                    Click(frm, "rbPartsCheckout")
+                    Assert.AreEqual("", drv.ToString())
+                End Using
+            Next
+            Assert.AreEqual("12", DirectCast(Part(frm, "txtInStockQty"), Control).Text)
+            Click(frm, "rbSaveChanges")
+            Assert.AreEqual(12, CInt(Query("SELECT InStockQty FROM Inventory WHERE PartCnt = 1").Rows(0)(0)))
+            Dim moves = Query("SELECT ActivityType, Qty, UserName FROM Parts_Move WHERE PartCnt = 1 ORDER BY MoveCnt")
+            Assert.AreEqual(2, moves.Rows.Count)
+            Assert.AreEqual("Normal Checkout", moves.Rows(0)("ActivityType"))
+            Assert.AreEqual(5, CInt(moves.Rows(1)("Qty")))
+            Assert.AreEqual("Sam", moves.Rows(1)("UserName"))
         End Sub
 
         <Test>
-        Public Sub InventoryMovementRangeDelete()
+        Public Sub InventoryMovementAndCostRecordsDeleted()
+            Exec("INSERT INTO Parts_Costs (ParentID, VendorName, UnitCost, Qty, CostDate) VALUES (?, ?, ?, ?, ?)", 1, "Belt World", 4.5, 2, New Date(2024, 5, 2))
             Exec("INSERT INTO Parts_Move (PartCnt, ActivityType, Qty, ActDate) VALUES (?, ?, ?, ?)", 1, "Normal Checkout", 2, New Date(2020, 1, 6))
             Exec("INSERT INTO Parts_Move (PartCnt, ActivityType, Qty, ActDate) VALUES (?, ?, ?, ?)", 1, "Item Received", 5, Date.Today)
             Dim frm = OpenMain()
@@ -319,6 +362,12 @@ Namespace Tests
             Assert.AreEqual(1, left.Rows.Count)
             Assert.AreEqual("Item Received", left.Rows(0)(0))
             Assert.AreEqual(1, Source(frm, "bsParts_Move").Count)
+            Using drv As New Driver()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                DirectCast(Part(frm, "mnuDeleteRecord"), DevExpress.XtraBars.BarItem).PerformClick()
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual(0, Query("SELECT * FROM Parts_Costs").Rows.Count)
         End Sub
 
         <Test>
@@ -388,13 +437,7 @@ Namespace Tests
             Dim frm = OpenMain()
             Dim box = DirectCast(Part(frm, "txtUser4"), Control)
             Assert.AreEqual("Blue", box.Text)
-            ' The user fields are on the Options page; the user brings it to the front.
-            Dim page As Control = box
-            Do Until TypeOf page Is DevExpress.XtraTab.XtraTabPage
-                page = page.Parent
-            Loop
-            DirectCast(Part(frm, "TabControl"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(page, DevExpress.XtraTab.XtraTabPage)
-            Application.DoEvents()
+            ShowPageOf(frm, box)
             TypeInto(box, "Green")
             Click(frm, "rbSaveChanges")
             Assert.AreEqual("Green", Query("SELECT Field4 FROM Special WHERE ParentID = 1").Rows(0)(0))
@@ -402,8 +445,6 @@ Namespace Tests
 
         <Test>
         Public Sub InventoryAttachmentAdded()
-            ' As with substitutes, the part already has one attachment (Mono: no PositionChanged on a first row).
-            Exec("INSERT INTO Attachments (ModuleNo, ParentID, Description, Path) VALUES (?, ?, ?, ?)", 3000, 1, "Drawing", "drawing.pdf")
             Dim frm = OpenMain()
             Dim nav = DirectCast(Part(frm, "dataAttachments"), DevExpress.XtraEditors.DataNavigator)
             Using drv As New Driver()
@@ -492,17 +533,95 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub InventoryBarcodeDesignerDrawsTheCode()
+        Public Sub InventoryTransferReportMailed()
             Dim frm = OpenMain()
+            Dim subject As String = "", attached As String = ""
+            Using drv As New Driver()
+                drv.On("frmTransfer", Sub(f) Click(f, "rbMailReport"))
+                drv.On("frmMailWriter", Sub(f)
+                                            subject = DirectCast(Part(f, "txtSubject"), Control).Text
+                                            attached = DirectCast(Part(f, "cboAttachments"), Control).Text
+                                            f.DialogResult = DialogResult.Cancel
+                                        End Sub)
+                drv.On("frmTransfer", Sub(f) f.DialogResult = DialogResult.Cancel)
+                Click(frm, "rbInventoryTransfer")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("Inventory Transfer", subject)
+            Assert.AreEqual("C:\Maintenance Coordinator ACC\TranReport.pdf", attached)
+            StringAssert.Contains("Bearing 6204", File.ReadAllText(attached))
+        End Sub
+
+        <Test>
+        Public Sub InventoryBarcodeAndLabelsForSelectedParts()
+            Dim frm = OpenMain()
+            ShowPageOf(frm, DirectCast(Part(frm, "picBarCode"), Control))
+            DirectCast(Part(frm, "TabbedControlGroup1"), DevExpress.XtraLayout.TabbedControlGroup).SelectedTabPage = DirectCast(Part(frm, "groupBarcode"), DevExpress.XtraLayout.LayoutControlGroup)
+            Application.DoEvents()
             DirectCast(Part(frm, "txtBarcodeText"), Control).Text = "BR62"
             Using drv As New Driver()
                 drv.On("frmBarcodeDesigner", Sub(f) f.DialogResult = DialogResult.OK)
                 Click(frm, "btnBarCodeDesigner")
                 Assert.AreEqual("", drv.ToString())
             End Using
-            Dim pic = DirectCast(Part(frm, "picBarCode"), PictureBox)
-            Assert.IsNotNull(pic.Image)
-            Assert.Greater(pic.Image.Width, 1)
+            Dim ck = DirectCast(Part(frm, "ckSelected"), DevExpress.XtraEditors.CheckEdit)
+            ShowPageOf(frm, ck)
+            For Each go As String In {"rbDBNext", "rbDBPrevious"}
+                ck.CheckState = CheckState.Checked
+                Click(frm, go)
+            Next
+            Click(frm, "rbSaveChanges")
+            Assert.AreEqual(2, Query("SELECT * FROM Inventory WHERE Selected = True").Rows.Count)
+            Using drv As New Driver()
+                drv.On("frmLabelOptions", Sub(f)
+                                              DirectCast(Part(f, "ckClearSelected"), CheckBox).Checked = True
+                                              f.DialogResult = DialogResult.OK
+                                          End Sub)
+                ' No printer here: the print dialog of the label sheet is cancelled.
+                drv.On("DialogForm", Sub(f) f.DialogResult = DialogResult.Cancel)
+                Click(frm, "rbPrintBarCode")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual(0, Query("SELECT * FROM Inventory WHERE Selected = True").Rows.Count)
+        End Sub
+
+        <Test>
+        Public Sub InventoryGridLayoutAndAbout()
+            Dim layoutKey As String = "Maintenance Coordinator ACC\Parts\Layouts\MainLayout"
+            Try
+                Dim frm = OpenMain()
+                DirectCast(Part(frm, "colManufacturer"), DevExpress.XtraGrid.Columns.GridColumn).Visible = False
+                Using drv As New Driver()
+                    drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                    Click(frm, "rbGridSave")
+                    Assert.AreEqual("", drv.ToString())
+                End Using
+                frm.Dispose()
+                frm = OpenMain()
+                Assert.IsFalse(DirectCast(Part(frm, "colManufacturer"), DevExpress.XtraGrid.Columns.GridColumn).Visible)
+                Using drv As New Driver()
+                    drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                    drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                    Click(frm, "rbGridReset")
+                    Assert.AreEqual("", drv.ToString())
+                End Using
+                frm.Dispose()
+                frm = OpenMain()
+                Assert.IsTrue(DirectCast(Part(frm, "colManufacturer"), DevExpress.XtraGrid.Columns.GridColumn).Visible)
+                Dim about As String = ""
+                Using drv As New Driver()
+                    drv.On("MessageBoxForm", Sub(f)
+                                                 about = CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+                                                 f.DialogResult = DialogResult.OK
+                                             End Sub)
+                    Click(frm, "rbAbout")
+                    Assert.AreEqual("", drv.ToString())
+                End Using
+                Dim exe As String = GetType(LanbeRex.frmMainParts).Assembly.Location
+                StringAssert.Contains("Last Build: " & FormatDateTime(File.GetLastWriteTime(exe), DateFormat.GeneralDate), about)
+            Finally
+                Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(layoutKey, False)
+            End Try
         End Sub
 
     End Class

@@ -78,6 +78,10 @@ Namespace Tests
             Return o.GetType().GetField(name, Flags).GetValue(o)
         End Function
 
+        Private Shared Function Has(ByVal o As Object, ByVal name As String) As Boolean
+            Return o.GetType().GetProperty(name, Flags) IsNot Nothing OrElse o.GetType().GetField(name, Flags) IsNot Nothing
+        End Function
+
         Private Shared Sub CallOn(ByVal o As Object, ByVal name As String, ParamArray args() As Object)
             o.GetType().GetMethod(name, Flags).Invoke(o, args)
         End Sub
@@ -94,6 +98,13 @@ Namespace Tests
                 Dim t As New Timer With {.Interval = 200}
                 AddHandler t.Tick, Sub()
                                        For Each o As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If answered.Contains(o) AndAlso o.Visible AndAlso answered.Where(Function(x) x Is o).Count() < 50 Then
+                                               answered.Add(o)
+                                           ElseIf answered.Contains(o) AndAlso o.Visible Then
+                                               ' Ten seconds after its answer a window still open: noted and closed, never hung.
+                                               trouble &= "still open: " & o.GetType().Name & " " & o.Text & " "
+                                               o.DialogResult = DialogResult.Cancel
+                                           End If
                                            If o IsNot f AndAlso o.Visible AndAlso o.Modal AndAlso Not answered.Contains(o) Then
                                                Dim key As String = If(answers Is Nothing, Nothing, {o.Text, o.GetType().Name}.FirstOrDefault(Function(k) answers.ContainsKey(k)))
                                                If key IsNot Nothing Then
@@ -141,19 +152,50 @@ Namespace Tests
             Exec("INSERT INTO Issues (IssueType, Reference, Issue, Status) VALUES (0, 'R-1', 'Leaking valve', 'Needs Attention')")
             Exec("INSERT INTO Issues (IssueType, Reference, Issue, Status) VALUES (1, 'G-1', 'Broken door', 'Needs Attention')")
             Dim shown As Integer = -1
+            Dim rows As Integer = -1
             Dim issue As String = ""
             Dim trouble As String = Run(Sub(f)
                                             Dim bs As BindingSource = Part(f, "bsIssues")
                                             shown = bs.Count
+                                            rows = DirectCast(Part(f, "gridLookup"), DevExpress.XtraGrid.GridControl).Table.Rows.Count
                                             issue = CStr(DirectCast(bs.Current, DataRowView)("Issue"))
                                         End Sub)
             Assert.AreEqual("", trouble)
             Assert.AreEqual(1, shown, "only the maintenance issues are listed")
+            Assert.AreEqual(1, rows, "and shown in the lookup grid")
             Assert.AreEqual("Leaking valve", issue)
         End Sub
 
         <Test>
-        Public Sub IssuesAddEditAndSave()
+        Public Sub IssuesRunAsGeneralIssues()
+            ' As IxreRix.exe "05496|<user>": MainStartup sets IssuesType to IGeneral.
+            Dim kind As FieldInfo = GetType(frmMainIssues).Assembly.GetType("IxreRix.modIssues").GetField("IssuesType")
+            kind.SetValue(Nothing, 1)
+            Try
+                Exec("INSERT INTO Issues (IssueType, Reference, Issue, Status, IsCompleted) VALUES (0, 'R-1', 'Leaking valve', 'Needs Attention', False)")
+                Exec("INSERT INTO Issues (IssueType, Reference, Issue, Status, IsCompleted) VALUES (1, 'G-1', 'Broken door', 'Needs Attention', False)")
+                Dim title As String = ""
+                Dim shown As New List(Of String)
+                Dim trouble As String = Run(Sub(f)
+                                                title = f.Text
+                                                CallOn(f, "dataActions", "AddNew")
+                                                CallOn(f, "dataActions", "EndEdit")
+                                                CallOn(f, "rbFilterOpen_ItemClick", Nothing, Nothing)
+                                                For Each r As DataRowView In DirectCast(Part(f, "bsIssues"), BindingSource)
+                                                    shown.Add(CStr(r("Reference")))
+                                                Next
+                                            End Sub, New Dictionary(Of String, Action(Of Form)) From {{"New Issue", Sub(o) o.DialogResult = DialogResult.No}})
+                Assert.AreEqual("", trouble)
+                Assert.AreEqual("General Issues Tracking", title)
+                Dim added As String = CStr(Query("SELECT Reference FROM Issues WHERE IssueType = 1 AND Reference <> 'G-1'").Rows(0)(0))
+                Assert.AreEqual(String.Join(",", {"G-1", added}.OrderBy(Function(x) x)), String.Join(",", shown.OrderBy(Function(x) x)), "only the open general issues are listed")
+            Finally
+                kind.SetValue(Nothing, 0)
+            End Try
+        End Sub
+
+        <Test>
+        Public Sub IssuesAddEditSaveAndDelete()
             Dim trouble As String = Run(Sub(f)
                                             CallOn(f, "dataActions", "AddNew")
                                             Dim bs As BindingSource = Part(f, "bsIssues")
@@ -167,6 +209,12 @@ Namespace Tests
             Assert.AreEqual("Pump noise", dt.Rows(0)("Issue"))
             Assert.AreEqual("Needs Attention", dt.Rows(0)("Status"))
             Assert.AreEqual(Format(Now, "yyMM") & "-1", dt.Rows(0)("Reference"), "the first issue's reference")
+            trouble = Run(Sub(f)
+                              CallOn(f, "dataActions", "Remove")
+                              CallOn(f, "dataActions", "EndEdit")
+                          End Sub, New Dictionary(Of String, Action(Of Form)) From {{"Warning", Sub(o) o.DialogResult = DialogResult.Yes}})
+            Assert.AreEqual("", trouble)
+            Assert.AreEqual(0, Query("SELECT * FROM Issues").Rows.Count, "the issue deleted")
         End Sub
 
         <Test>
@@ -292,20 +340,58 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub IssuesLineListKeepsNewLine()
+        Public Sub IssuesLineListDeleteAndAdd()
+            ' The line list is 019's pick-list dialog, working here on the issues database's IssueAssign.
+            Exec("INSERT INTO IssueAssign (ItemType, QItem) VALUES (1404, 'Line Old')")
             Dim answers As New Dictionary(Of String, Action(Of Form)) From {
                 {"frmIssueAssign", Sub(w)
-                                       Dim dt As DataTable = DirectCast(Part(w, "gridItems"), DataGridView).DataSource
-                                       Dim r As DataRow = dt.NewRow()
-                                       r("QItem") = "Line C"
-                                       dt.Rows.Add(r)
-                                       DirectCast(Part(w, "gridItems"), DataGridView).CurrentCell = DirectCast(Part(w, "gridItems"), DataGridView).Rows(0).Cells("QItem")
-                                       DirectCast(Part(w, "btnAccept"), Button).PerformClick()
-                                   End Sub}}
+                                       DirectCast(Part(w, "btnRemove"), Button).PerformClick()
+                                       DirectCast(Part(w, "btnAddNew"), Button).PerformClick()
+                                       DirectCast(Part(w, "btnOK"), Button).PerformClick()
+                                   End Sub},
+                {"Warning", Sub(o) o.DialogResult = DialogResult.Yes},
+                {"New Item", Sub(o)
+                                 AllControls(o).OfType(Of TextBox)().First().Text = "Line C"
+                                 o.DialogResult = DialogResult.OK
+                             End Sub},
+                {"Unsaved Information", Sub(o) o.DialogResult = DialogResult.Yes}}
             Dim trouble As String = Run(Sub(f) CallOn(f, "rbEditLines_ItemClick", Nothing, Nothing), answers)
             Assert.AreEqual("", trouble)
-            Assert.AreEqual(0, answers.Count, "the line list shown")
-            Assert.AreEqual(1404, CInt(Query("SELECT ItemType FROM IssueAssign WHERE QItem = 'Line C'").Rows(0)(0)))
+            Assert.AreEqual(0, answers.Count, "the line list, its delete and its new-item prompts shown")
+            Dim dt As DataTable = Query("SELECT ItemType, QItem FROM IssueAssign")
+            Assert.AreEqual(1, dt.Rows.Count)
+            Assert.AreEqual("Line C", dt.Rows(0)("QItem"))
+            Assert.AreEqual(1404, CInt(dt.Rows(0)("ItemType")))
+        End Sub
+
+        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+        End Function
+
+        <Test>
+        Public Sub IssuesCreateWorkOrderOnce()
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, Line, ReportedBy) VALUES (0, 'R-13', 'Belt slip', 'Line A', 'Pat Doe')")
+            Dim answers As New Dictionary(Of String, Action(Of Form)) From {
+                {"frmEditProcedure", Sub(w) DirectCast(Part(w, "btnAccept"), Button).PerformClick()},
+                {"frmSelMechanic", Sub(w) DirectCast(Part(w, "btnAccept"), Button).PerformClick()},
+                {"Create Work Order", Sub(o) o.DialogResult = DialogResult.OK}}
+            Dim trouble As String = Run(Sub(f)
+                                            CallOn(f, "btnCreateWO_Click", Nothing, Nothing)
+                                            CallOn(f, "dataActions", "EndEdit")
+                                            CallOn(f, "btnCreateWO_Click", Nothing, Nothing)
+                                        End Sub, answers)
+            Assert.AreEqual("", trouble)
+            Assert.AreEqual(0, answers.Count, "the wizard, the mechanic and the one-only notice shown")
+            Dim wo As New DataTable
+            Using da As New OleDbDataAdapter("SELECT UniqueID, Subject, Comments1 FROM WorkOrders", Conn("MCWork"))
+                da.Fill(wo)
+            End Using
+            Assert.AreEqual(1, wo.Rows.Count)
+            Assert.AreEqual("Work Order from Issue: R-13, Line/System: Line A, Issue/Problem: Belt slip", wo.Rows(0)("Subject"))
+            StringAssert.Contains("Reported By: Pat Doe", CStr(wo.Rows(0)("Comments1")))
+            Dim issue As DataRow = Query("SELECT WorkID, HasWO FROM Issues").Rows(0)
+            Assert.AreEqual(CInt(wo.Rows(0)("UniqueID")), CInt(issue("WorkID")))
+            Assert.IsTrue(CBool(issue("HasWO")))
         End Sub
 
         <Test>
@@ -328,6 +414,93 @@ Namespace Tests
             Dim text As String = IO.File.ReadAllText(file)
             StringAssert.Contains("Maintenance Issues Status Report", text)
             StringAssert.Contains("R-11", text)
+        End Sub
+
+        <Test>
+        Public Sub IssuesReportsFromTheRibbon()
+            Dim day As Date = Date.Today.AddDays(-1)
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, Line, AssetID, AssetName, IssueDate, DownTime, AssignedTo, IsCompleted, Status) VALUES (0, 'R-21', 'Belt slip', 'Line A', 7, 'Pump 7', ?, 95, 'Sam Hill', False, 'Needs Attention')", day)
+            Dim id As Integer = CInt(Query("SELECT IssueID FROM Issues").Rows(0)(0))
+            Exec("INSERT INTO IssueParts (IssueID, QtyUsed, Description, PartCnt) VALUES (?, 2, 'Bearing 6204', 5)", id)
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, Line, AssetID, AssetName, IssueDate, IsCompleted) VALUES (0, 'R-20', 'Noisy bearing', 'Line A', 7, 'Pump 7', ?, True)", day.AddDays(-30))
+            Exec("INSERT INTO IssueParts (IssueID, QtyUsed, Description, PartCnt) SELECT IssueID, 1, 'Bearing 6204', 5 FROM Issues WHERE Reference = 'R-20'")
+            Exec("INSERT INTO IssueAssign (ItemType, QItem) VALUES (1404, 'Line A')")
+            Exec("INSERT INTO Counts (CntDate, Line, CountValue) VALUES (?, 'Line A', 1250)", day)
+            Dim texts As New Dictionary(Of String, String)
+            Dim charts As Integer = 0
+            Dim answers As New Dictionary(Of String, Action(Of Form))
+            Dim accept As Func(Of String, Action(Of Form)) = Function(btn) Sub(w)
+                                                                                If Has(w, "btnSelectAll") Then CallOn(Part(w, "btnSelectAll"), "PerformClick")
+                                                                                If Has(w, "dateStart") Then Part(w, "dateStart").EditValue = day.AddDays(-3)
+                                                                                CallOn(Part(w, btn), "PerformClick")
+                                                                            End Sub
+            Dim steps As New List(Of KeyValuePair(Of String, String())) From {
+                New KeyValuePair(Of String, String())("rbReportMaster_ItemClick", {"frmMstrSummary", "btnAccept"}),
+                New KeyValuePair(Of String, String())("rbRptDownTime_ItemClick", {"frmIssueWizSort", "btnAccept"}),
+                New KeyValuePair(Of String, String())("rbRepTopTEN_ItemClick", {"frmIssueWizSort", "btnAccept"}),
+                New KeyValuePair(Of String, String())("rbRptCounts7_ItemClick", {"frmDateLine", "btnOK"}),
+                New KeyValuePair(Of String, String())("rbRptIssueParts_ItemClick", {"frmDateRange", "btnAccept"}),
+                New KeyValuePair(Of String, String())("rbAssigmentRange_ItemClick", {"frmDateRange", "btnAccept"}),
+                New KeyValuePair(Of String, String())("rbRptPredictive_ItemClick", {}),
+                New KeyValuePair(Of String, String())("rbReportIssueWizard_ItemClick", {"frmIssueWizSort", "btnAccept"})}
+            Dim trouble As String = Run(Sub(f)
+                                            For Each st In steps
+                                                answers.Clear()
+                                                If st.Value.Length > 0 Then answers(st.Value(0)) = accept(st.Value(1))
+                                                answers("Print Assignments") = Sub(o) o.DialogResult = DialogResult.Yes
+                                                answers("frmChart") = Sub(w)
+                                                                          charts += 1
+                                                                          w.DialogResult = DialogResult.Cancel
+                                                                      End Sub
+                                                answers("frmPrintPreview") = Sub(w)
+                                                                                 Dim file As String = Path.Combine(WorkDir, st.Key & ".txt")
+                                                                                 DirectCast(Part(w, "C1PrintDocument1"), C1.C1Preview.C1PrintDocument).Export(file)
+                                                                                 texts(st.Key) = IO.File.ReadAllText(file)
+                                                                                 w.DialogResult = DialogResult.Cancel
+                                                                             End Sub
+                                                CallOn(f, st.Key, Nothing, Nothing)
+                                            Next
+                                        End Sub, answers)
+            Assert.AreEqual("", trouble)
+            Assert.AreEqual(2, charts, "019's chart shown by the top-ten and production reports")
+            For Each seen In {"rbReportMaster_ItemClick|Bearing 6204", "rbReportMaster_ItemClick|Line A - 1,250", "rbRptDownTime_ItemClick|Total Down Time: 1 hrs 35 mins",
+                              "rbRepTopTEN_ItemClick|Belt slip | 1.0", "rbRptCounts7_ItemClick|R-21", "rbRptIssueParts_ItemClick|R-21 | Bearing 6204",
+                              "rbAssigmentRange_ItemClick|Assigned To | Sam Hill", "rbRptPredictive_ItemClick|Pump 7 | Bearing 6204 | ", "rbReportIssueWizard_ItemClick|R-21"}
+                Dim part() As String = seen.Split({"|"c}, 2)
+                Assert.IsTrue(texts.ContainsKey(part(0)), part(0) & " shown")
+                StringAssert.Contains(part(1), texts(part(0)), part(0))
+            Next
+        End Sub
+
+        <Test>
+        Public Sub IssuesGridLayoutAndHelp()
+            Dim layoutKey As String = "Maintenance Coordinator\Issues\Layouts\MainLayout"
+            Try
+                Dim said As String = ""
+                Dim trouble As String = Run(Sub(f)
+                                                Part(f, "colLine").Visible = False
+                                                CallOn(f, "rbGridSave_ItemClick", Nothing, Nothing)
+                                                CallOn(f, "rbHelp_ItemClick", Nothing, Nothing)
+                                            End Sub, New Dictionary(Of String, Action(Of Form)) From {
+                                                {"Save Layout", Sub(o) o.DialogResult = DialogResult.OK},
+                                                {"Launch Error", Sub(o)
+                                                                     said = CStr(o.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(o))
+                                                                     o.DialogResult = DialogResult.OK
+                                                                 End Sub}})
+                Dim shown As New List(Of Boolean)
+                trouble &= Run(Sub(f)
+                                   shown.Add(Part(f, "colLine").Visible)
+                                   CallOn(f, "rbGridReset_ItemClick", Nothing, Nothing)
+                               End Sub, New Dictionary(Of String, Action(Of Form)) From {
+                                   {"Reset Grid", Sub(o) o.DialogResult = DialogResult.Yes},
+                                   {"Restore Lookup Grid", Sub(o) o.DialogResult = DialogResult.OK}})
+                trouble &= Run(Sub(f) shown.Add(Part(f, "colLine").Visible))
+                Assert.AreEqual("", trouble)
+                Assert.AreEqual("False,True", String.Join(",", shown), "the saved layout is restored, and after a reset the default one")
+                StringAssert.Contains(Path.Combine(Path.GetDirectoryName(GetType(frmMainIssues).Assembly.Location), "HelpFiles", "Issue Tracking Modules.pdf"), said)
+            Finally
+                Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(layoutKey, False)
+            End Try
         End Sub
 
         <Test>

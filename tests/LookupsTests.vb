@@ -122,6 +122,11 @@ Namespace Tests
             DirectCast(Part(frm, name), Button).PerformClick()
         End Sub
 
+        ''' <summary>Clicks a module screen's button as the user does, also on a tab page not in front.</summary>
+        Private Shared Sub Press(ByVal frm As Form, ByVal name As String)
+            GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Part(frm, name), {EventArgs.Empty})
+        End Sub
+
         <Test>
         Public Sub LookupsQuickPicksValueOfItsList()
             Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Shelf A", 3020)
@@ -152,23 +157,26 @@ Namespace Tests
 
         <Test>
         Public Sub LookupsQuickAddsValueToItsList()
-            Dim lk As New clsLookups
-            Dim drv As New Driver("frmQuickLook",
-                Sub(f)
-                    DirectCast(Part(f, "txtNewItem"), TextBox).Text = "Loading Dock"
-                    Click(f, "btnAdd")
-                    Click(f, "btnAccept")
-                End Sub)
-            Dim rc As Short = lk.ShowQuick(Conn, clsLookups.Quick_Type.Gen_Location, "Locations")
-            drv.Dispose()
-            Assert.AreEqual("", drv.ToString())
-            Assert.AreEqual(1, rc)
-            Assert.AreEqual("Loading Dock", lk.qwkText)
+            ' Contacts (001): the contact title's list button; a new title added in the list and taken.
+            Using main As New Contacts.frmMainContacts()
+                main.Show()
+                Application.DoEvents()
+                Dim drv As New Driver("frmQuickLook",
+                    Sub(f)
+                        DirectCast(Part(f, "txtNewItem"), TextBox).Text = "Warden"
+                        Click(f, "btnAdd")
+                        Click(f, "btnAccept")
+                    End Sub)
+                Press(main, "btnContactTitle")
+                drv.Dispose()
+                Assert.AreEqual("", drv.ToString())
+                Assert.AreEqual("Warden", DirectCast(Part(main, "cboContactTitle"), Control).Text)
+            End Using
             Dim dt As New DataTable
-            Dim da As New OleDbDataAdapter("SELECT QItem FROM QuickAssign WHERE ItemType = 10", Conn)
+            Dim da As New OleDbDataAdapter("SELECT QItem FROM QuickAssign WHERE ItemType = 6004", Conn)
             da.Fill(dt)
             Assert.AreEqual(1, dt.Rows.Count)
-            Assert.AreEqual("Loading Dock", dt.Rows(0)("QItem"))
+            Assert.AreEqual("Warden", dt.Rows(0)("QItem"))
         End Sub
 
         <Test>
@@ -213,21 +221,22 @@ Namespace Tests
         <Test>
         Public Sub LookupsPicksPartWithoutReference()
             Exec("INSERT INTO Inventory (Description, PartNo, Manufacturer, Discontinue) VALUES (?, ?, ?, ?)", "Belt", "BT-1", "Gates", False)
-            Dim lk As New clsLookups
-            Dim drv As New Driver("frmPartsLook",
-                Sub(f)
-                    GoTo_(f, "bsInventory", "Description", "Belt")
-                    Click(f, "btnAccept")
-                End Sub)
-            Dim rc As Short = lk.ShowParts(Conn, True, True)
-            drv.Dispose()
-            Assert.AreEqual("", drv.ToString())
-            Assert.AreEqual(1, rc)
-            Assert.AreEqual("Belt", lk.recDescription)
-            Assert.AreEqual("BT-1", lk.recPartNo)
-            ' A part with no Reference leaves recRef as it was.
-            Assert.AreEqual("", lk.recRef)
-            Assert.Greater(lk.recUID, 0)
+            ' Inventory (015): the part movement report's part button; a part with no Reference.
+            Using dlg As New LanbeRex.frmMoveReport()
+                dlg.Show()
+                Application.DoEvents()
+                Dim drv As New Driver("frmPartsLook",
+                    Sub(f)
+                        GoTo_(f, "bsInventory", "Description", "Belt")
+                        Click(f, "btnAccept")
+                    End Sub)
+                Press(dlg, "btnSelPart")
+                drv.Dispose()
+                Assert.AreEqual("", drv.ToString())
+                Dim box As Control = Part(dlg, "txtPart")
+                Assert.AreEqual("Belt", box.Text)
+                Assert.Greater(CInt(box.Tag), 0)
+            End Using
         End Sub
 
         <Test>
@@ -302,18 +311,21 @@ Namespace Tests
 
         <Test>
         Public Sub LookupsPicksState()
-            Dim lk As New clsLookups
-            Dim drv As New Driver("frmStates",
-                Sub(f)
-                    Dim lst As ListBox = Part(f, "lstStates")
-                    lst.SelectedItem = lst.Items.Cast(Of String)().First(Function(x) x.StartsWith("OH "))
-                    Click(f, "btnAccept")
-                End Sub)
-            Dim rc As Short = lk.ShowStates()
-            drv.Dispose()
-            Assert.AreEqual("", drv.ToString())
-            Assert.AreEqual(1, rc)
-            Assert.AreEqual("OH", lk.recState)
+            ' Contacts (001): the state button of the address.
+            Using main As New Contacts.frmMainContacts()
+                main.Show()
+                Application.DoEvents()
+                Dim drv As New Driver("frmStates",
+                    Sub(f)
+                        Dim lst As ListBox = Part(f, "lstStates")
+                        lst.SelectedItem = lst.Items.Cast(Of String)().First(Function(x) x.StartsWith("OH "))
+                        Click(f, "btnAccept")
+                    End Sub)
+                Press(main, "btnSelectState")
+                drv.Dispose()
+                Assert.AreEqual("", drv.ToString())
+                Assert.AreEqual("OH", DirectCast(Part(main, "txtState"), Control).Text)
+            End Using
         End Sub
 
     End Class

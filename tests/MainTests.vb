@@ -241,5 +241,217 @@ Namespace Tests
                 menu.Dispose()
             End Try
         End Sub
+
+        Private Shared Sub Exec(ByVal conn As String, ByVal sql As String, ParamArray values() As Object)
+            Using cn As New OleDbConnection(conn)
+                cn.Open()
+                Dim cmd As New OleDbCommand(sql, cn)
+                For Each v As Object In values
+                    cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, v)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Sub
+
+        Private Shared Function Scalar(ByVal conn As String, ByVal sql As String) As Object
+            Using cn As New OleDbConnection(conn)
+                cn.Open()
+                Return New OleDbCommand(sql, cn).ExecuteScalar()
+            End Using
+        End Function
+
+        ''' <summary>A scheduled work order due today, assigned to a mechanic with an e-mail address.</summary>
+        Private Shared Sub AddScheduledWorkOrder(ByVal taskID As String, ByVal subject As String, ByVal startDate As Date)
+            Exec(Conn, "INSERT INTO Employees (Name, EMail) VALUES (?, ?)", "Pat Mechanic", "pat@plant.example")
+            Exec(Conn.Replace("MCMain", "MCWork"), "INSERT INTO WorkOrders (TaskID, WOType, Status, Subject, Assign1, StartDate, AutoEmailAllow, AutoEmailSent) VALUES (?, 9, 7, ?, ?, ?, True, False)",
+                 taskID, subject, CInt(Scalar(Conn, "SELECT MAX(EmployID) FROM Employees")), startDate)
+        End Sub
+
+        ''' <summary>The skin picked in the Look and Feel menu is saved on closing and set again on the next start.</summary>
+        <Test>
+        Public Sub SkinIsKeptAcrossStarts()
+            StartInStandardDemo()
+            Try
+                Dim menu = ShowMenu()
+                Dim skins = CType(MainDialogs.Part(menu, "mnuSkins"), DevExpress.XtraBars.BarSubItem)
+                skins.ItemLinks.Cast(Of DevExpress.XtraBars.BarItemLink)().Single(Function(l) l.Item.Caption = "Blue").Item.PerformClick()
+                menu.Close()
+                DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = "DevExpress Style"
+                menu = ShowMenu()
+                menu.Dispose()
+                Assert.AreEqual("Blue", DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName)
+            Finally
+                DeleteSetting("Maintenance Coordinator", "LookandFeel")
+                DevExpress.LookAndFeel.UserLookAndFeel.Default.SkinName = "DevExpress Style"
+            End Try
+        End Sub
+
+        <Test>
+        Public Sub UserAccountsItemTurnsOnProtectionWithWindowsLogins()
+            StartInStandardDemo()
+            Dim menu = ShowMenu()
+            Try
+                Using d As New MainDialogs(Function(f)
+                                               If f.Name <> "frmToggleProtection" Then Return False
+                                               CType(MainDialogs.Part(f, "ckProtectionON"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                               CType(MainDialogs.Part(f, "cboProtectionType"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 1
+                                               CType(MainDialogs.Part(f, "btnAccept"), Button).PerformClick()
+                                               Return True
+                                           End Function)
+                    CType(MainDialogs.Part(menu, "mnuUserAccounts"), DevExpress.XtraBars.BarItem).PerformClick()
+                    Assert.AreEqual({"Password Protection"}, d.Captions.ToArray())
+                End Using
+            Finally
+                menu.Dispose()
+            End Try
+            Using cn As New OleDbConnection(Conn)
+                cn.Open()
+                Dim r = New OleDbCommand("SELECT PWOn, UseWinAuth FROM MainSettings", cn).ExecuteReader()
+                Assert.IsTrue(r.Read())
+                Assert.IsTrue(CBool(r("PWOn")))
+                Assert.IsTrue(CBool(r("UseWinAuth")))
+                Assert.IsFalse(r.Read())
+            End Using
+        End Sub
+
+        <Test>
+        Public Sub NewWorkOrderDatabaseIsCreatedWhereTheUserSaysAndNotOverAnOldOne()
+            StartInStandardDemo()
+            Dim file As String = Path.Combine(Environment.CurrentDirectory, "Plant2 Work.mdb")
+            Dim menu = ShowMenu()
+            Try
+                For Each attempt In {"created", "exists"}
+                    Using d As New MainDialogs(Function(f)
+                                                   If f.GetType().Name <> "DialogForm" Then Return False
+                                                   PreviewTests.PickFile(f, file, "MCWork.mdb")
+                                                   Return True
+                                               End Function)
+                        CType(MainDialogs.Part(menu, "mnuNewWOdb"), DevExpress.XtraBars.BarItem).PerformClick()
+                        Assert.AreEqual(If(attempt = "created", "New Database|New Database", "New Database|Save|New Database"), String.Join("|", d.Captions), attempt)
+                    End Using
+                    Using cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file)
+                        cn.Open()
+                        If attempt = "created" Then Call New OleDbCommand("INSERT INTO WorkOrders (Subject) VALUES ('kept')", cn).ExecuteNonQuery()
+                        Assert.AreEqual(1, CInt(New OleDbCommand("SELECT COUNT(*) FROM WorkOrders WHERE Subject = 'kept'", cn).ExecuteScalar()))
+                    End Using
+                Next
+            Finally
+                menu.Dispose()
+            End Try
+        End Sub
+
+        <Test>
+        Public Sub AboutItemShowsTheVersionAndTheDemoNotice()
+            StartInStandardDemo()
+            Dim menu = ShowMenu()
+            Dim text As String = ""
+            Try
+                Using d As New MainDialogs(Function(f)
+                                               If f.Name <> "frmAbout" Then Return False
+                                               text = MainDialogs.Part(f, "LabelVersion").Text & vbLf & MainDialogs.Part(f, "TextBoxDescription").Text
+                                               CType(MainDialogs.Part(f, "OKButton"), Button).PerformClick()
+                                               Return True
+                                           End Function)
+                    CType(MainDialogs.Part(menu, "mnuAboutMC"), DevExpress.XtraBars.BarItem).PerformClick()
+                End Using
+            Finally
+                menu.Dispose()
+            End Try
+            StringAssert.Contains("Last Build", text)
+            StringAssert.Contains("demostration version", text)
+        End Sub
+
+        ''' <summary>
+        ''' "Print today's work orders" asks first, then sends each work order starting today (and no
+        ''' other) to the printer; a machine without printers answers each with the printer's error.
+        ''' </summary>
+        <Test>
+        Public Sub PrintTodaysWorkOrdersSendsEachToThePrinter()
+            StartInStandardDemo()
+            AddScheduledWorkOrder("2612-31", "Check belts", Today)
+            AddScheduledWorkOrder("2612-32", "Check chains", Today)
+            AddScheduledWorkOrder("2612-33", "Check tomorrow", Today.AddDays(1))
+            Dim menu = ShowMenu()
+            Try
+                Using d As New MainDialogs(Function(f)
+                                               If f.Text <> "Print Work Orders" Then Return False
+                                               f.DialogResult = DialogResult.Yes
+                                               Return True
+                                           End Function)
+                    CType(MainDialogs.Part(menu, "btnPrintWOs"), Control).Select()
+                    CType(MainDialogs.Part(menu, "btnPrintWOs"), Button).PerformClick()
+                    MainDialogs.Pump(200)
+                    Dim perPrint = If(Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0, {"Print Work Order", "Print Work Order"}, {})
+                    Assert.AreEqual({"Print Work Orders"}.Concat(perPrint).ToArray(), d.Captions.ToArray())
+                End Using
+            Finally
+                menu.Dispose()
+            End Try
+        End Sub
+
+        <Test>
+        Public Sub SupportRequestIsMailedThroughTheMailAccount()
+            StartInStandardDemo()
+            Using sink As New SmtpSink(60)
+                Exec(Conn, "INSERT INTO MailAccts (UserName, UserEmail, SmtpServer, SmtpPort, SmtpUseSPA, SSLType) VALUES (?, ?, ?, ?, False, 'None')", "Plant Office", "office@plant.example", "127.0.0.1", sink.Port)
+                Dim menu = ShowMenu()
+                Try
+                    Using d As New MainDialogs(Function(f)
+                                                   If f.Name <> "frmEmailSupport" Then Return False
+                                                   MainDialogs.Part(f, "txtEmail").Text = "pat@plant.example"
+                                                   MainDialogs.Part(f, "txtProblem").Text = "The pump report stops at page 2"
+                                                   CType(MainDialogs.Part(f, "btnSend"), Button).PerformClick()
+                                                   Return True
+                                               End Function)
+                        CType(MainDialogs.Part(menu, "mnuMailSupportRequest"), DevExpress.XtraBars.BarItem).PerformClick()
+                        Assert.AreEqual({"Email Support Request", "Message Sent"}, d.Captions.ToArray())
+                    End Using
+                Finally
+                    menu.Dispose()
+                End Try
+                Assert.AreEqual(1, sink.Messages.Count)
+                StringAssert.Contains("pat@plant.example", SmtpSink.Decoded(sink.Messages(0)))
+                StringAssert.Contains("The pump report stops at page 2", SmtpSink.Decoded(sink.Messages(0)))
+            End Using
+        End Sub
+
+        ''' <summary>
+        ''' The menu's timer runs the automatic e-mail when Auto Email is allowed: the scheduled work
+        ''' order is saved to a file, mailed to its mechanic (the mail account points at a local sink)
+        ''' and marked sent; the file is removed.
+        ''' </summary>
+        <Test>
+        Public Sub TimerMailsTheScheduledWorkOrderAndMarksItSent()
+            StartInStandardDemo()
+            ' the settings row Main Settings creates (no company logo yet), set to mail all work order types
+            MainDialogs.Call_("modMCStartup", "CreateMainSettings")
+            Exec(Conn, "UPDATE MainSettings SET AutoWOTypes = 2")
+            AddScheduledWorkOrder("2612-21", "Lubricate press", Today)
+            Using sink As New SmtpSink(60)
+                Exec(Conn, "INSERT INTO MailAccts (UserName, UserEmail, SmtpServer, SmtpPort, SmtpUseSPA, SSLType) VALUES (?, ?, ?, ?, False, 'None')", "Plant Office", "office@plant.example", "127.0.0.1", sink.Port)
+                Dim menu = ShowMenu()
+                Dim tick = menu.GetType().GetMethod("Timer1_Tick", BindingFlags.Instance Or BindingFlags.NonPublic)
+                Try
+                    Using d As New MainDialogs(Nothing)
+                        SaveSetting("Maintenance Coordinator", "Auto Email", "Allow", "0")
+                        tick.Invoke(menu, {Nothing, EventArgs.Empty})
+                        Assert.AreEqual(0, sink.Messages.Count)
+                        SaveSetting("Maintenance Coordinator", "Auto Email", "Allow", "1")
+                        tick.Invoke(menu, {Nothing, EventArgs.Empty})
+                        Assert.AreEqual(0, d.Captions.Count, String.Join(",", d.Captions))
+                    End Using
+                Finally
+                    SaveSetting("Maintenance Coordinator", "Auto Email", "Allow", "0")
+                    menu.Dispose()
+                End Try
+                Assert.AreEqual(1, sink.Messages.Count)
+                CollectionAssert.AreEqual({"pat@plant.example"}, sink.Messages(0).Recipients)
+                StringAssert.Contains("W.O. Scheduled: Lubricate press", sink.Messages(0).Data)
+                StringAssert.Contains("filename=WorkOrder.pdf", sink.Messages(0).Data)
+                StringAssert.Contains("Subject: Lubricate press" & vbLf, SmtpSink.Decoded(sink.Messages(0)))
+            End Using
+            Assert.IsTrue(CBool(Scalar(Conn.Replace("MCMain", "MCWork"), "SELECT AutoEmailSent FROM WorkOrders")))
+            Assert.IsFalse(File.Exists(Path.Combine(MainDialogs.Call_("modMCStartup", "MyDocsPath"), "WorkOrder.pdf")))
+        End Sub
     End Class
 End Namespace

@@ -180,7 +180,7 @@ Namespace Tests
         End Sub
 
         ''' <summary>Types the file name into the save dialog and presses its Save button.</summary>
-        Private Shared Sub PickFile(ByVal dialog As Form, ByVal file As String)
+        Friend Shared Sub PickFile(ByVal dialog As Form, ByVal file As String, Optional ByVal shownName As String = "")
             Dim all As New List(Of Control)
             Dim walk As Action(Of Control) = Sub(c)
                                                  all.Add(c)
@@ -189,7 +189,7 @@ Namespace Tests
                                                  Next
                                              End Sub
             walk(dialog)
-            all.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = file
+            all.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = shownName).Text = file
             all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
         End Sub
     End Class
@@ -232,27 +232,33 @@ Namespace Tests
             End Using
         End Sub
 
-        ''' <summary>In frmSelMechanic a mechanic is picked, his record edited and saved, and he is assigned.</summary>
+        ''' <summary>
+        ''' In frmSelMechanic a mechanic is edited and a new one added, both saved, and the new one picked;
+        ''' called as 016's "create work order from issue" calls the wizard.
+        ''' </summary>
         <Test>
-        Public Sub WizardAssignsThePickedMechanicAndSavesHisEdit()
+        Public Sub WizardAssignsThePickedMechanicAndSavesTheEdits()
             Using bench As New PrintBench
                 bench.AddWorkOrder("2612-5", "Existing")
-                bench.Exec(bench.MainConn, "INSERT INTO Employees (Name, Reference) VALUES (?, ?)", "Lee Fitter", "LEEF00001")
-                Dim lee As Integer = CInt(bench.Exec(bench.MainConn, "SELECT EmployID FROM Employees WHERE Name = 'Lee Fitter'"))
                 bench.OnForm("frmEditProcedure", Sub(f) CType(Find(f, "btnAccept"), Button).PerformClick())
                 bench.OnForm("frmSelMechanic", Sub(f)
                                                     Dim bs As BindingSource = CType(f.GetType().GetProperty("bsEmployees", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), BindingSource)
-                                                    bs.Position = bs.Find("EmployID", lee)
-                                                    CType(bs.Current, DataRowView)("MobilePhone") = "555-0101"
                                                     Dim nav As DevExpress.XtraEditors.DataNavigator = CType(Find(f, "dataEmployees"), DevExpress.XtraEditors.DataNavigator)
+                                                    CType(bs(bs.Find("Name", "Pat Mechanic")), DataRowView)("MobilePhone") = "555-0199"
+                                                    nav.PerformClick(nav.Buttons.Append)
+                                                    CType(bs.Current, DataRowView)("Name") = "Lee Fitter"
+                                                    CType(bs.Current, DataRowView)("MobilePhone") = "555-0101"
                                                     nav.PerformClick(nav.Buttons.EndEdit)
+                                                    bs.Position = bs.Find("Name", "Lee Fitter")
                                                     CType(Find(f, "btnAccept"), Button).PerformClick()
                                                 End Sub)
                 Dim newID As Integer = -1
                 Dim work As New zalnoVio.clsWorkOrders
                 Assert.AreEqual(1, work.ShowWOWizard(bench.WorkConn, bench.MainConn, True, newID, False, "Noisy gearbox", ""), String.Join(vbLf, bench.Seen))
+                Dim lee As Integer = CInt(bench.Exec(bench.MainConn, "SELECT EmployID FROM Employees WHERE Name = 'Lee Fitter'"))
                 Assert.AreEqual(lee, CInt(bench.Exec(bench.WorkConn, "SELECT Assign1 FROM WorkOrders WHERE UniqueID = ?", newID)))
                 Assert.AreEqual("555-0101", bench.Exec(bench.MainConn, "SELECT MobilePhone FROM Employees WHERE EmployID = ?", lee))
+                Assert.AreEqual("555-0199", bench.Exec(bench.MainConn, "SELECT MobilePhone FROM Employees WHERE Name = 'Pat Mechanic'"))
                 Assert.IsFalse(bench.Seen.Any(Function(s) s.StartsWith("MessageBoxForm")), String.Join(vbLf, bench.Seen))
             End Using
         End Sub

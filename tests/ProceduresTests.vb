@@ -203,7 +203,13 @@ Namespace Tests
         <Test>
         Public Sub ProceduresFolderTreeAddRenameMoveDelete()
             Dim drv As New Driver()
-            drv.On(Main, Sub(f) Click(f, "rbAddTopFolder"))
+            ' With no folder chosen, the folder actions do nothing.
+            drv.On(Main, Sub(f)
+                Click(f, "rbAddSubFolder")
+                Click(f, "rbRenameFolder")
+                Click(f, "rbDeleteFolder")
+                Click(f, "rbAddTopFolder")
+            End Sub)
             drv.On(InputBox, Sub(f) Answer(f, "Pumps"))
             drv.On(Main, Sub(f) Click(f, "rbAddTopFolder"))
             drv.On(InputBox, Sub(f) Answer(f, "Valves"))

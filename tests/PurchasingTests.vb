@@ -288,10 +288,16 @@ Namespace Tests
             Dim partId = Exec(Main, "INSERT INTO Inventory (PartNo, Description, InStockQty, OnOrder, UnitPrice) VALUES (?, ?, ?, True, ?)", "V-1", "Valve", 3, 7)
             Dim id = AddPO("PO-R", 1)
             Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, QtyReceived, UnitPrice, PartID, ItemNo, Completed) VALUES (?, ?, ?, 0, ?, ?, 1, False)", id, "Valve", 5, 7, partId)
+            ' A non-stock line as the new-document wizard writes it: no PartID.
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, QtyReceived, UnitPrice, ItemNo, Completed) VALUES (?, ?, ?, 0, ?, 2, False)", id, "Rags", 4, 1)
             Using drv As New Driver()
                 Dim frm = OpenMain()
                 drv.On("frmReceiveItem", Sub(f)
                                              DirectCast(Part(f, "spinReceiving"), DevExpress.XtraEditors.BaseEdit).EditValue = 5
+                                             Click(f, "btnAccept")
+                                         End Sub)
+                drv.On("frmReceiveItem", Sub(f)
+                                             DirectCast(Part(f, "spinReceiving"), DevExpress.XtraEditors.BaseEdit).EditValue = 4
                                              Click(f, "btnAccept")
                                          End Sub)
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
@@ -301,7 +307,7 @@ Namespace Tests
                 Assert.AreEqual(8, CInt(inv("InStockQty")), drv.ToString())
                 Assert.IsFalse(CBool(inv("OnOrder")))
                 Assert.AreEqual(1, Query(Main, "SELECT * FROM Parts_Move WHERE PartCnt = " & partId).Rows.Count)
-                Assert.IsTrue(CBool(Query(Buy, "SELECT Completed FROM POItems").Rows(0)(0)))
+                Assert.AreEqual(0, Query(Buy, "SELECT * FROM POItems WHERE Completed = False").Rows.Count)
                 Assert.AreEqual(3, CInt(Query(Buy, "SELECT Status FROM Purchase").Rows(0)(0)), drv.ToString())
             End Using
         End Sub
@@ -555,6 +561,133 @@ Namespace Tests
             StringAssert.Contains("Drive chain", text)
             StringAssert.Contains("MRO", text)
             StringAssert.DoesNotContain("Old belt", text)
+        End Sub
+
+        <Test>
+        Public Sub PurchasingBudgetTakesItsActualsFromTheOrdersOfItsAccount()
+            Exec(Main, "INSERT INTO QuickAssign (ItemType, QItem) VALUES (?, ?)", 3030, "MRO")
+            Dim id = AddPO("PO-BUD", 1)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo, Account) VALUES (?, ?, ?, ?, ?, ?, ?)", id, "Drive chain", 2, 30, -1, 1, "MRO")
+            Dim text As String = ""
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmPOBudgets", Sub(f)
+                                           Click(f, "rbAddCategory")
+                                           Click(f, "rbGetActuals")
+                                           Click(f, "rbReportCurrent")
+                                           Click(f, "rbClose")
+                                       End Sub)
+                drv.On("frmQuickLook", Sub(f) Click(f, "btnAccept"))
+                drv.On("frmPrintPreview", Sub(f)
+                                              text = PreviewText(f)
+                                              f.DialogResult = DialogResult.Cancel
+                                          End Sub)
+                Click(frm, "rbBudgets")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Dim bud = Query(Main, "SELECT * FROM Budgets")
+            Assert.AreEqual(1, bud.Rows.Count)
+            Assert.AreEqual("MRO", bud.Rows(0)("BudCat"))
+            Assert.AreEqual(Today.Year, CInt(bud.Rows(0)("BudYear")))
+            Assert.AreEqual(60D, CDec(bud.Rows(0)("act_" & UCase(MonthName(Today.Month, True)))))
+            StringAssert.Contains("60.00", text)
+        End Sub
+
+        <Test>
+        Public Sub PurchasingBatchReceivesTheOutstandingQuantityOfTheSelectedLines()
+            Dim partId = Exec(Main, "INSERT INTO Inventory (PartNo, Description, InStockQty, OnOrder, UnitPrice) VALUES (?, ?, ?, True, ?)", "V-2", "Valve", 3, 7)
+            Dim id = AddPO("PO-BR", 1)
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, QtyReceived, UnitPrice, PartID, ItemNo) VALUES (?, ?, ?, ?, ?, ?, 1)", id, "Valve", 5, 2, 7, partId)
+            ' A non-stock line as the new-document wizard writes it: no PartID.
+            Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, QtyReceived, UnitPrice, ItemNo) VALUES (?, ?, ?, ?, ?, 2)", id, "Rags", 4, 0, 1)
+            Using drv As New Driver()
+                ' The batch screen reads the document of the program's main window (its default instance).
+                Dim forms = GetType(ElleRia.frmMainPurchase).Assembly.GetType("ElleRia.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+                Dim frm = DirectCast(Part(forms, "frmMainPurchase"), ElleRia.frmMainPurchase)
+                frm.Show()
+                Application.DoEvents()
+                drv.On("frmBatchReceive", Sub(f)
+                                              Click(f, "rbSelectAll")
+                                              Click(f, "rbReceiveSelected")
+                                              Click(f, "rbClose")
+                                          End Sub)
+                Click(frm, "rbBtachReceive")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Dim inv = Query(Main, "SELECT InStockQty, OnOrder FROM Inventory").Rows(0)
+            Assert.AreEqual(6, CInt(inv("InStockQty")))
+            Assert.IsFalse(CBool(inv("OnOrder")))
+            Assert.AreEqual(3, CInt(Query(Main, "SELECT Qty FROM Parts_Move WHERE PartCnt = " & partId).Rows(0)(0)))
+            Dim lines = Query(Buy, "SELECT Completed, QtyReceived FROM POItems ORDER BY ItemNo")
+            Assert.IsTrue(CBool(lines.Rows(0)("Completed")) AndAlso CBool(lines.Rows(1)("Completed")))
+            Assert.AreEqual(5, CInt(lines.Rows(0)("QtyReceived")))
+        End Sub
+
+        <Test>
+        Public Sub PurchasingClipboardCutsAndPastesTheSelectedText()
+            AddPO("PO-CLIP", 1)
+            Dim frm = OpenMain()
+            Dim box = DirectCast(Part(frm, "txtBarcodeFind"), DevExpress.XtraEditors.TextEdit)
+            box.Text = "ABC-1"
+            frm.Activate()
+            Application.DoEvents()
+            box.MaskBox.Focus()
+            box.MaskBox.SelectAll()
+            Click(frm, "rbClipCut")
+            Assert.AreEqual("", box.Text)
+            Click(frm, "rbClipPaste")
+            Assert.AreEqual("ABC-1", box.Text)
+        End Sub
+
+        <Test>
+        Public Sub PurchasingOpensThePartsSuppliersAndEmployeesLists()
+            Exec(Main, "INSERT INTO Inventory (PartNo, Description, InStockQty) VALUES (?, ?, ?)", "B-7", "Bearing", 2)
+            Exec(Main, "INSERT INTO Contacts (Company, Reference) VALUES (?, ?)", "Acme Vendor", "ACME")
+            Exec(Main, "INSERT INTO Employees (Name) VALUES (?)", "Jo Buyer")
+            Dim seen As New List(Of String)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                For Each item In {"rbInvntoryDB:frmPartsLook:bsInventory", "rbSuppliersDB:frmVendors:bsContacts", "rbEmployeeDB:frmEmployLook:bsEmployees"}
+                    Dim p = item.Split(":"c)
+                    drv.On(p(1), Sub(f)
+                                     seen.Add(p(1) & " " & Source(f, p(2)).Count)
+                                     f.DialogResult = DialogResult.Cancel
+                                 End Sub)
+                    Click(frm, p(0))
+                Next
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual({"frmPartsLook 1", "frmVendors 1", "frmEmployLook 1"}, seen.ToArray())
+        End Sub
+
+        <Test>
+        Public Sub PurchasingKeepsAttachmentsAndSpecialFieldsOnTheDocument()
+            Dim id = AddPO("PO-ATT", 1)
+            Exec(Buy, "INSERT INTO Special (ModuleNo, GroupName, Title1) VALUES (?, ?, ?)", 7000, "Site", "Dock")
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                Dim special = DirectCast(Part(frm, "dataSpecial"), DevExpress.XtraEditors.DataNavigator)
+                drv.On("frmSpecialGroups", Sub(f) Click(f, "btnAccept"))
+                special.PerformClick(special.Buttons.Append)
+                special.PerformClick(special.Buttons.EndEdit)
+                Dim fields = Query(Buy, "SELECT * FROM Special WHERE ModuleNo = 5000 AND ParentID = " & id)
+                Assert.AreEqual(1, fields.Rows.Count, drv.ToString())
+                Assert.AreEqual("Dock", fields.Rows(0)("Title1"))
+                Dim nav = DirectCast(Part(frm, "dataAttachments"), DevExpress.XtraEditors.DataNavigator)
+                drv.On("frmAttachments", Sub(f)
+                                             DirectCast(Part(f, "txtAttachPath"), Control).Text = "quote.pdf"
+                                             DirectCast(Part(f, "txtAttachDescription"), Control).Text = "Vendor quote"
+                                             Click(f, "btnOK")
+                                         End Sub)
+                nav.PerformClick(nav.Buttons.Append)
+                Dim att = Query(Buy, "SELECT * FROM Attachments")
+                Assert.AreEqual(1, att.Rows.Count, drv.ToString())
+                Assert.AreEqual(id, CInt(att.Rows(0)("ParentID")))
+                Assert.AreEqual("quote.pdf", att.Rows(0)("Link"))
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                nav.PerformClick(nav.Buttons.Remove)
+                Assert.AreEqual(0, Query(Buy, "SELECT * FROM Attachments").Rows.Count, drv.ToString())
+            End Using
         End Sub
 
     End Class

@@ -260,5 +260,109 @@ Namespace Tests
             Assert.AreEqual("A-1", Cell(1, 0).Value)
             Assert.AreEqual("7", Cell(2, 1).Value)
         End Sub
+        <Test>
+        Public Sub ReportsZoomInAndOut()
+            NewReport()
+            UtilsBoxes.Run(Report, "rbZoomIn_ItemClick", Nothing, Nothing)
+            UtilsBoxes.Run(Report, "rbZoomIn_ItemClick", Nothing, Nothing)
+            UtilsBoxes.Run(Report, "rbZoomOut_ItemClick", Nothing, Nothing)
+            Assert.AreEqual(110, Sheet().ActiveView.Zoom)
+            For i As Integer = 1 To 8
+                UtilsBoxes.Run(Report, "rbZoomOut_ItemClick", Nothing, Nothing)
+            Next
+            Assert.AreEqual(50, Sheet().ActiveView.Zoom)
+        End Sub
+        <Test>
+        Public Sub ReportsReportSavedAndOpened()
+            NewReport()
+            Dim rxml As String = Path.Combine(Environment.CurrentDirectory, "Parts.rxml")
+            Using boxes As New UtilsBoxes(Function(f) UtilsBoxes.Choose(CType(Member(Report, "SaveDialog"), FileDialog), rxml))
+                UtilsBoxes.Run(Report, "rbSaveReport_ItemClick", Nothing, Nothing)
+            End Using
+            Assert.IsTrue(File.Exists(rxml))
+            Cell(1, 0).Value = "changed"
+            Using boxes As New UtilsBoxes(Function(f) UtilsBoxes.Choose(CType(Member(Report, "OpenDialog"), FileDialog), rxml))
+                UtilsBoxes.Run(Report, "rbOpenReport_ItemClick", Nothing, Nothing)
+                Assert.AreEqual(1, boxes.Captions.Count)
+            End Using
+            Assert.AreEqual("A-1", Cell(1, 0).Value)
+            Assert.AreEqual("7", Cell(2, 1).Value)
+        End Sub
+        <Test>
+        Public Sub ReportsPrintPreviewShowsTheReport()
+            NewReport()
+            Dim pages As Integer = -1
+            Using boxes As New UtilsBoxes(Function(f)
+                                              If f.Text = "Print Preview" Then
+                                                  pages = f.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of PictureBox)().Count()
+                                                  Return DialogResult.Cancel
+                                              End If
+                                              ' Posted, so the timer is free to answer the preview it opens.
+                                              f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                  UtilsBoxes.Run(f, "btnPreview_Click", f, EventArgs.Empty)
+                                                                                  UtilsBoxes.Run(f, "btnClose_Click", f, EventArgs.Empty)
+                                                                              End Sub))
+                                              Return DialogResult.None
+                                          End Function)
+                UtilsBoxes.Run(Main, "nbSSPreview_LinkClicked1", Nothing, Nothing)
+                Assert.AreEqual({"Print Setup", "Print Preview"}, boxes.Captions.Take(2).ToArray())
+            End Using
+            Assert.AreEqual(1, pages)
+        End Sub
+        <Test>
+        Public Sub ReportsChartWizardAndPreview()
+            Dim nav As DevExpress.XtraNavBar.NavBarControl = CType(Member(Main, "NavBarControl1"), DevExpress.XtraNavBar.NavBarControl)
+            nav.ActiveGroup = CType(Member(Main, "barCharts"), DevExpress.XtraNavBar.NavBarGroup)
+            Application.DoEvents()
+            Dim charts As Object = Member(Main, "ucCharts")
+            Dim chart As DevExpress.XtraCharts.ChartControl = CType(Member(charts, "Chart1"), DevExpress.XtraCharts.ChartControl)
+            chart.Series.Clear()
+            Dim s As New DevExpress.XtraCharts.Series("Qty", DevExpress.XtraCharts.ViewType.Bar)
+            s.Points.Add(New DevExpress.XtraCharts.SeriesPoint("A-1", 3.0))
+            chart.Series.Add(s)
+            ' The wizard turns the bars into a pie; the navbar's preview shows the chart shown.
+            Using boxes As New UtilsBoxes(Function(f)
+                                              f.Controls.OfType(Of ComboBox)().First().SelectedItem = "Pie"
+                                              Return DialogResult.OK
+                                          End Function)
+                UtilsBoxes.Run(charts, "rbChartWizard_ItemClick", Nothing, Nothing)
+            End Using
+            Assert.AreEqual(DevExpress.XtraCharts.ViewType.Pie, chart.Series(0).ViewType)
+            Using boxes As New UtilsBoxes(Function(f) DialogResult.Cancel)
+                UtilsBoxes.Run(Main, "nbChartPreview_LinkClicked1", Nothing, Nothing)
+                Assert.AreEqual({"Print Preview"}, boxes.Captions.ToArray())
+            End Using
+        End Sub
+        <Test>
+        Public Sub ReportsSnapSaveAsAndExport()
+            Dim nav As DevExpress.XtraNavBar.NavBarControl = CType(Member(Main, "NavBarControl1"), DevExpress.XtraNavBar.NavBarControl)
+            nav.ActiveGroup = CType(Member(Main, "barReports"), DevExpress.XtraNavBar.NavBarGroup)
+            Application.DoEvents()
+            Dim snap As DevExpress.Snap.SnapControl = CType(Member(Member(Main, "ucSnap"), "SnapControl1"), DevExpress.Snap.SnapControl)
+            snap.Text = "Parts on hand"
+            ' The navbar's Save As and Export run the designer's Save As command; the file type follows the name.
+            Dim rtf As String = Path.Combine(Environment.CurrentDirectory, "Parts.rtf")
+            Dim txt As String = Path.Combine(Environment.CurrentDirectory, "Parts.txt")
+            For Each pair In {({"nbSnapSaveAs_LinkClicked", rtf}), ({"nbSnapExport_LinkClicked", txt})}
+                Using boxes As New UtilsBoxes(Function(f) UtilsBoxes.Choose(CType(f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), FileDialog), pair(1)))
+                    UtilsBoxes.Run(Main, pair(0), Nothing, Nothing)
+                End Using
+            Next
+            StringAssert.StartsWith("{\rtf", File.ReadAllText(rtf))
+            StringAssert.Contains("Parts on hand", File.ReadAllText(rtf))
+            Assert.AreEqual("Parts on hand", File.ReadAllText(txt).Trim())
+        End Sub
+        <Test>
+        Public Sub ReportsHelpOpensTheHelpFile()
+            ' No help files ship here, so the launcher's box names the file it was asked to open.
+            Dim said As String = ""
+            Using boxes As New UtilsBoxes(Function(f)
+                                              said = f.Text & " " & CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+                                              Return DialogResult.OK
+                                          End Function)
+                UtilsBoxes.Run(Report, "rbHelp_ItemClick", Nothing, Nothing)
+            End Using
+            StringAssert.Contains(Path.Combine("HelpFiles", "Reports and Graphics.pdf"), said)
+        End Sub
     End Class
 End Namespace

@@ -287,7 +287,6 @@ Namespace Tests
             End Sub)
             drv.On("frmToolCheckout", Sub(f) Click(f, "btnSelectEmployee"))
             drv.On("frmEmployLook", Sub(f)
-                GoTo_(f, "bsEmployees", "Name", "Ann Lee")
                 Click(f, "btnAccept")
             End Sub)
             drv.On("frmToolCheckout", Sub(f)

@@ -701,7 +701,8 @@ ErrorHandler:
         AddingRecord = True
     End Sub
 
-    Private Sub bsLinks_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles bsLinks.CurrentChanged
+    ' Under Mono the first row added to an empty list moves the position without a CurrentChanged.
+    Private Sub bsLinks_CurrentChanged(sender As System.Object, e As System.EventArgs) Handles bsLinks.CurrentChanged, bsLinks.PositionChanged
 
         If AddingRecord = True Then
             AddLinkedContact()

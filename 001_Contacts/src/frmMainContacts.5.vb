@@ -517,7 +517,7 @@ Partial Public Class frmMainContacts
   Private Sub rbSpecialFieldsCurrent_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSpecialFieldsCurrent.ItemClick
     If bsSpecial.Count > 0 Then
       Dim uRow As DataRowView = bsSpecial.Current
-      Dim wrkUID As Integer = uRow("ParentID")
+      Dim wrkUID As Integer = uRow("UniqueID")
       Dim tDocs As New drabeRex.clsDocs
       If tDocs.SpecialFieldsCurrent(MainConnect, wrkUID) = DialogResult.OK Then
         RefreshSpecial()

@@ -360,13 +360,13 @@ Fend_off:
         SetDataNavigator(dataSpecial, False)
     End Sub
     Private Sub rbHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        LaunchApp(AppPath() & "\HelpFiles\Contacts and Vendors.pdf")
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Contacts and Vendors.pdf"))
     End Sub
 
     Private Sub rbBrowseHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenFileDialog
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
 
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"

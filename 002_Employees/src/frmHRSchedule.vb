@@ -1,4 +1,5 @@
 Option Strict Off
+Imports BellaVel.modGeneralFunctions
 
 Public Class frmHRSchedule
 

@@ -24,6 +24,10 @@ Partial Public Class frmMainHR
         taDependants.Fill(MCMainDataSet.Dependants)
         taSpecial.Fill(MCMainDataSet.Special)
         UpdateFilter()
+        ' Under Mono a refilled list stays at position -1 and its grid empty; the first employee is
+        ' made current and the bound controls and grid are refreshed.
+        If bsEmployees.Position < 0 AndAlso bsEmployees.Count > 0 Then bsEmployees.Position = 0
+        bsEmployees.ResetBindings(False)
     End Sub
     
     ''' <summary>

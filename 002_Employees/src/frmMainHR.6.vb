@@ -45,13 +45,13 @@ Partial Public Class frmMainHR
     End Sub
 
     Private Sub rbHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        LaunchApp(AppPath() & "\HelpFiles\Human Resources.pdf")
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Human Resources.pdf"))
     End Sub
 
     Private Sub rbBrowseHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenFileDialog
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             ' The wildcard file name and FilterIndex 2 (one-based) open the dialog on the PDF
             ' filter.
             .FileName = "*.pdf"
@@ -198,7 +198,7 @@ Partial Public Class frmMainHR
         Dim sModule As String = "Human Resources module"
         Dim sRecord As String
         Dim dtExe As DateTime
-        Dim sPath As String = AppPath() & "\Employees.exe"
+        Dim sPath As String = IO.Path.Combine(AppPath(), "Employees.exe")
         dtExe = IO.File.GetLastWriteTime(sPath)
         sRecord = "About Maintenance Coordinator ACC" & vbCrLf & vbCrLf
         sRecord = sRecord & "Current Module: " & sModule & vbCrLf & vbCrLf

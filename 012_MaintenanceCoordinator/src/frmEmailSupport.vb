@@ -83,6 +83,8 @@ Public Class frmEmailSupport
         ' input intact. An empty attachment path is passed when no file was chosen.
         If Mail.sendMail(MainConnect(), "support@cytebex.com", "Free Email Support", Msg, Trim(txtAttachment.Text), "") = 1 Then
             MessageBox.Show("Support request was sent to: support@cytebex.com", "Message Sent", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' The dialog ends with a result, so its owner takes input again (a plain Hide leaves it disabled under Mono).
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Hide()
         Else
             MessageBox.Show("Message was not sent. Check your email settings.", "Free Email Support", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -92,6 +94,7 @@ Public Class frmEmailSupport
     End Sub
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Hide()
     End Sub
 End Class

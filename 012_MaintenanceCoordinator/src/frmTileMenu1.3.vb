@@ -273,6 +273,7 @@ ExitRoutine:
 
     Private Sub frmTileMenu1_Load(sender As Object, e As EventArgs) Handles Me.Load
         DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", DefaultLookAndFeel1.LookAndFeel.SkinName)
+        DevExpress.XtraBars.Helpers.SkinHelper.InitSkinPopupMenu(mnuSkins)
         lblLicensedTo.Caption = "Licensed to: " & LicensedTo
         GetDBName()
         LoadTiles()

@@ -5,6 +5,8 @@ Public Class frmToggleProtection
         ' The dialog edits only the first MainSettings row, so the row is loaded and made current
         ' before anything reads it.
         Me.taMainSettings.Fill(Me.MCMainDataSet.MainSettings)
+        ' With no settings row (a new database), one is created first, as the main settings do.
+        If Me.bsSettings.Count < 1 AndAlso modMCStartup.CreateMainSettings() Then Me.taMainSettings.Fill(Me.MCMainDataSet.MainSettings)
         Me.bsSettings.MoveFirst()
         Dim drvSet As DataRowView = Me.bsSettings.Current
         ' Index 0 stays selected when UseWinAuth is null or False; only a True value selects

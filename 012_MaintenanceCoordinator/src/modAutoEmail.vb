@@ -521,10 +521,10 @@ L0:
             Do While rdr.Read()
                 Dim xSubject As String = "New Work Order Scheduled"
                 Dim xBody As String = NewWODue(rdr)
-                Dim AttachPDF As String = MyDocsPath() & "\" & "WorkOrder.pdf"
+                Dim AttachPDF As String = IO.Path.Combine(MyDocsPath(), "WorkOrder.pdf")
 
                 If IsDBNull(rdr.Item("Subject")) = False Then xSubject = "W.O. Scheduled: " + rdr.Item("Subject")
-                If AutoSaveType = xRTF Or AutoSaveType = xRTFPrint Then AttachPDF = MyDocsPath() & "\" & "WorkOrder.rtf"
+                If AutoSaveType = xRTF Or AutoSaveType = xRTFPrint Then AttachPDF = IO.Path.Combine(MyDocsPath(), "WorkOrder.rtf")
 
                 Dim OneWO As New renteZo.printWO
                 If AutoSaveType <> xPrint Then

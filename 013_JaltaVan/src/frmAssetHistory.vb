@@ -35,7 +35,7 @@ Public Class frmAssetHistory
 
             Me.Text = "New Log Entry"
 
-            Me.bsEquipLog.AddNew()
+            Me.bsEquipLog.Position = Me.bsEquipLog.IndexOf(Me.bsEquipLog.AddNew())
 
             With CType(Me.bsEquipLog.Current, DataRowView)
 

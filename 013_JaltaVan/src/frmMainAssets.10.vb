@@ -336,7 +336,7 @@ Partial Public Class frmMainAssets
     Private Sub rbBrowseHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenFileDialog
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
             ' FilterIndex is 1-based, so 2 selects the PDF filter.
@@ -349,7 +349,7 @@ Partial Public Class frmMainAssets
     End Sub
 
     Private Sub rbHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        LaunchApp(AppPath() & "\HelpFiles\Equipment and Assets.pdf")
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Equipment and Assets.pdf"))
     End Sub
 
     ''' <summary>

@@ -405,8 +405,9 @@ Partial Public Class frmMainAssets
 
     Private Sub AddAttachment()
         ' This runs only straight after a navigator append, which sets AddingRecord; the flag is
-        ' cleared at the end whether or not a link was chosen.
+        ' cleared first, so the position changes of the save below do not open the dialog again.
         If Not AddingRecord Then Exit Sub
+        AddingRecord = False
         Dim Links As New drabeRex.clsDocs
         If Links.ShowLinks("New", "") = 1 Then
             Try
@@ -567,6 +568,8 @@ Partial Public Class frmMainAssets
             txtVendor.Text = cLook.recCompany
             ' The textbox shows the company name, and Tag carries the vendor's UID.
             txtVendor.Tag = cLook.recUID
+            ' Tag has no change event, so its binding is written here (Mono's EndEdit reads none back).
+            txtVendor.DataBindings("Tag").WriteValue()
         End If
         cLook = Nothing
         Me.Cursor = Cursors.Default

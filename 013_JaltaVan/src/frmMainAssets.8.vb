@@ -93,6 +93,7 @@ Partial Public Class frmMainAssets
                 ' was.
                 If DesignBarcode.ShowDesigner(txtBarcode.Text, R("Description")) = 1 Then
                     picBarcode.Image = DesignBarcode.BarImage
+                    picBarcode.DataBindings("Image").WriteValue()
                 End If
 
                 DesignBarcode = Nothing
@@ -135,7 +136,7 @@ Partial Public Class frmMainAssets
     End Sub
     Private Sub btnOpenPicture_Click(sender As Object, e As EventArgs) Handles btnOpenPicture.Click
         If bsAssets.Count > 0 Then
-            Dim tmpImage As String = AppPath() + "\Default.jpg"
+            Dim tmpImage As String = IO.Path.Combine(AppPath(), "Default.jpg")
             ' Each open overwrites the same Default.jpg in the application folder.
             picPicture.Image.Save(tmpImage)
 
@@ -176,6 +177,14 @@ Partial Public Class frmMainAssets
             frmAssetParts.LoadandConnect(AssetUID, AssetPart("Description"), False)
             frmAssetParts.ShowDialog()
             ' The form is disposed after each modal use.
+            frmAssetParts.Dispose()
+        End If
+    End Sub
+    Private Sub rbMaterials_SubAssemblies_ItemClick(sender As Object, e As ItemClickEventArgs) Handles rbMaterials_SubAssemblies.ItemClick
+        If bsAssets.Count > 0 Then
+            Dim AssetPart As DataRowView = bsAssets.Current
+            frmAssetParts.LoadandConnect(AssetUID, AssetPart("Description"), True)
+            frmAssetParts.ShowDialog()
             frmAssetParts.Dispose()
         End If
     End Sub
@@ -443,7 +452,8 @@ Partial Public Class frmMainAssets
     Private Sub bsLinks_AddingNew(sender As Object, e As AddingNewEventArgs) Handles bsLinks.AddingNew
         AddingRecord = True
     End Sub
-    Private Sub bsLinks_CurrentChanged(sender As Object, e As EventArgs) Handles bsLinks.CurrentChanged
+    ' On Mono a row appended to an empty list raises PositionChanged but not CurrentChanged.
+    Private Sub bsLinks_CurrentChanged(sender As Object, e As EventArgs) Handles bsLinks.CurrentChanged, bsLinks.PositionChanged
         If AddingRecord Then
             ' Without Rt_New the lookup is skipped and the flag cleared.
             If Not Rt_New Then

@@ -112,6 +112,15 @@ Partial Public Class frmMainAssets
         End If
     End Sub
 
+    Private Sub rbRptAssemblyMaterials_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptAssemblyMaterials.ItemClick
+        If bsAssets.Count > 0 Then
+            Cursor = Cursors.WaitCursor
+            Dim vRow As DataRowView = bsAssets.Current
+            Call RptAssemblyMaterials(vRow("EquipID"))
+            Cursor = Cursors.Default
+        End If
+    End Sub
+
     Private Sub rbRptPrintHistory_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptPrintHistory.ItemClick
         ' Printing is gated on the history list of the current asset, but the report is chosen by
         ' the asset's EquipID.
@@ -425,6 +434,8 @@ Partial Public Class frmMainAssets
         If vLook.ShowVendors(AssetsData.MainConnect, Rt_LookEdit, False) = 1 Then
             txtPurchaseVendor.Text = vLook.recCompany
             txtPurchaseVendor.Tag = vLook.recUID
+            ' Tag has no change event, so its binding is written here (Mono's EndEdit reads none back).
+            txtPurchaseVendor.DataBindings("Tag").WriteValue()
 
             vLook = Nothing
         End If

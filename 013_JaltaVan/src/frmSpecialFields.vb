@@ -97,10 +97,10 @@ oops:
                         Exit Sub
                     End If
                 Else
-                    bsSpecial.AddNew()
+                    bsSpecial.Position = bsSpecial.IndexOf(bsSpecial.AddNew())
                 End If
             Else
-                bsSpecial.AddNew()
+                bsSpecial.Position = bsSpecial.IndexOf(bsSpecial.AddNew())
             End If
             Dim drv As DataRowView = bsSpecial.Current
             drv("ModuleNo") = ModuleID

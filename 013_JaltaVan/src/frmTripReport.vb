@@ -60,7 +60,8 @@ Public Class frmTripReport
         Dim qTripStart As String = ""
         Dim qTripEnd As String = ""
         Dim myReturn As String = ""
-        Dim mySql As String = "SELECT * FROM TripLog WHERE Purpose <> 'Who Cares Charlie'"
+        ' The first condition only starts the AND chain; trips saved without a purpose count too.
+        Dim mySql As String = "SELECT * FROM TripLog WHERE (Purpose Is Null Or Purpose <> 'Who Cares Charlie')"
         qTripStart = Format$(dateStart.EditValue, "MM/dd/yyyy")
         qTripEnd = Format$(dateEnd.EditValue, "MM/dd/yyyy")
 

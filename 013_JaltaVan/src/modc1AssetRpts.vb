@@ -1329,8 +1329,8 @@ Flush:
 
         'PARTS
         Dim pQuery As String = "SELECT Inventory.*, Asset_Parts.* "
-        pQuery &= "FROM Asset_Parts INNER JOIN Inventory ON Asset_Parts.PartID = Inventory.UniqueID "
-        pQuery &= "WHERE Asset_Parts.AssetID = " & RecID.ToString() & " ORDER BY Description"
+        pQuery &= "FROM Asset_Parts INNER JOIN Inventory ON Asset_Parts.PartCnt = Inventory.PartCnt "
+        pQuery &= "WHERE Asset_Parts.EquipCnt = " & RecID.ToString() & " ORDER BY Description"
 
         Dim rdr2 As OleDb.OleDbDataReader
 
@@ -1352,10 +1352,10 @@ Flush:
 
             While rdr2.Read()
                 If plRow = 0 Then
-                    ShowPartRow(rdr2("UniqueID"), MyDoc, tbpl, 0, True)
+                    ShowPartRow(rdr2("PartCnt"), MyDoc, tbpl, 0, True)
                 End If
                 plRow += 1
-                ShowPartRow(rdr2("UniqueID"), MyDoc, tbpl, plRow)
+                ShowPartRow(rdr2("PartCnt"), MyDoc, tbpl, plRow)
             End While
 
             tbpl.Style.GridLines.All = LineDef.Default

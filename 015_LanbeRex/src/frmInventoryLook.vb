@@ -111,8 +111,8 @@ Public Class frmInventoryLook
     Private Sub bsInventory_PositionChanged(sender As Object, e As System.EventArgs) Handles bsInventory.PositionChanged
         Dim drv As DataRowView
 
-        ' Mono raises PositionChanged while the designer binds the still empty list.
-        If bsInventory.Count < 1 Then Exit Sub
+        ' Mono raises PositionChanged with no current row (position -1) while the list is bound and filled.
+        If bsInventory.Position < 0 Then Exit Sub
         drv = bsInventory.Current
         If Not IsDBNull(drv.Item("PartCnt")) Then
             SelectedID = drv.Item("PartCnt")
@@ -128,7 +128,8 @@ Public Class frmInventoryLook
         drv = bsInventory.Current
         Me.Tag = drv.Item("PartCnt")
         PartName = drv.Item("Description")
-        PartRef = drv.Item("Reference")
+        ' A part added without a reference gives "" (Add New leaves Reference empty).
+        PartRef = drv.Item("Reference").ToString
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         ' The form is hidden rather than closed, so the caller can still read Tag, PartName and
         ' PartRef.

@@ -23,6 +23,8 @@ Partial Public Class frmMainParts
                 ' keeps the current picture.
                 If bcode.ShowDesigner(txtBarcodeText.Text, CStr(drv("Description"))) = 1 Then
                     picBarCode.Image = bcode.BarImage
+                    ' Written to the row now: Mono's EndEdit does not read bound controls back on save.
+                    picBarCode.DataBindings("Image").WriteValue()
                 End If
 
                 bcode = Nothing

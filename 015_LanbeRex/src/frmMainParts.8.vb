@@ -265,13 +265,13 @@ ErrorHandler:
 
 
     Private Sub rbHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        LaunchApp(AppPath() & "\HelpFiles\Parts and Inventory.pdf")
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Parts and Inventory.pdf"))
     End Sub
 
     Private Sub rbBrowseHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenFileDialog1
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
             ' FilterIndex starts at 1, so 2 selects the PDF filter.
@@ -509,7 +509,7 @@ ErrorHandler:
         On Error Resume Next
         Dim sModuleName As String = "Parts and Inventory"
         Dim mDate As DateTime
-        Dim sPath As String = AppPath() & "\LanbeRex.exe"
+        Dim sPath As String = IO.Path.Combine(AppPath(), "LanbeRex.exe")
         Dim sMessage As String
 
         ' "Last Build" is the executable's last write time on disk.

@@ -10,8 +10,6 @@ Public Class frmPartGroups
     '*************************************************************************
     Private Sub frmPartGroups_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.taPartsGroups.Fill(Me.MCMainDataSet.Parts_Groups)
-        ' Under Mono a list that was empty keeps position -1 when the fill adds rows.
-        If bsPartGroups.Count > 0 Then bsPartGroups.Position = 0
     End Sub
 
     '****************************************************************************
@@ -80,7 +78,8 @@ Public Class frmPartGroups
     Private Sub bsPartGroups_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsPartGroups.PositionChanged
         ' The flag is cleared inside AddNewItem, so each added row is filled and saved only once.
         If AddingRecord Then AddNewItem()
-        If bsPartGroups.Count > 0 Then
+        ' Position, not Count: Mono raises PositionChanged at position -1 while the fill adds rows.
+        If bsPartGroups.Position >= 0 Then
             Dim dr As DataRowView = CType(bsPartGroups.Current, DataRowView)
             Me.lblCurrentRecord.Text = dr("Description")
         End If

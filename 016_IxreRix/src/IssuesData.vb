@@ -14,6 +14,22 @@ Module IssuesData
         MainConnect = connMain
     End Function
 
+    Private IssueAssignForm As BellaVel.frmIssueAssign
+    ''' <summary>
+    ''' The pick-list dialog of 019 (one copy) as this module's callers use it, like a form's default
+    ''' instance: made anew once disposed, and working on the issues database's IssueAssign list.
+    ''' </summary>
+    Public ReadOnly Property frmIssueAssign As BellaVel.frmIssueAssign
+        Get
+            If IssueAssignForm Is Nothing OrElse IssueAssignForm.IsDisposed Then
+                IssueAssignForm = New BellaVel.frmIssueAssign
+                IssueAssignForm.taIssueAssign.ListTable = "IssueAssign"
+                IssueAssignForm.taIssueAssign.ListConnect = IssuesConnect()
+            End If
+            Return IssueAssignForm
+        End Get
+    End Property
+
     Public Function IssuesDataReader(ByVal strSql As String) As OleDb.OleDbDataReader
         Return OpenReader(IssuesConnect(), strSql)
     End Function

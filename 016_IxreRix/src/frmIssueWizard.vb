@@ -61,7 +61,7 @@ Public Class frmIssueWizard
         taIssues.Fill(Me.ObmeRelDataSet.Issues)
 
         FillIssuesCombo(cboCrew, Issue_Crew, False, "")
-        FillComboTimes(timeIssue, 15)
+        BellaVel.modGeneralFunctions.FillComboTimes(timeIssue, 15)
         AddNewRecord()
     End Sub
     Private Sub AddNewRecord()
@@ -165,11 +165,11 @@ Public Class frmIssueWizard
     Private Sub spinHours_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spinHours.EditValueChanged
         ' DownTime is bound to spinMinutes.Tag, not to either spinner, so both handlers rebuild
         ' the combined value whenever hours or minutes change.
-        spinMinutes.Tag = TimeToInteger(CInt(spinHours.EditValue), CInt(spinMinutes.EditValue))
+        spinMinutes.Tag = BellaVel.modGeneralFunctions.TimeToInteger(CInt(spinHours.EditValue), CInt(spinMinutes.EditValue))
     End Sub
 
     Private Sub spinMinutes_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spinMinutes.EditValueChanged
-        spinMinutes.Tag = TimeToInteger(CInt(spinHours.EditValue), CInt(spinMinutes.EditValue))
+        spinMinutes.Tag = BellaVel.modGeneralFunctions.TimeToInteger(CInt(spinHours.EditValue), CInt(spinMinutes.EditValue))
     End Sub
     Private Sub btnReportedBy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReportedBy.Click
         If bsIssues.Count > 0 Then

@@ -37,7 +37,7 @@ Partial Public Class frmMainIssues
             regKey = "Maintenance Coordinator\GIssues\Layouts\MainLayout"
             barShortcuts.LargeImageIndex = 31
         End If
-        FillComboTimes(Me.timeIssue, 15)
+        BellaVel.modGeneralFunctions.FillComboTimes(Me.timeIssue, 15)
         ' The data is loaded before the saved grid layout is restored onto the view.
         RefreshData() '**** Get Issues linked to this Screen
         '**** Restore the layout if flag set
@@ -70,6 +70,8 @@ Partial Public Class frmMainIssues
         bsIssues.Filter = "IssueType = " & IssuesType.ToString
         ' Mono leaves the position at -1 after the filter; the list starts at its first row.
         bsIssues.MoveFirst()
+        ' Mono's grid does not take up the rows Fill loads into the bound table; a reset shows them.
+        bsIssues.ResetBindings(False)
     End Sub
 
 #Region "MOVE"
@@ -102,9 +104,9 @@ Partial Public Class frmMainIssues
         Dim RecID As Integer
         Dim myReference, myMessage As String
 
-        ' With an empty list only AddNew can go on, because every other action needs a current
-        ' row.
-        If bsIssues.Count < 1 And dAction <> "AddNew" Then Exit Sub
+        ' With an empty list only AddNew and EndEdit can go on: the other actions need a current
+        ' row, and EndEdit still saves the removal of the last row.
+        If bsIssues.Count < 1 And dAction <> "AddNew" And dAction <> "EndEdit" Then Exit Sub
 
         '**** Get Selected Row of Data
         DBRowView = bsIssues.Current

@@ -339,8 +339,8 @@ Partial Public Class frmMainIssues
 
             'Set the Duration time at the Control level
             If IsDBNull(Cols.Item("DownTime")) = False Then
-                spinMinutes.EditValue = TimeToMinutes(Cols.Item("DownTime"))
-                spinHours.EditValue = TimeToHours(Cols.Item("DownTime"))
+                spinMinutes.EditValue = BellaVel.modGeneralFunctions.TimeToMinutes(Cols.Item("DownTime"))
+                spinHours.EditValue = BellaVel.modGeneralFunctions.TimeToHours(Cols.Item("DownTime"))
             End If
 
             UpdateDataControl()
@@ -365,13 +365,13 @@ Partial Public Class frmMainIssues
             ' Both spin editors store the combined hours-and-minutes total in spinMinutes.Tag, so
             ' a change to either one updates it. This is skipped while a record is being added so
             ' the defaults do not overwrite it.
-            spinMinutes.Tag = TimeToInteger(spinHours.EditValue, spinMinutes.EditValue)
+            spinMinutes.Tag = BellaVel.modGeneralFunctions.TimeToInteger(spinHours.EditValue, spinMinutes.EditValue)
         End If
     End Sub
 
     Private Sub spinHours_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles spinHours.EditValueChanged
         If AddingRecord = False Then
-            spinMinutes.Tag = TimeToInteger(spinHours.EditValue, spinMinutes.EditValue)
+            spinMinutes.Tag = BellaVel.modGeneralFunctions.TimeToInteger(spinHours.EditValue, spinMinutes.EditValue)
         End If
     End Sub
 

@@ -364,7 +364,7 @@ Partial Public Class frmMainIssues
 
         drvIssue = bsIssues.Current
 
-        strAttach = TempPath() & "\Issue.pdf"
+        strAttach = IO.Path.Combine(TempPath(), "Issue.pdf")
         strSubject = "Unknown ID"
         ' A null Reference keeps "Unknown ID" as the subject. The body text reuses whichever
         ' subject was chosen.
@@ -396,7 +396,7 @@ Partial Public Class frmMainIssues
 
         drvIssue = bsIssues.Current
 
-        strAttach = TempPath() & "\Assignment.pdf"
+        strAttach = IO.Path.Combine(TempPath(), "Assignment.pdf")
         strSubject = "Unknown ID"
         ' Same pattern as rbMailIssue, but the attachment is the work assignment and it is written
         ' to Assignment.pdf.
@@ -465,7 +465,7 @@ Partial Public Class frmMainIssues
         Dim StrFile As String
 
         ' Opens the module help PDF from the HelpFiles folder under the application path.
-        StrFile = AppPath() & "\HelpFiles\Issue Tracking Modules.pdf"
+        StrFile = IO.Path.Combine(AppPath(), "HelpFiles", "Issue Tracking Modules.pdf")
         LaunchApp(StrFile)
 
     End Sub
@@ -473,7 +473,7 @@ Partial Public Class frmMainIssues
     Private Sub rbBrowseHelp_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenFileDialog1
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             ' Pre-fills the name box with the PDF pattern so the list opens filtered to PDF files.
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
@@ -503,7 +503,7 @@ Partial Public Class frmMainIssues
 
         ' This writes the PDF to the application folder, unlike rbMailIssue, which uses the temp
         ' folder.
-        strAttach = AppPath() & "\Issue.pdf"
+        strAttach = IO.Path.Combine(AppPath(), "Issue.pdf")
         strSubject = "Unknown ID"
         If Not IsDBNull(drvIssue.Item("Reference")) Then strSubject = "Issue: " & drvIssue.Item("Reference") & ". "
 

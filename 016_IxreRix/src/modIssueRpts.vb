@@ -230,7 +230,7 @@ Module modIssueRpts
         Dim tbl As New RenderTable
 
         Dim tVal As String = ""
-        If Not IsDBNull(rdr("DownTime")) Then tVal = TimeToString(rdr("DownTime"))
+        If Not IsDBNull(rdr("DownTime")) Then tVal = BellaVel.modGeneralFunctions.TimeToString(rdr("DownTime"))
         SectionHeader(doc, "Issue Down Time")
         rndrInfoRow(tbl, 1, " ", " ")
         RndrCell(tbl, 2, 0, "Down Time", 12, False)
@@ -289,7 +289,7 @@ Module modIssueRpts
         Dim tbl As New RenderTable
         'Issue Details
         Dim tVal As String = ""
-        If Not IsDBNull(rdr("DownTime")) Then tVal = TimeToString(rdr("DownTime"))
+        If Not IsDBNull(rdr("DownTime")) Then tVal = BellaVel.modGeneralFunctions.TimeToString(rdr("DownTime"))
         SectionHeader(doc, "Issue Details")
         rndrInfoRow(tbl, 1, " ", " ")
         PntInfoRow(tbl, 2, "Issue Details", "IssueDetails", rdr)
@@ -323,7 +323,7 @@ Module modIssueRpts
         Dim para As New RenderParagraph
         Dim tbl As New RenderTable
         Dim tVal As String = ""
-        If Not IsDBNull(rdr("DownTime")) Then tVal = TimeToString(rdr("DownTime"))
+        If Not IsDBNull(rdr("DownTime")) Then tVal = BellaVel.modGeneralFunctions.TimeToString(rdr("DownTime"))
 
         SectionHeader(doc, "Completion Details")
         rndrInfoRow(tbl, 1, " ", " ")
@@ -719,7 +719,7 @@ Module modIssueRpts
                 End If
                 If Not IsDBNull(rdr("DownTime")) Then
                     If IsNumeric(rdr("DownTime")) Then
-                        tCell3 += Chr(13) & Chr(10) & TimeToString(rdr("DownTime"))
+                        tCell3 += Chr(13) & Chr(10) & BellaVel.modGeneralFunctions.TimeToString(rdr("DownTime"))
                         ' Only numeric DownTime values are added. The running total is an Integer,
                         ' in whatever unit TimeToString expects.
                         rTime += rdr("DownTime")
@@ -872,7 +872,7 @@ Module modIssueRpts
                 RenderText(doc, Chr(13) & Chr(10) & "Maintenance Issues", "Blue", 12, True)
                 Dim tTime As Integer = PortraitIssues(doc, SQLRpt)
                 If tTime > 0 Then
-                    RenderText(doc, "Total Down Time: " & TimeToString(tTime), "Black", 10, False)
+                    RenderText(doc, "Total Down Time: " & BellaVel.modGeneralFunctions.TimeToString(tTime), "Black", 10, False)
                 End If
             End If
 
@@ -884,7 +884,7 @@ Module modIssueRpts
                 RenderText(doc, Chr(13) & Chr(10) & "General Issues", "Blue", 12, True)
                 Dim tTime As Integer = PortraitIssues(doc, SQLRpt)
                 If tTime > 0 Then
-                    RenderText(doc, "Total Down Time: " & TimeToString(tTime), "Black", 10, False)
+                    RenderText(doc, "Total Down Time: " & BellaVel.modGeneralFunctions.TimeToString(tTime), "Black", 10, False)
                 End If
             End If
 
@@ -1024,7 +1024,7 @@ Module modIssueRpts
         ' The total down time line is printed only when some listed issue had a numeric DownTime
         ' greater than zero.
         If downtime > 0 Then
-            RenderText(doc, "Total Down Time: " & TimeToString(downtime), "Black", 10, False)
+            RenderText(doc, "Total Down Time: " & BellaVel.modGeneralFunctions.TimeToString(downtime), "Black", 10, False)
         End If
 
         'begin printing stuff
@@ -1224,6 +1224,7 @@ Module modIssueRpts
     ''' Unsorted rows split one name into several entries.
     ''' </summary>
     Public Sub RptTopTen(ByVal rptSQL As String)
+        Dim frmChart As New BellaVel.frmChart()
         If Command() = "JQPublic" Then MsgBox(rptSQL, MsgBoxStyle.OkOnly, "Development")
         Dim cnIssues As String = IssuesData.IssuesConnect()
         Dim cnn As New OleDbConnection(cnIssues)
@@ -1345,7 +1346,7 @@ Module modIssueRpts
             End If
         Next
         'Create a chart image and get the image location to put it in the report
-        Dim imgLoc As String = TempPath() & "\Default.png"
+        Dim imgLoc As String = IO.Path.Combine(TempPath(), "Default.png")
         Dim cChart As ChartControl
         Try
             cChart = frmChart.Chart1
@@ -1463,6 +1464,7 @@ Module modIssueRpts
     ''' the 3rd through the 10th, and a 30-day month covers the 1st through the 30th.
     ''' </summary>
     Public Sub RptProduction(ByVal nDays As Int16) '7 days, ten days, whatever
+        Dim frmChart As New BellaVel.frmChart()
         ' Formatting to a date-only string and converting back drops any time of day from the
         ' picked start.
         Dim sDate As Date = Format(frmDateLine.dateStart.EditValue, "MM/dd/yyyy")
@@ -1524,7 +1526,7 @@ Module modIssueRpts
         rdr.Close()
         cnn.Close()
 
-        Dim imgLoc As String = TempPath() & "\Default.png"
+        Dim imgLoc As String = IO.Path.Combine(TempPath(), "Default.png")
         Dim cChart As ChartControl
         Try
             cChart = frmChart.Chart1

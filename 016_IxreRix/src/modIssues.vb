@@ -354,7 +354,7 @@ Module modIssues
             Dtr.Read()
             wDetails = "ISSUE COMPLETION DETAILS:" & vbCrLf
             If Not IsDBNull(Dtr.Item("DownTime")) Then
-                wDetails = wDetails & "Down Time: " & (TimeToString(Dtr.Item("DownTime"))) & vbCrLf
+                wDetails = wDetails & "Down Time: " & (BellaVel.modGeneralFunctions.TimeToString(Dtr.Item("DownTime"))) & vbCrLf
             End If
             If Not IsDBNull(Dtr.Item("Manager")) Then
                 wDetails = wDetails + ("Manager: " + Dtr.Item("Manager") + vbCrLf)

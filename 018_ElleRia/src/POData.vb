@@ -17,7 +17,7 @@ Public Module POData
         Return connBuy
     End Function
 
-    Private Function OpenReader(ByVal strConn As String, ByVal strSql As String) As OleDbDataReader
+    Private Function OpenReader(ByVal strConn As String, ByVal strSql As String, Optional ByVal values() As Object = Nothing) As OleDbDataReader
         If Trim(strSql) = "" Then
             MessageBox.Show("Bad SQL statement. Could not retreive information." & vbCrLf & vbCrLf & strSql, "Open Data Reader", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
@@ -29,6 +29,11 @@ Public Module POData
             Return Nothing
         End Try
         Dim sqlcomm As New OleDbCommand(strSql, oleConnect)
+        If values IsNot Nothing Then
+            For Each v As Object In values
+                sqlcomm.Parameters.AddWithValue("@p", v)
+            Next
+        End If
         ' The connection closes with the reader.
         Return sqlcomm.ExecuteReader(CommandBehavior.CloseConnection)
     End Function
@@ -37,8 +42,8 @@ Public Module POData
         Return OpenReader(POConnect(), strSql)
     End Function
 
-    Public Function MainDataReader(ByVal strSql As String) As OleDbDataReader
-        Return OpenReader(MainConnect(), strSql)
+    Public Function MainDataReader(ByVal strSql As String, ByVal ParamArray values() As Object) As OleDbDataReader
+        Return OpenReader(MainConnect(), strSql, values)
     End Function
 
     ''' <summary>

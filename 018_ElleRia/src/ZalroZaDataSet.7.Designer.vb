@@ -3714,7 +3714,6 @@ Partial Public Class ZalroZaDataSet
     Partial Public Class AttachmentsDataTable
         Inherits Global.System.Data.TypedTableBase(Of AttachmentsRow)
 
-        Private columnAttachCnt As Global.System.Data.DataColumn
         Private columnLinks As Global.System.Data.DataColumn
         Private columnParentID As Global.System.Data.DataColumn
         Private columnModuleNo As Global.System.Data.DataColumn
@@ -3742,12 +3741,6 @@ Partial Public Class ZalroZaDataSet
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
-
-        Public ReadOnly Property AttachCntColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAttachCnt
-            End Get
-        End Property
 
         Public ReadOnly Property LinksColumn() As Global.System.Data.DataColumn
             Get
@@ -3819,8 +3812,8 @@ Partial Public Class ZalroZaDataSet
             Me.Rows.Add(row)
         End Sub
 
-        Public Function FindByAttachCnt(ByVal AttachCnt As Integer) As AttachmentsRow
-            Return CType(Me.Rows.Find(New Object() {AttachCnt}), AttachmentsRow)
+        Public Function FindByAttachID(ByVal AttachID As Integer) As AttachmentsRow
+            Return CType(Me.Rows.Find(New Object() {AttachID}), AttachmentsRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -3834,7 +3827,6 @@ Partial Public Class ZalroZaDataSet
         End Function
 
         Friend Sub InitVars()
-            Me.columnAttachCnt = MyBase.Columns("AttachCnt")
             Me.columnLinks = MyBase.Columns("Links")
             Me.columnParentID = MyBase.Columns("ParentID")
             Me.columnModuleNo = MyBase.Columns("ModuleNo")
@@ -3847,8 +3839,6 @@ Partial Public Class ZalroZaDataSet
         End Sub
 
         Private Sub InitClass()
-            Me.columnAttachCnt = New Global.System.Data.DataColumn("AttachCnt", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAttachCnt)
             Me.columnLinks = New Global.System.Data.DataColumn("Links", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinks)
             Me.columnParentID = New Global.System.Data.DataColumn("ParentID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -3867,12 +3857,12 @@ Partial Public Class ZalroZaDataSet
             MyBase.Columns.Add(Me.columnModule)
             Me.columnAttachID = New Global.System.Data.DataColumn("AttachID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAttachID)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAttachCnt}, True))
-            Me.columnAttachCnt.AutoIncrement = True
-            Me.columnAttachCnt.AutoIncrementSeed = -1
-            Me.columnAttachCnt.AutoIncrementStep = -1
-            Me.columnAttachCnt.AllowDBNull = False
-            Me.columnAttachCnt.Unique = True
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAttachID}, True))
+            Me.columnAttachID.AutoIncrement = True
+            Me.columnAttachID.AutoIncrementSeed = -1
+            Me.columnAttachID.AutoIncrementStep = -1
+            Me.columnAttachID.AllowDBNull = False
+            Me.columnAttachID.Unique = True
         End Sub
 
         Public Function NewAttachmentsRow() As AttachmentsRow
@@ -3896,15 +3886,6 @@ Partial Public Class ZalroZaDataSet
             MyBase.New(rb)
             Me.tableAttachments = CType(Me.Table, AttachmentsDataTable)
         End Sub
-
-        Public Property [AttachCnt]() As Integer
-            Get
-                Return CType(Me(Me.tableAttachments.AttachCntColumn), Integer)
-            End Get
-            Set(ByVal value As Integer)
-                Me(Me.tableAttachments.AttachCntColumn) = value
-            End Set
-        End Property
 
         Public Property [ParentID]() As Integer
             Get

@@ -49,6 +49,8 @@ Public Class frmBatchReceive
                         MsgBox(dr("Description"))
 
                     End If
+                    bsPOItems.Position = bsPOItems.Find("UniqueID", dr("UniqueID"))
+                    ReceiveItem()
 
                 End If
 
@@ -60,15 +62,15 @@ Public Class frmBatchReceive
     End Sub
 
     Private Sub ReceiveItem()
-        Dim QtyReceiving As Integer = frmReceiveItem.spinReceiving.EditValue
-        Dim unitCost As Double = System.Convert.ToDouble(frmReceiveItem.calNewCosts.Value)
-        Dim PartsDBcost As Double = Val(frmReceiveItem.txtPartsDBCost.Text)
-        Dim drv As DataRowView
+        Dim drv As DataRowView = bsPOItems.Current
+        ' A batch receives each line in full, at its PO unit price, against the part's stored cost.
+        Dim QtyReceiving As Integer = Val(drv("Qty").ToString)
+        Dim unitCost As Double = Val(drv("UnitPrice").ToString)
+        Dim PartsDBcost As Double = If(IsDBNull(drv("PartID")), 0, GetUnitCost(drv("PartID")))
         Dim drd As DataRowView
         Dim ItemsQtyToReceive As Integer
         Dim POID As Integer
 
-        drv = bsPOItems.Current
         drd = frmMainPurchase.bsPurchase.Current
         POID = drv("PO_ID")
         Dim QtyReceived As Double = 0, Qty As Double = 0
@@ -76,8 +78,8 @@ Public Class frmBatchReceive
         If Not IsDBNull(drv("QtyReceived")) Then QtyReceived = drv("QtyReceived")
         If Not IsDBNull(drv("Qty")) Then Qty = drv("Qty")
 
-        ' The difference goes to POReceiveItem, but the movement and cost records get the full
-        ' QtyReceiving. Receiving 10 with 4 already received passes 6 here and 10 below.
+        ' Only the outstanding quantity is taken into stock and recorded: receiving 10 with 4
+        ' already received records 6.
         ItemsQtyToReceive = QtyReceiving - QtyReceived
 
         drv("DateReceived") = FormatDateTime(Now(), DateFormat.ShortDate)
@@ -88,7 +90,7 @@ Public Class frmBatchReceive
         drv("Completed") = True
         drv("DateReceived") = FormatDateTime(Now(), DateFormat.ShortDate)
 
-        SetOnOrder(drv("PartID"), False)
+        If Not IsDBNull(drv("PartID")) Then SetOnOrder(drv("PartID"), False)
 
         If ckUpdateCosts.EditValue = True Then
             If ckAvgPrice.EditValue = True Then
@@ -101,15 +103,18 @@ Public Class frmBatchReceive
             unitCost = PartsDBcost
         End If
 
-        ' Movement and cost records are written only if POReceiveItem succeeds. The save follows
-        ' only a recorded movement, even when costs fail.
-        If POReceiveItem(drv("PartID"), ItemsQtyToReceive, unitCost, True) Then
+        ' A non-stock line, or any line with inventory updates off, is only saved. Otherwise
+        ' movement and cost records are written only if POReceiveItem succeeds, and the save
+        ' follows only a recorded movement, even when costs fail.
+        If ckUpdateInventory.EditValue <> True OrElse IsDBNull(drv("PartID")) OrElse drv("PartID") < 0 Then
+            SavePOItems()
+        ElseIf POReceiveItem(drv("PartID"), ItemsQtyToReceive, unitCost, True) Then
             Dim Account As String = ""
             If Not IsDBNull(drv("Account")) Then Account = drv("Account")
-            If Record_PartMovement(drv("PartID"), "Received", POID, QtyReceiving, Account, "Unknown", "") Then
+            If Record_PartMovement(drv("PartID"), "Received", POID, ItemsQtyToReceive, Account, "Unknown", "") Then
                 ' Purchase costs need a VendorID on the current purchase.
                 If Not IsDBNull(drd!VendorID) Then
-                    If Not Record_PartsCosts(drv("PartID"), QtyReceiving, unitCost, drd!VendorID) Then
+                    If Not Record_PartsCosts(drv("PartID"), ItemsQtyToReceive, unitCost, drd!VendorID) Then
                         MessageBox.Show("Could not record purchase costs information", "Parts Costs", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 End If
@@ -166,7 +171,9 @@ Public Class frmBatchReceive
     End Sub
 
     Private Sub rbClose_ItemClick(sender As Object, e As ItemClickEventArgs) Handles rbClose.ItemClick
-        ' The form stays alive after Hide, so LoadandConnect must refill it before reuse.
+        ' The form stays alive after Hide, so LoadandConnect must refill it before reuse. The dialog
+        ' result ends ShowDialog also where hiding alone does not (Mono, opened from a drop-down).
+        Me.DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
 End Class

@@ -130,6 +130,9 @@ Partial Class frmMainPurchase
         Me.RibbonControl1.Toolbar.ItemLinks.Add(Me.rbDBDelete)
         Me.RibbonControl1.Toolbar.ItemLinks.Add(Me.rbDBPostChanges, True)
         Me.RibbonControl1.Toolbar.ItemLinks.Add(Me.rbDBCancelChanges)
+        Me.RibbonControl1.Toolbar.ItemLinks.Add(Me.rbClipCut, True)
+        Me.RibbonControl1.Toolbar.ItemLinks.Add(Me.rbClipCopy)
+        Me.RibbonControl1.Toolbar.ItemLinks.Add(Me.rbClipPaste)
         Me.ApplicationMenu1.ItemLinks.Add(Me.rbPurchasingSetup, True)
         Me.ApplicationMenu1.ItemLinks.Add(Me.rmPrintCurrent, True)
         Me.ApplicationMenu1.ItemLinks.Add(Me.rmPrintDocuments)
@@ -605,7 +608,6 @@ Partial Class frmMainPurchase
         Me.rbBtachReceive.Id = 85
         Me.rbBtachReceive.ImageIndex = 16
         Me.rbBtachReceive.Name = "rbBtachReceive"
-        Me.rbBtachReceive.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         '
         'rbBudgets
         '

@@ -364,7 +364,7 @@ ErrorHandler:
         If Not lOrderedQty > lTotalReceived Then
             rView("Completed") = True
             rView("DateReceived") = FormatDateTime(Now, DateFormat.ShortDate)
-            SetOnOrder(rView("PartID"), False)
+            If Not IsDBNull(rView("PartID")) Then SetOnOrder(rView("PartID"), False)
         Else
             rView("Completed") = False
         End If

@@ -261,19 +261,29 @@ Partial Public Class frmMainPurchase
     End Sub
 #End Region
 
+    ''' <summary>The control with the focus: the active control of a container (a split container) is followed down.</summary>
+    Private Function FocusedControl() As Control
+        Dim ctrl As Control = Me.ActiveControl
+        While TypeOf ctrl Is ContainerControl AndAlso CType(ctrl, ContainerControl).ActiveControl IsNot Nothing
+            ctrl = CType(ctrl, ContainerControl).ActiveControl
+        End While
+        Return ctrl
+    End Function
+
     Private Sub rbClipPaste_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClipPaste.ItemClick
+        ClipEdit(FocusedControl(), 3)
     End Sub
 
     Private Sub rbClipCut_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClipCut.ItemClick
         Dim ctrl As Control
-        ctrl = Me.ActiveControl
+        ctrl = FocusedControl()
         ' ClipEdit mode 1 is cut. Copy below uses mode 2.
         ClipEdit(ctrl, 1)
     End Sub
 
     Private Sub rbClipCopy_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClipCopy.ItemClick
         Dim ctrl As Control
-        ctrl = Me.ActiveControl
+        ctrl = FocusedControl()
         ClipEdit(ctrl, 2)
     End Sub
 

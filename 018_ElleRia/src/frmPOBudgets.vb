@@ -1,5 +1,6 @@
 Imports zalsaRex.clsControls
 Imports System.Data.SqlClient
+Imports System.Data.OleDb
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmPOBudgets
@@ -94,4 +95,130 @@ Partial Public Class frmPOBudgets
     Private Const PO_CostCenter As Short = 5002
 
 #End Region
+    Private Shared ReadOnly Months() As String = {"JAN", "FEB", "MAR", "APR", "MAY", "JUN", "JUL", "AUG", "SEP", "OCT", "NOV", "DEC"}
+
+    Private Sub frmPOBudgets_Load(sender As Object, e As EventArgs) Handles Me.Load
+        For y As Integer = Year(Today) - 1 To Year(Today) + 1
+            cboAccountingYear.Properties.Items.Add(y.ToString)
+        Next
+        cboAccountingYear.Text = Year(Today).ToString
+        taBudgets.Fill(MCMainDataSet.Budgets)
+        ShowBudget()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the current budget's category and year, each month's difference (budget minus actual,
+    ''' as the budget reports count it) and the year's totals.
+    ''' </summary>
+    Private Sub ShowBudget()
+        Dim drv As DataRowView = TryCast(bsBudgets.Current, DataRowView)
+        Dim budTotal As Decimal = 0, actTotal As Decimal = 0
+        If drv IsNot Nothing Then
+            txtAccountingType.Text = drv("BudCat").ToString
+            If Not IsDBNull(drv("BudYear")) Then cboAccountingYear.Text = drv("BudYear").ToString
+        End If
+        For Each m As String In Months
+            Dim bud As Decimal = 0, act As Decimal = 0
+            If drv IsNot Nothing Then
+                If Not IsDBNull(drv("bud_" & m)) Then bud = drv("bud_" & m)
+                If Not IsDBNull(drv("act_" & m)) Then act = drv("act_" & m)
+            End If
+            Me.Controls.Find("txtDif_" & m, True)(0).Text = FormatNumber(bud - act, 2)
+            budTotal += bud
+            actTotal += act
+        Next
+        txtBudTotal.Text = FormatNumber(budTotal, 2)
+        txtActTotal.Text = FormatNumber(actTotal, 2)
+        txtDifTotal.Text = FormatNumber(budTotal - actTotal, 2)
+    End Sub
+
+    Private Sub bsBudgets_CurrentChanged(sender As Object, e As EventArgs) Handles bsBudgets.CurrentChanged, bsBudgets.PositionChanged
+        ShowBudget()
+    End Sub
+
+    Private Function SaveBudgets() As Boolean
+        Try
+            bsBudgets.EndEdit()
+            taBudgets.Update(MCMainDataSet.Budgets)
+            Return True
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Budgets", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>A new budget for a purchasing account, in the year shown, all months at zero.</summary>
+    Private Sub rbAddCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbAddCategory.ItemClick
+        Dim qk As New zalsaRex.clsLookups
+        If qk.ShowQuick(POData.MainConnect, Parts_Account, "Budget Category", False, False) <> 1 Then Exit Sub
+        Dim drv As DataRowView = bsBudgets.AddNew()
+        drv("BudType") = Parts_Account
+        drv("BudGroup") = txtExpenseType.Text
+        drv("BudYear") = If(Val(cboAccountingYear.Text) > 0, CInt(Val(cboAccountingYear.Text)), Year(Today))
+        drv("BudCat") = qk.qwkText
+        For Each m As String In Months
+            drv("bud_" & m) = 0
+            drv("act_" & m) = 0
+        Next
+        If SaveBudgets() Then bsBudgets.Position = bsBudgets.Find("BudgetID", drv("BudgetID"))
+    End Sub
+
+    Private Sub rbRemoveCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRemoveCategory.ItemClick
+        If bsBudgets.Current Is Nothing Then Exit Sub
+        If MessageBox.Show("Remove the budget " & DirectCast(bsBudgets.Current, DataRowView)("BudCat").ToString & "?", "Remove Budget", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            bsBudgets.RemoveCurrent()
+            SaveBudgets()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Actuals of the current budget: the lines of its account on the purchase orders of its year,
+    ''' quantity times unit price, by the month of the order.
+    ''' </summary>
+    Private Sub rbGetActuals_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbGetActuals.ItemClick
+        Dim drv As DataRowView = TryCast(bsBudgets.Current, DataRowView)
+        If drv Is Nothing Then Exit Sub
+        Dim act(12) As Decimal
+        Using cn As New OleDbConnection(POData.POConnect())
+            cn.Open()
+            Dim cmd As New OleDbCommand("SELECT Purchase.PODate, POItems.Qty, POItems.UnitPrice FROM POItems INNER JOIN Purchase ON POItems.PO_ID = Purchase.UniqueID WHERE Purchase.DocType = 1 AND POItems.Account = ?", cn)
+            cmd.Parameters.AddWithValue("Account", drv("BudCat").ToString)
+            Using rdr As OleDbDataReader = cmd.ExecuteReader()
+                While rdr.Read()
+                    If IsDBNull(rdr("PODate")) OrElse IsDBNull(rdr("Qty")) OrElse IsDBNull(rdr("UnitPrice")) Then Continue While
+                    If Year(rdr("PODate")) = drv("BudYear") Then act(Month(rdr("PODate"))) += CDec(rdr("Qty")) * CDec(rdr("UnitPrice"))
+                End While
+            End Using
+        End Using
+        For i As Integer = 1 To 12
+            drv("act_" & Months(i - 1)) = act(i)
+        Next
+        SaveBudgets()
+        ShowBudget()
+    End Sub
+
+    Private Sub rbRecalulateTotals_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRecalulateTotals.ItemClick
+        bsBudgets.EndEdit()
+        ShowBudget()
+    End Sub
+
+    Private Sub rbSaveChanges_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSaveChanges.ItemClick
+        SaveBudgets()
+    End Sub
+
+    Private Sub rbReportCurrent_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbReportCurrent.ItemClick
+        Dim drv As DataRowView = TryCast(bsBudgets.Current, DataRowView)
+        If drv Is Nothing OrElse Not SaveBudgets() Then Exit Sub
+        ReportBudgetSingle("SELECT * FROM Budgets WHERE BudgetID = ?", "Budget " & drv("BudCat").ToString & " " & drv("BudYear").ToString, drv("BudgetID"))
+    End Sub
+
+    Private Sub rbReportAll_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbReportAll.ItemClick
+        If Not SaveBudgets() Then Exit Sub
+        Dim y As Integer = If(Val(cboAccountingYear.Text) > 0, CInt(Val(cboAccountingYear.Text)), Year(Today))
+        ReportBudgetAll("SELECT * FROM Budgets WHERE BudYear = ? ORDER BY BudCat", "Budgets " & y.ToString, y)
+    End Sub
+
+    Private Sub rbClose_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClose.ItemClick
+        Me.Close()
+    End Sub
 End Class

@@ -1658,10 +1658,10 @@ Module modBuyReports
     ''' <summary>
     ''' Prints one budget line month by month.
     ''' </summary>
-    Public Sub ReportBudgetSingle(ByVal strSQL As String, ByVal strTitle As String)
+    Public Sub ReportBudgetSingle(ByVal strSQL As String, ByVal strTitle As String, ByVal ParamArray values() As Object)
 
         Dim rdr As OleDbDataReader
-        rdr = POData.MainDataReader(strSQL)
+        rdr = POData.MainDataReader(strSQL, values)
 
         If Not rdr.HasRows Then
             rdr.Close()
@@ -1726,10 +1726,10 @@ Module modBuyReports
     ''' <summary>
     ''' Prints every budget category month by month, with a total per month and an overall total.
     ''' </summary>
-    Public Sub ReportBudgetAll(ByVal strSQL As String, ByVal strTitle As String)
+    Public Sub ReportBudgetAll(ByVal strSQL As String, ByVal strTitle As String, ByVal ParamArray values() As Object)
 
         Dim rdr As OleDbDataReader
-        rdr = POData.MainDataReader(strSQL)
+        rdr = POData.MainDataReader(strSQL, values)
 
         If Not rdr.HasRows Then
             rdr.Close()

@@ -124,7 +124,8 @@ Public Class frmClaimEdit
     ''' </summary>
     Private Sub bsCompensation_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsCompensation.PositionChanged
         If Not AddingRecord Then
-            If bsCompensation.Count > 0 Then
+            ' Position rather than Count: on Mono a fill raises this event while Position is still -1.
+            If bsCompensation.Position >= 0 Then
                 Dim drv As DataRowView = CType(bsCompensation.Current, DataRowView)
                 ClaimUid = drv("ClaimID")
 
@@ -276,6 +277,8 @@ Public Class frmClaimEdit
             ' Tag and Text are bound to CarrierID and InsCarrier, so setting them updates the
             ' claim row.
             txtInsCarrier.Tag = drv("UniqueID")
+            ' Mono's EndEdit does not read bound controls back: the Tag binding is written here.
+            txtInsCarrier.DataBindings("Tag").WriteValue()
             If Not IsDBNull(drv("Organization")) Then txtInsCarrier.Text = drv("Organization")
         End If
 
@@ -294,6 +297,8 @@ Public Class frmClaimEdit
             drv = frmOrganizations.bsOrganizations.Current
 
             txtPhysician.Tag = drv("UniqueID")
+            ' Mono's EndEdit does not read bound controls back: the Tag binding is written here.
+            txtPhysician.DataBindings("Tag").WriteValue()
 
             ' AgentDoctor is preferred, and Organization is used when it is null.
             If Not IsDBNull(drv("AgentDoctor")) Then

@@ -131,6 +131,8 @@ Public Class frmIncidentWiz
             Dim mListforms As New zalsaRex.clsLookups
             If mListforms.ShowAssets(SafeData.MainConnect(), True, False, "") = 1 Then
                 txtAsset.Tag = mListforms.recUID
+                ' Mono's EndEdit does not read bound controls back: the Tag binding is written here.
+                txtAsset.DataBindings("Tag").WriteValue()
                 txtAsset.Text = mListforms.recDescription
             End If
             mListforms = Nothing

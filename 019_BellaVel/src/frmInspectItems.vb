@@ -12,8 +12,11 @@ Public Class frmInspectItems
     Private tblItems As New DataTable("InspectItems")
     Friend WithEvents bsGroups As New BindingSource
     Friend WithEvents bsItems As New BindingSource
-    Friend gridGroups As New DataGridView With {.Dock = DockStyle.Fill}
-    Friend gridItems As New DataGridView With {.Dock = DockStyle.Fill}
+    ' Rows are added with the Add buttons: Mono's grid mishandles rows typed into its new-row line.
+    Friend gridGroups As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False}
+    Friend gridItems As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False}
+    Friend WithEvents btnAddGroup As New Button With {.Text = "Add Group", .Dock = DockStyle.Left, .Width = 90}
+    Friend WithEvents btnAddItem As New Button With {.Text = "Add Item", .Dock = DockStyle.Left, .Width = 90}
     Friend WithEvents btnSave As New Button With {.Text = "Save", .Dock = DockStyle.Right}
     Friend WithEvents btnClose As New Button With {.Text = "Close", .Dock = DockStyle.Right, .DialogResult = DialogResult.Cancel}
 
@@ -28,11 +31,22 @@ Public Class frmInspectItems
         Dim bottom As New Panel With {.Dock = DockStyle.Bottom, .Height = 30}
         bottom.Controls.Add(btnSave)
         bottom.Controls.Add(btnClose)
+        bottom.Controls.Add(btnAddItem)
+        bottom.Controls.Add(btnAddGroup)
         Controls.Add(split)
         Controls.Add(bottom)
         Me.CancelButton = btnClose
         gridGroups.DataSource = bsGroups
         gridItems.DataSource = bsItems
+        AddHandler gridGroups.DataBindingComplete, AddressOf HideKeys
+        AddHandler gridItems.DataBindingComplete, AddressOf HideKeys
+    End Sub
+
+    ''' <summary>The grids show descriptions only: their key columns are hidden once made.</summary>
+    Private Sub HideKeys(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs)
+        For Each c As DataGridViewColumn In CType(sender, DataGridView).Columns
+            If c.Name = "GroupID" OrElse c.Name = "ListID" Then c.Visible = False
+        Next
     End Sub
 
     ''' <summary>Loads the groups and items of the checklist ListID, titled with its name.</summary>
@@ -57,8 +71,6 @@ Public Class frmInspectItems
         daItems.Fill(tblItems)
         bsGroups.DataSource = tblGroups
         bsItems.DataSource = tblItems
-        If gridGroups.Columns.Contains("GroupID") Then gridGroups.Columns("GroupID").Visible = False
-        If gridGroups.Columns.Contains("ListID") Then gridGroups.Columns("ListID").Visible = False
         ShowGroupItems()
     End Sub
 
@@ -83,11 +95,27 @@ Public Class frmInspectItems
             tblItems.Columns("GroupID").DefaultValue = dv("GroupID")
             gridItems.Enabled = True
         End If
-        If gridItems.Columns.Contains("GroupID") Then gridItems.Columns("GroupID").Visible = False
     End Sub
 
-    Private Sub bsGroups_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bsGroups.CurrentChanged
+    Private Sub bsGroups_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bsGroups.CurrentChanged, bsGroups.PositionChanged
         ShowGroupItems()
+    End Sub
+
+    ''' <summary>Adds a row to the list and opens its description for typing.</summary>
+    Private Sub AddRow(ByVal bs As BindingSource, ByVal grid As DataGridView)
+        bs.Position = bs.IndexOf(bs.AddNew())
+        bs.EndEdit()
+        bs.ResetBindings(False)
+        grid.CurrentCell = grid.Rows(bs.Position).Cells("Description")
+        grid.BeginEdit(True)
+    End Sub
+
+    Private Sub btnAddGroup_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddGroup.Click
+        AddRow(bsGroups, gridGroups)
+    End Sub
+
+    Private Sub btnAddItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddItem.Click
+        If gridItems.Enabled Then AddRow(bsItems, gridItems)
     End Sub
 
     ''' <summary>Writes the groups, then replaces the items of every group of the list.</summary>

@@ -74,6 +74,11 @@ Public Class frmInspectList
             ' CurrentChanged, and AddNewItem saves the row using this title.
             New_Title = Mid(strInp, 1, 30)
             HasChanges = True
+            ' On Mono, the first row of an empty list raises no CurrentChanged until EndEdit, so the
+            ' row is added here and saved at once when CurrentChanged has not done it.
+            e.Handled = True
+            bsInspectList.Position = bsInspectList.IndexOf(bsInspectList.AddNew())
+            If AddingRecord Then AddNewItem()
         ElseIf e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.EndEdit Then
             Try
                 bsInspectList.EndEdit()

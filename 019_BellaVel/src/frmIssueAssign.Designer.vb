@@ -298,7 +298,7 @@ Partial Class frmIssueAssign
     Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents dataQuicKAssign As DevExpress.XtraEditors.DataNavigator
     Friend WithEvents ObmeRelDataSet As BellaVel.ObmeRelDataSet
-    Friend WithEvents taIssueAssign As BellaVel.ObmeRelDataSetTableAdapters.QuickAssignTableAdapter
+    Public WithEvents taIssueAssign As BellaVel.ObmeRelDataSetTableAdapters.QuickAssignTableAdapter
     Friend WithEvents smallImages As System.Windows.Forms.ImageList
     Friend WithEvents medImages As System.Windows.Forms.ImageList
     Friend WithEvents grpRecords As DevExpress.XtraEditors.GroupControl

@@ -138,6 +138,8 @@ Public Class frmIssueAssign
                 ' through its own connection.
                 bsIssueAssign.RemoveCurrent()
                 Dim mOK As Boolean = DelItem(cDrv("AssignID"), cDrv("ItemType"))
+                ' Gone from the database, so the next save has no delete of it to send.
+                If mOK Then cDrv.Row.AcceptChanges()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Delete Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -155,9 +157,9 @@ Public Class frmIssueAssign
         DelItem = False
 
         Me.Cursor = Cursors.WaitCursor
-        Dim St As String = SafeData.SafeConnect()
-        Dim SqlSelect As String = "SELECT AssignID FROM QuickAssign WHERE AssignID = ?"
-        Dim SqlDelete As String = "DELETE FROM QuickAssign WHERE AssignID = @ItemID_del"
+        Dim St As String = taIssueAssign.ListConnect
+        Dim SqlSelect As String = "SELECT AssignID FROM " & taIssueAssign.ListTable & " WHERE AssignID = ?"
+        Dim SqlDelete As String = "DELETE FROM " & taIssueAssign.ListTable & " WHERE AssignID = @ItemID_del"
 
         Dim taSel As New OleDb.OleDbDataAdapter(SqlSelect, St)
         ' OleDb binds parameters by position, so these names need not match the SQL text.

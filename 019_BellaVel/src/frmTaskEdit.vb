@@ -14,7 +14,9 @@ Public Class frmTaskEdit
     Friend WithEvents btnDelete As New Button With {.Text = "Delete"}
     Friend txtSubject As New TextBox, txtDescription As New TextBox With {.Multiline = True, .Height = 60}
     Friend txtAssignedTo As New TextBox, txtRequestedBy As New TextBox, txtClassification As New TextBox
-    Friend txtPriority As New TextBox, txtStatus As New TextBox, txtPercentDone As New TextBox
+    ' Priority and Status hold the codes of the task list's lists: High 0, Normal 1, Low 2; Not Started 0 to Deferred 4.
+    Friend cboPriority As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}, cboStatus As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
+    Friend txtPercentDone As New TextBox
     Friend dteStartDate As New DateTimePicker, dteDueDate As New DateTimePicker, dteCompletionDate As New DateTimePicker
     Friend chkCompleted As New CheckBox With {.Text = "Completed"}
 
@@ -27,8 +29,8 @@ Public Class frmTaskEdit
         Me.bsSafetyTasks.DataMember = "SafetyTasks"
         Dim y As Integer = 10
         For Each pair In New Object()() {New Object() {"Subject", txtSubject}, New Object() {"Description", txtDescription}, New Object() {"Assigned To", txtAssignedTo},
-                                          New Object() {"Requested By", txtRequestedBy}, New Object() {"Classification", txtClassification}, New Object() {"Priority", txtPriority},
-                                          New Object() {"Status", txtStatus}, New Object() {"Percent Done", txtPercentDone}, New Object() {"Start Date", dteStartDate},
+                                          New Object() {"Requested By", txtRequestedBy}, New Object() {"Classification", txtClassification}, New Object() {"Priority", cboPriority},
+                                          New Object() {"Status", cboStatus}, New Object() {"Percent Done", txtPercentDone}, New Object() {"Start Date", dteStartDate},
                                           New Object() {"Due Date", dteDueDate}, New Object() {"Completion Date", dteCompletionDate}}
             Dim ctl As Control = CType(pair(1), Control)
             Controls.Add(New Label With {.Text = CStr(pair(0)), .Location = New Point(10, y + 3), .AutoSize = True})
@@ -46,10 +48,13 @@ Public Class frmTaskEdit
         Controls.AddRange(New Control() {btnDelete, btnOK, btnCancel})
         Me.CancelButton = btnCancel
         For Each b In New Object()() {New Object() {txtSubject, "Subject"}, New Object() {txtDescription, "Description"}, New Object() {txtAssignedTo, "AssignedTo"},
-                                       New Object() {txtRequestedBy, "RequestedBy"}, New Object() {txtClassification, "Classification"}, New Object() {txtPriority, "Priority"},
-                                       New Object() {txtStatus, "Status"}, New Object() {txtPercentDone, "PercentDone"}}
+                                       New Object() {txtRequestedBy, "RequestedBy"}, New Object() {txtClassification, "Classification"}, New Object() {txtPercentDone, "PercentDone"}}
             CType(b(0), Control).DataBindings.Add("Text", bsSafetyTasks, CStr(b(1)), True)
         Next
+        cboPriority.Items.AddRange(New Object() {"High Importance", "Normal", "Low Importance"})
+        cboStatus.Items.AddRange(New Object() {"Not Started", "In Progress", "Completed", "On Hold", "Deferred"})
+        cboPriority.DataBindings.Add(New Binding("SelectedIndex", bsSafetyTasks, "Priority", True) With {.NullValue = -1})
+        cboStatus.DataBindings.Add(New Binding("SelectedIndex", bsSafetyTasks, "Status", True) With {.NullValue = -1})
         dteStartDate.DataBindings.Add("Value", bsSafetyTasks, "StartDate", True)
         dteDueDate.DataBindings.Add("Value", bsSafetyTasks, "DueDate", True)
         dteCompletionDate.DataBindings.Add("Value", bsSafetyTasks, "CompletionDate", True)
@@ -65,6 +70,8 @@ Public Class frmTaskEdit
             dv("DueDate") = Today
             dv("Completed") = False
             dv("HasWork") = False
+            dv("Priority") = 1
+            dv("Status") = 0
             bsSafetyTasks.Position = bsSafetyTasks.IndexOf(dv)
             btnDelete.Enabled = False
         Else

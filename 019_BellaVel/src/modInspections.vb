@@ -230,6 +230,9 @@ Module modInspections
                     End Select
 
                 Next
+                ' The source row is copied. Its reader is closed before the save: an open reader keeps
+                ' the connection on a snapshot older than NewIncidentID's write, and the insert fails.
+                sqlread.Close()
                 'Handle The Inspectors After Re-Evaluation
                 AddHandler da.RowUpdated, New OleDb.OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
 

@@ -929,8 +929,8 @@ Module modRptIncidents
 
         ' The # delimiters are the Access/Jet date-literal syntax for OLE DB. Both ends are
         ' inclusive.
-        Dim sSql = "SELECT * FROM CompCosts WHERE Date >= #" & startDate.ToString & "# AND " _
-        & "Date <= #" & endDate.ToString & "# ORDER BY Date"
+        Dim sSql = "SELECT * FROM CompCosts WHERE RecDate >= #" & startDate.ToString & "# AND " _
+        & "RecDate <= #" & endDate.ToString & "# ORDER BY RecDate"
         Dim rdr As OleDb.OleDbDataReader
         Try
             rdr = SafeData.SafeDataReader(sSql)
@@ -1640,8 +1640,9 @@ Module modRptIncidents
 
         'Header Info
         InspectionHeader(prtDoc, rdr)
-        ' Groups with a null Description are skipped together with their items.
-        groupSql = "SELECT * FROM InspectGroups WHERE ListID = " + rdr("ListID").ToString
+        ' Groups with a null Description are skipped together with their items. An inspection with
+        ' no checklist yet (ListID null) prints without groups.
+        groupSql = "SELECT * FROM InspectGroups WHERE ListID = " + Val(rdr("ListID").ToString).ToString
         gdr = SafeData.SafeDataReader(groupSql)
         If gdr.HasRows Then
             While gdr.Read
@@ -1902,8 +1903,8 @@ Module modRptIncidents
         RenderText(doc, "  ", "Black", 12, False)
         richStr = New RenderRichText()
         ' Description is passed to RenderRichText, so it is read as rich text rather than plain
-        ' text.
-        Dim rrString As String = rdr("Description")
+        ' text. A task with no description prints an empty one.
+        Dim rrString As String = rdr("Description").ToString
         Dim richBody As New RenderRichText(rrString)
         descArea.Children.Add(richBody)
         doc.Body.Children.Add(descArea)

@@ -57,7 +57,8 @@ Partial Public Class ucCompensation
     ''' </summary>
     Private Sub bsCompensation_PositionChanged(sender As Object, e As EventArgs) Handles bsCompensation.PositionChanged
         ' With no claims, the filters and ClaimUid keep their previous values.
-        If bsCompensation.Count > 0 Then
+        ' Position rather than Count: on Mono a fill raises this event while Position is still -1.
+        If bsCompensation.Position >= 0 Then
             Dim drv As DataRowView = CType(bsCompensation.Current, DataRowView)
             ClaimUid = CInt(drv("ClaimID"))
             bsCompCosts.Filter = "ClaimID = " & ClaimUid.ToString
@@ -141,7 +142,7 @@ Partial Public Class ucCompensation
         Dim drv As DataRowView = CType(bsCompCosts.Current, DataRowView)
         Dim intID As Integer = CInt(drv("ClaimID"))
         ' Only the first 100 characters of the memo are shown in the prompt.
-        Dim recDesc As String = Mid$(CStr(drv("Memo")), 1, 100)
+        Dim recDesc As String = Mid$(CStr(drv("recMemo")), 1, 100)
 
         Dim msg As String = "Do you really want to delete the selected payment?" _
              & vbCrLf & vbCrLf & recDesc

@@ -25,13 +25,18 @@ Partial Public Class ucIncidents
         modSafety.FillSafeCombo(cboRootCause, Acc_Root, False, "")
         RefreshData()
         rbAddNew.Enabled = Rt_New
+        ' The saved grid layout comes back unless a reset was asked for; the reset lasts one load.
+        If GetSetting("Maintenance Coordinator", "Incidents", "MainGrid", "RELOAD") = "RELOAD" Then GridControl1.MainView.RestoreLayoutFromRegistry(regKey)
+        SaveSetting("Maintenance Coordinator", "Incidents", "MainGrid", "RELOAD")
     End Sub
 
     Private Sub bsIncidents_PositionChanged(sender As Object, e As EventArgs) Handles bsIncidents.PositionChanged
-        If bsIncidents.Count > 0 Then
+        ' Position rather than Count: on Mono a fill raises this event while Position is still -1.
+        If bsIncidents.Position >= 0 Then
             Dim drv As DataRowView = CType(bsIncidents.Current, DataRowView)
             If Not IsDBNull(drv("IncidentID")) Then
                 IncidentGuid = CInt(drv("IncidentID"))
+                lblCurrentRecord.Caption = drv("Reference").ToString
                 bsAttachments.Filter = "ParentID = " & IncidentGuid.ToString
             End If
         End If
@@ -74,7 +79,7 @@ Partial Public Class ucIncidents
         End Try
     End Sub
 
-    Private Sub rbSaveChanges_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSaveChanges.ItemClick
+    Private Sub rbSaveChanges_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSaveChanges.ItemClick, rbDBPostChanges.ItemClick
         SaveIncident()
     End Sub
 
@@ -297,5 +302,98 @@ Partial Public Class ucIncidents
             drv("EquipName") = lookup.recDescription
             bsIncidents.ResetCurrentItem()
         End If
+    End Sub
+
+    ''' <summary>Edits a long text of the incident in the text editor, as the associate and witness reports do.</summary>
+    Private Sub EditText(ByVal box As Control, ByVal title As String)
+        If CurrentIncident() Is Nothing Then Exit Sub
+        If Not Rt_Edit Then
+            NotAllowed()
+            Exit Sub
+        End If
+        Dim TForm As New drabeRex.clsDocs
+        If TForm.ShowTextEditor(box.Text, title, "") = 1 Then box.Text = TForm.PlainText
+    End Sub
+
+    Private Sub btnEditDetails_Click(sender As Object, e As EventArgs) Handles btnEditDetails.Click
+        EditText(txtDetails, "Incident Details")
+    End Sub
+    Private Sub btnEditTreatment_Click(sender As Object, e As EventArgs) Handles btnEditTreatment.Click
+        EditText(txtTreatment, "Treatment Provided")
+    End Sub
+    Private Sub btnEditImmediate_Click(sender As Object, e As EventArgs) Handles btnEditImmediate.Click
+        EditText(txtImmediateCause, "Immediate Causes")
+    End Sub
+    Private Sub btnEditBasicCause_Click(sender As Object, e As EventArgs) Handles btnEditBasicCause.Click
+        EditText(txtBasicCauses, "Basic Causes")
+    End Sub
+    Private Sub btnEditReview_Click(sender As Object, e As EventArgs) Handles btnEditReview.Click
+        EditText(txtHealthReview, "Safety Review")
+    End Sub
+    Private Sub btnEditCorrective_Click(sender As Object, e As EventArgs) Handles btnEditCorrective.Click
+        EditText(txtCorrective, "Corrective Action")
+    End Sub
+
+    Private Sub btnEditLink_Click(sender As Object, e As EventArgs) Handles btnEditLink.Click
+        If bsAttachments.Count < 1 Then Exit Sub
+        If Not Rt_Edit Then
+            NotAllowed()
+            Exit Sub
+        End If
+        Dim docs As New drabeRex.clsDocs
+        Dim drv As DataRowView = CType(bsAttachments.Current, DataRowView)
+        If docs.ShowLinks(drv("Description").ToString, drv("Link").ToString) = MsgBoxResult.Ok Then
+            drv("Link") = docs.LinkPath
+            drv("Description") = docs.LinkDescription
+        End If
+    End Sub
+    Private Sub btnOpenLink_Click(sender As Object, e As EventArgs) Handles btnOpenLink.Click
+        If bsAttachments.Count < 1 Then Exit Sub
+        LaunchApp(CType(bsAttachments.Current, DataRowView)("Link").ToString)
+    End Sub
+
+    Private Sub rbExit_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbExit.ItemClick
+        frmBellaVel.Close()
+    End Sub
+
+    Private Sub rbFind_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbFind.ItemClick
+        GridView1.ShowFindPanel()
+    End Sub
+
+    Private Sub rbGridPrint_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbGridPrint.ItemClick
+        If Not Rt_Print Then
+            NotAllowed()
+            Exit Sub
+        End If
+        If Not GridControl1.IsPrintingAvailable Then
+            MessageBox.Show("The 'Printing Library is not found'.", "Error")
+            Exit Sub
+        End If
+        GridControl1.ShowPrintPreview()
+    End Sub
+    Private Sub rbGridReset_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbGridReset.ItemClick
+        Dim msg As String = "Do you want to reset the Lookup grid to default settings?" & vbNewLine & vbNewLine & "WARNING: Any customization will be lost."
+        If MessageBox.Show(msg, "Reset Grid", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning) = DialogResult.Yes Then
+            SaveSetting("Maintenance Coordinator", "Incidents", "MainGrid", "RESET")
+            MessageBox.Show("The default layout will be restored the next time the module is started. Be sure to save it after it loads.", "Restore Lookup Grid", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+    Private Sub rbGridSave_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbGridSave.ItemClick
+        GridControl1.MainView.SaveLayoutToRegistry(regKey)
+        MessageBox.Show("The Lookup Grid was saved and will be reapplied on next startup.", "Save Layout", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub rbHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
+        LaunchApp(AppPath() & "\HelpFiles\Safety Management.pdf")
+    End Sub
+    Private Sub rbBrowseHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
+        With OpenFileDialog
+            .CheckPathExists = True
+            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .FileName = "*.pdf"
+            .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
+            .FilterIndex = 2
+        End With
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then LaunchApp(OpenFileDialog.FileName)
     End Sub
 End Class

@@ -69,7 +69,8 @@ Partial Public Class ucInspections
         UpdateDataControl()
         ' The caption is cleared first so it stays blank when the row has no ID or no Reference.
         lblCurrentRecord.Caption = ""
-        If Me.bsInspections.Count > 0 Then
+        ' Position rather than Count: on Mono a fill raises this event while Position is still -1.
+        If Me.bsInspections.Position >= 0 Then
             dRow = Me.bsInspections.Current
             ' When InspectionID is null, InspectGuid keeps its value from the previous row.
             If Not IsDBNull(dRow("InspectionID")) Then
@@ -360,6 +361,8 @@ Partial Public Class ucInspections
                     dRow = frmInspectList.bsInspectList.Current
                     txtGroup.Text = CStr(dRow("Description"))
                     txtGroup.Tag = dRow("ListID")
+                    ' Mono's EndEdit does not read bound controls back: the Tag binding is written here.
+                    txtGroup.DataBindings("Tag").WriteValue()
                 End If
             End If
             ' Disposal runs even when the list is empty and the dialog never opened.

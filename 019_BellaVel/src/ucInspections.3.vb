@@ -34,8 +34,7 @@ Partial Public Class ucInspections
 
         ' Only Yes writes the marker; No and Cancel both leave the saved layout alone.
         If MessageBox.Show(msg, "Reset Grid", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning) = DialogResult.Yes Then
-            ' Nothing is reset now; this only stores a RESET marker. The section name ends with a
-            ' space, so anything reading the marker must use "Inspections " exactly.
+            ' Nothing is reset now; this only stores a RESET marker, read under "Inspections" at load.
             SaveSetting("Maintenance Coordinator", "Inspections", "MainGrid", "RESET")
             MessageBox.Show("The default layout will be restored the next time the module is started. Be sure to save it after it loads.", "Restore Lookup Grid", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If

@@ -121,7 +121,8 @@ Public Class ucTasksList
     ''' navigation buttons.
     ''' </summary>
     Private Sub bsSafetyTasks_PositionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bsSafetyTasks.PositionChanged
-        If bsSafetyTasks.Count > 0 Then
+        ' Position rather than Count: on Mono a fill raises this event while Position is still -1.
+        If bsSafetyTasks.Position >= 0 Then
             Dim dv As DataRowView = bsSafetyTasks.Current
             TaskUid = dv.Item("TaskCnt")
         End If

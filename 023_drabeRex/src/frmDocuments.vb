@@ -583,7 +583,8 @@ L0:
 
 
     Private Sub rbClose_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClose.ItemClick
-        Me.Dispose()
+        ' Closed, not disposed: under Mono a modal window disposed in place leaves its caller disabled; clsDocs disposes it.
+        Me.Close()
     End Sub
 
     Private Sub TreeView1_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles TreeView1.DragDrop

@@ -1,3 +1,6 @@
+' ElleRia (018) shows the special-field dialogs by their form names and hands them its purchase database.
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("ElleRia")>
+
 ''' <summary>
 ''' The library's main database connection, handed in by the clsDocs calls, and the paths and launcher
 ''' the document screens use.

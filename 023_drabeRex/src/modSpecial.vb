@@ -51,8 +51,7 @@ Module modSpecial
 
             With drNewRow
                 .BeginEdit()
-                ' The stored module number is ModNo plus 50, so ModNo 3 is saved as 53.
-                .Item("ModuleNo") = ModNo + 50
+                .Item("ModuleNo") = ModNo
                 .Item("GroupName") = drv.Item("GroupName")
                 .Item("ParentID") = ParentID
                 ' Null titles are left unassigned and keep the new row's column default.

@@ -336,6 +336,7 @@ ErrHand:    'Error Logging Improvement
         Dim NewFolderAdp As OleDbDataAdapter
         Dim NewFolderSet As DataSet
 
+        If TreeList.SelectedNode Is Nothing Then Exit Sub
         AutoNoReset(strConnect, "DocFolders", "FolderID")
         connection = New OleDbConnection(strConnect)
         connection.Open()
@@ -671,6 +672,7 @@ ErrHand:    'Error Logging Improvement
         Dim strMsg As String
 
         delLevelNode = TreeList.SelectedNode
+        If delLevelNode Is Nothing Then Exit Sub
         nodeCount = delLevelNode.GetNodeCount(True)
         If nodeCount > 0 Then
             MessageBox.Show("The selected folder cannot be remove as it has child nodes", "Remove Folder", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -778,6 +780,7 @@ ErrHand:    'Error Logging Improvement
         Dim strCateg As String
 
         LoTmp = Treelist.SelectedNode
+        If LoTmp Is Nothing Then Exit Sub
         strOldName = LoTmp.Text
         delRecNo = Mid(LoTmp.Tag, 2, 100)
 

@@ -37,9 +37,9 @@ Partial Public Class frmAddPart
     Private Sub ShowSelected()
         'Load ComboBoxes
 
-        If bsInventory.Count < 1 Then Exit Sub
+        If bsInventory.Position < 0 Then Exit Sub
 
-        ' The Count check above ensures Current is a row before the cast.
+        ' The Position check above ensures Current is a row before the cast.
         Dim drv As DataRowView = CType(bsInventory.Current, DataRowView)
         Dim mydesc As String = ""
 

@@ -327,7 +327,7 @@ Public Class frmAssetsLook
             AddAsset()
         End If
 
-        If bsAssets.Count < 1 Then
+        If bsAssets.Position < 0 Then
             lblCurrentRecord.Text = "No Current Record"
         Else
             mydrv = CType(bsAssets.Current, DataRowView)

@@ -244,7 +244,7 @@ Public Class frmEmployLook
 
     Private Sub bsEmployees_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsEmployees.PositionChanged
         If AddingRecord = False Then
-            If bsEmployees.Count > 0 Then
+            If bsEmployees.Position >= 0 Then
                 Dim iRec As DataRowView
                 iRec = bsEmployees.Current
                 lblEmployee.Text = CStr(iRec.Item("Name"))

@@ -418,7 +418,7 @@ PartsError:
     ''' label text in place.
     ''' </summary>
     Private Sub bsInventory_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsInventory.PositionChanged
-        If bsInventory.Count < 1 Then
+        If bsInventory.Position < 0 Then
             lblCurrentRecord.Text = "No Current Record"
         Else
             Dim drv As DataRowView = bsInventory.Current

@@ -2222,13 +2222,13 @@ RdrExit:
         If intCt > 0 Then
             Try
                 ' The Logo of the last row is used. A null or non-image value throws here, and the
-                ' fallback image file is loaded instead.
+                ' fallback image file is loaded instead, when it is installed; else there is no logo.
                 Dim arrImage() As Byte = CType(dataSet.Tables(tableName).Rows(intCt - 1)("Logo"), Byte())
                 Dim ms As New System.IO.MemoryStream(arrImage)
                 CompanyLogo = Image.FromStream(ms)
             Catch ex As Exception
                 myConnection.Close()
-                CompanyLogo = Image.FromFile("c:\Maintenance Coordinator ACC\userlogo.png ")
+                If IO.File.Exists("c:\Maintenance Coordinator ACC\userlogo.png ") Then CompanyLogo = Image.FromFile("c:\Maintenance Coordinator ACC\userlogo.png ")
                 Exit Function
             End Try
         End If

@@ -235,6 +235,10 @@ Partial Public Class frmSelMechanic
 
         MCUpdateDA = New OleDbDataAdapter(sSQL, MainConnect)
         MCCommandBuilder = New OleDbCommandBuilder(MCUpdateDA)
+        ' A new employee takes the number the database gave it, so a later save of it finds its row.
+        AddHandler MCUpdateDA.RowUpdated, Sub(s As Object, ev As OleDbRowUpdatedEventArgs)
+                                              If ev.StatementType = StatementType.Insert AndAlso ev.Status = UpdateStatus.Continue Then ev.Row("EmployID") = New OleDbCommand("SELECT @@IDENTITY", ev.Command.Connection).ExecuteScalar()
+                                          End Sub
 
         Try
 
@@ -339,6 +343,10 @@ Partial Public Class frmSelMechanic
         HasChanges = True
     End Sub
 
+    Private Sub bsEmployees_AddingNew(sender As Object, e As System.ComponentModel.AddingNewEventArgs) Handles bsEmployees.AddingNew
+        AddingRecord = True
+    End Sub
+
     ''' <summary>Select returns the current employee to the caller.</summary>
     Private Sub btnAccept_Click(sender As Object, e As System.EventArgs) Handles btnAccept.Click
         DialogResult = Windows.Forms.DialogResult.OK
@@ -347,6 +355,8 @@ Partial Public Class frmSelMechanic
 
     ''' <summary>The navigator's save button writes the edited employees to the database.</summary>
     Private Sub dataEmployees_ButtonClick(sender As Object, e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles dataEmployees.ButtonClick
+        ' Any navigator button ends the adding of a new employee (Append starts a new one after this).
+        AddingRecord = False
         If e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.EndEdit Then
             SaveChanges()
             HasChanges = False

@@ -19,10 +19,8 @@ CREATE TABLE [Assemblies] (
 CREATE TABLE [Asset_Parts] (
     [EquipCnt] LONG,
     [PartCnt] LONG,
-    [SubID] LONG,
-    [QtyNeed] LONG,
-    [PartID] LONG,
-    [AssetID] LONG
+    [SubID] COUNTER PRIMARY KEY,
+    [QtyNeed] LONG
 );
 CREATE TABLE [AltContacts] (
     [UniqueID] COUNTER PRIMARY KEY,
@@ -82,6 +80,37 @@ CREATE TABLE [Benefits] (
     [InsPlan] TEXT(40),
     [EmployID] LONG,
     [PensionPlan] TEXT(40)
+);
+CREATE TABLE [Budgets] (
+    [BudgetID] COUNTER PRIMARY KEY,
+    [BudType] SHORT,
+    [BudGroup] TEXT(255),
+    [BudYear] LONG,
+    [BudCat] TEXT(255),
+    [act_JAN] CURRENCY,
+    [act_FEB] CURRENCY,
+    [act_MAR] CURRENCY,
+    [act_APR] CURRENCY,
+    [act_MAY] CURRENCY,
+    [act_JUN] CURRENCY,
+    [act_JUL] CURRENCY,
+    [act_AUG] CURRENCY,
+    [act_SEP] CURRENCY,
+    [act_OCT] CURRENCY,
+    [act_NOV] CURRENCY,
+    [act_DEC] CURRENCY,
+    [bud_JAN] CURRENCY,
+    [bud_FEB] CURRENCY,
+    [bud_MAR] CURRENCY,
+    [bud_APR] CURRENCY,
+    [bud_MAY] CURRENCY,
+    [bud_JUN] CURRENCY,
+    [bud_JUL] CURRENCY,
+    [bud_AUG] CURRENCY,
+    [bud_SEP] CURRENCY,
+    [bud_OCT] CURRENCY,
+    [bud_NOV] CURRENCY,
+    [bud_DEC] CURRENCY
 );
 CREATE TABLE [Checkout] (
     [UniqueID] COUNTER PRIMARY KEY,
@@ -377,7 +406,10 @@ CREATE TABLE [FuelUsage] (
     [AssetUID] LONG,
     [EquipID] LONG,
     [Description] TEXT(255),
-    [Date] DATETIME
+    [Date] DATETIME,
+    [Meter] DOUBLE,
+    [UnitsPurchased] DOUBLE,
+    [Cost] CURRENCY
 );
 CREATE TABLE [HRActivities] (
     [UniqueID] COUNTER PRIMARY KEY,

@@ -1,6 +1,6 @@
 -- ZalroZa.mdb: the tables and columns the parts use, in Jet DDL, before the updates of evlaTia run
 CREATE TABLE [Attachments] (
-    [AttachCnt] COUNTER PRIMARY KEY,
+    [AttachID] COUNTER PRIMARY KEY,
     [Links] TEXT(255),
     [ModuleNo] LONG,
     [ParentID] LONG,
@@ -8,8 +8,7 @@ CREATE TABLE [Attachments] (
     [Description] TEXT(255),
     [Module] TEXT(255),
     [Link] TEXT(255),
-    [AttType] LONG,
-    [AttachID] LONG
+    [AttType] LONG
 );
 CREATE TABLE [BlanketPO] (
     [BlanketCnt] COUNTER PRIMARY KEY,

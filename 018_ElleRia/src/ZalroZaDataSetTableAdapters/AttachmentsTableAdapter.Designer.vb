@@ -4,7 +4,7 @@ Namespace ZalroZaDataSetTableAdapters
 
     ''' <summary>
     ''' Fills and saves the Attachments table of ZalroZaDataSet on the purchase database (POConnect).
-    ''' Inserts, updates and deletes come from a command builder; a new row gets its AttachCnt back
+    ''' Inserts, updates and deletes come from a command builder; a new row gets its AttachID back
     ''' from @@IDENTITY on the connection of the insert.
     ''' </summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"), Global.System.ComponentModel.ToolboxItem(True)>
@@ -32,7 +32,7 @@ Namespace ZalroZaDataSetTableAdapters
         Private Sub OnRowUpdated(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs)
             If e.StatementType = StatementType.Insert AndAlso e.Status = UpdateStatus.Continue Then
                 Dim identity As New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection)
-                e.Row("AttachCnt") = CInt(identity.ExecuteScalar())
+                e.Row("AttachID") = CInt(identity.ExecuteScalar())
             End If
         End Sub
 

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Namespace ObmeRelDataSetTableAdapters
 
     ''' <summary>
-    ''' Fills and saves the QuickAssign table of ObmeRelDataSet on the module's safety database (SafeConnect).
+    ''' Fills and saves the QuickAssign table of ObmeRelDataSet from ListTable on ListConnect (the safety database unless a caller names another).
     ''' Inserts, updates and deletes come from a command builder; a new row gets its AssignID back from
     ''' @@IDENTITY on the connection of the insert.
     ''' </summary>
@@ -15,10 +15,25 @@ Namespace ObmeRelDataSetTableAdapters
 
         Public Property ClearBeforeFill As Boolean = True
 
+        ''' <summary>
+        ''' The list's table and database: QuickAssign on the safety database, or a list of the same
+        ''' columns that a caller names before the first fill (the issues module's IssueAssign).
+        ''' </summary>
+        Public Property ListTable As String = "QuickAssign"
+        Private _listConnect As String = ""
+        Public Property ListConnect As String
+            Get
+                Return If(_listConnect = "", SafeConnect(), _listConnect)
+            End Get
+            Set(value As String)
+                _listConnect = value
+            End Set
+        End Property
+
         Friend ReadOnly Property Adapter() As OleDbDataAdapter
             Get
                 If (Me._adapter Is Nothing) Then
-                    Me._adapter = New OleDbDataAdapter("SELECT * FROM QuickAssign", New OleDbConnection(SafeConnect()))
+                    Me._adapter = New OleDbDataAdapter("SELECT * FROM " & ListTable, New OleDbConnection(ListConnect))
                     Dim builder As New OleDbCommandBuilder(Me._adapter)
                     Me._adapter.InsertCommand = builder.GetInsertCommand()
                     Me._adapter.UpdateCommand = builder.GetUpdateCommand()

@@ -1,4 +1,4 @@
-' Stand-in for DevExpress.XtraBars.Commands.CommandBarController: joins ribbon items to the control they command; keeps both, runs no commands.
+' Stand-in for DevExpress.XtraBars.Commands.CommandBarController: joins ribbon items to the control they command; keeps both; a controller that runs commands joins its items at EndInit.
 Namespace DevExpress.XtraBars.Commands
     Public Class CommandBarController
         Inherits System.ComponentModel.Component
@@ -7,6 +7,10 @@ Namespace DevExpress.XtraBars.Commands
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+            JoinItems()
+        End Sub
+        ''' <summary>Hands the commanded control to the items whose commands run on it.</summary>
+        Protected Overridable Sub JoinItems()
         End Sub
     End Class
 End Namespace

@@ -1,9 +1,10 @@
-' Stand-in for DevExpress.XtraBars.Ribbon.RibbonControl: shows its pages as WinForms tabs, each with a tool strip of its groups' items; items raise ItemClick; the page header items stand at the right of the tabs.
+' Stand-in for DevExpress.XtraBars.Ribbon.RibbonControl: shows its pages as WinForms tabs, each with a tool strip of its groups' items; items raise ItemClick; the quick-access toolbar stands above the tabs, the page header items at their right.
 Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonControl
         Inherits System.Windows.Forms.Control
         Implements System.ComponentModel.ISupportInitialize
         Private ReadOnly _tabs As New System.Windows.Forms.TabControl() With {.Dock = System.Windows.Forms.DockStyle.Fill}
+        Private ReadOnly _quickAccess As New System.Windows.Forms.ToolStrip() With {.Dock = System.Windows.Forms.DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .Visible = False}
         Private ReadOnly _header As New System.Windows.Forms.ToolStrip() With {.Dock = System.Windows.Forms.DockStyle.None, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = True, .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
         Private _built As Boolean
         Private _selectedPage As RibbonPage
@@ -16,6 +17,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Height = 100
             Controls.Add(_header)
             Controls.Add(_tabs)
+            Controls.Add(_quickAccess)
             Items.Add(ExpandCollapseItem)
             AddHandler _tabs.SelectedIndexChanged, Sub()
                                                        Dim p = Pages.Concat(PageCategories.SelectMany(Function(c) c.Pages)).FirstOrDefault(Function(x) x.Tab Is _tabs.SelectedTab)
@@ -99,6 +101,13 @@ Namespace DevExpress.XtraBars.Ribbon
                 p.Tab = tp
                 _tabs.TabPages.Add(tp)
             Next
+            ' The quick-access toolbar stands above the page tabs.
+            _quickAccess.Items.Clear()
+            _quickAccess.ImageList = imgs
+            For Each l In Toolbar.ItemLinks
+                If l.Visible Then _quickAccess.Items.Add(l.Item.CreateStripItem(False, imgs))
+            Next
+            _quickAccess.Visible = _quickAccess.Items.Count > 0
             ' The page header items stand at the right of the page tabs.
             _header.Items.Clear()
             _header.ImageList = imgs

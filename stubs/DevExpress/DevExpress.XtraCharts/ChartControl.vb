@@ -43,8 +43,14 @@ Namespace DevExpress.XtraCharts
             AddHandler doc.PrintPage, Sub(s, e) Draw(e.Graphics, e.MarginBounds)
             Return doc
         End Function
+        ''' <summary>The chart drawn on a page in a plain window (no printer is needed to look).</summary>
         Public Sub ShowPrintPreview()
-            Using dlg As New System.Windows.Forms.PrintPreviewDialog() With {.Document = CreatePrintDocument()}
+            Using page As New System.Drawing.Bitmap(850, 1100), dlg As New System.Windows.Forms.Form With {.Text = "Print Preview", .Width = 700, .Height = 800, .StartPosition = FormStartPosition.CenterScreen}
+                Using g = System.Drawing.Graphics.FromImage(page)
+                    g.Clear(System.Drawing.Color.White)
+                    Draw(g, New System.Drawing.Rectangle(50, 50, 750, 500))
+                End Using
+                dlg.Controls.Add(New System.Windows.Forms.PictureBox With {.Image = page, .Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.Zoom})
                 dlg.ShowDialog()
             End Using
         End Sub

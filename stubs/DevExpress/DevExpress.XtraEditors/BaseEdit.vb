@@ -77,6 +77,16 @@ Namespace DevExpress.XtraEditors
                 End Try
             Next
         End Sub
+        ''' <summary>Sets EditValue from a pick in the drop-down: shown in the inner control and, as a user's edit, written to the data source.</summary>
+        Protected Sub SetEditValueFromPick(value As Object)
+            EditValue = value
+            For Each b As Binding In DataBindings
+                Try
+                    b.WriteValue()
+                Catch ex As Exception
+                End Try
+            Next
+        End Sub
         ''' <summary>Shows EditValue in the inner control.</summary>
         Protected Overridable Sub UpdateDisplay()
         End Sub

@@ -53,7 +53,8 @@ Namespace DevExpress.XtraEditors
                 Return Box.Checked
             End Get
             Set(value As Boolean)
-                Box.Checked = value
+                ' Through EditValue, which shows it and raises CheckedChanged: Mono's CheckBox raises no CheckStateChanged when Checked is set from code.
+                EditValue = If(value, Properties.ValueChecked, Properties.ValueUnchecked)
             End Set
         End Property
         Public Property CheckState As System.Windows.Forms.CheckState

@@ -64,7 +64,7 @@ Namespace DevExpress.XtraEditors
             For i = 0 To Properties.Items.Count - 1
                 Dim idx = i
                 Dim it = dd.Items.Add(If(Properties.Items(i) Is Nothing, "", Properties.Items(i).ToString()))
-                AddHandler it.Click, Sub() SelectedIndex = idx
+                AddHandler it.Click, Sub() SetEditValueFromPick(Properties.Items(idx))
             Next
             Return dd
         End Function

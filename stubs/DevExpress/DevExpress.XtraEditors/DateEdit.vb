@@ -66,7 +66,7 @@ Namespace DevExpress.XtraEditors
             Dim dd As New System.Windows.Forms.ToolStripDropDown()
             dd.Items.Add(host)
             AddHandler cal.DateSelected, Sub(s, e)
-                                             EditValue = e.Start.Date
+                                             SetEditValueFromPick(e.Start.Date)
                                              dd.Close()
                                          End Sub
             Return dd

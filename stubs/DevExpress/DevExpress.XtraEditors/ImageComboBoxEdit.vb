@@ -57,7 +57,7 @@ Namespace DevExpress.XtraEditors
                 Dim it = TryCast(o, DevExpress.XtraEditors.Controls.ImageComboBoxItem)
                 If it Is Nothing Then Continue For
                 Dim mi = dd.Items.Add(it.Description)
-                AddHandler mi.Click, Sub() EditValue = it.Value
+                AddHandler mi.Click, Sub() SetEditValueFromPick(it.Value)
             Next
             Return dd
         End Function

@@ -51,7 +51,11 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public Sub LoadImage()
             Using d As New OpenFileDialog() With {.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.png;*.gif|All Files|*.*"}
-                If d.ShowDialog() = DialogResult.OK Then EditValue = System.Drawing.Image.FromFile(d.FileName)
+                If d.ShowDialog() = DialogResult.OK Then
+                    ' The user's pick is shown and goes to the bound column, as a user's edit does.
+                    EditValue = System.Drawing.Image.FromFile(d.FileName)
+                    SetEditValueFromUser(EditValue)
+                End If
             End Using
         End Sub
         Public Sub Clear()

@@ -113,6 +113,17 @@ Namespace DevExpress.XtraGrid
             Catch
             End Try
             LayoutColumns()
+            If _boundSource IsNot Nothing Then RemoveHandler _boundSource.ListChanged, AddressOf BoundListChanged
+            _boundSource = If(_dataMember = "", TryCast(_dataSource, BindingSource), Nothing)
+            If _boundSource IsNot Nothing Then AddHandler _boundSource.ListChanged, AddressOf BoundListChanged
+        End Sub
+        Private _boundSource As BindingSource
+        ''' <summary>
+        ''' Mono's DataView raises a second ItemAdded when a row made by AddNew is committed, and the
+        ''' DataGridView then shows a blank extra row; the rows are reloaded when they outnumber the list.
+        ''' </summary>
+        Private Sub BoundListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Table.Rows.Count > _boundSource.Count Then _boundSource.ResetBindings(False)
         End Sub
         ''' <summary>Makes the DataGridView's columns from the view's visible columns (or from the data when the view has none).</summary>
         Friend Sub LayoutColumns()

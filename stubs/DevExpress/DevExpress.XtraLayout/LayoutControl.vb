@@ -40,6 +40,16 @@ Namespace DevExpress.XtraLayout
                 Dim r As New System.Drawing.Rectangle(it.Location.X + 2 + AutoScrollPosition.X, it.Control.Top, Math.Max(10, it.Control.Left - it.Location.X - AutoScrollPosition.X - 2), it.Control.Height)
                 TextRenderer.DrawText(e.Graphics, it.Text, If(it.AppearanceItemCaption.Font, Font), r, ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
             Next
+            ' The tab headers of the tabbed groups; the selected one on a window-coloured ground.
+            For Each t In ItemsOf(Root).OfType(Of TabbedControlGroup)()
+                For Each h In t.Headers(Font, AutoScrollPosition.Y)
+                    Dim r = h.Value
+                    r.Offset(AutoScrollPosition)
+                    If h.Key Is t.SelectedTabPage Then e.Graphics.FillRectangle(System.Drawing.SystemBrushes.Window, r)
+                    e.Graphics.DrawRectangle(System.Drawing.SystemPens.ControlDark, r)
+                    TextRenderer.DrawText(e.Graphics, h.Key.Text, Font, r, ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.HorizontalCenter)
+                Next
+            Next
         End Sub
         Private Function ItemAt(p As System.Drawing.Point) As BaseLayoutItem
             If Root Is Nothing Then Return Nothing
@@ -47,6 +57,18 @@ Namespace DevExpress.XtraLayout
         End Function
         Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
             MyBase.OnMouseClick(e)
+            ' A click on a tab header brings that tab's group to the front.
+            For Each t In ItemsOf(Root).OfType(Of TabbedControlGroup)()
+                For Each h In t.Headers(Font, AutoScrollPosition.Y)
+                    Dim r = h.Value
+                    r.Offset(AutoScrollPosition)
+                    If r.Contains(e.Location) Then
+                        t.SelectedTabPage = h.Key
+                        Invalidate()
+                        Return
+                    End If
+                Next
+            Next
             Dim i = ItemAt(e.Location)
             If i IsNot Nothing Then i.RaiseClick(False)
         End Sub

@@ -166,7 +166,7 @@ Namespace DevExpress.XtraSpreadsheet
         End Sub
 
         ''' <summary>The preview window: the pages drawn as images one under another, and a Print button.</summary>
-        Private Class PreviewForm
+        Friend Class PreviewForm
             Inherits Form
 
             Public Sub New(doc As WorksheetPrinter)

@@ -47,15 +47,15 @@ Namespace DevExpress.XtraTab
                 Return TryCast(MyBase.SelectedTab, XtraTabPage)
             End Get
             Set(value As XtraTabPage)
-                If value IsNot Nothing AndAlso TabPages.Contains(value) Then MyBase.SelectedTab = value
+                If value IsNot Nothing AndAlso MyBase.TabPages.Contains(value) Then MyBase.SelectedTab = value
             End Set
         End Property
         Public Property SelectedTabPageIndex As Integer
             Get
-                Return MyBase.SelectedIndex
+                Return TabPages.IndexOf(SelectedTabPage)
             End Get
             Set(value As Integer)
-                MyBase.SelectedIndex = value
+                If value >= 0 AndAlso value < TabPages.Count Then SelectedTabPage = TabPages(value) Else MyBase.SelectedIndex = value
             End Set
         End Property
         Protected Overrides Sub OnSelecting(e As TabControlCancelEventArgs)

@@ -12,7 +12,7 @@ Namespace DevExpress.XtraTab
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
         Public Property ShowCloseButton As DevExpress.Utils.DefaultBoolean
         Public Property PageEnabled As Boolean = True
-        ''' <summary>Hiding a page takes it out of its tab control and keeps its place to put it back.</summary>
+        ''' <summary>A hidden page stays in its control's TabPages, off the tabs shown.</summary>
         Public Property PageVisible As Boolean
             Get
                 Return _pageVisible
@@ -20,20 +20,10 @@ Namespace DevExpress.XtraTab
             Set(value As Boolean)
                 If _pageVisible = value Then Return
                 _pageVisible = value
-                Dim owner = TryCast(If(value, HiddenFrom, Parent), XtraTabControl)
-                If owner Is Nothing Then Return
-                If value Then
-                    owner.TabPages.Insert(Math.Min(HiddenIndex, owner.TabPages.Count), Me)
-                    HiddenFrom = Nothing
-                Else
-                    HiddenFrom = owner
-                    HiddenIndex = owner.TabPages.IndexOf(Me)
-                    owner.TabPages.Remove(Me)
-                End If
+                If Owner IsNot Nothing Then Owner.Show(Me)
             End Set
         End Property
-        Private HiddenFrom As XtraTabControl
-        Private HiddenIndex As Integer
+        Friend Owner As XtraTabPageCollection
     End Class
     ''' <summary>The appearances of a tab page (kept only).</summary>
     Public Class PageAppearance
