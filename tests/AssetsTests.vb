@@ -57,11 +57,7 @@ Namespace Tests
         End Sub
 
         Private Function Query(ByVal sql As String) As DataTable
-            Dim dt As New DataTable
-            Using da As New OleDbDataAdapter(sql, Conn)
-                da.Fill(dt)
-            End Using
-            Return dt
+            Return JetTestDb.Query(Conn, sql)
         End Function
 
         Private Sub Exec(ByVal sql As String, ParamArray values() As Object)
@@ -74,13 +70,6 @@ Namespace Tests
                 cmd.ExecuteNonQuery()
             End Using
         End Sub
-
-        Private Shared Function Part(ByVal frm As Object, ByVal name As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(frm)
-            Return frm.GetType().GetField(name, flags).GetValue(frm)
-        End Function
 
         ''' <summary>
         ''' Opens the main screen (the default instance the program's other forms read) modally and runs

@@ -45,21 +45,11 @@ Namespace Tests
         End Sub
 
         Private Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-            Using cn As New OleDbConnection(Conn), cm As New OleDbCommand(sql, cn)
-                For Each v As Object In values
-                    cm.Parameters.AddWithValue("p", v)
-                Next
-                cn.Open()
-                cm.ExecuteNonQuery()
-            End Using
+            JetTestDb.Exec(Conn, sql, values)
         End Sub
 
         Private Function Query(ByVal sql As String) As DataTable
-            Dim dt As New DataTable
-            Using da As New OleDbDataAdapter(sql, Conn)
-                da.Fill(dt)
-            End Using
-            Return dt
+            Return JetTestDb.Query(Conn, sql)
         End Function
 
         Private Shared Function OpenMain() As Contacts.frmMainContacts
@@ -72,13 +62,6 @@ Namespace Tests
             Return frm
         End Function
 
-        Private Shared Function Part(ByVal frm As Object, ByVal name As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(frm)
-            Return frm.GetType().GetField(name, flags).GetValue(frm)
-        End Function
-
         Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
             Dim p As Object = Part(frm, name)
             If TypeOf p Is Button Then
@@ -88,27 +71,7 @@ Namespace Tests
             End If
         End Sub
 
-        Private Shared Function Source(ByVal frm As Form, ByVal name As String) As BindingSource
-            Return DirectCast(Part(frm, name), BindingSource)
-        End Function
-
-        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-        End Function
-
-        Private Shared Sub TypeInto(ByVal box As Control, ByVal text As String)
-            box.Text = text
-            For Each b As Binding In box.DataBindings
-                b.WriteValue()
-            Next
-        End Sub
-
         Private Const InputBox As String = "Form"
-
-        Private Shared Sub Answer(ByVal f As Form, ByVal text As String)
-            AllControls(f).OfType(Of TextBox)().First().Text = text
-            f.DialogResult = DialogResult.OK
-        End Sub
 
         ''' <summary>Answers modal windows in turn by type name; any other modal window is noted and closed.</summary>
         Private Class Driver
@@ -301,11 +264,11 @@ Namespace Tests
         Public Sub ContactsLookupMovesToThePickedContact()
             Dim frm = OpenMain()
             Using drv As New Driver
-                drv.On("frmContactsLook", Sub(f)
-                                              Dim lv = AllControls(f).OfType(Of ListView)().First()
-                                              lv.Items(1).Selected = True
-                                              Click(f, "btnSelect")
-                                          End Sub)
+                drv.On("frmVendors", Sub(f)
+                                         Dim bs = Source(f, "bsContacts")
+                                         bs.Position = bs.Find("Company", "Brick Works")
+                                         Click(f, "btnAccept")
+                                     End Sub)
                 Click(frm, "rbContactLookup")
                 Assert.AreEqual("", drv.ToString())
             End Using

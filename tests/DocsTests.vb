@@ -48,19 +48,7 @@ Namespace Tests
         End Sub
 
         Private Function Query(ByVal sql As String) As DataTable
-            Dim dt As New DataTable
-            Using da As New OleDbDataAdapter(sql, Conn)
-                da.Fill(dt)
-            End Using
-            Return dt
-        End Function
-
-        ''' <summary>A Friend control or component of a library form.</summary>
-        Private Shared Function Part(ByVal frm As Form, ByVal name As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(frm)
-            Return frm.GetType().GetField(name, flags).GetValue(frm)
+            Return JetTestDb.Query(Conn, sql)
         End Function
 
         Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
@@ -85,10 +73,6 @@ Namespace Tests
             box.Text = text
             f.DialogResult = DialogResult.OK
         End Sub
-
-        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-        End Function
 
         ''' <summary>
         ''' Runs the steps in turn: each waits until a visible window whose type name is its key

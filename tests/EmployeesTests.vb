@@ -50,21 +50,11 @@ Namespace Tests
         End Sub
 
         Private Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-            Using cn As New OleDbConnection(Conn), cm As New OleDbCommand(sql, cn)
-                For Each v As Object In values
-                    cm.Parameters.AddWithValue("p", v)
-                Next
-                cn.Open()
-                cm.ExecuteNonQuery()
-            End Using
+            JetTestDb.Exec(Conn, sql, values)
         End Sub
 
         Private Function Query(ByVal sql As String) As DataTable
-            Dim dt As New DataTable
-            Using da As New OleDbDataAdapter(sql, Conn)
-                da.Fill(dt)
-            End Using
-            Return dt
+            Return JetTestDb.Query(Conn, sql)
         End Function
 
         ''' <summary>The main screen, shown and loaded as the program starts it.</summary>
@@ -73,13 +63,6 @@ Namespace Tests
             frm.Show()
             Application.DoEvents()
             Return frm
-        End Function
-
-        Private Shared Function Part(ByVal frm As Object, ByVal name As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(frm)
-            Return frm.GetType().GetField(name, flags).GetValue(frm)
         End Function
 
         Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
@@ -92,29 +75,8 @@ Namespace Tests
             End If
         End Sub
 
-        Private Shared Function Source(ByVal frm As Form, ByVal name As String) As BindingSource
-            Return DirectCast(Part(frm, name), BindingSource)
-        End Function
-
-        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-        End Function
-
-        ''' <summary>Types into a bound field and leaves it, which writes the text to its row.</summary>
-        Private Shared Sub TypeInto(ByVal box As Control, ByVal text As String)
-            box.Text = text
-            For Each b As Binding In box.DataBindings
-                b.WriteValue()
-            Next
-        End Sub
-
         ''' <summary>The type name of the window InputBox shows under Mono.</summary>
         Private Const InputBox As String = "Form"
-
-        Private Shared Sub Answer(ByVal f As Form, ByVal text As String)
-            AllControls(f).OfType(Of TextBox)().First().Text = text
-            f.DialogResult = DialogResult.OK
-        End Sub
 
         ''' <summary>
         ''' Answers windows in turn: each step waits for a visible window whose type name is its key

@@ -263,6 +263,33 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub IssuesFilterByAssetPickedFromTheLookup()
+            ExecOn("MCMain", "INSERT INTO Equipment (Description, Reference, Inservice) VALUES ('Boiler 2', 'B-2', True)")
+            Dim asset As Integer = CInt(JetTestDb.Query(Conn("MCMain"), "SELECT EquipID FROM Equipment").Rows(0)(0))
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, AssetID) VALUES (0, 'R-1', 'Leaking valve', ?)", asset)
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, AssetID) VALUES (0, 'R-2', 'Belt slip', ?)", asset + 1)
+            Dim shown As New List(Of String)
+            Dim answers As New Dictionary(Of String, Action(Of Form)) From {
+                {"frmIssueWizSort", Sub(w)
+                                        DirectCast(Part(w, "btnGetAsset"), DevExpress.XtraEditors.SimpleButton).PerformClick()
+                                        DirectCast(Part(w, "ckUseAllDates"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                        DirectCast(Part(w, "btnAccept"), DevExpress.XtraEditors.SimpleButton).PerformClick()
+                                    End Sub},
+                {"frmAssetsLook", Sub(l)
+                                      DirectCast(Part(l, "bsAssets"), BindingSource).Position = 0
+                                      DirectCast(Part(l, "btnAccept"), DevExpress.XtraEditors.SimpleButton).PerformClick()
+                                  End Sub}}
+            Dim trouble As String = Run(Sub(f)
+                                            CallOn(f, "FilterWizard")
+                                            For Each r As DataRowView In DirectCast(Part(f, "bsIssues"), BindingSource)
+                                                shown.Add(CStr(r("Issue")))
+                                            Next
+                                        End Sub, answers)
+            Assert.AreEqual("", trouble)
+            Assert.AreEqual("Leaking valve", String.Join(",", shown))
+        End Sub
+
+        <Test>
         Public Sub IssuesPrintOneIssueToFile()
             Exec("INSERT INTO Issues (IssueType, Reference, Issue, AssetName, IssueDetails) VALUES (0, 'R-7', 'Leaking valve', 'Boiler 2', 'Drips under the flange')")
             Dim id As Integer = CInt(Query("SELECT IssueID FROM Issues").Rows(0)(0))
@@ -363,10 +390,6 @@ Namespace Tests
             Assert.AreEqual("Line C", dt.Rows(0)("QItem"))
             Assert.AreEqual(1404, CInt(dt.Rows(0)("ItemType")))
         End Sub
-
-        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-        End Function
 
         <Test>
         Public Sub IssuesCreateWorkOrderOnce()

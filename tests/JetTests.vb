@@ -36,6 +36,17 @@ Namespace Tests
             Return dt
         End Function
 
+        ''' <summary>Runs a statement with its values as parameters.</summary>
+        Public Sub Exec(conn As String, sql As String, ParamArray values() As Object)
+            Using cn As New OleDbConnection(conn), cmd As New OleDbCommand(sql, cn)
+                For Each v As Object In values
+                    cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, v)
+                Next
+                cn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+        End Sub
+
     End Module
 
     <TestFixture>

@@ -44,20 +44,8 @@ Namespace Tests
         End Sub
 
         Private Sub Exec(ByVal sql As String, ParamArray values() As Object)
-            Using cn As New OleDbConnection(Conn)
-                cn.Open()
-                Dim cmd As New OleDbCommand(sql, cn)
-                For Each v As Object In values
-                    cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, v)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
+            JetTestDb.Exec(Conn, sql, values)
         End Sub
-
-        ''' <summary>A Friend control or component of a library form.</summary>
-        Private Shared Function Part(ByVal frm As Form, ByVal name As String) As Object
-            Return frm.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(frm)
-        End Function
 
         ''' <summary>Moves a form's binding source to the row whose column holds value.</summary>
         Private Shared Sub GoTo_(ByVal frm As Form, ByVal bs As String, ByVal column As String, ByVal value As Object)

@@ -47,14 +47,7 @@ Namespace Tests
         End Sub
 
         Private Sub Exec(ByVal sql As String, ParamArray values() As Object)
-            Using cn As New OleDbConnection(Conn)
-                cn.Open()
-                Dim cmd As New OleDbCommand(sql, cn)
-                For Each v As Object In values
-                    cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, v)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
+            JetTestDb.Exec(Conn, sql, values)
         End Sub
 
         ''' <summary>The mail account of the tests: the sink on this machine, no encryption.</summary>
@@ -67,10 +60,6 @@ Namespace Tests
             Dim f As String = Path.Combine(WorkDir, "report.txt")
             File.WriteAllText(f, "ATTACHED-REPORT-LINE")
             Return f
-        End Function
-
-        Private Shared Function Part(ByVal o As Object, ByVal name As String) As Object
-            Return o.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(o)
         End Function
 
         ''' <summary>Runs a form's event handler as its control would.</summary>

@@ -242,17 +242,6 @@ Namespace Tests
             End Try
         End Sub
 
-        Private Shared Sub Exec(ByVal conn As String, ByVal sql As String, ParamArray values() As Object)
-            Using cn As New OleDbConnection(conn)
-                cn.Open()
-                Dim cmd As New OleDbCommand(sql, cn)
-                For Each v As Object In values
-                    cmd.Parameters.AddWithValue("p" & cmd.Parameters.Count, v)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Sub
-
         Private Shared Function Scalar(ByVal conn As String, ByVal sql As String) As Object
             Using cn As New OleDbConnection(conn)
                 cn.Open()

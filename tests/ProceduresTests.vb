@@ -45,11 +45,7 @@ Namespace Tests
         End Sub
 
         Private Function Query(ByVal sql As String) As DataTable
-            Dim dt As New DataTable
-            Using da As New OleDbDataAdapter(sql, Conn)
-                da.Fill(dt)
-            End Using
-            Return dt
+            Return JetTestDb.Query(Conn, sql)
         End Function
 
         Private Function Exec(ByVal sql As String, ParamArray values() As Object) As Integer
@@ -76,13 +72,6 @@ Namespace Tests
             Return Exec("INSERT INTO Procedures (FolderID, Description, DocLink, DocType) VALUES (?, ?, ?, 0)", folder, name, rtf)
         End Function
 
-        Private Shared Function Part(ByVal frm As Form, ByVal name As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(frm)
-            Return frm.GetType().GetField(name, flags).GetValue(frm)
-        End Function
-
         Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
             Dim p As Object = Part(frm, name)
             If TypeOf p Is Button Then DirectCast(p, Button).PerformClick() Else DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
@@ -105,15 +94,6 @@ Namespace Tests
         ''' <summary>The type name of the window InputBox shows under Mono.</summary>
         Private Const InputBox As String = "Form"
 
-        Private Shared Sub Answer(ByVal f As Form, ByVal text As String)
-            AllControls(f).OfType(Of TextBox)().First().Text = text
-            f.DialogResult = DialogResult.OK
-        End Sub
-
-        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-        End Function
-
         ''' <summary>What a box says: Mono's message box draws its text, kept in msgbox_text.</summary>
         Private Shared Function Says(ByVal f As Form) As String
             Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -130,7 +110,7 @@ Namespace Tests
         ''' (posted, so a dialog it opens runs its own loop). A modal window no step names is noted
         ''' and closed; after the last step, a failed step or nine seconds, the first window closes.
         ''' </summary>
-        Private Class Driver
+        Friend Class Driver
             Implements IDisposable
             Private WithEvents Tick As New Timer With {.Interval = 150}
             Private ReadOnly Steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
@@ -395,6 +375,22 @@ Namespace Tests
             Click(f, "rbClose")
             Application.DoEvents()
             Assert.IsTrue(f.IsDisposed)
+        End Sub
+
+        <Test>
+        Public Sub ProceduresReadsTheRightsOfTheLaunchingUser()
+            SelveZaTests.NewDataFolder()
+            ' Procedures is module 10: its 20 rights start at character 200; this clerk may view, not edit.
+            Dim levels As String = StrDup(199, "0") & "01100000000000000000"
+            Dim id As Integer = SelveZaTests.AddUser("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Maintenance Coordinator ACC\MCMain.mdb", "CLERK", "X", levels, 2)
+            Try
+                ReadUserRights("05496|" & id)
+                Assert.IsFalse(Rt_Admin)
+                Assert.IsFalse(Rt_Edit)
+            Finally
+                Rt_Admin = True
+                Rt_Edit = True
+            End Try
         End Sub
 
         <Test>

@@ -116,10 +116,6 @@ Namespace Tests
                                             End Sub)
         End Function
 
-        Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control).SelectMany(Function(k) {k}.Concat(AllControls(k)))
-        End Function
-
         Private Shared Function AllText(f As Form) As IEnumerable(Of String)
             Dim texts As New List(Of String) From {f.Text}
             ' Mono's message box draws its message itself and keeps it in a field.

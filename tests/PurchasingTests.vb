@@ -80,13 +80,6 @@ Namespace Tests
             Return Exec(Buy, "INSERT INTO Purchase (PONum, PODate, DocType, Status, Supplier, BlanketCnt) VALUES (?, ?, ?, ?, ?, -1)", PONum, Today, DocType, Status, "Acme")
         End Function
 
-        Private Shared Function Part(ByVal frm As Object, ByVal name As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(frm)
-            Return frm.GetType().GetField(name, flags).GetValue(frm)
-        End Function
-
         Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
             Dim p As Object = Part(frm, name)
             If TypeOf p Is Button Then
@@ -95,14 +88,6 @@ Namespace Tests
                 DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
             End If
         End Sub
-
-        Private Shared Function Source(ByVal frm As Form, ByVal name As String) As BindingSource
-            Return DirectCast(Part(frm, name), BindingSource)
-        End Function
-
-        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-        End Function
 
         Private Shared Function OpenMain() As ElleRia.frmMainPurchase
             Dim frm As New ElleRia.frmMainPurchase()
@@ -256,12 +241,6 @@ Namespace Tests
             End Using
         End Sub
 
-
-        ''' <summary>Closes the InputBox window (a Form under Mono) with the text typed into it.</summary>
-        Private Shared Sub Answer(ByVal f As Form, ByVal text As String)
-            AllControls(f).OfType(Of TextBox)().First().Text = text
-            f.DialogResult = DialogResult.OK
-        End Sub
 
         <Test>
         Public Sub PurchasingAddsANonStockLineAndTotalsTheDocument()

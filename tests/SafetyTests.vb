@@ -47,28 +47,11 @@ Namespace Tests
         End Sub
 
         Private Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-            Using cn As New OleDbConnection(Conn), cm As New OleDbCommand(sql, cn)
-                For Each v As Object In values
-                    cm.Parameters.AddWithValue("p", v)
-                Next
-                cn.Open()
-                cm.ExecuteNonQuery()
-            End Using
+            JetTestDb.Exec(Conn, sql, values)
         End Sub
 
         Private Function Query(ByVal sql As String) As DataTable
-            Dim dt As New DataTable
-            Using da As New OleDbDataAdapter(sql, Conn)
-                da.Fill(dt)
-            End Using
-            Return dt
-        End Function
-
-        Private Shared Function Part(ByVal frm As Object, ByVal name As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(frm)
-            Return frm.GetType().GetField(name, flags).GetValue(frm)
+            Return JetTestDb.Query(Conn, sql)
         End Function
 
         Private Shared Sub Click(ByVal frm As Object, ByVal name As String)
@@ -82,10 +65,6 @@ Namespace Tests
 
         Private Shared Function Source(ByVal frm As Object, ByVal name As String) As BindingSource
             Return DirectCast(Part(frm, name), BindingSource)
-        End Function
-
-        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
         End Function
 
         ''' <summary>Brings the tab page that holds a field to the front, as a user does before typing.</summary>
@@ -197,11 +176,6 @@ Namespace Tests
 
         ''' <summary>The type name of the window InputBox shows under Mono.</summary>
         Private Const InputBox As String = "Form"
-
-        Private Shared Sub Answer(ByVal f As Form, ByVal text As String)
-            AllControls(f).OfType(Of TextBox)().First().Text = text
-            f.DialogResult = DialogResult.OK
-        End Sub
 
         ''' <summary>Clicks a button later, so that a window it opens can be answered by the next step.</summary>
         Private Shared Sub ClickLater(ByVal f As Form, ByVal name As String)

@@ -50,11 +50,7 @@ Namespace Tests
         End Sub
 
         Private Function Query(ByVal sql As String) As DataTable
-            Dim dt As New DataTable
-            Using da As New OleDbDataAdapter(sql, Conn)
-                da.Fill(dt)
-            End Using
-            Return dt
+            Return JetTestDb.Query(Conn, sql)
         End Function
 
         Private Function Exec(ByVal sql As String, ParamArray values() As Object) As Integer
@@ -71,13 +67,6 @@ Namespace Tests
 
         Private Function AddTool(ByVal description As String, Optional ByVal reference As String = "") As Integer
             Return Exec("INSERT INTO Tools (Description, Reference, IsAvailable, Cost) VALUES (?, ?, True, 12.5)", description, reference)
-        End Function
-
-        Private Shared Function Part(ByVal frm As Form, ByVal name As String) As Object
-            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
-            If p IsNot Nothing Then Return p.GetValue(frm)
-            Return frm.GetType().GetField(name, flags).GetValue(frm)
         End Function
 
         Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
@@ -101,10 +90,6 @@ Namespace Tests
             Return DirectCast(DirectCast(Part(frm, bs), BindingSource).Current, DataRowView)
         End Function
 
-        Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-        End Function
-
         ''' <summary>What a box says: Mono's message box draws its text, kept in msgbox_text.</summary>
         Private Shared Function Says(ByVal f As Form) As String
             Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -116,72 +101,10 @@ Namespace Tests
             Return Sub(f) f.DialogResult = DialogResult.Yes
         End Function
 
-        ''' <summary>
-        ''' Runs the steps in turn: each waits for a visible window of its type name and acts on it
-        ''' (posted, so a dialog it opens runs its own loop). A modal window no step names is noted
-        ''' and closed; after the last step, a failed step or nine seconds, the first window closes.
-        ''' </summary>
-        Private Class Driver
-            Implements IDisposable
-            Private WithEvents Tick As New Timer With {.Interval = 150}
-            Private ReadOnly Steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
-            Private NextStep As Integer
-            Private Busy As Boolean
-            Private First As Form
-            Private Waited As Integer
-            Public ReadOnly Troubles As New List(Of String)
-
-            Public Sub [On](ByVal key As String, ByVal act As Action(Of Form))
-                Steps.Add(New KeyValuePair(Of String, Action(Of Form))(key, act))
-                Tick.Start()
-            End Sub
-
-            Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
-                If Busy Then Return
-                Waited += 1
-                If NextStep < Steps.Count AndAlso Waited > 60 Then
-                    Troubles.Add("never showed: " & Steps(NextStep).Key)
-                    NextStep = Steps.Count
-                End If
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not f.Visible Then Continue For
-                    Dim name As String = f.GetType().Name
-                    If NextStep < Steps.Count AndAlso name = Steps(NextStep).Key Then
-                        If First Is Nothing Then First = f
-                        Dim act As Action(Of Form) = Steps(NextStep).Value
-                        NextStep += 1
-                        Waited = 0
-                        Busy = True
-                        f.BeginInvoke(New MethodInvoker(Sub()
-                                                            Busy = False
-                                                            Try
-                                                                act(f)
-                                                            Catch ex As Exception
-                                                                Troubles.Add(ex.ToString())
-                                                                NextStep = Steps.Count
-                                                            End Try
-                                                        End Sub))
-                        Return
-                    ElseIf f.Modal AndAlso f IsNot First AndAlso Not Steps.Any(Function(s) name = s.Key) Then
-                        Troubles.Add(name & ": " & Says(f))
-                        f.DialogResult = DialogResult.Cancel
-                    End If
-                Next
-                If NextStep >= Steps.Count AndAlso First IsNot Nothing AndAlso First.Visible Then First.DialogResult = DialogResult.Cancel
-            End Sub
-
-            Public Overrides Function ToString() As String
-                Return String.Join(vbLf, Troubles)
-            End Function
-
-            Public Sub Dispose() Implements IDisposable.Dispose
-                Tick.Stop()
-                Tick.Dispose()
-            End Sub
-        End Class
+        ' The steps are run by the Procedures tests' driver (the same one).
 
         ''' <summary>Opens the main screen modally while the driver works it.</summary>
-        Private Shared Sub Run(ByVal drv As Driver)
+        Private Shared Sub Run(ByVal drv As ProceduresScreen.Driver)
             Using f As New frmMainTools
                 f.ShowDialog()
             End Using
@@ -195,7 +118,7 @@ Namespace Tests
         Public Sub ToolsLoadAddEditAndSave()
             AddTool("Pipe wrench")
             Dim loaded As Integer = -1
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 loaded = DirectCast(Part(f, "bsTools"), BindingSource).Count
                 Click(f, "rbDBAddNew")
@@ -222,7 +145,7 @@ Namespace Tests
             AddTool("Pipe wrench")
             Exec("INSERT INTO Checkout (ToolID, EmployName) VALUES (?, ?)", saw, "Ann Lee")
             Exec("INSERT INTO ToolInspect (ToolID, Inspector) VALUES (?, ?)", saw, "Bob")
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 GoTo_(f, "bsTools", "Description", "Saw")
                 Click(f, "rbDBDelete")
@@ -240,7 +163,7 @@ Namespace Tests
             AddTool("Torque wrench", "TORQ00001")
             AddTool("Torque set")
             Dim made As String = ""
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 GoTo_(f, "bsTools", "Description", "Torque set")
                 Details(f)
@@ -258,7 +181,7 @@ Namespace Tests
             Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Model X", 9012)
             Dim listed As String = ""
             Dim picked As String = ""
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 listed = String.Join("|", DirectCast(Part(f, "cboLocation"), DevExpress.XtraEditors.ComboBoxEdit).Properties.Items.Cast(Of Object))
                 Details(f)
@@ -280,7 +203,7 @@ Namespace Tests
             Exec("INSERT INTO Employees (Name, Reference) VALUES (?, ?)", "Ann Lee", "E-7")
             Dim outState As String = ""
             Dim history As Integer = -1
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 Details(f)
                 Click(f, "btnCheckout")
@@ -325,7 +248,7 @@ Namespace Tests
             Dim saw As Integer = AddTool("Saw")
             Exec("INSERT INTO Checkout (ToolID, EmployName, DateOut, DateIn) VALUES (?, ?, ?, ?)", saw, "Ann Lee", Today.AddDays(-3), Today.AddDays(-2))
             Exec("INSERT INTO Checkout (ToolID, EmployName, DateOut, DateIn) VALUES (?, ?, ?, ?)", saw, "Bob Ray", Today.AddDays(-40), Today.AddDays(-30))
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 GoTo_(f, "bsCheckout", "EmployName", "Ann Lee")
                 Click(f, "rbHistoryEdit")
@@ -355,7 +278,7 @@ Namespace Tests
             AddTool("Saw")
             Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Sharpened", 9940)
             Dim log As String = ""
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f) Click(f, "rbInspectAdd"))
             drv.On("frmInspectEdit", Sub(f)
                 DirectCast(Part(f, "txtInspectedBy"), Control).Text = "Bob Ray"
@@ -382,7 +305,7 @@ Namespace Tests
         Public Sub ToolsMassInspectionOfSelectedTools()
             AddTool("Saw")
             AddTool("Drill")
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f) Click(f, "rbMassInspect"))
             drv.On("frmMassInspections", Sub(f)
                 Click(f, "rbSelectAll")
@@ -400,7 +323,7 @@ Namespace Tests
         <Test>
         Public Sub ToolsNotesSavedWithTool()
             AddTool("Saw")
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f) Click(f, "rbToolNotes"))
             drv.On("frmRichEditor", Sub(f)
                 DirectCast(Part(f, "RichEdit"), Control).Text = "Keep oiled"
@@ -417,7 +340,7 @@ Namespace Tests
             AddTool("Saw", "SAW00001")
             Exec("UPDATE Tools SET IsAvailable = False WHERE ToolID = ?", pipe)
             Dim counts As New List(Of Integer)
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 Dim bs As BindingSource = Part(f, "bsTools")
                 Click(f, "rbFilterCheckedOut")
@@ -436,7 +359,7 @@ Namespace Tests
             AddTool("Saw", "SAW00001")
             Dim text As String = ""
             Dim img As Image = Nothing
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 Details(f, "LayoutControlGroup3")
                 Click(f, "btnInsertReference")
@@ -460,7 +383,7 @@ Namespace Tests
             Exec("UPDATE Tools SET IsAvailable = False, Building = ? WHERE ToolID = ?", "North", pipe)
             Dim listed As String = ""
             Dim sheet As String = ""
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f) Click(f, "rbRptCheckedOut"))
             drv.On("frmPrintPreview", Sub(f)
                 listed = f.Controls(0).Text
@@ -485,7 +408,7 @@ Namespace Tests
         Public Sub ToolsGridLayoutResetAndHelp()
             AddTool("Saw")
             Dim help As String = ""
-            Dim drv As New Driver()
+            Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f) Click(f, "rbGridReset"))
             drv.On("MessageBoxForm", Yes())
             drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)

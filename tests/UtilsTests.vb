@@ -72,6 +72,39 @@ Namespace Tests
         End Function
     End Class
 
+    ''' <summary>Helpers the fixtures share to reach and work a program's forms (one copy for all).</summary>
+    Friend Module FormParts
+        ''' <summary>A control, component or field of a program's form or control (they are Friend to the program).</summary>
+        Public Function Part(ByVal frm As Object, ByVal name As String) As Object
+            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+            Dim p As PropertyInfo = frm.GetType().GetProperty(name, flags)
+            If p IsNot Nothing Then Return p.GetValue(frm)
+            Return frm.GetType().GetField(name, flags).GetValue(frm)
+        End Function
+
+        Public Function Source(ByVal frm As Form, ByVal name As String) As BindingSource
+            Return DirectCast(Part(frm, name), BindingSource)
+        End Function
+
+        Public Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+        End Function
+
+        ''' <summary>Types into a bound box as a user would: the value reaches the data source.</summary>
+        Public Sub TypeInto(ByVal box As Control, ByVal text As String)
+            box.Text = text
+            For Each b As Binding In box.DataBindings
+                b.WriteValue()
+            Next
+        End Sub
+
+        ''' <summary>Answers an InputBox with the text.</summary>
+        Public Sub Answer(ByVal f As Form, ByVal text As String)
+            AllControls(f).OfType(Of TextBox)().First().Text = text
+            f.DialogResult = DialogResult.OK
+        End Sub
+    End Module
+
     <TestFixture, Apartment(ApartmentState.STA)>
     Public Class PatchCheckerTests
         Private Const App As String = "Maintenance Coordinator ACC"

@@ -152,10 +152,11 @@ Partial Public Class frmMainContacts
 #Region "Lookup List"
 
   Private Sub rbContactLookup_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbContactLookup.ItemClick
-    If frmContactsLook.ShowDialog = Windows.Forms.DialogResult.OK Then
-      ' The lookup form returns the chosen contact's ContactCnt in its Tag. That value is used to
-      ' move to the matching row.
-      bsContacts.Position = bsContacts.Find("ContactCnt", frmContactsLook.Tag)
+    Dim look As New clsLookups
+    If look.ShowVendors(MainConnect, False, False) = 1 Then
+      ' The lookup returns the chosen contact's ContactCnt. That value is used to move to the
+      ' matching row.
+      bsContacts.Position = bsContacts.Find("ContactCnt", look.recUID)
     End If
   End Sub
 

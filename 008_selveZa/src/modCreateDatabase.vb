@@ -22,7 +22,7 @@ Public Module modCreateDatabase
             Exit Function
         End Try
 
-        Dim cnNew As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dbPath)
+        Dim cnNew As New OleDbConnection(CreateConnection(dbPath))
         Try
             IO.File.Create(dbPath).Dispose()
             cnNew.Open()

@@ -4,16 +4,9 @@ Public Class frmImportAccess
     Private strConn As String = ""
 
     Private Sub btnSource_Click(sender As Object, e As EventArgs) Handles btnSource.Click
-        OpenDialog.FileName = ""
-        If OpenDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Try
-            GetTables(AccessConnection(OpenDialog.FileName), cboSourceTables)
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Import Access", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End Try
-        strSourceConn = AccessConnection(OpenDialog.FileName)
-        txtSource.Text = OpenDialog.FileName
+        Dim strNew As String = PickDatabase(OpenDialog, cboSourceTables, txtSource, "Import Access")
+        If strNew = "" Then Exit Sub
+        strSourceConn = strNew
     End Sub
 
     Private Sub cboSourceTables_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboSourceTables.SelectedIndexChanged
@@ -28,16 +21,9 @@ Public Class frmImportAccess
     End Sub
 
     Private Sub btnDatabase_Click(sender As Object, e As EventArgs) Handles btnDatabase.Click
-        OpenDialog.FileName = ""
-        If OpenDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Try
-            GetTables(AccessConnection(OpenDialog.FileName), cboTables)
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Import Access", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End Try
-        strConn = AccessConnection(OpenDialog.FileName)
-        txtDatabase.Text = OpenDialog.FileName
+        Dim strNew As String = PickDatabase(OpenDialog, cboTables, txtDatabase, "Import Access")
+        If strNew = "" Then Exit Sub
+        strConn = strNew
     End Sub
 
     Private Sub btnImport_Click(sender As Object, e As EventArgs) Handles btnImport.Click

@@ -17,17 +17,10 @@ Public Class frmImportExcel
     End Sub
 
     Private Sub btnDatabase_Click(sender As Object, e As EventArgs) Handles btnDatabase.Click
-        OpenDialog.FileName = ""
         OpenDialog.Filter = "Access Database (*.mdb;*.accdb)|*.mdb;*.accdb|All Files|*.*"
-        If OpenDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Try
-            GetTables(AccessConnection(OpenDialog.FileName), cboTables)
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Import Excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End Try
-        strConn = AccessConnection(OpenDialog.FileName)
-        txtDatabase.Text = OpenDialog.FileName
+        Dim strNew As String = PickDatabase(OpenDialog, cboTables, txtDatabase, "Import Excel")
+        If strNew = "" Then Exit Sub
+        strConn = strNew
     End Sub
 
     Private Sub btnImport_Click(sender As Object, e As EventArgs) Handles btnImport.Click

@@ -2,16 +2,9 @@ Public Class frmOpenDatabase
     Private strConn As String = ""
 
     Private Sub btnOpen_Click(sender As Object, e As EventArgs) Handles btnOpen.Click
-        OpenDialog.FileName = ""
-        If OpenDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
-        Try
-            GetTables(AccessConnection(OpenDialog.FileName), cboTables)
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Open Database", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End Try
-        strConn = AccessConnection(OpenDialog.FileName)
-        txtDatabase.Text = OpenDialog.FileName
+        Dim strNew As String = PickDatabase(OpenDialog, cboTables, txtDatabase, "Open Database")
+        If strNew = "" Then Exit Sub
+        strConn = strNew
         grdData.DataSource = Nothing
     End Sub
 

@@ -46,6 +46,23 @@ Module modImports
         Next
     End Sub
 
+    ''' <summary>
+    ''' Asks for an Access database, lists its tables in cbo and puts its file name in box. Returns
+    ''' its connection, or "" when none was chosen or it can't be read (the error is shown).
+    ''' </summary>
+    Public Function PickDatabase(ByVal dlg As OpenFileDialog, ByVal cbo As DevExpress.XtraEditors.ComboBoxEdit, ByVal box As Control, ByVal strTitle As String) As String
+        dlg.FileName = ""
+        If dlg.ShowDialog() <> DialogResult.OK Then Return ""
+        Try
+            GetTables(AccessConnection(dlg.FileName), cbo)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, strTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return ""
+        End Try
+        box.Text = dlg.FileName
+        Return AccessConnection(dlg.FileName)
+    End Function
+
     ''' <summary>Fills a combo with the column names of a table.</summary>
     Public Sub GetFields(ByVal strTableName As String, ByVal strConnection As String, ByVal cbo As DevExpress.XtraEditors.ComboBoxEdit, ByVal ClearItems As Boolean)
         If ClearItems Then cbo.Properties.Items.Clear()

@@ -60,24 +60,11 @@ Module IssuesData
     End Sub
 
     ''' <summary>
-    ''' Restarts the AutoNumber of tblName.fldName one after its highest value.
+    ''' Restarts the AutoNumber of tblName.fldName one after its highest value, through drabeRex's
+    ''' AutoNoReset.
     ''' </summary>
     Public Sub AutoNoReset(ByVal strConn As String, ByVal tblName As String, ByVal fldName As String)
-        Dim maxFld As Integer = 1
-        Using connection As New OleDb.OleDbConnection(strConn)
-            connection.Open()
-            Using dbComm As New OleDb.OleDbCommand("SELECT " & fldName & " FROM " & tblName & " ORDER BY " & fldName & " DESC", connection)
-                Using dbRdr As OleDb.OleDbDataReader = dbComm.ExecuteReader
-                    If dbRdr.Read() Then maxFld = dbRdr(fldName)
-                End Using
-            End Using
-            Using com As New OleDb.OleDbCommand("ALTER TABLE " & tblName & " ALTER COLUMN " & fldName & " COUNTER(" & (maxFld + 1) & ");", connection)
-                Try
-                    com.ExecuteNonQuery()
-                Catch ex As Exception
-                End Try
-            End Using
-        End Using
+        drabeRex.modTreeView.AutoNoReset(strConn, tblName, fldName)
     End Sub
 
     ''' <summary>

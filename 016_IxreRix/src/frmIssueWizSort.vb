@@ -61,13 +61,13 @@ Public Class frmIssueWizSort
     End Sub
 
     Private Sub btnGetAsset_Click(sender As Object, e As EventArgs) Handles btnGetAsset.Click
-        ' The lookup's Tag holds the asset ID used in the query. Its accept button's Tag holds the
-        ' text shown in the box.
-        If frmAssetsLookup.ShowDialog = Windows.Forms.DialogResult.OK Then
-            txtAsset.Tag = frmAssetsLookup.Tag
-            txtAsset.Text = frmAssetsLookup.btnAccept.Tag
+        ' The asset lookup of zalsaRex gives the asset ID used in the query and the text shown in
+        ' the box.
+        Dim look As New zalsaRex.clsLookups
+        If look.ShowAssets(MainConnect(), True, False, "") = 1 Then
+            txtAsset.Tag = look.recUID
+            txtAsset.Text = look.recDescription
         End If
-        frmAssetsLookup.Dispose()
     End Sub
 
     Private Sub btnAllAssets_Click(sender As Object, e As EventArgs) Handles btnAllAssets.Click

@@ -135,9 +135,7 @@ Public Class frmInspectItems
                 groupIDs.Add(CInt(g("GroupID")))
             Next
             For Each id As Integer In groupIDs
-                Dim del As New OleDbCommand("DELETE FROM InspectItems WHERE GroupID = ?", conn)
-                del.Parameters.AddWithValue("@GroupID", id)
-                del.ExecuteNonQuery()
+                SafeData.DelALL_InspectItems(id)
             Next
             For Each item As DataRow In tblItems.Rows
                 If item.RowState = DataRowState.Deleted OrElse IsDBNull(item("GroupID")) OrElse deleted.Contains(CInt(item("GroupID"))) Then Continue For

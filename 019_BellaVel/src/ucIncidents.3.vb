@@ -122,9 +122,7 @@ Partial Public Class ucIncidents
                            MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
         Try
             Dim uid As Integer = CInt(drv("IncidentID"))
-            SafeData.oleDeleteRecs(SafeConnect, "Associate", "IncidentID", uid)
-            SafeData.oleDeleteRecs(SafeConnect, "Witness", "IncidentID", uid)
-            SafeData.DelALL_Attachments(uid)
+            SafeData.DeleteIncidentRecord(uid)
             bsIncidents.RemoveCurrent()
             taIncidents.Update(ObmeRelDataSet.Incidents)
             RefreshData()

@@ -53,6 +53,7 @@ Public Class frmMainProcedures
     End Sub
     Private Sub frmDocuments_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         GetMCSet()
+        ReadUserRights(Command())
 
         'Initialize theme engine and apply the saved skin
         Dim ul As DevExpress.LookAndFeel.UserLookAndFeel

@@ -23,13 +23,6 @@ Namespace ADODB
             _conn = Nothing
         End Sub
 
-        ''' <summary>The open connection the ADOX catalogue works through.</summary>
-        Public ReadOnly Property OleDbConnection As OleDbConnection
-            Get
-                Return _conn
-            End Get
-        End Property
-
         ''' <summary>adSchemaProviderSpecific with the Jet user-roster id gives one row per connected
         ''' computer: COMPUTER_NAME, LOGIN_NAME, CONNECTED, SUSPECTED_STATE. A SQLite file keeps no
         ''' roster, so the row is this computer.</summary>

@@ -1,5 +1,4 @@
-' Stand-in for ADOX.Catalog: the tables of a Jet database (a SQLite file of the Jet stand-in);
-' Create makes a new, empty database file.
+' Stand-in for ADOX.Catalog: the tables of a Jet database (a SQLite file of the Jet stand-in).
 Imports System.Data.OleDb
 
 Namespace ADOX
@@ -28,22 +27,6 @@ Namespace ADOX
                 Return New Tables(_connectionString)
             End Get
         End Property
-
-        Public Function Create(ConnectString As String) As Object
-            Dim file As String = OleDbConnectionStringValue(ConnectString, "Data Source")
-            If IO.File.Exists(file) Then Throw New InvalidOperationException("Database already exists.")
-            IO.File.WriteAllBytes(file, New Byte() {})
-            _connectionString = ConnectString
-            Return Nothing
-        End Function
-
-        Friend Shared Function OleDbConnectionStringValue(connectionString As String, key As String) As String
-            For Each part In If(connectionString, "").Split(";"c)
-                Dim eq As Integer = part.IndexOf("="c)
-                If eq > 0 AndAlso String.Equals(part.Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase) Then Return part.Substring(eq + 1).Trim().Trim(""""c)
-            Next
-            Return ""
-        End Function
 
         ''' <summary>Runs one Jet statement on the catalogue's database.</summary>
         Friend Shared Sub Execute(connectionString As String, sql As String)

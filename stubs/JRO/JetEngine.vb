@@ -9,8 +9,8 @@ Namespace JRO
     Public Class JetEngine
 
         Public Sub CompactDatabase(SourceConnection As String, Destconnection As String)
-            Dim src As String = DataSource(SourceConnection)
-            Dim dest As String = DataSource(Destconnection)
+            Dim src As String = New System.Data.OleDb.OleDbConnection(SourceConnection).DataSource
+            Dim dest As String = New System.Data.OleDb.OleDbConnection(Destconnection).DataSource
             If Not IO.File.Exists(src) Then Throw New IO.FileNotFoundException("Could not find file '" & src & "'.")
             If IO.File.Exists(dest) Then Throw New InvalidOperationException("Database already exists.")
             Using conn As New SqliteConnection("Data Source=" & src & ";Version=3;Pooling=False")
@@ -20,14 +20,6 @@ Namespace JRO
                 End Using
             End Using
         End Sub
-
-        Private Shared Function DataSource(connectionString As String) As String
-            For Each part In If(connectionString, "").Split(";"c)
-                Dim eq As Integer = part.IndexOf("="c)
-                If eq > 0 AndAlso String.Equals(part.Substring(0, eq).Trim(), "Data Source", StringComparison.OrdinalIgnoreCase) Then Return part.Substring(eq + 1).Trim().Trim(""""c)
-            Next
-            Return connectionString
-        End Function
 
     End Class
 

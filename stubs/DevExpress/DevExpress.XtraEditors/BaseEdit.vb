@@ -69,17 +69,15 @@ Namespace DevExpress.XtraEditors
             Finally
                 _fromUser = False
             End Try
-            ' Mono's EndCurrentEdit does not read bound controls back: a user's edit goes to the data source at once.
-            For Each b As Binding In DataBindings
-                Try
-                    b.WriteValue()
-                Catch ex As Exception
-                End Try
-            Next
+            WriteToDataSource()
         End Sub
         ''' <summary>Sets EditValue from a pick in the drop-down: shown in the inner control and, as a user's edit, written to the data source.</summary>
         Protected Sub SetEditValueFromPick(value As Object)
             EditValue = value
+            WriteToDataSource()
+        End Sub
+        ' Mono's EndCurrentEdit does not read bound controls back: a user's edit goes to the data source at once.
+        Private Sub WriteToDataSource()
             For Each b As Binding In DataBindings
                 Try
                     b.WriteValue()

@@ -105,9 +105,6 @@ Namespace DevExpress.XtraEditors
             MyBase.OnGotFocus(e)
             If Box IsNot Nothing AndAlso Box.CanFocus Then Box.Focus()
         End Sub
-        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
-            MyBase.OnEnabledChanged(e)
-        End Sub
         Public Sub SelectAll()
             Box.SelectAll()
         End Sub
