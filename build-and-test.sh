@@ -4,8 +4,9 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build MaintenanceCoordinator.sln -nologo -v:q -clp:ErrorsOnly
 RUNNER="$HOME/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe"
-rm -rf bin/testwork && mkdir -p bin/testwork/home/Desktop
-cd bin/testwork
+BIN="bin${MCAGENT:+-$MCAGENT}"   # MCAGENT: a side-by-side build's own bin-<name>/ (Directory.Build.props)
+rm -rf "$BIN/testwork" && mkdir -p "$BIN/testwork/home/Desktop"
+cd "$BIN/testwork"
 set +e
 # a fresh HOME: Mono's registry and its file dialogs' remembered folders start empty
 HOME="$PWD/home" xvfb-run -a mono "$RUNNER" ../Tests.dll --inprocess --noheader --result=TestResult.xml "$@"

@@ -26,16 +26,9 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "assets-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Dim c As New Dictionary(Of String, String)
-            For Each name As String In {"MCMain", "MCWork", "ZalroZa", "IxreRix"}
-                Dim db As String = Path.Combine(WorkDir, name & ".mdb")
-                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
-                c(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
-            Next
+            Dim c As Dictionary(Of String, String) = JetTestDb.ProgramDbs(WorkDir)
             Conn = c("MCMain")
             WorkConn = c("MCWork")
-            Dim u As New evlaTia.clsUpdate
-            u.ApplyUpdate(Conn, c("MCWork"), c("ZalroZa"), False, c("IxreRix"))
             ' As JaltaVan.exe after GetMCSet: the connections its settings take over at load.
             zalsaRex.modLookups.connMain = Conn
             zalsaRex.modLookups.connWork = c("MCWork")
@@ -208,6 +201,30 @@ Namespace Tests
             StringAssert.Contains("NOT unique", said)
         End Sub
         <Test>
+        Public Sub AssetsNewDescriptionTypedInTheSortedListStaysWithTheNewAsset()
+            Exec("INSERT INTO Equipment (Description, Reference) VALUES (?, ?)", "Boiler", "BLR-1")
+            Exec("INSERT INTO Equipment (Description) VALUES (?)", "Pump")
+            Dim said As String = ""
+            Run(Sub(f)
+                    Press(f, "rbAddRecord")
+                    Dim box As DevExpress.XtraEditors.TextEdit = Part(f, "txtDescription")
+                    For i As Integer = 1 To "Air Dryer".Length
+                        box.MaskBox.Text = "Air Dryer".Substring(0, i)
+                    Next
+                    DirectCast(Part(f, "txtReference"), Control).Text = "BLR-1"
+                    Handle(f, "btnCheckReference_Click")
+                    Press(f, "rbSaveChanges")
+                End Sub, Answer("MessageBoxForm", DialogResult.Yes), Reply("MessageBoxForm", Sub(b)
+                                                                                               said = Says(b)
+                                                                                               b.DialogResult = DialogResult.OK
+                                                                                           End Sub))
+            Assert.AreEqual("", String.Join(vbLf, Troubles))
+            StringAssert.Contains("NOT unique", said)
+            Dim rows As DataTable = Query("SELECT Description, Reference FROM Equipment ORDER BY EquipID")
+            Assert.AreEqual({"Boiler", "Pump", "Air Dryer"}, rows.Rows.Cast(Of DataRow).Select(Function(r) r("Description")).ToArray())
+            Assert.AreEqual("BLR-1", rows.Rows(2)("Reference"))
+        End Sub
+        <Test>
         Public Sub AssetsFilterSelected()
             Exec("INSERT INTO Equipment (Description, Selected, Reference) VALUES (?, True, 'BLR-1')", "Boiler")
             Exec("INSERT INTO Equipment (Description, Selected, Reference) VALUES (?, False, 'CHL-1')", "Chiller")
@@ -253,18 +270,24 @@ Namespace Tests
         Public Sub AssetsCopyAndPaste()
             Exec("INSERT INTO Equipment (Description, Manufacturer, Location) VALUES (?, ?, ?)", "Lathe", "Acme", "Shop")
             Exec("INSERT INTO Equipment (Description) VALUES (?)", "Mill")
-            Dim pasted As DataRowView = Nothing
+            Exec("INSERT INTO Equipment (Description) VALUES (?)", "Saw")
+            Dim pasted As DataRowView = Nothing, mill As DataRowView = Nothing
             Run(Sub(f)
+                    Show(f, "tabDetails")
                     Dim bs As BindingSource = Part(f, "bsAssets")
                     bs.Position = bs.Find("Description", "Lathe")
                     Press(f, "rbCopyAsset")
-                    bs.Position = bs.Find("Description", "Mill")
+                    mill = DirectCast(bs(bs.Find("Description", "Mill")), DataRowView)
+                    ' The pasted description sorts the Saw before the Mill.
+                    bs.Position = bs.Find("Description", "Saw")
                     pasted = DirectCast(bs.Current, DataRowView)
                     Press(f, "rbPasteAsset")
                 End Sub, Answer("MessageBoxForm", DialogResult.Yes))
             Assert.AreEqual("", String.Join(vbLf, Troubles))
             Assert.AreEqual("Acme", pasted("Manufacturer"))
             Assert.AreEqual("Shop", pasted("Location"))
+            Assert.AreEqual("Mill", mill("Description"))
+            Assert.IsTrue(IsDBNull(mill("Manufacturer")))
         End Sub
         <Test>
         Public Sub AssetsMeterCollectionReport()
@@ -349,10 +372,7 @@ Namespace Tests
                     Press(f, "rbSaveChanges")
                     Press(f, "rbPrintProperty")
                 End Sub, Pick("frmQuickLook", "bsQuickAssign", "QItem", "Acme"), Pick("frmVendors", "bsContacts", "Company", "Parts Co"),
-                Pick("frmEmployLook", "bsEmployees", "Name", "Ann Lee"), Reply("frmInsLookup", Sub(i)
-                                                                                            DirectCast(Part(i, "bsInstructions"), BindingSource).Position = 0
-                                                                                            Handle(i, "btnSelect_Click")
-                                                                                        End Sub),
+                Pick("frmEmployLook", "bsEmployees", "Name", "Ann Lee"), Reply("frmInsLookup", Sub(i) Handle(i, "btnSelect_Click")),
                 Pick("frmVendors", "bsContacts", "Company", "Buy Co"), Pick("frmProperties", "bsProperties", "Description", "North Plant"), Preview(shown))
             Dim r As DataRow = Query("SELECT * FROM Equipment").Rows(0)
             Assert.AreEqual("Acme", r("Manufacturer"))
@@ -367,6 +387,42 @@ Namespace Tests
                 Assert.AreEqual(ins.Rows(0)(0), r("SafetyInsID"))
             End Using
             StringAssert.Contains("North Plant", shown.Single())
+            Assert.AreEqual("", String.Join(vbLf, Troubles))
+        End Sub
+
+        <Test>
+        Public Sub AssetsQuickListAddsFromTheManageButton()
+            Exec("INSERT INTO Equipment (Description) VALUES (?)", "Compressor")
+            Run(Sub(f)
+                    Show(f, "tabDetails")
+                    Handle(f, "btnManufacturer_Click")
+                    Press(f, "rbSaveChanges")
+                End Sub, Reply("frmQuickLook", Sub(q)
+                                                   DirectCast(Part(q, "txtNewItem"), Control).Text = "Sullair"
+                                                   DirectCast(Part(q, "btnAdd"), Button).PerformClick()
+                                                   DirectCast(Part(q, "btnAccept"), Button).PerformClick()
+                                                   If q.Visible Then q.Close()
+                                               End Sub))
+            Assert.AreEqual(1, Query("SELECT * FROM QuickAssign WHERE QItem = 'Sullair' AND ItemType = 6602").Rows.Count)
+            Assert.AreEqual("Sullair", Query("SELECT Manufacturer FROM Equipment").Rows(0)(0))
+            Assert.AreEqual("", String.Join(vbLf, Troubles))
+        End Sub
+
+        <Test>
+        Public Sub AssetsPropertiesListShowsTheStoredProperties()
+            Exec("INSERT INTO Equipment (Description) VALUES (?)", "Lathe")
+            Exec("INSERT INTO Properties (Description) VALUES (?)", "North Plant")
+            Exec("INSERT INTO Properties (Description) VALUES (?)", "South Yard")
+            Dim shown As New List(Of String)
+            Dim look As Action(Of Form) = Sub(p)
+                                              shown.Add(DirectCast(Part(p, "lblCurrentRecord"), Control).Text & " " & DirectCast(Part(p, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).RowCount)
+                                              p.Close()
+                                          End Sub
+            Run(Sub(f)
+                    Press(f, "rbOpenProperties")
+                    Press(f, "rbPropertyAssignment")
+                End Sub, Reply("frmProperties", look), Reply("frmProperties", look))
+            Assert.AreEqual({"North Plant 2", "North Plant 2"}, shown.ToArray())
             Assert.AreEqual("", String.Join(vbLf, Troubles))
         End Sub
 
@@ -471,7 +527,9 @@ Namespace Tests
         <Test>
         Public Sub AssetsBillOfMaterials()
             Exec("INSERT INTO Equipment (Description) VALUES (?)", "Conveyor")
-            Exec("INSERT INTO Inventory (Description, PartNo) VALUES (?, ?)", "V-Belt", "VB-42")
+            For Each part As String In {"V-Belt", "Filter", "Bearing"}
+                Exec("INSERT INTO Inventory (Description, PartNo) VALUES (?, ?)", part, part.ToUpper())
+            Next
             Dim shown As New List(Of String), title As String = "", listed As Integer = -1
             Run(Sub(f)
                     Press(f, "rbBillofMaterials")
@@ -479,19 +537,22 @@ Namespace Tests
                     Press(f, "rbMaterials_SubAssemblies")
                 End Sub, Reply("frmAssetParts", Sub(p)
                                                     Nav(p, "DataNavigator1", "Append")
+                                                    Nav(p, "DataNavigator1", "Append")
                                                     p.Close()
                                                 End Sub),
-                Pick("frmPartsLook", "bsInventory", "Description", "V-Belt"), Preview(shown),
+                Pick("frmPartsLook", "bsInventory", "Description", "V-Belt"), Pick("frmPartsLook", "bsInventory", "Description", "Filter"), Preview(shown),
                 Reply("frmAssetParts", Sub(p)
                                            title = DirectCast(Part(p, "lblFormTitle"), Control).Text
+                                           Nav(p, "DataNavigator1", "Append")
                                            listed = DirectCast(Part(p, "bsAssetParts"), BindingSource).Count
                                            Nav(p, "DataNavigator1", "Remove")
                                            p.Close()
-                                       End Sub), Answer("MessageBoxForm", DialogResult.Yes))
+                                       End Sub), Pick("frmPartsLook", "bsInventory", "Description", "Bearing"), Answer("MessageBoxForm", DialogResult.Yes))
             StringAssert.Contains("V-Belt", shown.Single())
+            StringAssert.Contains("Filter", shown.Single())
             StringAssert.Contains("Sub-Assembly Bill of Materials", title)
-            Assert.AreEqual(1, listed)
-            Assert.AreEqual(0, Query("SELECT * FROM Asset_Parts").Rows.Count)
+            Assert.AreEqual(3, listed)
+            Assert.AreEqual(2, Query("SELECT * FROM Asset_Parts").Rows.Count)
             Assert.AreEqual("", String.Join(vbLf, Troubles))
         End Sub
 
@@ -552,6 +613,33 @@ Namespace Tests
             Assert.AreEqual(1, Query("SELECT * FROM FuelUsage INNER JOIN Equipment ON FuelUsage.AssetUID = Equipment.EquipID WHERE Equipment.Description = 'Van'").Rows.Count)
             StringAssert.Contains("Van", shown.Single())
             StringAssert.Contains("40", shown.Single())
+            Assert.AreEqual("", String.Join(vbLf, Troubles))
+        End Sub
+
+        <Test>
+        Public Sub AssetsFuelUsageEditsAndDeletes()
+            Exec("INSERT INTO Equipment (Description, IsVehicle) VALUES (?, True)", "Van")
+            Dim van As Integer = NewId("Equipment", "EquipID", "Description", "Van")
+            Exec("INSERT INTO FuelUsage (AssetUID, Description, UnitsPurchased) VALUES (?, ?, ?)", van, "Diesel", 40)
+            Exec("INSERT INTO FuelUsage (AssetUID, Description, UnitsPurchased) VALUES (?, ?, ?)", van, "Petrol", 10)
+            Run(Sub(f) Press(f, "rbFuelUsage"), Reply("frmFuelUsage", Sub(u)
+                                                                        Dim dt As DataTable = Part(u, "dtFuel")
+                                                                        dt.Select("Description = 'Diesel'")(0)("UnitsPurchased") = 45
+                                                                        dt.Select("Description = 'Petrol'")(0).Delete()
+                                                                        ' A new entry as the user makes it: typed into the grid's last (new) row, then Tab.
+                                                                        Dim grid As DataGridView = Part(u, "gridFuel")
+                                                                        grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells("Description")
+                                                                        grid.BeginEdit(True)
+                                                                        grid.EditingControl.Text = "AdBlue"
+                                                                        grid.NotifyCurrentCellDirty(True)
+                                                                        grid.CurrentCell = grid.CurrentRow.Cells("Meter")
+                                                                        Handle(u, "btnSave_Click")
+                                                                        dt.Select("Description = 'AdBlue'")(0)("UnitsPurchased") = 5
+                                                                        Handle(u, "btnSave_Click")
+                                                                        u.Close()
+                                                                    End Sub))
+            Dim rows As DataTable = Query("SELECT Description, UnitsPurchased FROM FuelUsage ORDER BY Description")
+            Assert.AreEqual({"AdBlue", 5.0, "Diesel", 45.0}, rows.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray).ToArray())
             Assert.AreEqual("", String.Join(vbLf, Troubles))
         End Sub
 

@@ -23,8 +23,7 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "contacts-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCMain.mdb"), "MCMain"))
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCMain.mdb")
+            Conn = JetTestDb.ProgramDbs(WorkDir)("MCMain")
             zalsaRex.modLookups.connMain = Conn
             Exec("INSERT INTO Contacts (Company, City, Zip, ContactType, InActive) VALUES (?, ?, ?, ?, ?)", "Acme Supply", "Leeds", "LS1 4AB", 0, False)
             Exec("INSERT INTO Contacts (Company, City, Zip, ContactType, InActive) VALUES (?, ?, ?, ?, ?)", "Brick Works", "York", "YO1 7HH", 1, False)
@@ -61,15 +60,6 @@ Namespace Tests
             Application.DoEvents()
             Return frm
         End Function
-
-        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
-            Dim p As Object = Part(frm, name)
-            If TypeOf p Is Button Then
-                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
-            Else
-                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
-            End If
-        End Sub
 
         Private Const InputBox As String = "Form"
 
@@ -147,6 +137,7 @@ Namespace Tests
             Click(frm, "rbDBMoveNext")
             Assert.AreEqual("Brick Works", DirectCast(Part(frm, "txtCompany"), Control).Text)
             Assert.AreEqual(0, Source(frm, "bsAltContacts").Count)
+            Assert.AreEqual("", DirectCast(Part(frm, "AltName"), Control).Text, "no alternate contact shows")
         End Sub
 
         <Test>
@@ -183,6 +174,29 @@ Namespace Tests
             Dim row As DataRow = Query("SELECT * FROM Contacts WHERE ContactCnt = 1").Rows(0)
             Assert.AreEqual("Hull", row("City"))
             Assert.AreEqual("sales@acme.test", row("ContactEmail"))
+        End Sub
+
+        <Test>
+        Public Sub ContactsNamesAndMemoUseTheUpdatedColumns()
+            Exec("UPDATE Contacts SET FirstName = ?, LastName = ? WHERE ContactCnt = 1", "Ann", "Archer")
+            Dim frm = OpenMain()
+            Dim view = DirectCast(Part(frm, "GridView3"), DevExpress.XtraGrid.Views.Grid.GridView)
+            Assert.AreEqual("Ann Archer", view.GetRowCellDisplayText(0, DirectCast(Part(frm, "colFirst"), DevExpress.XtraGrid.Columns.GridColumn)) & " " &
+                                          view.GetRowCellDisplayText(0, DirectCast(Part(frm, "colLast"), DevExpress.XtraGrid.Columns.GridColumn)))
+            TypeInto(DirectCast(Part(frm, "txtMemo"), Control), "Call after five")
+            Click(frm, "rvSaveChanges")
+            Assert.AreEqual("Call after five", Query("SELECT recMemo FROM Contacts WHERE ContactCnt = 1").Rows(0)(0))
+            Dim text As String = ""
+            Using drv As New Driver
+                drv.On("frmPrintPreview", Sub(f)
+                                              DirectCast(Part(f, "C1PrintDocument1"), C1.C1Preview.C1PrintDocument).Export("contact.txt")
+                                              text = File.ReadAllText("contact.txt")
+                                              f.Close()
+                                          End Sub)
+                Click(frm, "rbPrintPreview")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            StringAssert.Contains("Call after five", text)
         End Sub
 
         <Test>
@@ -424,6 +438,20 @@ Namespace Tests
             End Using
             Assert.AreEqual("RESET", GetSetting("Maintenance Coordinator", "Contacts", "MainGrid", ""))
             SaveSetting("Maintenance Coordinator", "Contacts", "MainGrid", before)
+        End Sub
+
+        <Test>
+        Public Sub ContactsSavedGridLayoutComesBackOnReopening()
+            Dim frm = OpenMain()
+            DirectCast(Part(frm, "colCompany"), DevExpress.XtraGrid.Columns.GridColumn).Width = 240
+            Using drv As New Driver
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Click(frm, "rbSaveGrid")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            frm.Close()
+            Assert.AreEqual(240, DirectCast(Part(OpenMain(), "colCompany"), DevExpress.XtraGrid.Columns.GridColumn).Width)
+            Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Maintenance Coordinator\Contacts\Layouts")
         End Sub
 
         ''' <summary>No desktop launcher is installed here, so the launcher's error names what it was handed.</summary>

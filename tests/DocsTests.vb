@@ -25,9 +25,7 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "docs-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Dim db As String = Path.Combine(WorkDir, "MCMain.mdb")
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, "MCMain"), "MCMain schema")
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+            Conn = JetTestDb.ProgramDbs(WorkDir)("MCMain")
             ' The module programs read their main database from the settings (GetMCSet).
             OldConn = zalsaRex.modLookups.connMain
             zalsaRex.modLookups.connMain = Conn
@@ -77,8 +75,9 @@ Namespace Tests
         ''' <summary>
         ''' Runs the steps in turn: each waits until a visible window whose type name is its key
         ''' shows, then acts on it (posted, so a dialog the act opens runs its own loop). A modal
-        ''' window that no step names is noted and closed; after the last step, a failed step or nine
-        ''' seconds of waiting, the first window is closed.
+        ''' window that no step names, or a message box that the next step does not name, is noted and
+        ''' closed; after the last step, a failed step or nine seconds of waiting, the first window is
+        ''' closed.
         ''' </summary>
         Private Class Driver
             Implements IDisposable
@@ -123,7 +122,7 @@ Namespace Tests
                                                             End Try
                                                         End Sub))
                         Return
-                    ElseIf f.Modal AndAlso f IsNot First AndAlso Not Steps.Any(Function(s) name = s.Key) Then
+                    ElseIf f.Modal AndAlso f IsNot First AndAlso (name = "MessageBoxForm" OrElse Not Steps.Any(Function(s) name = s.Key)) Then
                         Troubles.Add(name & ": " & f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text)))
                         f.DialogResult = DialogResult.Cancel
                     End If
@@ -179,6 +178,17 @@ Namespace Tests
                 Click(f, "btnMovetoFolder")
             End Sub)
             drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+            ' A second document in the folder that holds the first.
+            drv.On("frmDocuments", Sub(f)
+                DirectCast(Part(f, "TreeView1"), TreeView).SelectedNode = Node(f, "Archive")
+                Click(f, "rbAddNewDocument")
+            End Sub)
+            drv.On("frmNewDoc", Sub(f)
+                DirectCast(Part(f, "txtDocName"), Control).Text = "Pump parts"
+                DirectCast(Part(f, "RadioGroup1"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 0
+                Click(f, "btnSelect")
+            End Sub)
+            drv.On("frmRichEditor", Sub(f) Click(f, "rbSaveClose"))
             drv.On("frmDocuments", Sub(f) Click(f, "rbClose"))
             ' Contacts (001): its Documents ribbon item opens the library for module 6000.
             Using main As New Contacts.frmMainContacts()
@@ -192,9 +202,9 @@ Namespace Tests
             Dim folders As DataTable = Query("SELECT FolderID, Description, ParentID, IsParent FROM DocFolders WHERE ModuleID = 6000 ORDER BY FolderID")
             Assert.AreEqual("Manuals|Archive", String.Join("|", folders.Rows.Cast(Of DataRow).Select(Function(r) r("Description"))))
             Assert.AreEqual(-1, CInt(folders.Rows(1)("ParentID")))
-            Dim doc As DataTable = Query("SELECT Description, DocType, DocLink, FolderID FROM Documents")
-            Assert.AreEqual(1, doc.Rows.Count)
-            Assert.AreEqual("Pump notes", doc.Rows(0)("Description"))
+            Dim doc As DataTable = Query("SELECT Description, DocType, DocLink, FolderID FROM Documents ORDER BY DocCnt")
+            Assert.AreEqual("Pump notes|Pump parts", String.Join("|", doc.Rows.Cast(Of DataRow).Select(Function(r) r("Description"))))
+            Assert.AreEqual(doc.Rows(0)("FolderID"), doc.Rows(1)("FolderID"))
             Assert.AreEqual(0, CInt(doc.Rows(0)("DocType")))
             StringAssert.StartsWith("{\rtf", CStr(doc.Rows(0)("DocLink")))
             StringAssert.Contains("Check the seals", shown)
@@ -229,13 +239,6 @@ Namespace Tests
         <Test>
         Public Sub DocsSpecialGroupAddedToRecordAndEdited()
             ' Tools (028): a group made in the special lists, added to a tool by the navigator, its field renamed.
-            Dim c As New Dictionary(Of String, String)
-            For Each name As String In {"MCWork", "ZalroZa", "IxreRix"}
-                Dim db As String = Path.Combine(WorkDir, name & ".mdb")
-                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
-                c(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
-            Next
-            Call New evlaTia.clsUpdate().ApplyUpdate(Conn, c("MCWork"), c("ZalroZa"), False, c("IxreRix"))
             Using cn As New OleDbConnection(Conn), cm As New OleDbCommand("INSERT INTO Tools (Description, IsAvailable) VALUES ('Saw', True)", cn)
                 cn.Open()
                 cm.ExecuteNonQuery()

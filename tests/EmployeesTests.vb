@@ -24,11 +24,7 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "hr-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCMain.mdb"), "MCMain"))
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCMain.mdb")
-            ' The two columns evlaTia's start-up update adds to Employees.
-            Exec("ALTER TABLE Employees ADD COLUMN Department TEXT(30)")
-            Exec("ALTER TABLE Employees ADD COLUMN recMemo MEMO")
+            Conn = JetTestDb.ProgramDbs(WorkDir)("MCMain")
             ' The program's own settings and the lookups library take the main database as GetMCSet leaves it.
             zalsaRex.modLookups.connMain = Conn
             Dim settings As Object = Prog.GetType("Employees.My.MySettings").GetProperty("Default").GetValue(Nothing)
@@ -64,16 +60,6 @@ Namespace Tests
             Application.DoEvents()
             Return frm
         End Function
-
-        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
-            Dim p As Object = Part(frm, name)
-            If TypeOf p Is Button Then
-                ' As a click on the button, also on a tab page that is not in front.
-                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
-            Else
-                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
-            End If
-        End Sub
 
         ''' <summary>The type name of the window InputBox shows under Mono.</summary>
         Private Const InputBox As String = "Form"
@@ -259,7 +245,9 @@ Namespace Tests
             SelectEmployee(frm, "Ann Archer")
             Using drv As New Driver()
                 drv.On("frmEmployeeLookup", Sub(f)
-                                                SelectEmployee(f, "Bob Baker")
+                                                Dim table = DirectCast(Part(f, "gridEmployees"), DevExpress.XtraGrid.GridControl).Table
+                                                Assert.AreEqual(2, table.Rows.Count, "both employees listed")
+                                                table.CurrentCell = table.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) "Bob Baker".Equals(c.Value))).Cells(0)
                                                 Click(f, "btnAccept")
                                             End Sub)
                 Click(frm, "rbHRLookup")
@@ -295,13 +283,19 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub EmployeesBenefitsRowIsMadeOnTheBenefitsTab()
+        Public Sub EmployeesBenefitsAreSavedWithTheEmployee()
             Dim frm = OpenMain()
             SelectEmployee(frm, "Bob Baker")
             Dim tabs = DirectCast(Part(frm, "TabControl1"), DevExpress.XtraTab.XtraTabControl)
             tabs.SelectedTabPage = DirectCast(Part(frm, "tabBenifits"), DevExpress.XtraTab.XtraTabPage)
             Application.DoEvents()
-            Assert.AreEqual("2", String.Join("|", Query("SELECT EmployID FROM Benefits").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString)))
+            TypeInto(DirectCast(Part(frm, "txtPensionPlan"), Control), "Final Salary")
+            TypeInto(DirectCast(Part(frm, "txtMedSelfPlan"), Control), "Gold")
+            Click(frm, "rbSaveChanges")
+            Click(frm, "rbRefresh")
+            Assert.AreEqual("2|Final Salary|Gold", String.Join("|", Query("SELECT EmployID, PensionPlan, MedicalPlan FROM Benefits").Rows(0).ItemArray))
+            SelectEmployee(frm, "Bob Baker")
+            Assert.AreEqual("Final Salary", DirectCast(Part(frm, "txtPensionPlan"), Control).Text)
         End Sub
 
         <Test>
@@ -337,12 +331,13 @@ Namespace Tests
                 drv.On("frmHRCalendar", Sub(f)
                                             Dim sc = DirectCast(Part(f, "SchedulerControl1"), DevExpress.XtraScheduler.SchedulerControl)
                                             subjects = String.Join("|", sc.Storage.Appointments.Select(Function(a) a.Subject))
-                                            f.Close()
+                                            Click(f, "rbCloseScheduler")
                                         End Sub)
                 Click(frm, "rbHRCalendar")
                 Assert.AreEqual("", drv.ToString())
             End Using
             Assert.AreEqual("Bob Baker-Leave", subjects)
+            Assert.IsTrue(frm.Enabled, "the HR window takes input again")
         End Sub
 
         <Test>

@@ -20,7 +20,7 @@ Namespace Tests
             OldDir = Environment.CurrentDirectory
             WorkDir = UtilsBoxes.NewWorkFolder()
             MainDb = Path.Combine(WorkDir, "MCMain.mdb")
-            Assert.IsTrue(selveZa.CreateDatabase(MainDb, "MCMain"))
+            JetTestDb.ProgramDbs(WorkDir)
         End Sub
 
         <TearDown>

@@ -23,11 +23,10 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "inv-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCMain.mdb"), "MCMain"))
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "ZalroZa.mdb"), "ZalroZa"))
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCMain.mdb")
+            Dim c As Dictionary(Of String, String) = JetTestDb.ProgramDbs(WorkDir)
+            Conn = c("MCMain")
             zalsaRex.modLookups.connMain = Conn
-            zalsaRex.modLookups.connBuy = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "ZalroZa.mdb")
+            zalsaRex.modLookups.connBuy = c("ZalroZa")
             Exec("INSERT INTO Inventory (Description, Reference, InStockQty, MinLevel) VALUES (?, ?, ?, ?)", "Bearing 6204", "BR62", 10, 2)
             Exec("INSERT INTO Inventory (Description, Reference, InStockQty, MinLevel) VALUES (?, ?, ?, ?)", "V-Belt A42", "VB42", 1, 3)
         End Sub
@@ -59,16 +58,6 @@ Namespace Tests
             Application.DoEvents()
             Return frm
         End Function
-
-        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
-            Dim p As Object = Part(frm, name)
-            If TypeOf p Is Button Then
-                ' As a click on the button, also on a tab page that is not in front.
-                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
-            Else
-                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
-            End If
-        End Sub
 
         ''' <summary>Clicks the grid row that shows the text, as a user picks it.</summary>
         Private Shared Sub PickRow(ByVal frm As Form, ByVal grid As String, ByVal text As String)
@@ -260,21 +249,76 @@ Namespace Tests
             Exec("INSERT INTO Inventory (Description) VALUES (?)", "Gasket G1")
             Dim frm = OpenMain()
             Dim nav = DirectCast(Part(frm, "dataSubs"), DevExpress.XtraEditors.DataNavigator)
-            Using drv As New Driver()
-                drv.On("frmInventoryLook", Sub(f)
-                                               DirectCast(Part(f, "ckViewPartGroups"), DevExpress.XtraEditors.CheckEdit).Checked = False
-                                               PickRow(f, "GridControl1", "Gasket G1")
-                                               Click(f, "btnAccept")
-                                           End Sub)
-                nav.PerformClick(nav.Buttons.Append)
-                Assert.AreEqual("", drv.ToString())
-            End Using
+            For Each name As String In {"V-Belt A42", "Gasket G1"}
+                Using drv As New Driver()
+                    drv.On("frmInventoryLook", Sub(f)
+                                                   DirectCast(Part(f, "ckViewPartGroups"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                                                   PickRow(f, "GridControl1", name)
+                                                   Click(f, "btnAccept")
+                                               End Sub)
+                    nav.PerformClick(nav.Buttons.Append)
+                    Assert.AreEqual("", drv.ToString())
+                End Using
+            Next
             Dim subs = Query("SELECT PartCnt, SubID, Description FROM Parts_Subs WHERE SubID = 3")
             Assert.AreEqual(1, subs.Rows.Count)
             Assert.AreEqual(1, CInt(subs.Rows(0)("PartCnt")))
             Assert.AreEqual("Gasket G1", subs.Rows(0)("Description"))
             Click(frm, "btnViewSubPart")
             Assert.AreEqual("Gasket G1", DirectCast(Source(frm, "bsInventory").Current, DataRowView)("Description"))
+            frm.Dispose()
+            ' Loaded again, the substitutes of part 1 show the references they were given.
+            Assert.AreEqual("VB42|", String.Join("|", Source(OpenMain(), "bsParts_Subs").Cast(Of DataRowView)().Select(Function(r) r("PartID"))))
+        End Sub
+
+        <Test>
+        Public Sub InventoryPrimaryVendorAndEquipmentSaved()
+            Exec("INSERT INTO Contacts (Company) VALUES (?)", "Belt World")
+            Exec("INSERT INTO Equipment (Description, Reference, Inservice) VALUES (?, ?, ?)", "Conveyor 3", "CV3", True)
+            Dim frm = OpenMain()
+            ShowPageOf(frm, DirectCast(Part(frm, "txtVendor"), Control))
+            Using drv As New Driver()
+                drv.On("frmVendors", Sub(f)
+                                         Source(f, "bsContacts").Position = 0
+                                         Click(f, "btnAccept")
+                                     End Sub)
+                drv.On("frmAssetsLook", Sub(f)
+                                            Source(f, "bsAssets").Position = 0
+                                            Click(f, "btnAccept")
+                                        End Sub)
+                Click(frm, "btnVendor")
+                Click(frm, "btnAsset")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Click(frm, "rbSaveChanges")
+            Assert.AreEqual("Belt World|1|Conveyor 3|1", String.Join("|", Query("SELECT Vendor, VendorID, EquipmentName, EquipmentID FROM Inventory WHERE PartCnt = 1").Rows(0).ItemArray))
+            Using drv As New Driver()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                Dim box = DirectCast(Part(frm, "txtEquipment"), DevExpress.XtraEditors.ButtonEdit)
+                box.PerformClick(box.Properties.Buttons(0))
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Click(frm, "rbSaveChanges")
+            Assert.AreEqual("Belt World|1||", String.Join("|", Query("SELECT Vendor, VendorID, EquipmentName, EquipmentID FROM Inventory WHERE PartCnt = 1").Rows(0).ItemArray))
+        End Sub
+
+        <Test>
+        Public Sub InventoryPartGroupDeleted()
+            Exec("INSERT INTO Parts_Groups (Description, Type) VALUES (?, ?)", "Belts", 3000)
+            Exec("INSERT INTO Parts_Groups (Description, Type) VALUES (?, ?)", "Bearings", 3000)
+            Dim frm = OpenMain()
+            Using drv As New Driver()
+                drv.On("frmPartGroups", Sub(f)
+                                            PickRow(f, "gridGroups", "Belts")
+                                            Dim nav = DirectCast(Part(f, "dataGroups"), DevExpress.XtraEditors.DataNavigator)
+                                            nav.PerformClick(nav.Buttons.Remove)
+                                            f.DialogResult = DialogResult.Cancel
+                                        End Sub)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                Click(frm, "btnAddGroup")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("Bearings", String.Join("|", Query("SELECT Description FROM Parts_Groups").Rows.Cast(Of DataRow)().Select(Function(r) r(0))))
         End Sub
 
         <Test>

@@ -24,13 +24,7 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "issues-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            For Each name As String In {"MCMain", "MCWork", "ZalroZa", "IxreRix"}
-                Dim db As String = Path.Combine(WorkDir, name & ".mdb")
-                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
-                Conn(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
-            Next
-            Dim u As New evlaTia.clsUpdate
-            u.ApplyUpdate(Conn("MCMain"), Conn("MCWork"), Conn("ZalroZa"), False, Conn("IxreRix"))
+            Conn = JetTestDb.ProgramDbs(WorkDir)
             ' As IxreRix.exe after GetMCSet: the settings' databases.
             zalsaRex.modLookups.connMain = Conn("MCMain")
             zalsaRex.modLookups.connWork = Conn("MCWork")
@@ -242,6 +236,55 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub IssuesWizardKeepsTheContactCopyAndDownTime()
+            ExecOn("MCMain", "INSERT INTO Employees (Name, EMail) VALUES (?, ?)", "Pat Doe", "pat@plant.example")
+            Dim shown As String = ""
+            Dim answers As New Dictionary(Of String, Action(Of Form)) From {
+                {"New Issue", Sub(o) o.DialogResult = DialogResult.Yes},
+                {"frmIssueWizard", Sub(w)
+                                       CallOn(Part(w, "btnReportedBy"), "PerformClick")
+                                       ' Through the pages to the contact's, as a user steps through the wizard, typing an hour of down time.
+                                       For page As Integer = 1 To 4
+                                           CallOn(Part(w, "btnNext"), "PerformClick")
+                                           Application.DoEvents()
+                                           If page = 1 Then Part(w, "spinHours").MaskBox.Text = "1"
+                                       Next
+                                       shown = Part(w, "txtContactName").Text & "|" & Part(w, "txtEMail").Text
+                                       CallOn(Part(w, "btnAccept"), "PerformClick")
+                                   End Sub},
+                {"frmEmployLook", Sub(l) CallOn(Part(l, "btnAccept"), "PerformClick")},
+                {"Reported By", Sub(o) o.DialogResult = DialogResult.Yes}}
+            Dim trouble As String = Run(Sub(f) CallOn(f, "dataActions", "AddNew"), answers)
+            Assert.AreEqual("", trouble)
+            Assert.AreEqual(0, answers.Count, "the lookup and the offer to copy shown")
+            Assert.AreEqual("Pat Doe|pat@plant.example", shown)
+            Dim row As DataRow = Query("SELECT ReportedBy, ContactName, ContactEMail, DownTime FROM Issues").Rows(0)
+            Assert.AreEqual("Pat Doe|Pat Doe|pat@plant.example|60", String.Join("|", row.ItemArray))
+        End Sub
+
+        <Test>
+        Public Sub IssuesDownTimeAndAssignmentAreSaved()
+            ExecOn("MCMain", "INSERT INTO Employees (Name) VALUES (?)", "Pat Doe")
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, IssueDate) VALUES (0, 'R-1', 'Leaking valve', ?)", Date.Today)
+            Dim answers As New Dictionary(Of String, Action(Of Form)) From {{"frmEmployLook", Sub(l) CallOn(Part(l, "btnAccept"), "PerformClick")}}
+            Dim trouble As String = Run(Sub(f)
+                                            ' Typed on the details page: two hours of down time.
+                                            Part(f, "TabControl").SelectedTabPage = Part(f, "tabDetails")
+                                            Application.DoEvents()
+                                            Part(f, "spinHours").MaskBox.Text = "2"
+                                            ' The assignment picked on the open issue's page.
+                                            Part(f, "TabControl").SelectedTabPage = Part(f, "tabOpenIssue")
+                                            Application.DoEvents()
+                                            CallOn(f, "btnAssignment_Click", Nothing, Nothing)
+                                            CallOn(f, "dataActions", "EndEdit")
+                                        End Sub, answers)
+            Assert.AreEqual("", trouble)
+            Assert.AreEqual(0, answers.Count, "the employee lookup shown")
+            Dim row As DataRow = Query("SELECT DownTime, AssignedTo, EmployID FROM Issues").Rows(0)
+            Assert.AreEqual("120|Pat Doe|1", String.Join("|", row.ItemArray))
+        End Sub
+
+        <Test>
         Public Sub IssuesFilterByLine()
             Exec("INSERT INTO Issues (IssueType, Reference, Issue, Line) VALUES (0, 'R-1', 'Leaking valve', 'Line A')")
             Exec("INSERT INTO Issues (IssueType, Reference, Issue, Line) VALUES (0, 'R-2', 'Belt slip', 'Line B')")
@@ -364,6 +407,8 @@ Namespace Tests
             Assert.AreEqual(1, log.Rows.Count)
             Assert.AreEqual("Issue", log.Rows(0)("LogType"))
             StringAssert.Contains("Bearing 6204", CStr(log.Rows(0)("Details")))
+            ' The issue's asset, whose history Assets reads by EquipCnt.
+            Assert.AreEqual("7|7", log.Rows(0)("EquipCnt").ToString() & "|" & log.Rows(0)("EquipID").ToString())
         End Sub
 
         <Test>
@@ -493,6 +538,26 @@ Namespace Tests
                 Assert.IsTrue(texts.ContainsKey(part(0)), part(0) & " shown")
                 StringAssert.Contains(part(1), texts(part(0)), part(0))
             Next
+        End Sub
+
+        <Test>
+        Public Sub IssuesTopTenChartClosesBackToTheScreen()
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, IssueDate, IsCompleted) VALUES (0, 'R-31', 'Belt slip', ?, False)", Date.Today.AddDays(-1))
+            Dim usable As Boolean
+            Dim answers As New Dictionary(Of String, Action(Of Form)) From {
+                {"frmIssueWizSort", Sub(w)
+                                        Part(w, "dateStart").EditValue = Date.Today.AddDays(-3)
+                                        CallOn(Part(w, "btnAccept"), "PerformClick")
+                                    End Sub},
+                {"frmChart", Sub(w) CallOn(Part(w, "rbClose"), "PerformClick")},
+                {"frmPrintPreview", Sub(w) w.DialogResult = DialogResult.Cancel}}
+            Dim trouble As String = Run(Sub(f)
+                                            CallOn(f, "rbRepTopTEN_ItemClick", Nothing, Nothing)
+                                            usable = f.Enabled
+                                        End Sub, answers)
+            Assert.AreEqual("", trouble)
+            Assert.AreEqual(0, answers.Count, "the chart and the report shown")
+            Assert.IsTrue(usable, "the screen is usable again after the chart's Close")
         End Sub
 
         <Test>

@@ -28,6 +28,22 @@ Namespace Tests
             Return conn
         End Function
 
+        ''' <summary>The program's databases in the folder as its start leaves them: selveZa's CreateDatabase, then
+        ''' evlaTia's updates (012 MainStart). MCMain, MCWork, ZalroZa and IxreRix (which the updates read) and any
+        ''' others named; answers their connection strings by name.</summary>
+        Public Function ProgramDbs(dir As String, ParamArray others() As String) As Dictionary(Of String, String)
+            Dim c As New Dictionary(Of String, String)
+            For Each name As String In {"MCMain", "MCWork", "ZalroZa", "IxreRix"}.Concat(others)
+                Dim db As String = Path.Combine(dir, name & ".mdb")
+                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
+                c(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+            Next
+            Dim u As New evlaTia.clsUpdate
+            u.ApplyUpdate(c("MCMain"), c("MCWork"), c("ZalroZa"), False, c("IxreRix"))
+            u.ApplyBuyUpdates(c("ZalroZa"))
+            Return c
+        End Function
+
         Public Function Query(conn As String, sql As String) As DataTable
             Dim dt As New DataTable()
             Using da As New OleDbDataAdapter(sql, conn)

@@ -23,11 +23,9 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "lookups-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Dim db As String = Path.Combine(WorkDir, "MCMain.mdb")
             Using boxes As New Driver("", Nothing)
-                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, "MCMain"), "MCMain schema " & boxes.ToString())
+                Conn = JetTestDb.ProgramDbs(WorkDir)("MCMain")
             End Using
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
             ' The library takes its connections from the suite settings once, while connMain is blank.
             modLookups.connMain = Conn
             modLookups.GetMCSet()

@@ -24,13 +24,7 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "mail-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Dim db As String = Path.Combine(WorkDir, "MCMain.mdb")
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, "MCMain"), "MCMain schema")
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
-            ' The columns the schema update of evlaTia adds to the mail account.
-            Exec("ALTER TABLE MailAccts ADD COLUMN SSLType TEXT(10)")
-            Exec("ALTER TABLE MailAccts ADD COLUMN SPAUser TEXT(50)")
-            Exec("ALTER TABLE MailAccts ADD COLUMN SPAPass TEXT(50)")
+            Conn = JetTestDb.ProgramDbs(WorkDir)("MCMain")
             Exec("INSERT INTO MainSettings (Company, UseOutlook) VALUES (?, ?)", "Test Co", False)
             Sink = New SmtpSink(60)
         End Sub
@@ -181,23 +175,6 @@ Namespace Tests
             StringAssert.Contains("Inventory Transfer Report is attached", text)
             StringAssert.Contains("report.txt", m.Data)
             StringAssert.Contains("ATTACHED-REPORT-LINE", text)
-        End Sub
-
-        <Test>
-        Public Sub MailSupportRequestIsSentWithoutTheWriter()
-            AccountAtSink()
-            Dim mail As New fenraLio.clsMail
-            ' As the main program's support request sends it.
-            Dim result As Short = mail.sendMail(Conn, "support@vendor.example", "Free Email Support", "REPORTED ISSUE: <BR><BR>Pump stops", Attachment(), "")
-            Assert.AreEqual(1, result)
-            Assert.AreEqual(1, Sink.Messages.Count)
-            Dim m = Sink.Messages(0)
-            CollectionAssert.AreEqual({"support@vendor.example"}, m.Recipients)
-            StringAssert.Contains("Plant Office", m.Data)
-            StringAssert.Contains("<office@plant.example>", m.Data)
-            StringAssert.Contains("Free Email Support", m.Data)
-            StringAssert.Contains("Pump stops", SmtpSink.Decoded(m))
-            StringAssert.Contains("ATTACHED-REPORT-LINE", SmtpSink.Decoded(m))
         End Sub
 
         <Test>

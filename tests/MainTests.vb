@@ -68,6 +68,12 @@ Namespace Tests
             MC.GetType("Maintenance_Coordinator." & moduleName).GetField(name, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(Nothing, value)
         End Sub
 
+        ''' <summary>A box's caption and, for a message box, its text.</summary>
+        Public Shared Function Says(ByVal f As Form) As String
+            Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+            Return f.Text & If(text Is Nothing, "", ": " & CStr(text.GetValue(f)))
+        End Function
+
         ''' <summary>Lets queued window messages run for a while.</summary>
         Public Shared Sub Pump(ByVal ms As Integer)
             Dim until = DateTime.Now.AddMilliseconds(ms)
@@ -88,16 +94,26 @@ Namespace Tests
 
         ''' <summary>Starts the program's own way (MainStart) and picks the standard demo in frmDemo.</summary>
         Private Function StartInStandardDemo() As List(Of String)
+            Return StartInDemo("btnStandard")
+        End Function
+
+        ''' <summary>Starts the program's own way and picks a demo in frmDemo, after installing the activation file named, if any.</summary>
+        Private Function StartInDemo(ByVal demo As String, Optional ByVal activationFile As String = "") As List(Of String)
             MainDialogs.NewWorkFolder("main")
             ' a new start in a new folder reads (and first writes) that folder's settings file
             MainDialogs.SetField("modGenModules", "connMain", "")
+            ' and a new process has not yet turned on the activation messages (an earlier activation did)
+            MainDialogs.SetField("modMCStartup", "ActFeedback", False)
             Using d As New MainDialogs(Function(f)
                                            If f.Name = "frmDemo" Then
-                                               CType(MainDialogs.Part(f, "btnStandard"), Control).Select()
-                                               CType(MainDialogs.Part(f, "btnStandard"), Button).PerformClick()
+                                               If activationFile <> "" Then CType(MainDialogs.Part(f, "btnActivate"), Button).PerformClick()
+                                               CType(MainDialogs.Part(f, demo), Control).Select()
+                                               CType(MainDialogs.Part(f, demo), Button).PerformClick()
                                                Return True
                                            End If
-                                           Return False
+                                           If f.GetType().Name <> "DialogForm" Then Return False
+                                           UtilsBoxes.Choose(CType(MainDialogs.Part(Application.OpenForms("frmDemo"), "OpenDialog"), FileDialog), activationFile)
+                                           Return True
                                        End Function)
                 MainDialogs.Call_("modMCStartup", "MainStart")
                 Return d.Captions
@@ -127,9 +143,9 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub ModuleItemStartsItsProgramWithTheUserIdOnlyWhenPurchased()
+        Public Sub TileStartsItsProgramWithTheUserId()
             StartInStandardDemo()
-            ' Scheduler is not in this tree: a stand-in program beside the main program records its arguments.
+            ' Scheduler is not in this tree: a stand-in program beside the main program records its arguments and ends.
             Dim program As String = Path.Combine(Path.GetDirectoryName(GetType(Maintenance_Coordinator.frmTileMenu1).Assembly.Location), "Scheduler.exe")
             Dim record As String = Path.Combine(Environment.CurrentDirectory, "args.txt")
             File.WriteAllText(program, "#!/bin/sh" & vbLf & "echo ""$@"" > '" & record & "'" & vbLf)
@@ -137,22 +153,95 @@ Namespace Tests
             Dim menu = ShowMenu()
             Try
                 Using d As New MainDialogs(Nothing)
-                    CType(MainDialogs.Part(menu, "mnuSafetyMgr"), DevExpress.XtraBars.BarItem).PerformClick()
-                    Assert.AreEqual({"Run Module"}, d.Captions.ToArray())
-                    CType(MainDialogs.Part(menu, "mnuScheduler"), DevExpress.XtraBars.BarItem).PerformClick()
+                    CType(MainDialogs.Part(menu, "TileGroup2"), DevExpress.XtraEditors.TileGroup).Items.Single(Function(t) t.Text = "Maintenance Scheduler").PerformClick()
                     For i = 1 To 50
                         If File.Exists(record) Then Exit For
                         MainDialogs.Pump(100)
                     Next
+                    Assert.AreEqual(0, d.Captions.Count, String.Join(",", d.Captions))
                 End Using
                 Assert.AreEqual("05496|" & MainDialogs.Field("modDemoSecurity", "strUserUid"), File.ReadAllText(record).Trim())
             Finally
-                For Each f In Application.OpenForms.OfType(Of Maintenance_Coordinator.frmRunModule)().ToList()
-                    f.Close()
-                Next
+                CloseRunModule()
                 menu.Dispose()
                 File.Delete(program)
             End Try
+        End Sub
+
+        Private Shared Sub CloseRunModule()
+            For Each f In Application.OpenForms.OfType(Of Maintenance_Coordinator.frmRunModule)().ToList()
+                f.Close()
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' Forms, module 13, is refused in the Standard demo (its first seven modules) and started in the
+        ''' Professional one; its program is not in this tree, so the start ends in the launch error.
+        ''' </summary>
+        <Test>
+        Public Sub StandardDemoRefusesAModuleTheProfessionalDemoStarts()
+            Dim said As New List(Of String)
+            For Each demo In {"btnStandard", "btnProfessional"}
+                StartInDemo(demo)
+                Dim menu = ShowMenu()
+                Try
+                    Using d As New MainDialogs(Function(f)
+                                                   said.Add(MainDialogs.Says(f))
+                                                   Return False
+                                               End Function)
+                        CType(MainDialogs.Part(menu, "mnuForms"), DevExpress.XtraBars.BarItem).PerformClick()
+                    End Using
+                Finally
+                    CloseRunModule()
+                    menu.Dispose()
+                End Try
+            Next
+            Assert.AreEqual(2, said.Count, String.Join(",", said))
+            Assert.AreEqual("Run Module: Sorry but the selected module was not purchased. Access is denied.", said(0))
+            StringAssert.StartsWith("Launch Error: ", said(1))
+            StringAssert.EndsWith(Path.Combine(Path.GetDirectoryName(GetType(Maintenance_Coordinator.frmTileMenu1).Assembly.Location), "Forms.exe"), said(1))
+        End Sub
+
+        ''' <summary>A refused activation file (not of this program) is reported and not installed: the start goes on in the demo.</summary>
+        <Test>
+        Public Sub RefusedActivationFileLeavesTheDemoAndNoActivationFile()
+            Dim refused As String = Path.Combine(Path.GetTempPath(), "refused-" & Guid.NewGuid().ToString("N") & ".lic")
+            File.WriteAllText(refused, StrDup(400, "x"))
+            Dim captions = StartInDemo("btnStandard", refused)
+            Assert.AreEqual({"Open Settings", "Demo Version", "Install License Activation File", "Bad Activation File"}, captions.ToArray())
+            Assert.IsTrue(CBool(MainDialogs.Field("modMCStartup", "DemoMode")))
+            Assert.IsFalse(File.Exists(New selveZa.clsModules().GetAppDataPath() & "\MC_Act.lic"))
+        End Sub
+
+        ''' <summary>
+        ''' The Help items hand the launcher the help files beside the program (Browse Help: the file
+        ''' picked in its dialog on that folder) and the maker's web site; neither is on this machine,
+        ''' so each ends in the launcher's error, which names its target.
+        ''' </summary>
+        <Test>
+        Public Sub HelpItemsHandTheirTargetsToTheLauncher()
+            StartInStandardDemo()
+            Dim help As String = Path.Combine(Path.GetDirectoryName(GetType(Maintenance_Coordinator.frmTileMenu1).Assembly.Location), "HelpFiles")
+            Dim picked As String = Path.Combine(Environment.CurrentDirectory, "Work Orders.pdf")
+            File.WriteAllText(picked, "")
+            Dim menu = ShowMenu()
+            Dim dialog = CType(MainDialogs.Part(menu, "OpenDialog"), FileDialog)
+            Dim said As New List(Of String)
+            Try
+                Using d As New MainDialogs(Function(f)
+                                               If f.GetType().Name = "DialogForm" Then Return UtilsBoxes.Choose(dialog, picked) = DialogResult.None
+                                               said.Add(f.Text & ": " & MainDialogs.Says(f).Split(CChar(vbLf)).Last())
+                                               Return False
+                                           End Function)
+                    For Each item In {"mnuHelp", "mnuBrowseHelp", "mnuUpgradeHelp", "mnuHowtoVideos", "mnuCheckUpdates", "mnuActandPurchase"}
+                        CType(MainDialogs.Part(menu, item), DevExpress.XtraBars.BarItem).PerformClick()
+                    Next
+                End Using
+            Finally
+                menu.Dispose()
+            End Try
+            Assert.AreEqual(help, dialog.InitialDirectory)
+            Assert.AreEqual({Path.Combine(help, "Maintenance Coordinator.pdf"), picked, Path.Combine(help, "Upgrade Instructions.pdf"), "http://www.cytebex.com", "http://www.cytebex.com", "http://www.cytebex.com"}.Select(Function(t) "Launch Error: " & t).ToArray(), said.ToArray())
         End Sub
 
         <Test>
@@ -219,9 +308,11 @@ Namespace Tests
                 Assert.AreEqual(0, d.Captions.Count, String.Join(",", d.Captions))
             End Using
         End Sub
+        ''' <summary>Refresh Charts counts the work orders added since the menu opened.</summary>
         <Test>
         Public Sub DashboardChartCountsTheOpenWorkOrders()
             StartInStandardDemo()
+            Dim menu = ShowMenu()
             Using cn As New OleDbConnection(Conn.Replace("MCMain", "MCWork"))
                 cn.Open()
                 ' defined, in progress, late, pending, and one closed (status 9) that is not counted
@@ -233,8 +324,8 @@ Namespace Tests
                     cmd.ExecuteNonQuery()
                 Next
             End Using
-            Dim menu = ShowMenu()
             Try
+                CType(MainDialogs.Part(menu, "mnuRefreshCharts"), DevExpress.XtraBars.BarItem).PerformClick()
                 Dim chart = CType(MainDialogs.Part(menu, "grpOpenWOs"), Control).Controls.OfType(Of DevExpress.XtraCharts.ChartControl)().Single()
                 Assert.AreEqual({"Defined:1", "Pending:1", "Late:1", "In Progress:1"}, chart.Series(0).Points.Select(Function(p) p.Argument & ":" & p.Value).ToArray())
             Finally

@@ -5,7 +5,7 @@ Imports NUnit.Framework
 Namespace Tests
 
     ''' <summary>
-    ''' A fresh working folder with new MCMain and MCWork databases (selveZa.CreateDatabase), and a
+    ''' A fresh working folder with the program's new databases (JetTestDb.ProgramDbs), and a
     ''' timer that acts on the windows the code opens (modal ones included) and notes every other
     ''' window or message that shows.
     ''' </summary>
@@ -25,10 +25,9 @@ Namespace Tests
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
             Tick.Start()
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCMain.mdb"), "MCMain"), String.Join(vbLf, Seen))
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCWork.mdb"), "MCWork"), String.Join(vbLf, Seen))
-            MainConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCMain.mdb")
-            WorkConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCWork.mdb")
+            Dim c As Dictionary(Of String, String) = JetTestDb.ProgramDbs(WorkDir)
+            MainConn = c("MCMain")
+            WorkConn = c("MCWork")
         End Sub
 
         ''' <summary>Runs act on the first visible window of that class, then closes it if still open.</summary>
@@ -230,6 +229,28 @@ Namespace Tests
                 Assert.AreEqual(Format(Now, "yyMM") & "-7", bench.Exec(bench.WorkConn, "SELECT TaskID FROM WorkOrders WHERE UniqueID = ?", newID))
                 Assert.AreEqual(8, CInt(bench.Exec(bench.WorkConn, "SELECT NextWO FROM WOSettings")))
             End Using
+        End Sub
+
+        ''' <summary>Check Spelling in the procedure editor offers the words not in the shipped word list.</summary>
+        <Test>
+        Public Sub EditorSpellCheckOffersTheWordsNotInTheList()
+            Dim said As String = Nothing
+            Using boxes As New UtilsBoxes(Function(f)
+                                              If f.GetType().Name = "frmEditProcedure" Then
+                                                  ' Clicked outside the timer's tick, so the box it opens is answered by the next tick.
+                                                  f.BeginInvoke(New MethodInvoker(Sub()
+                                                                                      Find(f, "txtTasks").Text = "Fit the seel and check the seal"
+                                                                                      CType(Find(f, "btnCheckSpelling"), Button).PerformClick()
+                                                                                      f.DialogResult = DialogResult.Cancel
+                                                                                  End Sub))
+                                                  Return DialogResult.None
+                                              End If
+                                              said = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f))
+                                              Return DialogResult.OK
+                                          End Function)
+                Call New zalnoVio.clsWorkOrders().ShowWOWizard("", "", False, 0, False, "Leaking pump", "")
+            End Using
+            Assert.AreEqual("Not in the dictionary: seel", said)
         End Sub
 
         ''' <summary>

@@ -24,9 +24,7 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "procs-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Dim db As String = Path.Combine(WorkDir, "MCMain.mdb")
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, "MCMain"), "MCMain schema")
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
+            Conn = JetTestDb.ProgramDbs(WorkDir)("MCMain")
             ' As a fresh Procedures.exe: settings read (here handed in), no module number, no documents library connection.
             OldConn = zalsaRex.modLookups.connMain
             zalsaRex.modLookups.connMain = Conn

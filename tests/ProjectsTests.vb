@@ -305,6 +305,28 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub ReopenedProjectKeepsBlankFieldsBlank()
+            Sheet.SetActiveCell(5, 0)
+            Dim task = EditTask("Drain tank", Today, DateAdd(DateInterval.Day, 3, Today))
+            Assert.AreEqual("", Drive("rbEditTask", [Step]("TaskEdit", Sub(f)
+                                                                           For Each box As String In {"txtAssign1", "txtAssign2", "txtAssign3", "txtNotes1", "txtNotes2"}
+                                                                               CType(Part(f, box), TextBox).Text = ""
+                                                                           Next
+                                                                           task.Value.Invoke(f)
+                                                                       End Sub)))
+            Dim file As String = Path.Combine(WorkDir, "plan.ppr")
+            Run("SaveTheFile", file)
+            Run("LoadFromFile", file)
+            Dim shown As String = Nothing
+            Assert.AreEqual("", Drive("rbReport", [Step]("PrjReport", Sub(f)
+                                                                          Dim rep = CType(Part(f, "fp1"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                                                                          shown = String.Join("|", {rep.GetText(3, 1), rep.GetText(8, 0), rep.GetText(10, 1), rep.GetText(10, 3), rep.GetText(11, 1), rep.GetText(12, 1), rep.GetText(13, 1)})
+                                                                          Click(f, "rbClose")
+                                                                      End Sub)))
+            Assert.AreEqual("|Drain tank|||||", shown)
+        End Sub
+
+        <Test>
         Public Sub HelpOpensTheGuideBesideTheProgram()
             Dim seen As New List(Of String)
             Assert.AreEqual("", Drive("rbHelp", Answer("OK", seen)))

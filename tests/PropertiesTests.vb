@@ -24,11 +24,10 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "props-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCMain.mdb"), "MCMain"))
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCWork.mdb"), "MCWork"))
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCMain.mdb")
+            Dim c As Dictionary(Of String, String) = JetTestDb.ProgramDbs(WorkDir)
+            Conn = c("MCMain")
             SetGlobal("connMain", Conn)
-            SetGlobal("connWork", "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCWork.mdb"))
+            SetGlobal("connWork", c("MCWork"))
             Exec("INSERT INTO Properties (Description, City) VALUES (?, ?)", "Harbour House", "Leeds")
             Exec("INSERT INTO Properties (Description, City) VALUES (?, ?)", "Mill Yard", "York")
             Exec("INSERT INTO Equipment (Description, PropertyID) VALUES (?, ?)", "Boiler", 1)
@@ -70,16 +69,6 @@ Namespace Tests
             Application.DoEvents()
             Return frm
         End Function
-
-        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
-            Dim p As Object = Part(frm, name)
-            If TypeOf p Is Button Then
-                ' As a click on the button, also on a tab page that is not in front.
-                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
-            Else
-                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
-            End If
-        End Sub
 
         ''' <summary>The type name of the window InputBox shows under Mono.</summary>
         Private Const InputBox As String = "Form"
@@ -201,6 +190,19 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub PropertiesDeletedPropertyLeavesTheScreen()
+            Dim frm = OpenMain()
+            Using drv As New Driver()
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                Click(frm, "rbDBDelete")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("Mill Yard", DirectCast(Part(frm, "lblCurrentRecord"), DevExpress.XtraBars.BarItem).Caption)
+            Assert.AreEqual(0, Source(frm, "bsInventory").Count, "Harbour House's inventory is gone from the screen")
+            Assert.AreEqual(0, Source(frm, "bsAssets").Count)
+        End Sub
+
+        <Test>
         Public Sub PropertiesLookupFillsFromItsOwnList()
             Exec("INSERT INTO QuickAssign (ItemType, QItem) VALUES (?, ?)", 6640, "Caretaker")
             Exec("INSERT INTO QuickAssign (ItemType, QItem) VALUES (?, ?)", 6620, "Sofa")
@@ -253,6 +255,35 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub PropertiesNewSpecialGroupIsShown()
+            Exec("INSERT INTO Special (ModuleNo, GroupName, Title1) VALUES (?, ?, ?)", 7000, "Site", "Roof type")
+            Dim frm = OpenMain()
+            Click(frm, "rbDBMoveNext")
+            Dim nav = DirectCast(Part(frm, "dataSpecial"), DevExpress.XtraEditors.DataNavigator)
+            Using drv As New Driver()
+                drv.On("frmSpecialGroups", Sub(f) Click(f, "btnAccept"))
+                nav.PerformClick(nav.Buttons.Append)
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual(1, Query("SELECT * FROM Special WHERE ModuleNo = 7000 AND ParentID = 2").Rows.Count)
+            Assert.AreEqual(1, Source(frm, "bsSpecial").Count, "Mill Yard's new fields are shown")
+        End Sub
+
+        <Test>
+        Public Sub PropertiesWithoutSpecialFieldsShowsThemEmpty()
+            ' The Inventory module's special fields of part 1; Harbour House (1) has none, Mill Yard (2) has its own.
+            Exec("INSERT INTO Special (ParentID, ModuleNo, GroupName, Field1) VALUES (?, ?, ?, ?)", 1, 3000, "Parts", "Bearing data")
+            Exec("INSERT INTO Special (ParentID, ModuleNo, GroupName, Field1) VALUES (?, ?, ?, ?)", 2, 7000, "Site", "Slate roof")
+            Dim frm = OpenMain()
+            DirectCast(Part(frm, "tabControl"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Part(frm, "tabDetails"), DevExpress.XtraTab.XtraTabPage)
+            Click(frm, "rbDBMoveNext")
+            Assert.AreEqual("Slate roof", DirectCast(Part(frm, "txtUser1"), Control).Text)
+            Click(frm, "rbDBMovePrevious")
+            Assert.AreEqual(0, Source(frm, "bsSpecial").Count)
+            Assert.AreEqual("", DirectCast(Part(frm, "txtUser1"), Control).Text)
+        End Sub
+
+        <Test>
         Public Sub PropertiesInventoryItemIsAddedToTheProperty()
             Dim frm = OpenMain()
             Dim nav = DirectCast(Part(frm, "dataInventory"), DevExpress.XtraEditors.DataNavigator)
@@ -267,7 +298,7 @@ Namespace Tests
         Public Sub PropertiesAssetWorkOrdersListOpenOrdersOfTheAsset()
             Dim work As String = CStr(GetGlobal("connWork"))
             For Each wo In {({1, 2}), ({1, 9}), ({5, 2})}
-                Using cn As New OleDbConnection(work), cm As New OleDbCommand("INSERT INTO WorkOrders (AssetID, Status, Subject) VALUES (?, ?, 'x')", cn)
+                Using cn As New OleDbConnection(work), cm As New OleDbCommand("INSERT INTO WorkOrders (AssetID, Status, Subject, Location) VALUES (?, ?, 'Leak', 'Plant room')", cn)
                     cm.Parameters.AddWithValue("a", wo(0))
                     cm.Parameters.AddWithValue("s", wo(1))
                     cn.Open()
@@ -275,10 +306,12 @@ Namespace Tests
                 End Using
             Next
             Dim frm = OpenMain()
-            Dim shown As Integer = -1
+            Dim shown As Integer = -1, cells As String = ""
             Using drv As New Driver()
                 drv.On("frmAssetWOs", Sub(f)
                                           shown = Source(f, "bsWorkOrders").Count
+                                          Dim row = AllControls(f).OfType(Of DataGridView)().First().Rows(0)
+                                          cells = row.Cells("colSubject").Value & " " & row.Cells("colLocation").Value
                                           Click(f, "btnClose")
                                           f.DialogResult = DialogResult.Cancel
                                       End Sub)
@@ -286,6 +319,7 @@ Namespace Tests
                 Assert.AreEqual("", drv.ToString())
             End Using
             Assert.AreEqual(1, shown)
+            Assert.AreEqual("Leak Plant room", cells)
         End Sub
 
         <Test>
@@ -372,7 +406,7 @@ Namespace Tests
                                          End Sub)
                 Click(frm, "rbHelp")
             End Using
-            StringAssert.Contains("Properties Database.pdf", said)
+            StringAssert.Contains(Path.Combine(Path.GetDirectoryName(Prog.Location), "HelpFiles", "Properties Database.pdf"), said)
         End Sub
     End Class
 End Namespace

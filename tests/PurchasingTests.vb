@@ -24,17 +24,9 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "buy-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Dim c As New Dictionary(Of String, String)
-            For Each name As String In {"MCMain", "MCWork", "ZalroZa", "IxreRix"}
-                Dim db As String = Path.Combine(WorkDir, name & ".mdb")
-                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
-                c(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
-            Next
+            Dim c As Dictionary(Of String, String) = JetTestDb.ProgramDbs(WorkDir)
             Main = c("MCMain")
             Buy = c("ZalroZa")
-            Dim u As New evlaTia.clsUpdate
-            u.ApplyUpdate(Main, c("MCWork"), Buy, False, c("IxreRix"))
-            u.ApplyBuyUpdates(Buy)
             ' As ElleRia.exe after GetMCSet: the settings' main and purchase databases.
             BellaVel.modGeneralFunctions.connMain = Main
             BellaVel.modGeneralFunctions.connBuy = Buy
@@ -79,15 +71,6 @@ Namespace Tests
         Private Function AddPO(ByVal PONum As String, ByVal DocType As Short, Optional ByVal Status As Short = 1) As Integer
             Return Exec(Buy, "INSERT INTO Purchase (PONum, PODate, DocType, Status, Supplier, BlanketCnt) VALUES (?, ?, ?, ?, ?, -1)", PONum, Today, DocType, Status, "Acme")
         End Function
-
-        Private Shared Sub Click(ByVal frm As Form, ByVal name As String)
-            Dim p As Object = Part(frm, name)
-            If TypeOf p Is Button Then
-                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
-            Else
-                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
-            End If
-        End Sub
 
         Private Shared Function OpenMain() As ElleRia.frmMainPurchase
             Dim frm As New ElleRia.frmMainPurchase()
@@ -181,6 +164,26 @@ Namespace Tests
 
 
         <Test>
+        Public Sub PurchasingHelpAndAboutNameTheProgramFolder()
+            Dim said As New List(Of String)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                For Each item As String In {"rbHelp", "rbAbout"}
+                    drv.On("MessageBoxForm", Sub(f)
+                                                 said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                                 f.DialogResult = DialogResult.OK
+                                             End Sub)
+                    Click(frm, item)
+                Next
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Dim folder As String = Path.GetDirectoryName(GetType(ElleRia.frmMainPurchase).Assembly.Location)
+            StringAssert.EndsWith(Path.Combine(folder, "HelpFiles", "Purchasing and Receiving.pdf"), said(0), "no help file ships: the launch error names the file looked for")
+            StringAssert.Contains("Executable path: " & Path.Combine(folder, "ElleRia.exe"), said(1))
+            StringAssert.Contains("Last Build: " & FormatDateTime(File.GetLastWriteTime(Path.Combine(folder, "ElleRia.exe")), DateFormat.GeneralDate), said(1))
+        End Sub
+
+        <Test>
         Public Sub PurchasingFiltersOpenOrdersAndKeepsTheWizardSort()
             AddPO("PO-B", 1)
             AddPO("RQ-A", 0)
@@ -204,21 +207,23 @@ Namespace Tests
 
         <Test>
         Public Sub PurchasingAddsEditsAndDeletesADocument()
+            ' A document exists: the new row is not the list's first.
+            Dim first = AddPO("PO-1", 1)
             Using drv As New Driver()
                 Dim frm = OpenMain()
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.No)
                 Click(frm, "rbDBAddNew")
-                Dim added = Query(Buy, "SELECT * FROM Purchase")
+                Dim added = Query(Buy, "SELECT * FROM Purchase WHERE UniqueID <> " & first)
                 Assert.AreEqual(1, added.Rows.Count, drv.ToString())
                 Dim bs = Source(frm, "bsPurchase")
                 Dim cur = DirectCast(bs.Current, DataRowView)
                 Assert.AreEqual(added.Rows(0)("UniqueID"), cur("UniqueID"))
                 cur("Supplier") = "Bolt Supply"
                 Click(frm, "rbDBPostChanges")
-                Assert.AreEqual("Bolt Supply", Query(Buy, "SELECT Supplier FROM Purchase").Rows(0)(0))
+                Assert.AreEqual("Bolt Supply", Query(Buy, "SELECT Supplier FROM Purchase WHERE UniqueID <> " & first).Rows(0)(0))
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
                 Click(frm, "rbDBDelete")
-                Assert.AreEqual(0, Query(Buy, "SELECT * FROM Purchase").Rows.Count, drv.ToString())
+                Assert.AreEqual(1, Query(Buy, "SELECT * FROM Purchase").Rows.Count, drv.ToString())
                 Assert.AreEqual("", drv.ToString())
             End Using
         End Sub
@@ -347,18 +352,43 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub PurchasingAddsABlanketOrder()
+        Public Sub PurchasingAddsBlanketOrdersAndAttachesOrdersToThem()
+            Dim orders = {AddPO("PO-A", 1), AddPO("PO-B", 1)}
+            Exec(Buy, "UPDATE Purchase SET CostTotal = 30")
+            Dim shown As Integer = -1
             Using drv As New Driver()
                 Dim frm = OpenMain()
                 drv.On("frmBlanketPOs", Sub(f)
-                                            f.GetType().GetMethod("AddNewRecord", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing)
+                                            ' "+" with none, then with one present; the first takes both orders.
+                                            Dim nav = DirectCast(Part(f, "dataBlanketPOs"), DevExpress.XtraEditors.DataNavigator)
+                                            nav.PerformClick(nav.Buttons.Append)
+                                            nav.PerformClick(nav.Buttons.Append)
+                                            Dim bs = Source(f, "bsBlanketPO")
+                                            bs.MoveFirst()
+                                            DirectCast(bs.Current, DataRowView)("Amount") = 100
+                                            Click(f, "btnAddExisting")
+                                            Click(f, "btnAddExisting")
+                                            Click(f, "btnRecalulate")
+                                            Click(f, "btnSaveChanges")
+                                            Click(f, "btnRefreshData")
+                                            shown = Source(f, "bsPurchase").Count
                                             f.DialogResult = DialogResult.Cancel
                                         End Sub)
+                For Each po In orders
+                    drv.On("frmPOLookup", Sub(f)
+                                              Dim bs = Source(f, "bsPurchase")
+                                              bs.Position = bs.Find("UniqueID", po)
+                                              Click(f, "btnAccept")
+                                          End Sub)
+                Next
                 Click(frm, "rbBlanketPOs")
-                Dim rows = Query(Buy, "SELECT PONum, Status FROM BlanketPO")
-                Assert.AreEqual(1, rows.Rows.Count, drv.ToString())
                 Assert.AreEqual("", drv.ToString())
             End Using
+            Dim blankets = Query(Buy, "SELECT BlanketCnt, Balance FROM BlanketPO WHERE PONum <> '' ORDER BY BlanketCnt")
+            Assert.AreEqual(2, blankets.Rows.Count)
+            Assert.AreEqual(40D, CDec(blankets.Rows(0)("Balance")))
+            Assert.AreEqual(2, Query(Buy, "SELECT * FROM Purchase WHERE BlanketCnt = " & blankets.Rows(0)("BlanketCnt").ToString).Rows.Count)
+            Assert.AreEqual(2, shown)
         End Sub
 
         <Test>
@@ -371,12 +401,13 @@ Namespace Tests
                                             Assert.AreEqual(1, Source(f, "bsInventory").Count)
                                             Click(f, "rbSelectAll")
                                             Click(f, "rbCreateRequistion")
-                                            f.DialogResult = DialogResult.Cancel
+                                            Click(f, "rbClose")
                                         End Sub)
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
                 Click(frm, "rbUnderStock")
+                Assert.IsTrue(frm.Enabled, "Purchasing is usable again after Close")
                 Dim req = Query(Buy, "SELECT UniqueID, DocType FROM Purchase")
                 Assert.AreEqual(1, req.Rows.Count, drv.ToString())
                 Assert.AreEqual(0, CInt(req.Rows(0)("DocType")))
@@ -545,11 +576,14 @@ Namespace Tests
         <Test>
         Public Sub PurchasingBudgetTakesItsActualsFromTheOrdersOfItsAccount()
             Exec(Main, "INSERT INTO QuickAssign (ItemType, QItem) VALUES (?, ?)", 3030, "MRO")
+            ' A budget saved before as Add Category saves one, every month at zero: the new one is the second.
+            Exec(Main, "INSERT INTO Budgets (BudType, BudYear, BudCat) VALUES (?, ?, ?)", 3030, Today.Year, "Freight")
+            Exec(Main, "UPDATE Budgets SET " & String.Join(", ", From m In Enumerable.Range(1, 12) From p In {"bud_", "act_"} Select p & UCase(MonthName(m, True)) & " = 0"))
             Dim id = AddPO("PO-BUD", 1)
             Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo, Account) VALUES (?, ?, ?, ?, ?, ?, ?)", id, "Drive chain", 2, 30, -1, 1, "MRO")
-            Dim text As String = ""
+            Dim text As String = "", shown As String = ""
+            Dim frm = OpenMain()
             Using drv As New Driver()
-                Dim frm = OpenMain()
                 drv.On("frmPOBudgets", Sub(f)
                                            Click(f, "rbAddCategory")
                                            Click(f, "rbGetActuals")
@@ -564,12 +598,34 @@ Namespace Tests
                 Click(frm, "rbBudgets")
                 Assert.AreEqual("", drv.ToString())
             End Using
-            Dim bud = Query(Main, "SELECT * FROM Budgets")
+            ' Reopened: both budgets, the first shown.
+            Using drv As New Driver()
+                drv.On("frmPOBudgets", Sub(f)
+                                           shown = Source(f, "bsBudgets").Count & " " & DirectCast(Part(f, "txtAccountingType"), Control).Text
+                                           Click(f, "rbClose")
+                                       End Sub)
+                Click(frm, "rbBudgets")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual("2 Freight", shown)
+            Dim bud = Query(Main, "SELECT * FROM Budgets WHERE BudCat <> 'Freight'")
             Assert.AreEqual(1, bud.Rows.Count)
             Assert.AreEqual("MRO", bud.Rows(0)("BudCat"))
             Assert.AreEqual(Today.Year, CInt(bud.Rows(0)("BudYear")))
             Assert.AreEqual(60D, CDec(bud.Rows(0)("act_" & UCase(MonthName(Today.Month, True)))))
             StringAssert.Contains("60.00", text)
+        End Sub
+
+        <Test>
+        Public Sub PurchasingBudgetWithEmptyMonthsCloses()
+            ' A budget saved without month values: its month boxes are empty.
+            Exec(Main, "INSERT INTO Budgets (BudType, BudYear, BudCat) VALUES (?, ?, ?)", 3030, Today.Year, "Freight")
+            Dim frm = OpenMain()
+            Using drv As New Driver()
+                drv.On("frmPOBudgets", Sub(f) Click(f, "rbClose"))
+                Click(frm, "rbBudgets")
+                Assert.AreEqual("", drv.ToString())
+            End Using
         End Sub
 
         <Test>
@@ -642,13 +698,24 @@ Namespace Tests
         <Test>
         Public Sub PurchasingKeepsAttachmentsAndSpecialFieldsOnTheDocument()
             Dim id = AddPO("PO-ATT", 1)
-            Exec(Buy, "INSERT INTO Special (ModuleNo, GroupName, Title1) VALUES (?, ?, ?)", 7000, "Site", "Dock")
             Using drv As New Driver()
                 Dim frm = OpenMain()
                 Dim special = DirectCast(Part(frm, "dataSpecial"), DevExpress.XtraEditors.DataNavigator)
-                drv.On("frmSpecialGroups", Sub(f) Click(f, "btnAccept"))
+                ' A group made in the dialog, its titles saved, then taken for the document.
+                drv.On("frmSpecialGroups", Sub(f)
+                                               Click(f, "btnAddNew")
+                                               DirectCast(Part(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = Part(f, "tabDetails")
+                                               TypeInto(DirectCast(Part(f, "txtField1"), Control), "Dock")
+                                               TypeInto(DirectCast(Part(f, "txtField2"), Control), "Gate")
+                                               Click(f, "btnSaveChanges")
+                                               Click(f, "btnAccept")
+                                           End Sub)
+                drv.On("Form", Sub(f) Answer(f, "Site"))
                 special.PerformClick(special.Buttons.Append)
                 special.PerformClick(special.Buttons.EndEdit)
+                Dim group = Query(Buy, "SELECT Title1, Title2 FROM Special WHERE ModuleNo = 7000 AND GroupName = 'Site'")
+                Assert.AreEqual(1, group.Rows.Count, drv.ToString())
+                Assert.AreEqual("Gate", group.Rows(0)("Title2"), drv.ToString())
                 Dim fields = Query(Buy, "SELECT * FROM Special WHERE ModuleNo = 5000 AND ParentID = " & id)
                 Assert.AreEqual(1, fields.Rows.Count, drv.ToString())
                 Assert.AreEqual("Dock", fields.Rows(0)("Title1"))

@@ -23,13 +23,11 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "safety-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "BellaVel.mdb"), "BellaVel"))
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCMain.mdb"), "MCMain"))
-            Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(WorkDir, "MCWork.mdb"), "MCWork"))
-            Conn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "BellaVel.mdb")
+            Dim c As Dictionary(Of String, String) = JetTestDb.ProgramDbs(WorkDir, "BellaVel")
+            Conn = c("BellaVel")
             BellaVel.modGeneralFunctions.connSafety = Conn
-            BellaVel.modGeneralFunctions.connMain = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCMain.mdb")
-            BellaVel.modGeneralFunctions.connWork = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(WorkDir, "MCWork.mdb")
+            BellaVel.modGeneralFunctions.connMain = c("MCMain")
+            BellaVel.modGeneralFunctions.connWork = c("MCWork")
             Exec("INSERT INTO Incidents (Reference, EmployName, IncDate, Location, IncType, WorkStatus, TreatmentType, JobProcedures, Serverity, Probability) VALUES (?, ?, ?, ?, 0, 0, 0, 0, 0, 0)",
                  "INC-1", "Ann Smith", New Date(2026, 3, 2), "Yard")
         End Sub
@@ -53,15 +51,6 @@ Namespace Tests
         Private Function Query(ByVal sql As String) As DataTable
             Return JetTestDb.Query(Conn, sql)
         End Function
-
-        Private Shared Sub Click(ByVal frm As Object, ByVal name As String)
-            Dim p As Object = Part(frm, name)
-            If TypeOf p Is Button Then
-                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
-            Else
-                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
-            End If
-        End Sub
 
         Private Shared Function Source(ByVal frm As Object, ByVal name As String) As BindingSource
             Return DirectCast(Part(frm, name), BindingSource)
@@ -337,6 +326,54 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub SafetyClaimActivitiesAreSavedWithOnePromptEach()
+            Dim reg = Register(OpenMain())
+            Dim append As Action(Of Form) = Sub(f)
+                                                Dim nav = DirectCast(Part(f, "dataClaims"), DevExpress.XtraEditors.DataNavigator)
+                                                f.BeginInvoke(New MethodInvoker(Sub() nav.PerformClick(nav.Buttons.Append)))
+                                            End Sub
+            Using drv As New Driver
+                For Each activity As String() In {({"X-ray", "120"}), ({"Physio", "80"}), ({"Brace", "45"})}
+                    drv.On("frmClaimEdit", append)
+                    drv.On(InputBox, Sub(f) Answer(f, activity(0)))
+                    drv.On(InputBox, Sub(f) Answer(f, activity(1)))
+                Next
+                drv.On("frmClaimEdit", Sub(f) ClickLater(f, "btnCancel"))
+                Click(reg, "rbWorkersComp")
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Dim rows = Query("SELECT CompCosts.ClaimID, recMemo, Amount FROM CompCosts INNER JOIN Compensation ON CompCosts.ClaimID = Compensation.ClaimID ORDER BY CostID")
+            Assert.AreEqual("X-ray 120|Physio 80|Brace 45", String.Join("|", rows.Rows.Cast(Of DataRow)().Select(Function(r) r("recMemo") & " " & r("Amount"))))
+        End Sub
+
+        <Test>
+        Public Sub SafetyClaimScreenAddsPaymentsAndAttachmentsWithOnePromptEach()
+            Exec("INSERT INTO Compensation (IncidentID, Name, ClaimNo, Completed) VALUES (1, 'Ann Smith', 'WC-7', False)")
+            Dim claims = ShowGroup(Of BellaVel.ucCompensation)(OpenMain(), "barCompensation")
+            Using drv As New Driver
+                For Each payment As String() In {({"X-ray", "120"}), ({"Physio", "80"})}
+                    drv.On(InputBox, Sub(f) Answer(f, payment(0)))
+                    drv.On(InputBox, Sub(f) Answer(f, payment(1)))
+                Next
+                For Each link As String In {"xray.pdf", "physio.pdf"}
+                    drv.On("frmAttachments", Sub(f)
+                                                 DirectCast(Part(f, "txtAttachPath"), Control).Text = link
+                                                 Click(f, "btnOK")
+                                             End Sub)
+                Next
+                For Each navigator As String In {"dataClaims", "dataClaims", "dataAttachments", "dataAttachments"}
+                    Dim nav = DirectCast(Part(claims, navigator), DevExpress.XtraEditors.DataNavigator)
+                    nav.PerformClick(nav.Buttons.Append)
+                Next
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Dim costs = Query("SELECT recMemo, Amount FROM CompCosts ORDER BY CostID")
+            Assert.AreEqual("X-ray 120|Physio 80", String.Join("|", costs.Rows.Cast(Of DataRow)().Select(Function(r) r("recMemo") & " " & r("Amount"))))
+            Dim links = Query("SELECT Link, ParentID FROM Attachments ORDER BY AttachID")
+            Assert.AreEqual("xray.pdf 1|physio.pdf 1", String.Join("|", links.Rows.Cast(Of DataRow)().Select(Function(r) r("Link") & " " & r("ParentID"))))
+        End Sub
+
+        <Test>
         Public Sub SafetyClaimsListShowsTheClaims()
             Exec("INSERT INTO Compensation (IncidentID, Name, ClaimNo, Completed) VALUES (1, 'Ann Smith', 'WC-7', False)")
             Dim frm = OpenMain()
@@ -441,23 +478,183 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub SafetyQuickAssignEntryIsAddedAndPickedForTheInjuries()
+        Public Sub SafetyQuickAssignEntriesAreAddedAndPicked()
+            Dim reg = Register(OpenMain())
+            ' The button of each list, the box that shows the pick, the incident's field, the list's ItemType and the entry.
+            Dim picks = {({"txtInjuries", "txtInjuries", "Injuries", "1502", "Sprained wrist"}), ({"txtPosition", "txtPosition", "JobTitle", "1508", "Fitter"}),
+                         ({"btnRootCause", "cboRootCause", "RootCause", "1504", "Wet floor"})}
+            For Each pick In picks
+                Using drv As New Driver
+                    drv.On("frmIssueAssign", Sub(f) ClickLater(f, "btnAddNew"))
+                    drv.On(InputBox, Sub(f) Answer(f, pick(4)))
+                    drv.On("frmIssueAssign", Sub(f) ClickLater(f, "btnOK"))
+                    drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                    If pick(0) = "btnRootCause" Then
+                        Click(reg, pick(0))
+                    Else
+                        DirectCast(Part(reg, pick(0)), DevExpress.XtraEditors.ButtonEdit).PerformClick(New DevExpress.XtraEditors.Controls.EditorButton())
+                    End If
+                    Assert.IsEmpty(drv.Troubles, drv.ToString())
+                End Using
+                Assert.AreEqual(pick(4), DirectCast(Part(reg, pick(1)), Control).Text, pick(0))
+            Next
+            Click(reg, "rbSaveChanges")
+            Dim row = Query("SELECT * FROM Incidents").Rows(0)
+            For Each pick In picks
+                Assert.AreEqual(pick(4), Query("SELECT QItem FROM QuickAssign WHERE ItemType = " & pick(3)).Rows(0)(0), pick(3))
+                Assert.AreEqual(pick(4), row(pick(2)), pick(2))
+            Next
+        End Sub
+
+        ''' <summary>An employee in the main database, as the employee lookups list them.</summary>
+        Private Sub AddEmployee()
+            JetTestDb.Exec(BellaVel.modGeneralFunctions.connMain, "INSERT INTO Employees (Name, Reference, Crew, JobTitle, HireDate) VALUES (?, ?, ?, ?, ?)", "Bob Jones", "E-7", "Night", "Fitter", "3/1/2020")
+            zalsaRex.modLookups.connMain = BellaVel.modGeneralFunctions.connMain
+        End Sub
+
+        <Test>
+        Public Sub SafetySignaturesArePickedFromTheEmployees()
+            AddEmployee()
+            Dim reg = Register(OpenMain())
+            ' The button, the box that shows the name, the name's field and the date's field.
+            Dim signs = {({"btnInvestigated", "txtInvestigated", "InvestigateBy", "InvestDate"}), ({"btnTeamLeader", "txtTeamLeader", "Supervisor", "SuperDate"}),
+                         ({"btnEmployee", "txtEmployee", "Employee", "EmployDate"}), ({"btnCoordinator", "txtCoordinator", "Coordinator", "CoordDate"}),
+                         ({"btnManager", "txtManager", "PlantManager", "ManagerDate"}), ({"btnMadeAssignment", "txtMadeAssignment", "MadeAssignment", ""}),
+                         ({"txtWitness", "txtWitness", "Witness", ""})}
+            For Each sign In signs
+                Using drv As New Driver
+                    drv.On("frmEmployLook", Sub(f) Click(f, "btnAccept"))
+                    If sign(0) = "txtWitness" Then
+                        DirectCast(Part(reg, sign(0)), DevExpress.XtraEditors.ButtonEdit).PerformClick(New DevExpress.XtraEditors.Controls.EditorButton())
+                    Else
+                        Click(reg, sign(0))
+                    End If
+                    Assert.IsEmpty(drv.Troubles, drv.ToString())
+                End Using
+                Assert.AreEqual("Bob Jones", DirectCast(Part(reg, sign(1)), Control).Text, sign(0))
+            Next
+            Click(reg, "rbSaveChanges")
+            Dim row = Query("SELECT * FROM Incidents").Rows(0)
+            For Each sign In signs
+                Assert.AreEqual("Bob Jones", row(sign(2)), sign(2))
+                If sign(3) <> "" Then Assert.AreEqual(Today, CDate(row(sign(3))).Date, sign(3))
+            Next
+        End Sub
+
+        <Test>
+        Public Sub SafetyInjuredEmployeeIsPickedFromTheEmployees()
+            AddEmployee()
             Dim reg = Register(OpenMain())
             Using drv As New Driver
-                drv.On("frmIssueAssign", Sub(f) ClickLater(f, "btnAddNew"))
-                drv.On(InputBox, Sub(f) Answer(f, "Sprained wrist"))
-                drv.On("frmIssueAssign", Sub(f) ClickLater(f, "btnOK"))
-                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
-                Dim box = DirectCast(Part(reg, "txtInjuries"), DevExpress.XtraEditors.ButtonEdit)
-                box.PerformClick(New DevExpress.XtraEditors.Controls.EditorButton())
+                drv.On("frmEmployLook", Sub(f) Click(f, "btnAccept"))
+                Click(reg, "btnEmployeeLookup")
                 Assert.IsEmpty(drv.Troubles, drv.ToString())
             End Using
+            Assert.AreEqual("Bob Jones|E-7|Night|Fitter", String.Join("|", {"txtEmployeeName", "txtReference", "txtShift", "txtPosition"}.Select(Function(n) DirectCast(Part(reg, n), Control).Text)))
             Click(reg, "rbSaveChanges")
-            Dim items = Query("SELECT ItemType, QItem FROM QuickAssign")
-            Assert.AreEqual(1, items.Rows.Count)
-            Assert.AreEqual(1502, CInt(items.Rows(0)("ItemType")), "the injuries list")
-            Assert.AreEqual("Sprained wrist", items.Rows(0)("QItem"))
-            Assert.AreEqual("Sprained wrist", Query("SELECT Injuries FROM Incidents").Rows(0)(0))
+            Dim row = Query("SELECT EmployName, EmployRef, EmployID, Shift, JobTitle, HireDate FROM Incidents").Rows(0)
+            Assert.AreEqual("Bob Jones|E-7|1|Night|Fitter|2020-03-01", String.Join("|", row.ItemArray.Select(Function(v) If(TypeOf v Is Date, CDate(v).ToString("yyyy-MM-dd"), v.ToString()))))
+        End Sub
+
+        <Test>
+        Public Sub SafetyAssetIsPickedForTheIncident()
+            JetTestDb.Exec(BellaVel.modGeneralFunctions.connMain, "INSERT INTO Equipment (Description, Reference, Inservice) VALUES ('Forklift 3', 'F-3', True)")
+            zalsaRex.modLookups.connMain = BellaVel.modGeneralFunctions.connMain
+            Dim reg = Register(OpenMain())
+            Using drv As New Driver
+                drv.On("frmAssetsLook", Sub(f)
+                                            Source(f, "bsAssets").Position = 0
+                                            Click(f, "btnAccept")
+                                        End Sub)
+                DirectCast(Part(reg, "txtEquipment"), DevExpress.XtraEditors.ButtonEdit).PerformClick(New DevExpress.XtraEditors.Controls.EditorButton())
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Assert.AreEqual("Forklift 3", DirectCast(Part(reg, "txtEquipment"), Control).Text)
+            Click(reg, "rbSaveChanges")
+            Dim row = Query("SELECT EquipID, EquipName FROM Incidents").Rows(0)
+            Assert.AreEqual(JetTestDb.Query(BellaVel.modGeneralFunctions.connMain, "SELECT EquipID FROM Equipment").Rows(0)(0), row("EquipID"))
+            Assert.AreEqual("Forklift 3", row("EquipName"))
+        End Sub
+
+        <Test>
+        Public Sub SafetyMoveFirstShowsTheFirstIncident()
+            Exec("INSERT INTO Incidents (Reference, EmployName, IncDate, Location, IncType, WorkStatus, TreatmentType, JobProcedures, Serverity, Probability) VALUES (?, ?, ?, ?, 0, 0, 0, 0, 0, 0)",
+                 "INC-2", "Cy Young", New Date(2026, 3, 3), "Shop")
+            Dim reg = Register(OpenMain())
+            Click(reg, "rbDBMoveLast")
+            Assert.AreEqual("Cy Young", DirectCast(Part(reg, "txtEmployeeName"), Control).Text)
+            Click(reg, "rbDBMoveFirst")
+            Assert.AreEqual("Ann Smith|Yard", DirectCast(Part(reg, "txtEmployeeName"), Control).Text & "|" & DirectCast(Part(reg, "txtLocation"), Control).Text)
+            Assert.AreEqual("INC-1|Record 1 of 2", DirectCast(Part(reg, "lblCurrentRecord"), DevExpress.XtraBars.BarItem).Caption & "|" & DirectCast(Part(reg, "lblRecordxOFx"), DevExpress.XtraBars.BarItem).Caption)
+            Assert.IsFalse(DirectCast(Part(reg, "rbDBMoveFirst"), DevExpress.XtraBars.BarItem).Enabled, "already on the first")
+        End Sub
+
+        <Test>
+        Public Sub SafetyEmployeePickShowsAtOnce()
+            JetTestDb.Exec(BellaVel.modGeneralFunctions.connMain, "INSERT INTO Employees (Name) VALUES (?)", "Bob Jones")
+            zalsaRex.modLookups.connMain = BellaVel.modGeneralFunctions.connMain
+            Exec("INSERT INTO Incidents (Reference, EmployName, IncDate, Location, IncType, WorkStatus, TreatmentType, JobProcedures, Serverity, Probability) VALUES (?, ?, ?, ?, 0, 0, 0, 0, 0, 0)",
+                 "INC-2", "Cy Young", New Date(2026, 3, 3), "Shop")
+            Dim reg = Register(OpenMain())
+            ' The second incident, as picked in the register's grid.
+            Source(reg, "bsIncidents").Position = 1
+            Using drv As New Driver
+                drv.On("frmEmployLook", Sub(f) Click(f, "btnAccept"))
+                Click(reg, "btnInvestigated")
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Assert.AreEqual("Bob Jones", DirectCast(Part(reg, "txtInvestigated"), Control).Text)
+        End Sub
+
+        Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
+        Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+        Private Declare Function XTranslateCoordinates Lib "libX11.so.6" (ByVal display As IntPtr, ByVal src As IntPtr, ByVal dest As IntPtr, ByVal x As Integer, ByVal y As Integer, ByRef destX As Integer, ByRef destY As Integer, ByRef child As IntPtr) As Boolean
+
+        ''' <summary>What a user sees in the middle of a panel: the control whose window is on top there on the display.</summary>
+        Private Shared Function SeenIn(ByVal panel As Control) As Control
+            Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+            Dim x, y As Integer
+            Dim child As IntPtr
+            ' The frame window on top there, then its inner window, which is the control's handle under Mono.
+            XTranslateCoordinates(display, panel.Handle, panel.Handle, panel.Width \ 2, panel.Height \ 2, x, y, child)
+            XTranslateCoordinates(display, panel.Handle, child, panel.Width \ 2, panel.Height \ 2, x, y, child)
+            XCloseDisplay(display)
+            Return Control.FromHandle(child)
+        End Function
+
+        <Test>
+        Public Sub SafetyGroupsEachShowTheirScreen()
+            Dim frm = OpenMain()
+            Dim nav = DirectCast(Part(frm, "NavBarControl1"), DevExpress.XtraNavBar.NavBarControl)
+            Dim group = DirectCast(Part(frm, "GroupControl1"), Control)
+            ' Each group of the navigation bar and the screen it shows, the register shown twice.
+            For Each shown As String() In {({"barCompensation", "ucCompensation"}), ({"barIncidents", "ucIncidents"}), ({"barInspections", "ucInspections"}),
+                                           ({"barTaskList", "ucTasksList"}), ({"barIncidents", "ucIncidents"}), ({"barCompensation", "ucCompensation"})}
+                nav.ActiveGroup = nav.Groups.Cast(Of DevExpress.XtraNavBar.NavBarGroup)().First(Function(g) g.Name = shown(0))
+                Application.DoEvents()
+                Assert.AreEqual(shown(1), SeenIn(group).GetType().Name, shown(0))
+            Next
+        End Sub
+
+        <Test>
+        Public Sub SafetyHelpIsLookedForInTheProgramFolder()
+            Dim frm = OpenMain()
+            Dim said As New List(Of String)
+            For Each screen As Control In {Register(frm), ShowGroup(Of BellaVel.ucInspections)(frm, "barInspections")}
+                Using drv As New Driver
+                    drv.On("MessageBoxForm", Sub(f)
+                                                 said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                                                 f.DialogResult = DialogResult.OK
+                                             End Sub)
+                    Click(screen, "rbHelp")
+                    Assert.IsEmpty(drv.Troubles, drv.ToString())
+                End Using
+            Next
+            Dim help As String = Path.Combine(Path.GetDirectoryName(GetType(BellaVel.frmBellaVel).Assembly.Location), "HelpFiles", "Safety Management.pdf")
+            Assert.AreEqual(2, said.Count)
+            For Each text As String In said
+                StringAssert.EndsWith(vbCrLf & help, text, "no help file ships: the launch error names the file looked for")
+            Next
         End Sub
 
         <Test>

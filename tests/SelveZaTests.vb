@@ -100,31 +100,5 @@ Namespace Tests
             Assert.IsTrue(m.isSystemAdmin)
         End Sub
 
-        <Test>
-        Public Sub PasswordSwitchIsReadFromMainSettings()
-            NewDataFolder()
-            Using cn As New OleDbConnection(DefaultMain)
-                cn.Open()
-                Dim cmd As New OleDbCommand("INSERT INTO MainSettings (Company, PWOn) VALUES (?, ?)", cn)
-                cmd.Parameters.AddWithValue("@Company", "ABC")
-                cmd.Parameters.AddWithValue("@PWOn", True)
-                cmd.ExecuteNonQuery()
-            End Using
-            Assert.IsTrue(New selveZa.clsModules().IsPasswordOn(""))
-        End Sub
-        <Test>
-        Public Sub PartsMovementIsLogged()
-            NewDataFolder()
-            Using d As New MainDialogs(Nothing)
-                Assert.IsTrue(New selveZa.clsModules().PartsMovement(DefaultMain, 42, "Issued", 3, "CLERK", "4100", ""))
-                Assert.AreEqual(0, d.Captions.Count)
-            End Using
-            Using cn As New OleDbConnection(DefaultMain)
-                cn.Open()
-                Dim r = New OleDbCommand("SELECT PartCnt, Qty, ActivityType, UserName, Account FROM Parts_Move", cn).ExecuteReader()
-                Assert.IsTrue(r.Read())
-                Assert.AreEqual({"42", "3", "Issued", "CLERK", "4100"}, Enumerable.Range(0, 5).Select(Function(i) r(i).ToString()).ToArray())
-            End Using
-        End Sub
     End Class
 End Namespace

@@ -25,15 +25,7 @@ Namespace Tests
             WorkDir = Path.Combine(Path.GetTempPath(), "tools-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(WorkDir)
             Environment.CurrentDirectory = WorkDir
-            Dim c As New Dictionary(Of String, String)
-            For Each name As String In {"MCMain", "MCWork", "ZalroZa", "IxreRix"}
-                Dim db As String = Path.Combine(WorkDir, name & ".mdb")
-                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(db, name), name)
-                c(name) = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & db
-            Next
-            Conn = c("MCMain")
-            Dim u As New evlaTia.clsUpdate
-            u.ApplyUpdate(Conn, c("MCWork"), c("ZalroZa"), False, c("IxreRix"))
+            Conn = JetTestDb.ProgramDbs(WorkDir)("MCMain")
             ' As a fresh ToolsDatabase.exe after GetMCSet: the settings' main database.
             OldConn = zalsaRex.modLookups.connMain
             zalsaRex.modLookups.connMain = Conn
@@ -198,12 +190,13 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub ToolsCheckOutAndInKeepsHistory()
-            AddTool("Pipe wrench")
+        Public Sub ToolsNewToolCheckOutInAndInspectionKeepHistory()
             Exec("INSERT INTO Employees (Name, Reference) VALUES (?, ?)", "Ann Lee", "E-7")
             Dim outState As String = ""
-            Dim history As Integer = -1
+            Dim history As String = ""
             Dim drv As New ProceduresScreen.Driver()
+            drv.On(Main, Sub(f) Click(f, "rbDBAddNew"))
+            drv.On("MessageBoxForm", Yes())
             drv.On(Main, Sub(f)
                 Details(f)
                 Click(f, "btnCheckout")
@@ -230,13 +223,16 @@ Namespace Tests
             End Sub)
             drv.On(Main, Sub(f)
                 Click(f, "rbSaveChanges")
-                history = DirectCast(Part(f, "bsCheckout"), BindingSource).Count
+                Click(f, "rbInspectAdd")
             End Sub)
+            drv.On("frmInspectEdit", Sub(f) Click(f, "btnAccept"))
+            drv.On(Main, Sub(f) history = DirectCast(Part(f, "bsCheckout"), BindingSource).Count & "|" & DirectCast(Part(f, "bsToolInspect"), BindingSource).Count)
             Run(drv)
             Assert.AreEqual("False|Ann Lee|E-7", outState)
-            Assert.AreEqual(1, history)
+            Assert.AreEqual("1|1", history)
             Dim back As DataRow = Query("SELECT ToolID, EmployName, Condition, DateOut, DateIn FROM Checkout").Rows.Cast(Of DataRow).Single()
             Assert.AreEqual(1, CInt(back("ToolID")))
+            Assert.AreEqual(1, CInt(Query("SELECT ToolID FROM ToolInspect").Rows.Cast(Of DataRow).Single()(0)))
             Assert.AreEqual("Ann Lee", back("EmployName"))
             Assert.AreEqual("Good", back("Condition"))
             Assert.AreEqual(Today, CDate(back("DateIn")).Date)
@@ -355,8 +351,9 @@ Namespace Tests
         End Sub
 
         <Test>
-        Public Sub ToolsBarcodeFromReference()
+        Public Sub ToolsBarcodeAndFieldTitleSavedWithTool()
             AddTool("Saw", "SAW00001")
+            Exec("INSERT INTO Special (ParentID, ModuleNo, Title1) VALUES (?, ?, ?)", 1, 6000, "Drawing")
             Dim text As String = ""
             Dim img As Image = Nothing
             Dim drv As New ProceduresScreen.Driver()
@@ -369,11 +366,23 @@ Namespace Tests
             drv.On(Main, Sub(f)
                 text = DirectCast(Part(f, "txtBarcodeText"), Control).Text
                 img = DirectCast(Part(f, "picBarCode"), PictureBox).Image
+                ' The start's "No Elements" notes are windows of the InputBox's type: closed first.
+                For Each note As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType() Is GetType(Form)).ToList()
+                    note.Dispose()
+                Next
+                ' A double click on the Special tab where the user field's caption is drawn, before its box, asks for its new title.
+                Details(f, "LayoutControlGroup2")
+                Dim box As Control = Part(f, "txtUser1")
+                GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Part(f, "LayoutControl1"), {New MouseEventArgs(MouseButtons.Left, 2, box.Left - 10, box.Top + 5, 0)})
             End Sub)
+            drv.On("Form", Sub(f) Answer(f, "Blade size"))
+            drv.On(Main, Sub(f) Click(f, "rbSaveChanges"))
             Run(drv)
             Assert.AreEqual("SAW00001", text)
             Assert.IsNotNull(img)
             Assert.Greater(img.Width, 60)
+            Assert.IsFalse(IsDBNull(Query("SELECT Barcode FROM Tools").Rows(0)(0)))
+            Assert.AreEqual("Blade size", Query("SELECT Title1 FROM Special").Rows(0)(0))
         End Sub
 
         <Test>

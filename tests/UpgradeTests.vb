@@ -102,9 +102,7 @@ Namespace Tests
         ''' </summary>
         <Test>
         Public Sub UpgradeImportsOlderDatabasesIntoCurrentOnes()
-            For Each db As String In {"MCMain", "MCWork", "ZalroZa", "IxreRix", "BellaVel"}
-                Assert.IsTrue(selveZa.modCreateDatabase.CreateDatabase(Path.Combine(Environment.CurrentDirectory, db & ".mdb"), db), db)
-            Next
+            JetTestDb.ProgramDbs(Environment.CurrentDirectory, "BellaVel")
             ' the settings row that Main Settings creates on its first opening; the import fills it in
             Using cn As New OleDbConnection(Conn("MCMain.mdb")), cmd As New OleDbCommand("INSERT INTO MainSettings (Company) VALUES (?)", cn)
                 cmd.Parameters.AddWithValue("@Company", "Demo")
@@ -181,7 +179,9 @@ Namespace Tests
             Dim propertyID As Object = Rows("MCMain.mdb", "SELECT UniqueID FROM Properties WHERE Description = 'North Plant'")(0)(0)
             Dim asset As DataRow = Rows("MCMain.mdb", "SELECT EquipID, PropertyID FROM Equipment WHERE Description = 'Press'")(0)
             Assert.AreEqual(propertyID, asset("PropertyID"))
-            Dim woID As Object = Rows("MCWork.mdb", "SELECT UniqueID FROM WorkOrders WHERE Subject = 'Oil the press'")(0)(0)
+            Dim wo As DataRow = Rows("MCWork.mdb", "SELECT UniqueID, AssetID, AssetName FROM WorkOrders WHERE Subject = 'Oil the press'")(0)
+            Dim woID As Object = wo("UniqueID")
+            Assert.AreEqual({asset("EquipID"), "Press"}, {wo("AssetID"), wo("AssetName")}, "work order's asset")
             Dim links As DataRowCollection = Rows("MCWork.mdb", "SELECT WorkID, AssetID, AssetName FROM WOAssets")
             Assert.AreEqual(1, links.Count, "work order's asset link")
             Dim link As DataRow = links(0)

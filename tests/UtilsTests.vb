@@ -98,6 +98,16 @@ Namespace Tests
             Next
         End Sub
 
+        ''' <summary>Clicks a button (as a click on it, also on a tab page that is not in front) or a bar item.</summary>
+        Public Sub Click(ByVal frm As Object, ByVal name As String)
+            Dim p As Object = Part(frm, name)
+            If TypeOf p Is Button Then
+                GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(p, {EventArgs.Empty})
+            Else
+                DirectCast(p, DevExpress.XtraBars.BarItem).PerformClick()
+            End If
+        End Sub
+
         ''' <summary>Answers an InputBox with the text.</summary>
         Public Sub Answer(ByVal f As Form, ByVal text As String)
             AllControls(f).OfType(Of TextBox)().First().Text = text
@@ -236,6 +246,24 @@ Namespace Tests
             Dim settings As New selveZa.clsModules
             settings.GetConnections("")
             Assert.AreEqual(work, settings.getWOdb)
+        End Sub
+
+        ''' <summary>Fix Index on a table without a key (UniqueIDs 1,2,2,3,3,3): each repeated row is copied under a new UniqueID, none is lost.</summary>
+        <Test>
+        Public Sub ConnectionsFixIndexCopiesTheRowsOfAKeylessTable()
+            UtilsBoxes.NewWorkFolder()
+            IO.File.WriteAllBytes("C:\Maintenance Coordinator ACC\MCWork.mdb", New Byte() {})
+            Dim conn As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Maintenance Coordinator ACC\MCWork.mdb"
+            Exec(conn, "CREATE TABLE WorkOrders (UniqueID LONG, WONumber TEXT(20))")
+            For Each r As Object() In {New Object() {1, "A"}, New Object() {2, "B"}, New Object() {2, "C"}, New Object() {3, "D"}, New Object() {3, "E"}, New Object() {3, "F"}}
+                Exec(conn, "INSERT INTO WorkOrders (UniqueID, WONumber) VALUES (?, ?)", r)
+            Next
+            Using frm As New MCConnections.frmSetConnections, boxes As New UtilsBoxes(Function(f) If(f.Text = "Duplicates Found", DialogResult.No, DialogResult.Yes))
+                UtilsBoxes.Run(frm, "mnuFixWorkOrdersIndexProblems_Click", frm, EventArgs.Empty)
+                Assert.Contains("Duplicates Found", boxes.Captions)
+            End Using
+            Assert.AreEqual("ABCDEF", Exec(conn, "SELECT GROUP_CONCAT(WONumber, '') FROM (SELECT WONumber FROM WorkOrders ORDER BY WONumber)"))
+            Assert.AreEqual(6L, CLng(Exec(conn, "SELECT COUNT(DISTINCT UniqueID) FROM WorkOrders")))
         End Sub
 
         <Test>

@@ -129,8 +129,8 @@ Partial Public Class MCMainDataSet
             Me.TableName = "Contacts"
             Me.BeginInit()
             AddCounter(Me, "ContactCnt")
-            AddColumns(Me, GetType(String), "Reference", "Company", "First", "Last", "ContactTitle", "Address1", "Address2", "City", "State", "Country", "Zip", "Account",
-                       "BusinessPhone", "Extension", "FaxNumber", "MobilePhone", "VoiceMail", "ContactEmail", "Memo")
+            AddColumns(Me, GetType(String), "Reference", "Company", "FirstName", "LastName", "ContactTitle", "Address1", "Address2", "City", "State", "Country", "Zip", "Account",
+                       "BusinessPhone", "Extension", "FaxNumber", "MobilePhone", "VoiceMail", "ContactEmail", "recMemo")
             AddColumns(Me, GetType(Short), "ContactType", "Temp")
             AddColumns(Me, GetType(String), "Editor", "Description", "AltName", "AltTitle", "AltPhone", "AltEmail", "User1", "User2", "User3", "User4", "User5", "User6", "WebSite")
             AddColumns(Me, GetType(Boolean), "InActive")

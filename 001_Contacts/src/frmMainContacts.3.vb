@@ -21,10 +21,6 @@ Partial Public Class frmMainContacts
         Me.taAltContacts.Fill(Me.MCMainDataSet.AltContacts)
         Me.taRec_Links.Fill(Me.MCMainDataSet.Rec_Links)
         Me.taSpecial.Fill(Me.MCMainDataSet.Special)
-        ' Under Mono a refilled list stays at position -1 and its grid empty; the first contact is
-        ' made current and the bound controls are refreshed.
-        If bsContacts.Position < 0 AndAlso bsContacts.Count > 0 Then bsContacts.Position = 0
-        bsContacts.ResetBindings(False)
 
         ' This runs only after all five Fill calls have returned, so it sees the reloaded rows in
         ' every table rather than a mix of old and new data.

@@ -203,9 +203,6 @@ ErrorHandler:
             ' ContactCnt the database gave it.
             taContacts.Update(Me.MCMainDataSet.Contacts)
             taContacts.Fill(Me.MCMainDataSet.Contacts)
-            ' Under Mono the refilled list stays at position -1 and its grid empty (as in RefreshData).
-            If bsContacts.Position < 0 AndAlso bsContacts.Count > 0 Then bsContacts.Position = 0
-            bsContacts.ResetBindings(False)
             drnCurrent = bsContacts.Current
 
             ' Fill can leave a different row current, so the new row is found again by company

@@ -387,7 +387,8 @@ Fend_off:
     Private Sub bsContacts_PositionChanged1(sender As Object, e As EventArgs) Handles bsContacts.PositionChanged
         Dim drv As DataRowView
 
-        If bsContacts.Count > 0 Then
+        ' Position, not Count: under Mono a fill raises this event while Position is still -1.
+        If bsContacts.Position >= 0 Then
             drv = bsContacts.Current
             Contactuid = drv.Item("ContactCnt")
 

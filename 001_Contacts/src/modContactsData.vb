@@ -160,7 +160,7 @@ Module modContactsData
         Dim rdr As OleDbDataReader = MainDataReader("SELECT * FROM Contacts WHERE ContactCnt = " & ContactUid.ToString)
         If rdr.Read() Then
             Dim rows() As String = {"Reference", "Company", "Account", "WebSite", "ContactName", "ContactTitle", "BusinessPhone", "Extension", "MobilePhone",
-                                    "FaxNumber", "ContactEmail", "Address1", "Address2", "City", "State", "Zip", "Country", "Classification", "Rating", "Memo"}
+                                    "FaxNumber", "ContactEmail", "Address1", "Address2", "City", "State", "Zip", "Country", "Classification", "Rating", "recMemo"}
             For r As Integer = 0 To rows.Length - 1
                 tbl.Cells(r, 0).Text = rows(r)
                 tbl.Cells(r, 1).Text = Field(rdr, rows(r))

@@ -24,10 +24,6 @@ Partial Public Class frmMainHR
         taDependants.Fill(MCMainDataSet.Dependants)
         taSpecial.Fill(MCMainDataSet.Special)
         UpdateFilter()
-        ' Under Mono a refilled list stays at position -1 and its grid empty; the first employee is
-        ' made current and the bound controls and grid are refreshed.
-        If bsEmployees.Position < 0 AndAlso bsEmployees.Count > 0 Then bsEmployees.Position = 0
-        bsEmployees.ResetBindings(False)
     End Sub
     
     ''' <summary>
@@ -83,7 +79,8 @@ Partial Public Class frmMainHR
         Dim drv As DataRowView
 
         UpdateDataControl()
-        If bsEmployees.Count > 0 Then
+        ' Position, not Count: under Mono a fill raises this event while Position is still -1.
+        If bsEmployees.Position >= 0 Then
             drv = bsEmployees.Current
             EmployUid = CInt(drv.Item("EmployID"))
             lblCurrentRecord.Caption = CStr(drv.Item("Name"))

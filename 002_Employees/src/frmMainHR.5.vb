@@ -553,7 +553,7 @@ Partial Public Class frmMainHR
     End Sub
 
     ''' <summary>
-    ''' Writes activities, dependants, special fields, the employee and training, in that order. The
+    ''' Writes activities, dependants, special fields, the employee with its benefits and training, in that order. The
     ''' activity and dependant steps each catch their own errors, so a failure there does not stop
     ''' the later saves.
     ''' </summary>

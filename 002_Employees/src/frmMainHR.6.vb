@@ -11,6 +11,9 @@ Partial Public Class frmMainHR
         Try
             ' Commits pending edits from the bound controls to the row before the adapter saves.
             bsEmployees.EndEdit()
+            ' The Benefits tab's row is written first: oleSave accepts every pending change of the data set.
+            bsBenefits.EndEdit()
+            taBenefits.Update(MCMainDataSet.Benefits)
             HRData.oleSave(taEmployees.Adapter, MCMainDataSet, "Employees")
         Catch ex As Exception
             ' InStr returns 0 when the text is absent. Errors whose message mentions DeleteCommand

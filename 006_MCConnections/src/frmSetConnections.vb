@@ -284,10 +284,8 @@ PickUp:
                 'There is a current record that can be safely duplicated, give it another index, and then delete
                 'the original of the duplicate
                 strSql = "SELECT * FROM " & StrTbl & " WHERE " & strFieldName & " = " & lReading.ToString & " ORDER BY " & strFieldName
-                NewCopy(strConn, StrTbl, strSql, strFieldName)
-
-                'Delete this original duplicate Record (updated autofield value filled when new record was created added above)
-                oleDeleteOneRecord(strConn, StrTbl, strFieldName, lReading)
+                'Delete this original duplicate Record once its copy was saved (updated autofield value filled when new record was created added above)
+                If NewCopy(strConn, StrTbl, strSql, strFieldName) Then oleDeleteOneRecord(strConn, StrTbl, strFieldName, lReading)
             End If
 
             'Set for the next loop

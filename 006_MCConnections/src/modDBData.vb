@@ -5,8 +5,8 @@ Module modDBData
 
     Dim FirstTime As Boolean = True
     ''' <summary>
-    ''' Copies every row of selectSQL into TableName as new rows and returns True once the copy
-    ''' steps finish.
+    ''' Copies every row of selectSQL into TableName as new rows and returns True once every copy
+    ''' was saved.
     ''' </summary>
     Public Function NewCopy(ByVal strConn As String, ByVal TableName As String, _
                             ByVal selectSQL As String, ByVal IndexField As String) As Boolean
@@ -26,6 +26,7 @@ Module modDBData
         Dim rdr As OleDbDataReader
 
         Dim res As Boolean = False
+        Dim Saved As Boolean = True
         ' Resetting the flag lets oleSave show at most one error message for each copy.
         FirstTime = True
         '
@@ -112,7 +113,7 @@ Module modDBData
 
             nreqRow.EndEdit()
             ds.Tables(TableName).Rows.Add(nreqRow)
-            oleSave(da, ds, TableName)
+            Saved = oleSave(da, ds, TableName) And Saved
 
             ' SELECT @@IDENTITY returns the last auto-number made on this connection, so it must
             ' run on cnopp, the connection the adapter used for the insert.
@@ -125,7 +126,7 @@ Module modDBData
         rdrSource.Close()
         DataConn.Close()
         selConn.Close()
-        res = True
+        res = Saved
         Return res
 SaveErr:
         Dim Msg As Short
@@ -259,8 +260,8 @@ Public Sub adSetAutoField(ByVal AConn As String, _
 
 End Sub
 ''' <summary>
-''' Builds insert, update and delete commands from the adapter's select command, then sends the
-''' table's changes.
+''' Builds the insert command from the adapter's select command (a table without a key has no
+''' update or delete command), sends the new rows and returns True when one was saved.
 ''' </summary>
 Public Function oleSave(ByVal da As OleDbDataAdapter, _
                            ByVal ds As DataSet, ByVal tblName As String) As Boolean
@@ -274,13 +275,10 @@ Public Function oleSave(ByVal da As OleDbDataAdapter, _
             ' With this set, a failing row does not throw; its error is stored on that row and the
             ' other rows are still sent.
             da.ContinueUpdateOnError = True
-            da.UpdateCommand = cb.GetUpdateCommand
             da.InsertCommand = cb.GetInsertCommand
-            da.DeleteCommand = cb.GetDeleteCommand
 
-            da.Update(ds, tblName)
+            OK = da.Update(ds, tblName) > 0
             ds.AcceptChanges()
-            OK = True
         Catch ex As Exception
             ' Errors whose text mentions DeleteCommand are never shown.
             If InStr(ex.Message, "DeleteCommand") < 1 Then

@@ -745,6 +745,16 @@ Public Class ProjectDesigner
     ''' </summary>
     Private Sub StoreRecordsFromLoad(ByVal RowNo As Int64)
         On Error GoTo L1
+        ' Mono writes a blank fixed-length string of the record as Chr(0) characters, read back here.
+        With PFile
+            .StartTime = Replace(.StartTime, Chr(0), "")
+            .EndTime = Replace(.EndTime, Chr(0), "")
+            .Notes1 = Replace(.Notes1, Chr(0), "")
+            .Notes2 = Replace(.Notes2, Chr(0), "")
+            .Assign1 = Replace(.Assign1, Chr(0), "")
+            .Assign2 = Replace(.Assign2, Chr(0), "")
+            .Assign3 = Replace(.Assign3, Chr(0), "")
+        End With
         If RowNo = 1 Then
             With SS1.ActiveSheet
 

@@ -44,11 +44,14 @@ Public Class frmDemo
 
     ''' <summary>
     ''' Copies the activation file the user picks to MC_Act.lic in the data folder and returns True
-    ''' when it passes the activation check (OpenActivationFile reports why it does not).
+    ''' when it passes the activation check (OpenActivationFile reports why it does not); a refused
+    ''' file is not copied.
     ''' </summary>
     Public Function InstallActivationFile() As Boolean
         InstallActivationFile = False
         If OpenDialog.ShowDialog() <> DialogResult.OK Then Exit Function
+        ActFeedback = True
+        If Not OpenActivationFile(OpenDialog.FileName) Then Exit Function
         Dim clsMod As New selveZa.clsModules
         Dim ActivationPath As String = clsMod.GetAppDataPath() & "\MC_Act.lic"
         Try
@@ -57,7 +60,6 @@ Public Class frmDemo
             MessageBox.Show(ex.Message, "Install Activation", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
         End Try
-        ActFeedback = True
-        InstallActivationFile = OpenActivationFile()
+        InstallActivationFile = True
     End Function
 End Class

@@ -26,7 +26,8 @@ Public Class frmEmployeeLookup
     End Sub
 
     Private Sub bsEmployees_PositionChanged(sender As Object, e As EventArgs) Handles bsEmployees.PositionChanged
-        If bsEmployees.Count < 1 Then
+        ' Position, not Count: under Mono a fill raises this event while Position is still -1.
+        If bsEmployees.Position < 0 Then
             lblEmployee.Text = "No Current Record"
         Else
             Dim row As DataRowView = bsEmployees.Current

@@ -420,4 +420,34 @@ ExitRoutine:
     Private Sub mnuUpgradeAccess_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuUpgradeAccess.ItemClick
         StartModule(IO.Path.Combine(RunPath(), "SelmeTix.exe"), "05496|" & strUserUid)
     End Sub
+
+    Private Sub mnuHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuHelp.ItemClick
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Maintenance Coordinator.pdf"))
+    End Sub
+
+    Private Sub mnuUpgradeHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuUpgradeHelp.ItemClick
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Upgrade Instructions.pdf"))
+    End Sub
+
+    Private Sub mnuBrowseHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuBrowseHelp.ItemClick
+        With OpenDialog
+            .CheckPathExists = True
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
+            .FileName = "*.pdf"
+            .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
+            ' FilterIndex is 1-based, so 2 selects the PDF filter.
+            .FilterIndex = 2
+        End With
+
+        If OpenDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+            LaunchApp(OpenDialog.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The web items open the maker's web site, the one frmAbout names.
+    ''' </summary>
+    Private Sub mnuWebSite_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuHowtoVideos.ItemClick, mnuCheckUpdates.ItemClick, mnuActandPurchase.ItemClick
+        LaunchApp("http://www.cytebex.com")
+    End Sub
 End Class

@@ -92,10 +92,12 @@ Public Class frmAssetParts
         Dim oLook As New zalsaRex.clsLookups
         ' Only a return of 1 adds a row; recUID then holds the picked part's key.
         If oLook.ShowParts(connMain, False, False, "") = 1 Then
-            bsAsset_Parts.AddNew()
-            Dim rw As DataRowView = bsAsset_Parts.Current
+            ' The new row is the one AddNew returns, and is committed on itself (Mono's binding
+            ' source stays on the old row).
+            Dim rw As DataRowView = bsAsset_Parts.AddNew()
             rw.Item("EquipCnt") = AssetID
             rw.Item("PartCnt") = oLook.recUID
+            rw.EndEdit()
             SaveChanges()
         End If
         oLook = Nothing

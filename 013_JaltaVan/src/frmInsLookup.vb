@@ -22,7 +22,7 @@ Public Class frmInsLookup
 
     Private Sub bsInstructions_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsInstructions.PositionChanged
         'update the record label
-        If bsInstructions.Count > 0 Then
+        If bsInstructions.Position >= 0 Then
             Dim drv As DataRowView = bsInstructions.Current
             ' This is skipped when the filter leaves no rows, so the label keeps its previous
             ' text.

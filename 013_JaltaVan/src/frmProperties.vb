@@ -130,7 +130,7 @@ Public Class frmProperties
 
   Private Sub bsProperties_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsProperties.PositionChanged
     If Not AddingRecord Then
-      If bsProperties.Count > 0 Then
+      If bsProperties.Position >= 0 Then
         Dim DRV As DataRowView = bsProperties.Current
         lblCurrentRecord.Text = DRV.Item("Description")
       Else : lblCurrentRecord.Text = "No Current Record"

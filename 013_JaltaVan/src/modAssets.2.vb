@@ -32,7 +32,7 @@ Module modAssets
     Public Rt_Setup As Boolean = True
     Public Rt_DB As Boolean = True
     Public Rt_Docs As Boolean = True
-    Public Rt_LookEdit As Boolean = True
+    Public Rt_LookEdit As Boolean = False
     Public Rt_HistEdit As Boolean = True
 
     Public Sub MainStartup()

@@ -486,6 +486,7 @@ SearchError:
                 txtEquipment.Text = newAsset.recDescription
                 ' The Tag holds the asset's UID while the text shows only its description.
                 txtEquipment.Tag = newAsset.recUID
+                txtEquipment.DataBindings("Tag").WriteValue()
             End If
             newAsset = Nothing
             Cursor = Cursors.Default

@@ -59,6 +59,7 @@ Partial Public Class frmMainParts
             If cLook.ShowVendors(My.Settings.MCMainConnectionString, False, False) = 1 Then
                 Me.txtVendor.Text = cLook.recDescription
                 Me.txtVendor.Tag = cLook.recUID
+                Me.txtVendor.DataBindings("Tag").WriteValue()
             End If
             cLook = Nothing
             Me.Cursor = Cursors.Default
@@ -453,6 +454,7 @@ Partial Public Class frmMainParts
                 ' Text and Tag are cleared together, so no UID stays behind without a description.
                 Me.txtVendor.Text = ""
                 Me.txtVendor.Tag = Nothing
+                Me.txtVendor.DataBindings("Tag").WriteValue()
             End If
         End If
     End Sub
@@ -467,6 +469,7 @@ Partial Public Class frmMainParts
             If MessageBox.Show("Do you want to clear the currently assigned equipment?", "Clear Asset", MessageBoxButtons.YesNoCancel) = Windows.Forms.DialogResult.Yes Then
                 Me.txtEquipment.Text = ""
                 Me.txtEquipment.Tag = Nothing
+                Me.txtEquipment.DataBindings("Tag").WriteValue()
             End If
         End If
     End Sub

@@ -166,6 +166,8 @@ Public Class frmIssueWizard
         ' DownTime is bound to spinMinutes.Tag, not to either spinner, so both handlers rebuild
         ' the combined value whenever hours or minutes change.
         spinMinutes.Tag = BellaVel.modGeneralFunctions.TimeToInteger(CInt(spinHours.EditValue), CInt(spinMinutes.EditValue))
+        ' Mono's EndEdit does not read bound controls back: the Tag binding is written here.
+        spinMinutes.DataBindings("Tag").WriteValue()
     End Sub
 
     Private Sub spinMinutes_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spinMinutes.EditValueChanged
@@ -180,8 +182,9 @@ Public Class frmIssueWizard
                 ' contact is never overwritten. Only the name and e-mail are copied.
                 If Trim(txtContactName.Text) = "" Then
                     If MessageBox.Show("Would you like to add the 'Reported By' information for the use with the 'Contact Information' section too?", "Reported By", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                        txtContactName.Text = MyLook.recName
-                        txtEMail.Text = MyLook.recEmail
+                        ' Into the row: the contact boxes stand on a page not shown yet, whose bindings would overwrite them.
+                        CType(bsIssues.Current, DataRowView)("ContactName") = MyLook.recName
+                        CType(bsIssues.Current, DataRowView)("ContactEMail") = MyLook.recEmail
                     End If
                 End If
             End If

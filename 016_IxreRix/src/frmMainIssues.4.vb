@@ -372,6 +372,8 @@ Partial Public Class frmMainIssues
     Private Sub spinHours_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles spinHours.EditValueChanged
         If AddingRecord = False Then
             spinMinutes.Tag = BellaVel.modGeneralFunctions.TimeToInteger(spinHours.EditValue, spinMinutes.EditValue)
+            ' Mono's EndEdit does not read bound controls back: the Tag binding is written here.
+            spinMinutes.DataBindings("Tag").WriteValue()
         End If
     End Sub
 
@@ -405,6 +407,8 @@ Partial Public Class frmMainIssues
             If Result = 1 Then
                 txtAssignment.Text = rptSel.recName
                 txtAssignment.Tag = rptSel.recUID
+                ' Mono's EndEdit does not read bound controls back: the Tag binding is written here.
+                txtAssignment.DataBindings("Tag").WriteValue()
             End If
             rptSel = Nothing
         End If

@@ -414,6 +414,8 @@ Module modIssues
                 End If
                 EnRow.Item("LogType") = "Issue"
                 EnRow.Item("ParentID") = Dtr.Item("IssueID")
+                EnRow.Item("EquipCnt") = Dtr.Item("AssetID")
+                EnRow.Item("EquipID") = Dtr.Item("AssetID")
                 EnRow.Item("Entry") = (GeneralDetails(Dtr.Item("IssueID")))
                 wDetails = (CompletionDetails(Dtr.Item("IssueID")))
                 wDetails = wDetails & (PartsUsed(Dtr.Item("IssueID")))

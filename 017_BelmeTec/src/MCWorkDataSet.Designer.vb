@@ -2,8 +2,8 @@ Option Strict Off
 Option Explicit On
 
 ' Typed DataSet of the Properties module on the work-order database: the WorkOrders table that the
-' asset work-order list binds to. Columns the table does not list here are added by Fill from the
-' database.
+' asset work-order list binds to, with the columns its grid shows. Columns the table does not list
+' here are added by Fill from the database.
 <Global.System.Serializable(),
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),
  Global.System.ComponentModel.ToolboxItem(True),
@@ -52,6 +52,11 @@ Partial Public Class MCWorkDataSet
             col.Unique = True
             Me.PrimaryKey = New Global.System.Data.DataColumn() {col}
             Me.Columns.Add("StartDate", GetType(Date))
+            Me.Columns.Add("EndDate", GetType(Date))
+            Me.Columns.Add("CompletionDate", GetType(Date))
+            Me.Columns.Add("TaskID", GetType(String))
+            Me.Columns.Add("Subject", GetType(String))
+            Me.Columns.Add("Location", GetType(String))
             Me.Columns.Add("Status", GetType(Integer))
             Me.Columns.Add("AssetID", GetType(Integer))
             Me.EndInit()

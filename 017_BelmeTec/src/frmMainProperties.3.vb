@@ -120,6 +120,8 @@ Partial Public Class frmMainProperties
                     ' The row leaves the list only when DeleteProperty reports success, so the
                     ' grid does not drop a record that is still stored.
                     bsProperties.RemoveCurrent()
+                    ' Mono raises no PositionChanged here: the caption and filters follow the new current row.
+                    bsProperties_PositionChanged1(bsProperties, EventArgs.Empty)
                 End If
                 Me.Cursor = Cursors.Default
             End If

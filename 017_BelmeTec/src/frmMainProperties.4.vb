@@ -115,13 +115,13 @@ Partial Public Class frmMainProperties
 
 
     Private Sub RefreshSpecial()
-        If bsInventory.Count > 0 Then
-            Dim invRow As DataRowView = bsInventory.Current
+        If bsProperties.Count > 0 Then
+            Dim propRow As DataRowView = bsProperties.Current
             ' Fill reloads the whole Special table. The filter then narrows the view to module
-            ' 7000 rows whose ParentID is the current inventory item. With no inventory rows,
+            ' 7000 rows whose ParentID is the current property. With no property rows,
             ' nothing is reloaded.
             taSpecial.Fill(MCMainDataSet.Special)
-            bsSpecial.Filter = "ModuleNo = 7000 AND ParentID = " & invRow.Item("UniqueID").ToString
+            bsSpecial.Filter = "ModuleNo = 7000 AND ParentID = " & propRow.Item("UniqueID").ToString
         End If
     End Sub
 

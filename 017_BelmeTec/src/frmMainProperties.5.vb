@@ -337,13 +337,13 @@ Partial Public Class frmMainProperties
 
     End Sub
     Private Sub rbHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        Call LaunchApp(AppPath() & "\HelpFiles\" & "Properties Database.pdf")
+        Call LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Properties Database.pdf"))
     End Sub
 
     Private Sub rbBrowseHelp_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenDialog
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
             ' FilterIndex is 1-based, so 2 selects the PDF filter.

@@ -158,18 +158,7 @@ Module modProperties
 
     Public Function RunPath() As String
 
-        Dim strPath As String = Reflection.Assembly.GetExecutingAssembly.Location
-        Dim intCtr As Integer = Len(strPath)
-
-        Do While intCtr >= 1
-            If Mid(strPath, intCtr, 1) = "\" Then
-                strPath = Mid(strPath, 1, intCtr - 1)
-                Exit Do
-            End If
-            intCtr -= 1
-        Loop
-
-        Return strPath
+        Return IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location)
 
     End Function
 
@@ -227,18 +216,7 @@ Module modProperties
 #Region "Main Form Section"
     Public Function AppPath() As String
 
-        Dim strPath As String = Reflection.Assembly.GetExecutingAssembly.Location
-        Dim intCtr As Integer = Len(strPath)
-
-        Do While intCtr >= 1
-            If Mid(strPath, intCtr, 1) = "\" Then
-                strPath = Mid(strPath, 1, intCtr - 1)
-                Exit Do
-            End If
-            intCtr -= 1
-        Loop
-
-        Return strPath
+        Return IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location)
 
     End Function
 

@@ -375,7 +375,10 @@ Partial Public Class ZalroZaDataSet
             Me.columnUniqueID.AllowDBNull = False
             Me.columnUniqueID.Unique = True
             Me.columnPONum.MaxLength = 20
+            Me.columnDocType.DefaultValue = CType(0, Short)
             Me.columnSupplier.MaxLength = 30
+            Me.columnPriority.DefaultValue = CType(2, Short)
+            Me.columnStatus.DefaultValue = CType(0, Short)
             Me.columnNotes.MaxLength = 536870910
             Me.columnTemp.MaxLength = 30
             Me.columnShipTo.MaxLength = 536870910

@@ -69,9 +69,8 @@ Public Class frmBlanketPOs
     End Sub
 
     Private Sub dataBlanketPOs_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles dataBlanketPOs.ButtonClick
-        ' This returns before any button is checked, so on an empty list Append does nothing
-        ' either.
-        If bsBlanketPO.Count < 1 Then Exit Sub
+        ' On an empty list only Append goes on.
+        If bsBlanketPO.Count < 1 And e.Button.ButtonType <> DevExpress.XtraEditors.NavigatorButtonType.Append Then Exit Sub
 
         If e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.Remove Then
             e.Handled = True                        'Don't let navigator delete the record (ever!)
@@ -190,8 +189,8 @@ Public Class frmBlanketPOs
     End Sub
 
     Private Sub bsBlanketPO_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsBlanketPO.PositionChanged
-        ' Mono raises PositionChanged on the empty list while the form is built.
-        If bsBlanketPO.Current Is Nothing Then Exit Sub
+        ' Mono raises PositionChanged at position -1 on the empty list and while the fill adds rows.
+        If bsBlanketPO.Position < 0 Then Exit Sub
         Dim rec As DataRowView = CType(bsBlanketPO.Current, DataRowView)
         ' Unlike GetParentUID this has no DBNull check, so the current row must already carry a
         ' BlanketCnt when the position moves.
@@ -341,7 +340,7 @@ Public Class frmBlanketPOs
 #Region "Options"
     Private Function GetParentUID() As Integer
         Dim uid As Integer = -1
-        If bsBlanketPO.Count > 0 Then
+        If bsBlanketPO.Position >= 0 Then
             Dim rec As DataRowView = CType(bsBlanketPO.Current, DataRowView)
             If Not IsDBNull(rec("BlanketCnt")) Then uid = CInt(rec("BlanketCnt"))
         End If

@@ -320,13 +320,13 @@ Partial Public Class frmMainPurchase
    End Sub
 
    Private Sub rbHelp_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-      LaunchApp(AppPath() & "\HelpFiles\Purchasing and Receiving.pdf")
+      LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Purchasing and Receiving.pdf"))
    End Sub
 
    Private Sub rbBrowseHelp_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
       With OpenFileDialog
          .CheckPathExists = True
-         .InitialDirectory = AppPath() & "\HelpFiles\"
+         .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
          .FileName = "*.pdf"
          .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
          .FilterIndex = 2
@@ -523,7 +523,7 @@ Partial Public Class frmMainPurchase
    Private Sub ShowAbout()
       Dim Msg As String, Title As String
       Dim LastModified As DateTime
-      Dim AppPth As String = modGeneralFunctions.AppPath & "\ElleRia.exe"
+      Dim AppPth As String = IO.Path.Combine(modGeneralFunctions.AppPath, "ElleRia.exe")
 
       Title = "Purchasing and Receiving"
       ' The executable's last write time is shown as the build time.

@@ -445,6 +445,7 @@ Partial Public Class frmMainPurchase
         Dim drv As DataRowView = bsPurchase.Current
         Dim RecID As Integer = drv.Item("UniqueID")
 
+        frmSpecialGroups.LoadandConnect(ModuleNo)
         If frmSpecialGroups.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim drvGroup As DataRowView = frmSpecialGroups.bsSpecial.Current
 

@@ -111,7 +111,8 @@ Partial Public Class frmPOBudgets
     ''' as the budget reports count it) and the year's totals.
     ''' </summary>
     Private Sub ShowBudget()
-        Dim drv As DataRowView = TryCast(bsBudgets.Current, DataRowView)
+        ' Position, not Current: Mono raises PositionChanged at position -1 while the fill adds rows.
+        Dim drv As DataRowView = If(bsBudgets.Position >= 0, TryCast(bsBudgets.Current, DataRowView), Nothing)
         Dim budTotal As Decimal = 0, actTotal As Decimal = 0
         If drv IsNot Nothing Then
             txtAccountingType.Text = drv("BudCat").ToString
@@ -151,7 +152,8 @@ Partial Public Class frmPOBudgets
     Private Sub rbAddCategory_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbAddCategory.ItemClick
         Dim qk As New zalsaRex.clsLookups
         If qk.ShowQuick(POData.MainConnect, Parts_Account, "Budget Category", False, False) <> 1 Then Exit Sub
-        Dim drv As DataRowView = bsBudgets.AddNew()
+        bsBudgets.Position = bsBudgets.IndexOf(bsBudgets.AddNew())
+        Dim drv As DataRowView = bsBudgets.Current
         drv("BudType") = Parts_Account
         drv("BudGroup") = txtExpenseType.Text
         drv("BudYear") = If(Val(cboAccountingYear.Text) > 0, CInt(Val(cboAccountingYear.Text)), Year(Today))

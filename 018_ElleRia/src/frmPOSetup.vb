@@ -2,8 +2,6 @@ Public Class frmPOSetup
 
     Private Sub frmPOSetup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.taPOSetup.Fill(Me.ZalroZaDataSet.POSetup)
-        ' Mono's BindingSource stays before the first row after the Fill; the setup row is the first.
-        bsPOSetup.MoveFirst()
         txtApprovalEMail.Text = GetSetting("Maintenance Coordinator", "Purchasing", "Approval Email", "")
     End Sub
 
@@ -39,8 +37,8 @@ Public Class frmPOSetup
     ''' writes the same value back to the row.
     ''' </summary>
     Private Sub bsPOSetup_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsPOSetup.PositionChanged
-        ' Mono raises PositionChanged on the empty list while the form is built.
-        If bsPOSetup.Current Is Nothing Then Exit Sub
+        ' Mono raises PositionChanged at position -1 on the empty list and while the fill adds rows.
+        If bsPOSetup.Position < 0 Then Exit Sub
         Dim rv As DataRowView = bsPOSetup.Current
         'Set color
         If Not IsDBNull(rv.Item("POBackColor")) Then

@@ -14,6 +14,9 @@ Public Class frmBellaVel
             GroupControl1.Controls.Add(ctrl)
         End If
         ctrl.Dock = DockStyle.Fill
+        ' In front of the kept screens: on Mono their move off-screen does not reach their window
+        ' (Dock None puts back the old bounds without moving it, so the move is no change).
+        ctrl.BringToFront()
         Me.GroupControl1.Text = ctrlTitle
         Me.Cursor = Cursors.Default
     End Sub

@@ -178,6 +178,8 @@ Public Class frmClaimEdit
 
     Private Sub AddPayment()
         If AddingRecord = False Then Exit Sub
+        ' Cleared before the prompts: on Mono saving the new row raises PositionChanged again.
+        AddingRecord = False
 
         Dim Description As String
         Dim AmountValue As String
@@ -186,7 +188,6 @@ Public Class frmClaimEdit
 
         ' A blank or cancelled description drops the new row, so no empty activity is saved.
         If Trim(Description) = "" Then
-            AddingRecord = False
             bsCompCosts.CancelEdit()
             Exit Sub
         End If
@@ -206,8 +207,6 @@ Public Class frmClaimEdit
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Add Payment Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-
-        AddingRecord = False
     End Sub
 
     Private Sub RemovePayment()

@@ -225,20 +225,9 @@ Public Module modGeneralFunctions
     End Sub
     Public Function AppPath() As String
         'thus function returns the application path
-        Dim AppName As String
-        Dim p As Integer
-
-        ' Returns the running assembly's folder without a trailing backslash, so callers append
-        ' "\name". If the location has no backslash, it is returned whole.
-        AppName = System.Reflection.Assembly.GetExecutingAssembly.Location
-        For p = Len(AppName) To 1 Step -1
-            If Mid(AppName, p, 1) = "\" Then
-                AppName = Mid(AppName, 1, p - 1)
-                Exit For
-            End If
-        Next
-
-        Return AppName
+        ' The running assembly's folder without a trailing separator; callers join names to it
+        ' with IO.Path.Combine.
+        Return IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Function
     Public Function TempPath() As String
         'thus function returns the temporary path

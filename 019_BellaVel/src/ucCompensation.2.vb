@@ -99,11 +99,11 @@ Partial Public Class ucCompensation
         If AddingRecord = False Then
             Exit Sub
         End If
+        ' Cleared before the prompts: on Mono saving the new row raises PositionChanged again.
+        AddingRecord = False
         Dim newMemo As String = InputBox("Enter the description of the payment in the box provided, and the click OK.", "New Payment", "New")
         If Trim(newMemo) = "" Then
-            ' Every exit after the flag check clears AddingRecord, so later position changes do
-            ' not prompt again. CancelEdit drops the blank new row.
-            AddingRecord = False
+            ' CancelEdit drops the blank new row.
             bsCompCosts.CancelEdit()
             Exit Sub
         End If
@@ -111,7 +111,6 @@ Partial Public Class ucCompensation
         ' Val reads the leading number and ignores the rest. "abc" gives 0 and is rejected, and
         ' "12.50x" is stored as 12.5.
         If Val(newAmount) <= 0 Then
-            AddingRecord = False
             bsCompCosts.CancelEdit()
             Exit Sub
         End If
@@ -127,7 +126,6 @@ Partial Public Class ucCompensation
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Add Payment Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        AddingRecord = False
     End Sub
     Private Sub RemovePayment()
         If Rt_Edit = False Then
@@ -294,6 +292,7 @@ Partial Public Class ucCompensation
         If AddingRecord = False Then
             Exit Sub
         End If
+        AddingRecord = False
 
         Dim drvCombo As DataRowView = CType(bsCompensation.Current, DataRowView)
 
@@ -315,7 +314,6 @@ Partial Public Class ucCompensation
             End Try
         End If
         docs = Nothing
-        AddingRecord = False
     End Sub
     Private Sub RemoveAttachment()
         If Rt_Edit = False Then Exit Sub

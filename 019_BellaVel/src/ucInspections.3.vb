@@ -61,13 +61,13 @@ Partial Public Class ucInspections
 #End Region
 #Region "Application Help"
     Private Sub rbHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbHelp.ItemClick
-        LaunchApp(AppPath() & "\HelpFiles\Safety Management.pdf")
+        LaunchApp(IO.Path.Combine(AppPath(), "HelpFiles", "Safety Management.pdf"))
     End Sub
 
     Private Sub rbBrowseHelp_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbBrowseHelp.ItemClick
         With OpenFileDialog
             .CheckPathExists = True
-            .InitialDirectory = AppPath() & "\HelpFiles\"
+            .InitialDirectory = IO.Path.Combine(AppPath(), "HelpFiles")
             .FileName = "*.pdf"
             .Filter = "All Files (*.*)|*.*|PDF (*.pdf)|*.pdf"
             ' FilterIndex starts at 1, so 2 selects the PDF entry.

@@ -409,6 +409,20 @@ ErrHandler:
 
                     .EndEdit()
                 End With
+
+                ' The asset columns go in with the new row (a second save of the row would match
+                ' no stored row); only the asset link needs the new work order ID.
+                Dim intUID As Integer = -1
+                If IsDBNull(ODR.Item("EquipCnt")) = False Then
+                    intUID = GetNewAssetUID(ODR.Item("EquipCnt"))
+                    ' A result of zero or below means the asset was not found. No asset link
+                    ' is added and AssetID stays empty.
+                    If intUID > 0 Then
+                        Dim strEquip As String = GetNewAssetName(intUID)
+                        nwRow.Item("AssetID") = intUID
+                        nwRow.Item("AssetName") = Mid(strEquip, 1, 50)
+                    End If
+                End If
                 nwDS.Tables(DestTable).Rows.Add(nwRow)
 
                 Dim intWOUID As Integer
@@ -419,25 +433,7 @@ ErrHandler:
                     ' instruction, part and labour rows below.
                     Dim IdentCmd As New OleDbCommand("SELECT @@IDENTITY", nwConnection)
                     intWOUID = IdentCmd.ExecuteScalar()
-
-                    ' The saved row is edited again so the asset columns can be filled in. The
-                    ' second ACCSave stores them.
-                    nwRow.BeginEdit()
-
-                    If IsDBNull(ODR.Item("EquipCnt")) = False Then
-                        Dim intUID As Integer = -1
-                        intUID = GetNewAssetUID(ODR.Item("EquipCnt"))
-                        ' A result of zero or below means the asset was not found. No asset link
-                        ' is added and AssetID stays empty.
-                        If intUID > 0 Then
-                            Dim strEquip As String = GetNewAssetName(intUID)
-                            nwRow.Item("AssetID") = intUID
-                            nwRow.Item("AssetName") = Mid(strEquip, 1, 50)
-                            AddWOAsset(intWOUID, intUID)
-                        End If
-                    End If
-
-                    ACCSave(nwDS, nwAdapter, DestTable)
+                    If intUID > 0 Then AddWOAsset(intWOUID, intUID)
 
                     If IsDBNull(ODR.Item("InstructCnt")) = False Then
                         AddPMInstructions(intWOUID, ODR.Item("InstructCnt"), 1)

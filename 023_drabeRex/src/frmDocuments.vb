@@ -344,7 +344,7 @@ L0:
             If Trim(docName) = "" Then Exit Sub
             ' From here the new row is pending. Cancelling the link dialog, or leaving its path
             ' empty, cancels the row. The text and picture branches always go on to save it.
-            bsDocs.AddNew()
+            bsDocs.Position = bsDocs.IndexOf(bsDocs.AddNew())
             Dim docView As DataRowView = bsDocs.Current
 
             Dim docType As Short = frmDoc.RadioGroup1.SelectedIndex

@@ -95,8 +95,7 @@ Public Class frmSingleEmployee
             Dim DescString As String = Mid(fNewDoc.txtDocName.Text, 1, 30)
 
             If Trim(DescString) = "" Then Exit Function
-            ' AddNew makes the new row Current, which the next line relies on.
-            Me.bsDocuments.AddNew()
+            Me.bsDocuments.Position = Me.bsDocuments.IndexOf(Me.bsDocuments.AddNew())
             Dim dr As DataRowView = CType(bsDocuments.Current, DataRowView)
             Dim DocType As Short = fNewDoc.RadioGroup1.SelectedIndex
             If DocType = DocRTF Then
@@ -146,8 +145,8 @@ Public Class frmSingleEmployee
     End Function
 
     Private Sub bsDocuments_PositionChanged(sender As Object, e As System.EventArgs) Handles bsDocuments.PositionChanged
-        ' Current is Nothing on an empty list.
-        If bsDocuments.Count > 0 Then
+        ' Position, not Count: Mono raises PositionChanged at position -1 while the fill adds rows.
+        If bsDocuments.Position >= 0 Then
             Dim dr As DataRowView = CType(bsDocuments.Current, DataRowView)
             If Not IsDBNull(dr("Description")) Then lblEmployee.Text = dr("Description")
 

@@ -51,10 +51,10 @@ Public Class frmSpecialGroups
                     Exit Sub
                 End If
             Else
-                bsSpecial.AddNew()
+                bsSpecial.Position = bsSpecial.IndexOf(bsSpecial.AddNew())
             End If
         Else
-            bsSpecial.AddNew()
+            bsSpecial.Position = bsSpecial.IndexOf(bsSpecial.AddNew())
         End If
 
 

@@ -16,7 +16,8 @@ Public Class frmEditProcedure
    End Sub
 
    Private Sub frmEditProcedure_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-      Dim path As String = ""
+      ' The dictionary files ship beside the program.
+      Dim path As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location) & IO.Path.DirectorySeparatorChar
 
       'CustomDictionary
       Dim customDict As New SpellCheckerCustomDictionary()

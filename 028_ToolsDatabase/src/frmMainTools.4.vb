@@ -127,7 +127,7 @@ Partial Public Class frmMainTools
         Dim drv As DataRowView
 
         ' While AddTool adds and refills rows, position changes skip the filters and navigation
-        ' update. AddTool calls UpdateDataControl itself when it finishes.
+        ' update. AddTool runs this handler itself when it finishes.
         If AddingNew = True Then
             Exit Sub
         End If
@@ -312,6 +312,8 @@ Partial Public Class frmMainTools
         ' is now shown.
         UpdateDataControl()
         AddingNew = False
+        ' The moves above were skipped by PositionChanged: ToolUid and the child filters follow the new row now.
+        bsTools_PositionChanged(bsTools, EventArgs.Empty)
     End Sub
 
     Private Sub rbDBPostChanges_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbDBPostChanges.ItemClick
@@ -490,6 +492,8 @@ Partial Public Class frmMainTools
 
         If Trim(ofdID) <> "" Then
             lblUser1.Text = ofdID
+            ' Written to the row now: Mono's EndEdit does not read bound controls back on save.
+            lblUser1.DataBindings("Text").WriteValue()
         End If
     End Sub
     Private Sub lblUser2_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lblUser2.DoubleClick
@@ -505,6 +509,7 @@ Partial Public Class frmMainTools
 
         If Trim(ofdID) <> "" Then
             lblUser2.Text = ofdID
+            lblUser2.DataBindings("Text").WriteValue()
         End If
     End Sub
     Private Sub lblUser3_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lblUser3.DoubleClick
@@ -520,6 +525,7 @@ Partial Public Class frmMainTools
 
         If Trim(ofdID) <> "" Then
             lblUser3.Text = ofdID
+            lblUser3.DataBindings("Text").WriteValue()
         End If
     End Sub
     Private Sub lblUser4_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lblUser4.DoubleClick
@@ -535,6 +541,7 @@ Partial Public Class frmMainTools
 
         If Trim(ofdID) <> "" Then
             lblUser4.Text = ofdID
+            lblUser4.DataBindings("Text").WriteValue()
         End If
     End Sub
     Private Sub lblUser5_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lblUser5.DoubleClick
@@ -550,6 +557,7 @@ Partial Public Class frmMainTools
 
         If Trim(ofdID) <> "" Then
             lblUser5.Text = ofdID
+            lblUser5.DataBindings("Text").WriteValue()
         End If
     End Sub
     Private Sub lblUser6_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lblUser6.DoubleClick
@@ -565,6 +573,7 @@ Partial Public Class frmMainTools
 
         If Trim(ofdID) <> "" Then
             lblUser6.Text = ofdID
+            lblUser6.DataBindings("Text").WriteValue()
         End If
     End Sub
     Private Sub lblUser7_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lblUser7.DoubleClick
@@ -580,6 +589,7 @@ Partial Public Class frmMainTools
 
         If Trim(ofdID) <> "" Then
             lblUser7.Text = ofdID
+            lblUser7.DataBindings("Text").WriteValue()
         End If
     End Sub
     Private Sub lblUser8_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lblUser8.DoubleClick
@@ -595,6 +605,7 @@ Partial Public Class frmMainTools
 
         If Trim(ofdID) <> "" Then
             lblUser8.Text = ofdID
+            lblUser8.DataBindings("Text").WriteValue()
         End If
     End Sub
     Private Sub btnLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLocation.Click

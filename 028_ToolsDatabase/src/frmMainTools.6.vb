@@ -488,6 +488,8 @@ Partial Public Class frmMainTools
             If bc.ShowDesigner(txtBarcodeText.Text, drv("Description")) = 1 Then
                ' The picture is replaced only when the designer returns 1.
                picBarCode.Image = bc.BarImage
+               ' Written to the row now: Mono's EndEdit does not read bound controls back on save.
+               picBarCode.DataBindings("Image").WriteValue()
             End If
             bc = Nothing
          Else

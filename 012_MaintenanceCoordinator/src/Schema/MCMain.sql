@@ -403,6 +403,7 @@ CREATE TABLE [Folders] (
     [UniqueID] LONG
 );
 CREATE TABLE [FuelUsage] (
+    [UniqueID] COUNTER PRIMARY KEY,
     [AssetUID] LONG,
     [EquipID] LONG,
     [Description] TEXT(255),
@@ -631,7 +632,7 @@ CREATE TABLE [Parts_Subs] (
     [UniqueID] COUNTER PRIMARY KEY,
     [Description] TEXT(255),
     [PartCnt] LONG,
-    [PartID] LONG,
+    [PartID] TEXT(15),
     [SubID] LONG
 );
 CREATE TABLE [Parts_Vendors] (

@@ -4,7 +4,7 @@ Namespace MCMainDataSetTableAdapters
 
     ''' <summary>
     ''' Fills and saves the Asset_Parts table of MCMainDataSet (connection from My.Settings.MCMainConnectionString1). Inserts, updates and
-    ''' deletes come from a command builder.
+    ''' deletes come from a command builder; a new row gets its SubID back from @@IDENTITY.
     ''' </summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"), Global.System.ComponentModel.ToolboxItem(True)>
     Partial Public Class Asset_PartsTableAdapter
@@ -22,10 +22,18 @@ Namespace MCMainDataSetTableAdapters
                     Me._adapter.InsertCommand = builder.GetInsertCommand()
                     Me._adapter.UpdateCommand = builder.GetUpdateCommand()
                     Me._adapter.DeleteCommand = builder.GetDeleteCommand()
+                    AddHandler Me._adapter.RowUpdated, AddressOf OnRowUpdated
                 End If
                 Return Me._adapter
             End Get
         End Property
+
+        Private Sub OnRowUpdated(ByVal sender As Object, ByVal e As OleDbRowUpdatedEventArgs)
+            If e.StatementType = StatementType.Insert AndAlso e.Status = UpdateStatus.Continue Then
+                Dim identity As New OleDbCommand("SELECT @@IDENTITY", e.Command.Connection)
+                e.Row("SubID") = CInt(identity.ExecuteScalar())
+            End If
+        End Sub
 
         Public Overridable Function Fill(ByVal dataTable As MCMainDataSet.Asset_PartsDataTable) As Integer
             If (Me.ClearBeforeFill = True) Then

@@ -17,7 +17,9 @@ Namespace MCMainDataSetTableAdapters
         Friend ReadOnly Property Adapter() As OleDbDataAdapter
             Get
                 If (Me._adapter Is Nothing) Then
-                    Me._adapter = New OleDbDataAdapter("SELECT * FROM Special", New OleDbConnection(MainConnect()))
+                    ' The DataSet's columns only: a Yes/No column it lacks (PrintList in the purchase database)
+                    ' stores 0 for the null it would be saved with, and a later save of the row then finds no match.
+                    Me._adapter = New OleDbDataAdapter("SELECT UniqueID, ParentID, ModuleNo, Type, GroupName, Title1, Title2, Title3, Title4, Title5, Title6, Title7, Title8, Title9, Title10, Field1, Field2, Field3, Field4, Field5, Field6, Field7, Field8, Field9, Field10 FROM Special", New OleDbConnection(MainConnect()))
                     Dim builder As New OleDbCommandBuilder(Me._adapter)
                     Me._adapter.InsertCommand = builder.GetInsertCommand()
                     Me._adapter.UpdateCommand = builder.GetUpdateCommand()

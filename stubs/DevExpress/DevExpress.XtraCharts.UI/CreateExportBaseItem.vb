@@ -1,6 +1,9 @@
-' Stand-in for DevExpress.XtraCharts.UI.CreateExportBaseItem: a ribbon command; a plain BarSubItem.
+' Stand-in for DevExpress.XtraCharts.UI.CreateExportBaseItem: the sub-menu "Export" of the chart commands.
 Namespace DevExpress.XtraCharts.UI
     Public Class CreateExportBaseItem
         Inherits DevExpress.XtraBars.BarSubItem
+        Public Sub New()
+            Caption = "Export"
+        End Sub
     End Class
 End Namespace

@@ -1,6 +1,9 @@
-' Stand-in for DevExpress.XtraCharts.UI.ExportToPDFChartItem: a ribbon command; a plain BarButtonItem.
+' Stand-in for DevExpress.XtraCharts.UI.ExportToPDFChartItem: the chart command "Export to PDF" (the chart data as text).
 Namespace DevExpress.XtraCharts.UI
     Public Class ExportToPDFChartItem
-        Inherits DevExpress.XtraBars.BarButtonItem
+        Inherits ChartCommandItem
+        Public Sub New()
+            MyBase.New("Export to PDF", Sub(c) Export("PDF File (*.pdf)|*.pdf", AddressOf c.ExportToPdf))
+        End Sub
     End Class
 End Namespace

@@ -1,6 +1,9 @@
-' Stand-in for DevExpress.XtraCharts.UI.PrintPreviewChartItem: a ribbon command; a plain BarButtonItem.
+' Stand-in for DevExpress.XtraCharts.UI.PrintPreviewChartItem: the chart command "Print Preview" (the chart on a page in a preview window).
 Namespace DevExpress.XtraCharts.UI
     Public Class PrintPreviewChartItem
-        Inherits DevExpress.XtraBars.BarButtonItem
+        Inherits ChartCommandItem
+        Public Sub New()
+            MyBase.New("Print Preview", Sub(c) c.ShowPrintPreview())
+        End Sub
     End Class
 End Namespace

@@ -75,11 +75,24 @@ Namespace DevExpress.XtraCharts
             Next
             Invalidate()
         End Sub
+        ''' <summary>The document exports write the series and points as tab-separated text lines.</summary>
         Public Sub ExportToPdf(fileName As String)
             System.IO.File.WriteAllLines(fileName, DataLines(vbTab))
         End Sub
         Public Sub ExportToXls(fileName As String)
             System.IO.File.WriteAllLines(fileName, DataLines(vbTab))
+        End Sub
+        Public Sub ExportToXlsx(fileName As String)
+            ExportToXls(fileName)
+        End Sub
+        Public Sub ExportToHtml(fileName As String)
+            ExportToXls(fileName)
+        End Sub
+        Public Sub ExportToMht(fileName As String)
+            ExportToXls(fileName)
+        End Sub
+        Public Sub ExportToRtf(fileName As String)
+            ExportToXls(fileName)
         End Sub
         Private Function DataLines(sep As String) As List(Of String)
             Dim lines As New List(Of String)

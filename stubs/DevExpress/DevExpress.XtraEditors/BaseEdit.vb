@@ -18,6 +18,34 @@ Namespace DevExpress.XtraEditors
             _properties.OwnerEdit = Me
             AddHandler _properties.Appearance.Changed, Sub() OnPropertiesChanged()
             SetStyle(ControlStyles.Selectable, True)
+            AddHandler DataBindings.CollectionChanged, AddressOf BindingAdded
+        End Sub
+        ' The editor follows its BindingSource's notices, which Mono's bindings miss.
+        Private Sub BindingAdded(sender As Object, e As System.ComponentModel.CollectionChangeEventArgs)
+            Dim b As Binding = TryCast(e.Element, Binding)
+            If e.Action <> System.ComponentModel.CollectionChangeAction.Add OrElse b Is Nothing Then Return
+            AddHandler b.Parse, AddressOf ParseEmptyText
+            Dim bs As BindingSource = TryCast(b.DataSource, BindingSource)
+            If bs Is Nothing Then Return
+            RemoveHandler bs.ListChanged, AddressOf SourceListChanged
+            AddHandler bs.ListChanged, AddressOf SourceListChanged
+        End Sub
+        ' An empty text is the field's null, as WinForms parses it; Mono converts "" to the field's type and fails,
+        ' which cancels the box's validation: the focus stays in it and its window won't close.
+        Private Shared Sub ParseEmptyText(sender As Object, e As ConvertEventArgs)
+            If "".Equals(e.Value) AndAlso e.DesiredType IsNot GetType(String) Then e.Value = Nothing
+        End Sub
+        Private Sub SourceListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+            Dim bs As BindingSource = CType(sender, BindingSource)
+            ' The current row moved when its edit ended: it stays current, as WinForms' CurrencyManager keeps it.
+            If e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved AndAlso e.OldIndex = bs.Position Then bs.Position = e.NewIndex
+            If bs.Position < 0 Then
+                EditValue = Nothing
+            ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso e.NewIndex = bs.Position Then
+                For Each b As Binding In DataBindings
+                    If b.DataSource Is bs Then b.ReadValue()
+                Next
+            End If
         End Sub
         Protected Overridable Function CreateRepositoryItem() As DevExpress.XtraEditors.Repository.RepositoryItem
             Return New DevExpress.XtraEditors.Repository.RepositoryItem()
@@ -76,10 +104,17 @@ Namespace DevExpress.XtraEditors
             EditValue = value
             WriteToDataSource()
         End Sub
-        ' Mono's EndCurrentEdit does not read bound controls back: a user's edit goes to the data source at once.
+        ' Mono's EndCurrentEdit does not read bound controls back: a user's edit goes to the data source at once,
+        ' into the current row held in edit (BeginEdit, as WinForms binding does), so the row moves only when its edit ends;
+        ' a value the binding shows is the row's own and is not written back.
         Private Sub WriteToDataSource()
             For Each b As Binding In DataBindings
                 Try
+                    Dim bm As BindingManagerBase = b.BindingManagerBase
+                    Dim field As System.ComponentModel.PropertyDescriptor = bm.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+                    If Convert.ToString(field.GetValue(bm.Current)) = Convert.ToString(System.ComponentModel.TypeDescriptor.GetProperties(Me)(b.PropertyName).GetValue(Me)) Then Continue For
+                    Dim row As System.ComponentModel.IEditableObject = TryCast(bm.Current, System.ComponentModel.IEditableObject)
+                    If row IsNot Nothing Then row.BeginEdit()
                     b.WriteValue()
                 Catch ex As Exception
                 End Try

@@ -59,7 +59,8 @@ Namespace DevExpress.XtraEditors
             If TextLocation = NavigatorButtonsTextLocation.Begin Then Controls.Add(_label)
             For Each kv In faces
                 If Not kv.Key.Visible Then Continue For
-                Dim b As New System.Windows.Forms.Button() With {.Text = kv.Value, .Width = If(kv.Value.Length > 2, 36, 24), .Height = 22, .Margin = New Padding(0), .FlatStyle = FlatStyle.Flat, .Tag = kv.Key, .Enabled = kv.Key.Enabled}
+                ' The buttons share the navigator's width, so each one shows inside it.
+                Dim b As New System.Windows.Forms.Button() With {.Text = kv.Value, .Width = Math.Min(If(kv.Value.Length > 2, 36, 24), Width \ faces.Keys.Where(Function(k) k.Visible).Count()), .Height = 22, .Margin = New Padding(0), .FlatStyle = FlatStyle.Flat, .Tag = kv.Key, .Enabled = kv.Key.Enabled}
                 AddHandler b.Click, Sub(s, a) PerformClick(CType(CType(s, Control).Tag, NavigatorButtonBase))
                 Controls.Add(b)
             Next

@@ -56,6 +56,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                     c.Width = CInt(p(2))
                 Next
             End Using
+            If Grid IsNot Nothing Then Grid.Tag = Nothing
+            LayoutChanged()
         End Sub
         Public Overrides Sub LayoutChanged()
             If GridControl IsNot Nothing Then GridControl.LayoutColumns()
@@ -211,7 +213,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function GetSelectedRows() As Integer()
             If Grid Is Nothing Then Return New Integer() {}
             Dim rows = Grid.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).Where(Function(i) i < RowCount).OrderBy(Function(i) i).ToArray()
-            If rows.Length = 0 AndAlso IsValidRowHandle(FocusedRowHandle) Then rows = {FocusedRowHandle}
+            ' Without MultiSelect the focused row is the selection; with it, no selected row is none.
+            If rows.Length = 0 AndAlso Not OptionsSelection.MultiSelect AndAlso IsValidRowHandle(FocusedRowHandle) Then rows = {FocusedRowHandle}
             Return rows
         End Function
         Public Sub SelectRow(rowHandle As Integer)

@@ -1,4 +1,5 @@
-' Stand-in for DevExpress.XtraGrid.GridControl: shows its MainView's columns and its DataSource rows in a WinForms DataGridView.
+' Stand-in for DevExpress.XtraGrid.GridControl: shows its MainView's columns and its DataSource rows in a WinForms DataGridView,
+' and previews and prints the rows shown as text.
 Namespace DevExpress.XtraGrid
     Public Class GridControl
         Inherits System.Windows.Forms.UserControl
@@ -50,6 +51,8 @@ Namespace DevExpress.XtraGrid
             AddHandler Table.CellFormatting, AddressOf FormatCell
             AddHandler Table.CellPainting, AddressOf PaintCell
             AddHandler Table.DataError, Sub(s, e) e.ThrowException = False
+            ' a width the user drags is the column's own, which the saved layout keeps
+            AddHandler Table.ColumnWidthChanged, Sub(s, e) If TypeOf e.Column.Tag Is DevExpress.XtraGrid.Columns.GridColumn Then CType(e.Column.Tag, DevExpress.XtraGrid.Columns.GridColumn).Width = e.Column.Width
             AddHandler _find.TextChanged, Sub() ApplyFind()
         End Sub
         Public ReadOnly Property ViewCollection As New ViewCollectionList()
@@ -194,15 +197,18 @@ Namespace DevExpress.XtraGrid
         End Sub
         Private Sub ApplyFind()
             Dim text = _find.Text.Trim()
+            Dim hits = Table.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow AndAlso (text = "" OrElse r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) c.FormattedValue IsNot Nothing AndAlso c.FormattedValue.ToString().IndexOf(text, StringComparison.OrdinalIgnoreCase) >= 0))).ToList()
+            ' The matches show and the focus moves to the first of them (to none without one), so only they show.
+            hits.ForEach(Sub(r) r.Visible = True)
+            If Not hits.Contains(Table.CurrentRow) Then Table.CurrentCell = If(hits.Count = 0, Nothing, hits(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible))
             For Each r As DataGridViewRow In Table.Rows
-                If r.IsNewRow Then Continue For
-                Dim hit = text = "" OrElse r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) c.FormattedValue IsNot Nothing AndAlso c.FormattedValue.ToString().IndexOf(text, StringComparison.OrdinalIgnoreCase) >= 0)
+                If r.IsNewRow OrElse hits.Contains(r) Then Continue For
                 Try
-                    Dim cm = TryCast(BindingContext(Table.DataSource, Table.DataMember), CurrencyManager)
-                    If cm IsNot Nothing Then cm.SuspendBinding()
-                    r.Visible = hit OrElse r.Index = If(Table.CurrentCell Is Nothing, -1, Table.CurrentCell.RowIndex)
-                    If cm IsNot Nothing Then cm.ResumeBinding()
-                Catch
+                    r.Visible = False
+                Catch ex As InvalidOperationException
+                    ' Mono hides no row at the list's position, suspended binding or not (here no row matches): its band is hidden directly.
+                    GetType(DataGridViewBand).GetField("visible", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(r, False)
+                    Table.Invalidate()
                 End Try
             Next
         End Sub
@@ -224,10 +230,26 @@ Namespace DevExpress.XtraGrid
         Public Sub EndUpdate()
             LayoutColumns()
         End Sub
-        ' Printing the grid is not there (ShowPrintPreview says so).
-        Public ReadOnly Property IsPrintingAvailable As Boolean = False
+        ' The grid prints its visible columns and rows as a C1 print document (stand-in) does its text.
+        Public ReadOnly Property IsPrintingAvailable As Boolean = True
         Public Sub ShowPrintPreview()
-            MessageBox.Show("Print preview is not available for this grid.", "Print", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Dim cols = Table.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+            Dim lines = {cols.Select(Function(c) c.HeaderText).ToArray()}.Concat(Table.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible AndAlso Not r.IsNewRow).Select(Function(r) cols.Select(Function(c) CStr(If(r.Cells(c.Index).FormattedValue, ""))).ToArray())).ToList()
+            Dim widths = cols.Select(Function(c, i) lines.Max(Function(l) l(i).Length)).ToList()
+            Dim doc As New C1.C1Preview.C1PrintDocument()
+            doc.Body.Children.Add(New C1.C1Preview.RenderText(String.Join(vbLf, lines.Select(Function(l) String.Join("  ", l.Select(Function(t, i) t.PadRight(widths(i)))).TrimEnd()))))
+            Using dlg As New Form With {.Text = "Print Preview", .Size = New System.Drawing.Size(800, 600), .StartPosition = FormStartPosition.CenterScreen}, bar As New ToolStrip()
+                bar.Items.Add("Print", Nothing, Sub()
+                                                    Try
+                                                        doc.Print()
+                                                    Catch ex As Exception
+                                                        MessageBox.Show(ex.Message, "Print", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                                    End Try
+                                                End Sub)
+                dlg.Controls.Add(New C1.Win.C1Preview.C1PrintPreviewControl With {.Dock = DockStyle.Fill, .Document = doc})
+                dlg.Controls.Add(bar)
+                dlg.ShowDialog()
+            End Using
         End Sub
         Public Sub ShowRibbonPrintPreview()
             ShowPrintPreview()

@@ -13,7 +13,17 @@ Namespace DevExpress.XtraLayout
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
         Public Property Name As String = ""
-        Public Property Text As String = ""
+        Private _text As String = ""
+        ' A caption set by the code or its binding is drawn anew.
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                If TypeOf Me Is LayoutControlItem Then DirectCast(Me, LayoutControlItem).Update()
+            End Set
+        End Property
         Public Property CustomizationFormText As String = ""
         Public Property Location As System.Drawing.Point
         Public Property Size As System.Drawing.Size

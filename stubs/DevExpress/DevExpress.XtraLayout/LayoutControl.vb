@@ -36,9 +36,8 @@ Namespace DevExpress.XtraLayout
             MyBase.OnPaint(e)
             If Root Is Nothing Then Return
             For Each it In ItemsOf(Root).OfType(Of LayoutControlItem)()
-                If Not it.TextVisible OrElse it.Text = "" OrElse it.Control Is Nothing OrElse Not it.Control.Visible Then Continue For
-                Dim r As New System.Drawing.Rectangle(it.Location.X + 2 + AutoScrollPosition.X, it.Control.Top, Math.Max(10, it.Control.Left - it.Location.X - AutoScrollPosition.X - 2), it.Control.Height)
-                TextRenderer.DrawText(e.Graphics, it.Text, If(it.AppearanceItemCaption.Font, Font), r, ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+                Dim r = CaptionBounds(it)
+                If Not r.IsEmpty Then TextRenderer.DrawText(e.Graphics, it.Text, If(it.AppearanceItemCaption.Font, Font), r, ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
             Next
             ' The tab headers of the tabbed groups; the selected one on a window-coloured ground.
             For Each t In ItemsOf(Root).OfType(Of TabbedControlGroup)()
@@ -51,9 +50,21 @@ Namespace DevExpress.XtraLayout
                 Next
             Next
         End Sub
+        ''' <summary>Where a shown item's caption is drawn and clicked: just before its control (the item's Location is within its group), TextSize or the text wide; empty when not shown.</summary>
+        Private Function CaptionBounds(it As LayoutControlItem) As System.Drawing.Rectangle
+            If Not it.TextVisible OrElse it.Control Is Nothing OrElse Not it.Control.Visible Then Return System.Drawing.Rectangle.Empty
+            Dim w = Math.Max(CInt(it.TextSize.Width * _textScale), TextRenderer.MeasureText(it.Text, If(it.AppearanceItemCaption.Font, Font)).Width)
+            Return New System.Drawing.Rectangle(it.Control.Left - w - 4, it.Control.Top, w, it.Control.Height)
+        End Function
+        ' The controls are scaled to Mono's wider font; the captions' TextSize is in design pixels.
+        Private _textScale As Single = 1
+        Protected Overrides Sub ScaleControl(factor As System.Drawing.SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            _textScale *= factor.Width
+        End Sub
         Private Function ItemAt(p As System.Drawing.Point) As BaseLayoutItem
             If Root Is Nothing Then Return Nothing
-            Return ItemsOf(Root).OfType(Of LayoutControlItem)().FirstOrDefault(Function(i) New System.Drawing.Rectangle(i.Location.X + AutoScrollPosition.X, i.Location.Y + AutoScrollPosition.Y, i.Size.Width, i.Size.Height).Contains(p))
+            Return ItemsOf(Root).OfType(Of LayoutControlItem)().FirstOrDefault(Function(i) CaptionBounds(i).Contains(p))
         End Function
         Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
             MyBase.OnMouseClick(e)

@@ -16,9 +16,9 @@ Namespace DevExpress.XtraLayout
         Public Property TextAlignMode As TextAlignModeItem
         Public Property ControlAlignment As System.Drawing.ContentAlignment
         Public Property ImageOptions As Object
-        ''' <summary>Redraws the item (its caption may have changed).</summary>
+        ''' <summary>Redraws the item (its caption may have changed): the layout control draws the caption.</summary>
         Public Sub Update()
-            If Control IsNot Nothing Then Control.Invalidate()
+            If Control IsNot Nothing AndAlso Control.Parent IsNot Nothing Then Control.Parent.Invalidate()
         End Sub
         ' The caption can be bound to a data source (e.g. Text to a column of a BindingSource).
         Private _bindings As System.Windows.Forms.ControlBindingsCollection

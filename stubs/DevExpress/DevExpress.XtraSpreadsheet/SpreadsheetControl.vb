@@ -62,14 +62,16 @@ Namespace DevExpress.XtraSpreadsheet
             MyBase.Dispose(disposing)
         End Sub
 
-        ''' <summary>Paints a grid cell with its borders; each cell of a merged block paints its slice of the block's fill and text.</summary>
+        ''' <summary>Paints a grid cell with its fill, text and borders; each cell of a merged block paints its slice of the block's fill and text.</summary>
         Private Sub PaintCell(sender As Object, e As DataGridViewCellPaintingEventArgs)
             If shown Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim merge As Range = shown.MergeAt(e.RowIndex, e.ColumnIndex)
             Dim state As Drawing2D.GraphicsState = e.Graphics.Save()
             e.Graphics.SetClip(e.CellBounds)
             If merge Is Nothing Then
-                e.Paint(e.CellBounds, DataGridViewPaintParts.All)
+                ' Mono's grid leaves out a text line taller than the cell (11 pt in a 20 px row), so the text is drawn here too.
+                e.Paint(e.CellBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+                If shown.CellOrNothing(e.RowIndex, e.ColumnIndex) IsNot Nothing Then DrawContent(e.Graphics, shown(e.RowIndex, e.ColumnIndex), e.CellBounds)
             Else
                 Dim x As Integer = e.CellBounds.X, y As Integer = e.CellBounds.Y, w As Integer = 0, h As Integer = 0
                 For c As Integer = merge.LeftColumnIndex To Math.Min(merge.RightColumnIndex, grid.ColumnCount - 1)

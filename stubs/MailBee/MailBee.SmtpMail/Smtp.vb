@@ -21,7 +21,8 @@ Namespace MailBee.SmtpMail
                 Throw New MailBee.MailBeeException("No SMTP relay server is set.")
             End If
             Dim server As SmtpServer = SmtpServers(0)
-            Using msg As New System.Net.Mail.MailMessage()
+            ' Mono's MailMessage.Dispose leaves its attachments' files open: they are closed with the message.
+            Using msg As New System.Net.Mail.MailMessage(), files As System.Net.Mail.AttachmentCollection = msg.Attachments
                 Try
                     msg.From = From.ToMailAddress()
                     For Each a As MailBee.Mime.EmailAddress In [To]
