@@ -355,7 +355,7 @@ Namespace Tests
         Public Sub PurchasingAddsBlanketOrdersAndAttachesOrdersToThem()
             Dim orders = {AddPO("PO-A", 1), AddPO("PO-B", 1)}
             Exec(Buy, "UPDATE Purchase SET CostTotal = 30")
-            Dim shown As Integer = -1
+            Dim shown As Integer = -1, opened As Object = Nothing
             Using drv As New Driver()
                 Dim frm = OpenMain()
                 drv.On("frmBlanketPOs", Sub(f)
@@ -372,6 +372,7 @@ Namespace Tests
                                             Click(f, "btnSaveChanges")
                                             Click(f, "btnRefreshData")
                                             shown = Source(f, "bsPurchase").Count
+                                            opened = DirectCast(Part(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).GetRowCellValue(0, DirectCast(Part(f, "colDateOpen"), DevExpress.XtraGrid.Columns.GridColumn))
                                             f.DialogResult = DialogResult.Cancel
                                         End Sub)
                 For Each po In orders
@@ -389,6 +390,7 @@ Namespace Tests
             Assert.AreEqual(40D, CDec(blankets.Rows(0)("Balance")))
             Assert.AreEqual(2, Query(Buy, "SELECT * FROM Purchase WHERE BlanketCnt = " & blankets.Rows(0)("BlanketCnt").ToString).Rows.Count)
             Assert.AreEqual(2, shown)
+            Assert.AreEqual(Today, opened)
         End Sub
 
         <Test>

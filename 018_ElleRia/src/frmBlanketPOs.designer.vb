@@ -321,7 +321,7 @@ Partial Class frmBlanketPOs
         '
         'colDateOpen
         '
-        Me.colDateOpen.FieldName = "DateOpen"
+        Me.colDateOpen.FieldName = "DateOpened"
         Me.colDateOpen.Name = "colDateOpen"
         Me.colDateOpen.OptionsColumn.AllowEdit = False
         Me.colDateOpen.OptionsColumn.ReadOnly = True
