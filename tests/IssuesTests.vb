@@ -213,6 +213,8 @@ Namespace Tests
 
         <Test>
         Public Sub IssuesWizardSavesAndCancelLeavesNone()
+            ' An issue at a time the time list holds (as a new issue at 8:30 shows): the refill after the wizard clears the list with it selected.
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, Status, TxTime) VALUES (0, 'R-1', 'Leaking valve', 'Needs Attention', ?)", FormatDateTime(#8:30:00 AM#, DateFormat.ShortTime))
             Dim answers As New Dictionary(Of String, Action(Of Form)) From {
                 {"New Issue", Sub(o) o.DialogResult = DialogResult.Yes},
                 {"frmIssueWizard", Sub(w)
@@ -232,7 +234,7 @@ Namespace Tests
                 {"frmIssueWizard", Sub(w) DirectCast(Part(w, "btnCancel"), Button).PerformClick()}}
             trouble = Run(Sub(f) CallOn(f, "dataActions", "AddNew"), answers)
             Assert.AreEqual("", trouble)
-            Assert.AreEqual(1, Query("SELECT * FROM Issues").Rows.Count, "a cancelled wizard keeps no issue")
+            Assert.AreEqual(2, Query("SELECT * FROM Issues").Rows.Count, "a cancelled wizard keeps no issue")
         End Sub
 
         <Test>

@@ -534,9 +534,10 @@ Partial Public Class frmMainIssues
     Private Sub timeIssue_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles timeIssue.SelectedIndexChanged
         Dim drvIssue As DataRowView
 
-        ' This needs a current row in bsIssues. The combo's display text is written straight into
-        ' TxTime, not its index.
+        ' The combo's display text is written straight into TxTime, not its index. A refill clears
+        ' the list, and the combo with it, while there is no current row: nothing is written then.
         drvIssue = bsIssues.Current
+        If drvIssue Is Nothing Then Exit Sub
         drvIssue.Item("TxTime") = timeIssue.Text
     End Sub
 
