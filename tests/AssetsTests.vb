@@ -304,6 +304,19 @@ Namespace Tests
             StringAssert.Contains("Generator", text)
             StringAssert.DoesNotContain("Bench", text)
         End Sub
+        <Test>
+        Public Sub AssetsMeterCollectionPrintsFromThePreview()
+            Exec("INSERT INTO Equipment (Description, UseMeter, MeterValue) VALUES (?, True, 480)", "Generator")
+            Dim printed As New PrintedPdfs
+            Run(Sub(f) Press(f, "rbMeterCollection"),
+                Reply("frmPrintPreview", Sub(p)
+                                             p.Controls.OfType(Of ToolStrip)().Single().Items(0).PerformClick()
+                                             p.Close()
+                                         End Sub),
+                Reply("DialogForm", Sub(d) AllControls(d).OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()))
+            Assert.AreEqual("", String.Join(vbLf, Troubles))
+            StringAssert.Contains("Generator", String.Join(vbLf, printed.Texts()))
+        End Sub
 
         Private Shared Function Reply(ByVal formType As String, ByVal act As Action(Of Form)) As KeyValuePair(Of String, Action(Of Form))
             Return New KeyValuePair(Of String, Action(Of Form))(formType, act)

@@ -312,13 +312,17 @@ Namespace Tests
                                             PickRow(f, "gridGroups", "Belts")
                                             Dim nav = DirectCast(Part(f, "dataGroups"), DevExpress.XtraEditors.DataNavigator)
                                             nav.PerformClick(nav.Buttons.Remove)
+                                            ' OK saves the delete; a group added afterwards is stored.
+                                            nav.PerformClick(nav.Buttons.EndEdit)
+                                            nav.PerformClick(nav.Buttons.Append)
                                             f.DialogResult = DialogResult.Cancel
                                         End Sub)
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On(InputBox, Sub(f) Answer(f, "Valves"))
                 Click(frm, "btnAddGroup")
                 Assert.AreEqual("", drv.ToString())
             End Using
-            Assert.AreEqual("Bearings", String.Join("|", Query("SELECT Description FROM Parts_Groups").Rows.Cast(Of DataRow)().Select(Function(r) r(0))))
+            Assert.AreEqual("Bearings|Valves", String.Join("|", Query("SELECT Description FROM Parts_Groups").Rows.Cast(Of DataRow)().Select(Function(r) r(0))))
         End Sub
 
         <Test>
@@ -583,10 +587,15 @@ Namespace Tests
                                               DirectCast(Part(f, "ckClearSelected"), CheckBox).Checked = True
                                               f.DialogResult = DialogResult.OK
                                           End Sub)
-                ' No printer here: the print dialog of the label sheet is cancelled.
-                drv.On("DialogForm", Sub(f) f.DialogResult = DialogResult.Cancel)
+                drv.On("DialogForm", Sub(f) f.DialogResult = DialogResult.OK)
+                Dim printed As New PrintedPdfs
                 Click(frm, "rbPrintBarCode")
                 Assert.AreEqual("", drv.ToString())
+                ' One sheet holding a label for each selected part.
+                Dim texts As List(Of String) = printed.Texts()
+                Assert.AreEqual(1, texts.Count)
+                StringAssert.Contains("Reference: BR62", texts(0))
+                StringAssert.Contains("Reference: VB42", texts(0))
             End Using
             Assert.AreEqual(0, Query("SELECT * FROM Inventory WHERE Selected = True").Rows.Count)
         End Sub

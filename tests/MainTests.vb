@@ -443,7 +443,7 @@ Namespace Tests
 
         ''' <summary>
         ''' "Print today's work orders" asks first, then sends each work order starting today (and no
-        ''' other) to the printer; a machine without printers answers each with the printer's error.
+        ''' other) to the printer (the cups-pdf queue).
         ''' </summary>
         <Test>
         Public Sub PrintTodaysWorkOrdersSendsEachToThePrinter()
@@ -452,6 +452,7 @@ Namespace Tests
             AddScheduledWorkOrder("2612-32", "Check chains", Today)
             AddScheduledWorkOrder("2612-33", "Check tomorrow", Today.AddDays(1))
             Dim menu = ShowMenu()
+            Dim printed As New PrintedPdfs
             Try
                 Using d As New MainDialogs(Function(f)
                                                If f.Text <> "Print Work Orders" Then Return False
@@ -461,12 +462,15 @@ Namespace Tests
                     CType(MainDialogs.Part(menu, "btnPrintWOs"), Control).Select()
                     CType(MainDialogs.Part(menu, "btnPrintWOs"), Button).PerformClick()
                     MainDialogs.Pump(200)
-                    Dim perPrint = If(Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0, {"Print Work Order", "Print Work Order"}, {})
-                    Assert.AreEqual({"Print Work Orders"}.Concat(perPrint).ToArray(), d.Captions.ToArray())
+                    Assert.AreEqual({"Print Work Orders"}, d.Captions.ToArray())
                 End Using
             Finally
                 menu.Dispose()
             End Try
+            Dim texts As String = String.Join(vbLf, printed.Texts())
+            StringAssert.Contains("Check belts", texts)
+            StringAssert.Contains("Check chains", texts)
+            StringAssert.DoesNotContain("Check tomorrow", texts)
         End Sub
 
         <Test>

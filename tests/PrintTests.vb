@@ -138,19 +138,20 @@ Namespace Tests
 
         ''' <summary>
         ''' As the tile menu's "print today's work orders" and the auto e-mail's print do: straight to the
-        ''' printer, no window. A machine without printers answers with the printer's error message only.
+        ''' printer (the cups-pdf queue), no window.
         ''' </summary>
         <Test>
         Public Sub PrintGoesToThePrinterWithoutAWindow()
             Using bench As New PrintBench
                 Dim id As Integer = bench.AddWorkOrder("2612-9", "Grease bearings")
+                Dim printed As New PrintedPdfs
                 Dim wo As New renteZo.printWO
                 wo.PrintWorkOrder(bench.MainConn, bench.WorkConn, id, renteZo.printWO.pntAction.pNoDialog, "", False)
-                If Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
-                    CollectionAssert.AreEqual({"MessageBoxForm: Print Work Order OK"}, bench.Seen.Distinct())
-                Else
-                    Assert.IsEmpty(bench.Seen)
-                End If
+                Assert.IsEmpty(bench.Seen)
+                Dim texts As List(Of String) = printed.Texts()
+                Assert.AreEqual(1, texts.Count)
+                StringAssert.Contains("Grease bearings", texts(0))
+                StringAssert.Contains("2612-9", texts(0))
             End Using
         End Sub
     End Class

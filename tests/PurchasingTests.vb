@@ -31,6 +31,7 @@ Namespace Tests
             BellaVel.modGeneralFunctions.connMain = Main
             BellaVel.modGeneralFunctions.connBuy = Buy
             zalsaRex.modLookups.connMain = Main
+            zalsaRex.modLookups.GetMCSet()
         End Sub
 
         <TearDown>
@@ -424,14 +425,33 @@ Namespace Tests
 
         <Test>
         Public Sub PurchasingWizardCreatesADocument()
+            Dim partId = Exec(Main, "INSERT INTO Inventory (PartNo, Description, Reorder, OnOrder) VALUES (?, ?, 2, False)", "V-1", "Valve")
             Using drv As New Driver()
                 Dim frm = OpenMain()
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                ' A stocked line and a non-stock line added, then both removed (Yes to each).
                 drv.On("frmNewPOWizard", Sub(f)
+                                             Dim items = Source(f, "bsPOItems")
                                              DirectCast(Source(f, "bsPurchase").Current, DataRowView)("Supplier") = "Wizard Parts"
+                                             Click(f, "btnAddPart")
+                                             Click(f, "btnAddNonStock")
+                                             Assert.AreEqual(2, items.Count)
+                                             Assert.IsTrue(CBool(Query(Main, "SELECT OnOrder FROM Inventory").Rows(0)(0)))
+                                             items.Position = items.Find("Description", "Temp line")
+                                             Click(f, "btnRemovePart")
+                                             Click(f, "btnRemovePart")
+                                             Assert.AreEqual(0, items.Count)
                                              Click(f, "btnAccept")
                                          End Sub)
+                drv.On("frmAddPart", Sub(f)
+                                         Source(f, "bsInventory").Position = Source(f, "bsInventory").Find("PartNo", "V-1")
+                                         Click(f, "btnAccept")
+                                     End Sub)
+                drv.On("Form", Sub(f) Answer(f, "Temp line"))
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
                 Click(frm, "rbDBAddNew")
+                Assert.IsFalse(CBool(Query(Main, "SELECT OnOrder FROM Inventory WHERE PartCnt = " & partId).Rows(0)(0)), drv.ToString())
                 Dim docs = Query(Buy, "SELECT UniqueID, Supplier FROM Purchase")
                 Assert.AreEqual(1, docs.Rows.Count, drv.ToString())
                 Assert.AreEqual("Wizard Parts", docs.Rows(0)("Supplier"))

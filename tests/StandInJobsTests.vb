@@ -237,9 +237,10 @@ Namespace Tests
         Public Sub SafetyGridPrintPreviewsAndPrintsTheRegister()
             AddIncident()
             Dim reg = SafetyRegister()
-            Dim text As String = "", said As String = ""
+            Dim text As String = ""
+            Dim printed As New PrintedPdfs
             Using boxes As New UtilsBoxes(Function(f)
-                                              If f.Text <> "Print Preview" Then said = BoxText(f) : Return DialogResult.OK
+                                              If f.Text <> "Print Preview" Then Return DialogResult.OK
                                               text = AllControls(f).OfType(Of C1.Win.C1Preview.C1PrintPreviewControl)().Single().Text
                                               Return Later(f, Sub()
                                                                   AllControls(f).OfType(Of ToolStrip)().Single().Items(0).PerformClick()
@@ -247,11 +248,13 @@ Namespace Tests
                                                               End Sub)
                                           End Function)
                 Click(reg, "rbGridPrint")
-                Assert.AreEqual({"Print Preview", "Print"}, boxes.Captions.ToArray())
+                Assert.AreEqual({"Print Preview"}, boxes.Captions.ToArray())
             End Using
             StringAssert.Contains("2612-1", text)
             StringAssert.Contains("Ann Smith", text)
-            Assert.AreEqual("No printers are installed.", said)
+            Dim texts As String = String.Join(vbLf, printed.Texts())
+            StringAssert.Contains("2612-1", texts)
+            StringAssert.Contains("Ann Smith", texts)
         End Sub
 
     End Class

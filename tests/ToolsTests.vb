@@ -106,13 +106,26 @@ Namespace Tests
 
         Private Const Main As String = "frmMainTools"
 
+        ''' <summary>The "No Elements" notes open now, closed once counted.</summary>
+        Private Shared Function Notes() As Integer
+            Dim open As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(o) o.Controls.Count = 1 AndAlso o.Controls(0).Text.StartsWith("No Elements")).ToList()
+            open.ForEach(Sub(o) o.Dispose())
+            Return open.Count
+        End Function
+
         <Test>
         Public Sub ToolsLoadAddEditAndSave()
+            ' With no tools the start shows the "No Elements" note once; with one tool, none.
+            Dim shown As String = ""
+            Dim empty As New ProceduresScreen.Driver()
+            empty.On(Main, Sub(f) shown = CStr(Notes()))
+            Run(empty)
             AddTool("Pipe wrench")
             Dim loaded As Integer = -1
             Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f)
                 loaded = DirectCast(Part(f, "bsTools"), BindingSource).Count
+                shown &= " " & Notes()
                 Click(f, "rbDBAddNew")
             End Sub)
             drv.On("MessageBoxForm", Yes())
@@ -124,6 +137,7 @@ Namespace Tests
                 Click(f, "rbSaveChanges")
             End Sub)
             Run(drv)
+            Assert.AreEqual("1 0", shown)
             Assert.AreEqual(1, loaded)
             Assert.AreEqual("New Tool@0", before)
             Dim tools As DataTable = Query("SELECT Description, IsAvailable, UserTitle1 FROM Tools ORDER BY Description")
@@ -366,10 +380,6 @@ Namespace Tests
             drv.On(Main, Sub(f)
                 text = DirectCast(Part(f, "txtBarcodeText"), Control).Text
                 img = DirectCast(Part(f, "picBarCode"), PictureBox).Image
-                ' The start's "No Elements" notes are windows of the InputBox's type: closed first.
-                For Each note As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType() Is GetType(Form)).ToList()
-                    note.Dispose()
-                Next
                 ' A double click on the Special tab where the user field's caption is drawn, before its box, asks for its new title.
                 Details(f, "LayoutControlGroup2")
                 Dim box As Control = Part(f, "txtUser1")

@@ -141,8 +141,9 @@ Public Class frmPartGroups
         Dim sqlSELECT As String = "SELECT GroupID FROM Parts_Groups WHERE GroupID = ?"
         Dim DA As OleDbDataAdapter
         Dim Dr As DataRow
-        ' The group is deleted directly in the database with its own command.
-        sqlDelete = "DELETE Parts_Groups WHERE GroupID = @ItemID_del"
+        ' Quick-assign entries for the group are deleted directly in the database with their own
+        ' command.
+        sqlDelete = "DELETE QuickAssign WHERE GroupID = @ItemID_del"
         DA = New OleDbDataAdapter(sqlSELECT, Connect_String)
         DA.SelectCommand.Parameters.AddWithValue("GroupID", ItemID)
 

@@ -282,7 +282,8 @@ Public Class frmNewPOWizard
     Private Sub btnRemovePart_Click(sender As Object, e As EventArgs) Handles btnRemovePart.Click
         If bsPOItems.Count < 1 Then Exit Sub
         Dim dvCurrent As DataRowView = CType(bsPOItems.Current, DataRowView)
-        Dim itemsID As Integer = CInt(dvCurrent("PartID"))
+        Dim itemsID As Integer = -1
+        If Not IsDBNull(dvCurrent("PartID")) Then itemsID = CInt(dvCurrent("PartID"))
         Dim Description As String = CStr(dvCurrent("Description"))
         Dim ErrMessage As String = "Do you really want to remove the selected inventory item?" & vbNewLine & vbNewLine
         ErrMessage &= Description

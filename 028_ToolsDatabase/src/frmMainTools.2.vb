@@ -11,7 +11,9 @@ Imports smcBarcodes.Classes
 Partial Public Class frmMainTools
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Private AddingNew As Boolean = False
+    ' True from the start until RefreshData has filled the list: under Mono the form's set-up and
+    ' the fill raise PositionChanged while the list is still empty.
+    Private AddingNew As Boolean = True
     ''' <summary>
     ''' Starts at -1, before any tool has been selected.
     ''' </summary>

@@ -62,6 +62,7 @@ Partial Public Class frmMainTools
         Activate()
     End Sub
     Private Sub RefreshData()
+        AddingNew = True
         Me.taTools.Fill(MCMainDataSet.Tools)
         Me.taCheckout.Fill(MCMainDataSet.Checkout)
         Me.taToolInspect.Fill(MCMainDataSet.ToolInspect)
@@ -72,6 +73,9 @@ Partial Public Class frmMainTools
         bsToolInspect.Sort = "recDate"
         bsCheckout.Sort = "DateIn"
 
+        ' The fill's position changes were skipped: the note shows only if the list is empty now.
+        AddingNew = False
+        bsTools_PositionChanged(bsTools, EventArgs.Empty)
         UpdateDataControl()
     End Sub
     Private Sub UpdateDataControl()
@@ -126,13 +130,14 @@ Partial Public Class frmMainTools
         On Error Resume Next
         Dim drv As DataRowView
 
-        ' While AddTool adds and refills rows, position changes skip the filters and navigation
-        ' update. AddTool runs this handler itself when it finishes.
+        ' While RefreshData or AddTool fill rows, position changes skip the filters and navigation
+        ' update. Each runs this handler itself when it finishes.
         If AddingNew = True Then
             Exit Sub
         End If
 
-        If bsTools.Count > 0 Then
+        ' Position, not Count: under Mono a fill raises this event while Position is still -1.
+        If bsTools.Position >= 0 Then
             drv = CType(bsTools.Current, DataRowView)
 
             ToolUid = drv("ToolID")
@@ -147,7 +152,7 @@ Partial Public Class frmMainTools
 
             ' Update
             UpdateDataControl()
-        Else
+        ElseIf bsTools.Count = 0 Then
             ' The message shows for 5000, which is passed as the display time.
             DisplayBarmanMessage("No Elements in the database for this dataset", 5000)
         End If

@@ -704,7 +704,8 @@ CREATE TABLE [QuickAssign] (
     [QItem] TEXT(40),
     [ItemType] SHORT,
     [UserField] TEXT(40),
-    [AssetID] LONG
+    [AssetID] LONG,
+    [GroupID] LONG
 );
 CREATE TABLE [Rec_Links] (
     [LinkID] COUNTER PRIMARY KEY,
