@@ -221,7 +221,8 @@ ErrorHandler:
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Add Contact Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If drnCurrent IsNot Nothing AndAlso drnCurrent.Row.RowState = System.Data.DataRowState.Added Then drnCurrent.Row.RejectChanges()
         End Try
         ' This runs after the Try even if the add failed, so a failed add never leaves
         ' AddingRecord set.
@@ -474,7 +475,11 @@ ErrorHandler:
         If Contactuid < 0 Then Exit Sub
 
         sContact = InputBox("Please enter the new contact in the space provide and then click OK.", "New Contact", "New Contact")
-        If Trim(sContact) = "" Then Exit Sub
+        If Trim(sContact) = "" Then
+            AddingRecord = False
+            bsAltContacts.CancelEdit()
+            Exit Sub
+        End If
 
         Try
             drcCurrent = bsAltContacts.Current
