@@ -275,6 +275,8 @@ Module modContacts
                 End While
             Catch ex As Exception
                 If GiveFeedback = True Then MessageBox.Show(ex.Message(), "Check Task ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                DbReader.Close()
+                DbConnect.Close()
                 Exit Function
             End Try
         End If
@@ -284,7 +286,7 @@ Module modContacts
         ' Well, if we made it this far than the ID must be unique...
         UniqueReference = True
 
-BadID:  Exit Function
+BadID:  DbConnect.Close()
     End Function
 
     Public Function ContactAddress(RecUid As Integer, Optional ByVal UseBilling As Boolean = False) As String
@@ -328,6 +330,8 @@ BadID:  Exit Function
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Get Vendor Information Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Reader.Close()
         End Try
 
         ContactAddress = tAddress
