@@ -60,8 +60,8 @@ Public Class frmHRCalendar
 
     Private Sub LoadAppointments()
         Dim StrDate As String
-        ' A failing statement is skipped and the loop goes on. A row whose date text or Comments
-        ' cannot be converted is still added, with that field left at its default.
+        ' A failing statement is skipped and the loop goes on. A row whose date text or subject
+        ' cannot be built is left off; one whose Comments cannot be converted is still added.
         On Error Resume Next
 
         Dim StrSubject As String = ""
@@ -85,6 +85,7 @@ Public Class frmHRCalendar
                 ' StartTime text is appended to the short date, giving a literal such as "#<date>
                 ' 8:00 AM#".
                 If Not IsDBNull(hrRowView("StartDate")) And Not IsDBNull(hrRowView("EndDate")) And Not IsDBNull(hrRowView("AppType")) Then
+                    Err.Clear()
                     StrDate = "#" & FormatDateTime(hrRowView("StartDate"), DateFormat.ShortDate) & " " & Trim(hrRowView("StartTime")) & "#"
                     tobj.Start = CDate(StrDate)
 
@@ -93,6 +94,7 @@ Public Class frmHRCalendar
 
                     StrSubject = EmployeeName(hrRowView("EmployID")) + "-" + hrRowView("AppType")
                     tobj.Subject = StrSubject
+                    Dim bRowOk As Boolean = (Err.Number = 0)
 
                     ' These label ids do not follow the View_ constants. Here Training is 1 and
                     ' General is 2, while View_Gen is 1 and View_Train is 2. Any type not listed
@@ -122,7 +124,7 @@ Public Class frmHRCalendar
                     ' The click and double-click handlers read Location back as an Int32 row id,
                     ' so it must hold only the numeric UniqueID.
                     tobj.Location = hrRowView("UniqueID").ToString ' Save the Unique id of the Hr Activity
-                    SchedulerControl1.Storage.Appointments.Add(tobj)
+                    If bRowOk Then SchedulerControl1.Storage.Appointments.Add(tobj)
 
                 End If
 
@@ -376,10 +378,11 @@ Public Class frmHRCalendar
                 Dim pr As New Process()
                 pr.StartInfo.FileName = SaveDialog.FileName
                 ' Opens the PDF in the program associated with .pdf files. Any error in the export
-                ' or in opening the file is caught with no message.
+                ' or in opening the file is caught and shown in a message.
                 pr.Start()
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Export Schedule", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End Try
 
@@ -437,8 +440,8 @@ Public Class frmHRCalendar
         TestDate1 = DateAdd(DateInterval.Day, -90, Now())
         d2 = DateAdd(DateInterval.Day, 120, Now())
 
-        strFilter = "StartDate >= #" & TestDate1.ToString _
-        & "# AND EndDate <= #" & d2.ToString & "#"
+        strFilter = "StartDate >= #" & TestDate1.ToString(System.Globalization.CultureInfo.InvariantCulture) _
+        & "# AND EndDate <= #" & d2.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
 
 
         bsHRActivities.RemoveFilter()
