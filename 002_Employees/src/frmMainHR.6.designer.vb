@@ -102,6 +102,7 @@ Partial Class frmMainHR
         '
         'dateCreditUnionEligible
         '
+        Me.dateCreditUnionEligible.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.bsBenefits, "CreditEligible", True))
         Me.dateCreditUnionEligible.EditValue = Nothing
         Me.dateCreditUnionEligible.Location = New System.Drawing.Point(244, 91)
         Me.dateCreditUnionEligible.MenuManager = Me.RibbonControl1
