@@ -33,9 +33,9 @@ Public Class frmRptTraining
     ' If using all dates, skip the next block of code:
     If Not ckUasAllDates.Checked Then
       ' If not, we need to apply the proper filter:
-      DateFrom = Format(dateStart.EditValue, "MM/dd/yyyy")
+      DateFrom = Format(dateStart.EditValue, "MM\/dd\/yyyy")
       ' Dates between # marks are read month first.
-      DateTo = Format(dateEnd.EditValue, "MM/dd/yyyy")
+      DateTo = Format(dateEnd.EditValue, "MM\/dd\/yyyy")
       FilterText = "SELECT * FROM Training "
       FilterText += String.Format("WHERE RenewDate >= #{0}# AND RenewDate <= #{1}# ", DateFrom, DateTo)
     End If
@@ -62,12 +62,13 @@ Public Class frmRptTraining
   End Sub
 
   Private Sub ValidateDates()
-    On Error Resume Next
+    On Error GoTo SkipCheck
     ' Any error, such as an empty or unreadable date, skips the check. Setting the end date raises
     ' its changed event again, which then finds both dates equal and stops.
     If CDate(DateValue(CStr(dateStart.EditValue))) > CDate(DateValue(CStr(dateEnd.EditValue))) Then
       dateEnd.EditValue = dateStart.EditValue
     End If
+SkipCheck:
   End Sub
 
   Private Sub dateStart_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles dateStart.EditValueChanged
