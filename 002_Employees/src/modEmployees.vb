@@ -208,7 +208,7 @@ Module modEmployees
         dsI = New System.Data.DataSet()
         daI.Fill(dsI, "Employees")
         items = dsI.Tables("Employees").Rows.Count
-        If items > 0 Then
+        If items > 0 AndAlso Not IsDBNull(dsI.Tables("Employees").Rows(items - 1).Item("Picture")) Then
             Dim picture As Byte() = DirectCast(dsI.Tables("Employees").Rows(items - 1).Item("Picture"), Byte())
             Dim memoryStream As New System.IO.MemoryStream(picture)
             myImage = DirectCast(Drawing.Image.FromStream(memoryStream), Drawing.Image)
