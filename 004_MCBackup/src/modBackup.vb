@@ -115,7 +115,7 @@ Module modBackup
 
         ' Paths are reread on every backup, so changes to the settings file take effect without a
         ' restart.
-        GetConnections()
+        If GetConnections() <> 1 Then Exit Sub
 
         Result = ""
         Result = Result & CopyTheFile(Maindb, DesPath)
@@ -123,6 +123,7 @@ Module modBackup
 
         If IsPM = False Then
             Result = Result & CopyTheFile(POdb, DesPath)
+            Result = Result & CopyTheFile(Userdb, DesPath)
             Result = Result & CopyTheFile(Issues, DesPath)
             Result = Result & CopyTheFile(Safety, DesPath)
         End If
