@@ -51,7 +51,7 @@ Public Class clsUpdate
             adCreateField(BuyDB, "Purchase", "User7", colType.adText, 30)
             adCreateField(BuyDB, "Purchase", "User8", colType.adText, 30)
         End If
-        If ColumnExists(IssueDB, "Issues", "AssetRef") = False Then
+        If Trim(IssueDB) <> "" AndAlso ColumnExists(IssueDB, "Issues", "AssetRef") = False Then
             If Trim(IssueDB) <> "" Then adCreateField(IssueDB, "Issues", "AssetRef", colType.adText, 30)
         End If
         ' This runs on every call with no existence check.
@@ -100,7 +100,7 @@ Public Class clsUpdate
         xStr = GetFieldType(MainDB, "Users", "SLevels")
         If xStr = "OleDbType.LongVarChar" Then
             'Field already memo
-        ElseIf sSize < 50 Then
+        ElseIf xStr = "" OrElse sSize < 50 Then
             adRemoveField(MainDB, "Users", "SLevels")
             adCreateField(MainDB, "Users", "SLevels", colType.adMemo, 10)
         End If
@@ -139,6 +139,7 @@ Public Class clsUpdate
         MyComm.Connection = bConnection
         MyComm.CommandText = SqlString
         ' KeyInfo makes the schema table include BaseColumnName.
+        Try
         bDataRecords = MyComm.ExecuteReader(CommandBehavior.KeyInfo)
 
         dataTable = bDataRecords.GetSchemaTable()
@@ -157,7 +158,9 @@ Public Class clsUpdate
 
         Next
         bDataRecords.Close()
-        bConnection.Close()
+        Finally
+            bConnection.Close()
+        End Try
         Return xStr
     End Function
 
@@ -174,7 +177,13 @@ Public Class clsUpdate
             Exit Sub
         End Try
         Dim MyComm As New OleDbCommand(xStr, bConnection)
-        Dim Datar As OleDbDataReader = MyComm.ExecuteReader
+        Dim Datar As OleDbDataReader = Nothing
+        Try
+            Datar = MyComm.ExecuteReader
+        Catch bErr As Exception
+            bConnection.Close()
+            Throw
+        End Try
 
         ' An empty table skips the check entirely, so no warning is shown.
         If Datar.HasRows Then
@@ -301,6 +310,7 @@ Public Class clsUpdate
 ' A successful check returns above and never reaches this handler.
 L0:
         MessageBox.Show(Err.Description, "Column Exists")
+        If cnSource IsNot Nothing Then cnSource.Close()
     End Function
     '
 
