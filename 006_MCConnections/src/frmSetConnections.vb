@@ -117,7 +117,7 @@ Public Class frmSetConnections
         Exit Function
 
 Cont:
-        If Err.Number > 0 Then
+        If Err.Number <> 0 Then
             MessageBox.Show(Err.Description, "Compact and Repair Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End If
@@ -232,11 +232,18 @@ PickUp:
         objCommand = New OleDbCommand(str, objConnection)
 
         'The resultset desired are the rows of the requested table
-        objDataReader = objCommand.ExecuteReader()
+        Try
+            objDataReader = objCommand.ExecuteReader()
+        Catch
+            objConnection.Close()
+            Throw
+        End Try
 
         'Check to see if there are records
         If objDataReader.HasRows = False Then
             MessageBox.Show("The table is currectly empty. Action aborted", "No Data", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            objDataReader.Close()
+            objConnection.Close()
             Exit Sub
         End If
 
