@@ -86,7 +86,7 @@ Public Class frmPatchChecker
         Dim fi As System.IO.FileInfo() = dirInfo.GetFiles()
         Dim f As System.IO.FileInfo
         For Each f In fi
-            strDate = Format(f.LastWriteTime, "MM/dd/yyyy")
+            strDate = f.LastWriteTime.Date
 
             Select Case strDate
                 Case Is > OldDate
@@ -189,7 +189,7 @@ L0:
         End Try
 
         SaveDate = GetSetting(DALTATOProductName, "Update", "Date", "6/25/1954")
-        OldDate = Format(DateAdd(DateInterval.Year, -5, Now), "MM/dd/yyyy")
+        OldDate = DateAdd(DateInterval.Year, -5, Now).Date
         Try
             If IsDate(SaveDate) Then OldDate = DateValue(SaveDate)
         Catch
