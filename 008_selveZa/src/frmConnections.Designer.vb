@@ -19,9 +19,10 @@ Partial Class frmConnections
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmConnections))
         Me.btnAccept = New DevExpress.XtraEditors.SimpleButton()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.Label1 = New System.Windows.Forms.Label()
         Me.OpenDialog = New System.Windows.Forms.OpenFileDialog()
         Me.btnClose = New DevExpress.XtraEditors.SimpleButton()
@@ -41,8 +42,8 @@ Partial Class frmConnections
         Me.btnMainDB = New DevExpress.XtraEditors.SimpleButton()
         Me.grpWorkDB = New DevExpress.XtraEditors.GroupControl()
         Me.btnWorkDB = New DevExpress.XtraEditors.SimpleButton()
-        Me.smallImages = New System.Windows.Forms.ImageList()
-        Me.BarManager1 = New DevExpress.XtraBars.BarManager()
+        Me.smallImages = New System.Windows.Forms.ImageList(Me.components)
+        Me.BarManager1 = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar2 = New DevExpress.XtraBars.Bar()
         Me.BarSubItem1 = New DevExpress.XtraBars.BarSubItem()
         Me.mnuSetDefaultPaths = New DevExpress.XtraBars.BarButtonItem()
