@@ -15,8 +15,6 @@ Public Class frmSelConnection
             .FileName = "*.mdb"
             .Multiselect = False
             .ShowReadOnly = False
-            .Filter = "All Files|*.*"
-            .FilterIndex = 1
         End With
 
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
