@@ -83,10 +83,10 @@ Public Class PrjReport
                     .SetText(MRow + 3, 3, MyShet.GetText(T, 7))
                     .SetText(MRow + 4, 0, "Task Notes")
                     .SetText(MRow + 4, 1, MyShet.GetText(T, 8))
-                    .AddSpanCell(MRow + 4, 1, 1, 4)
+                    .AddSpanCell(MRow + 4, 1, 1, 3)
                     .SetText(MRow + 5, 0, "Completion Notes")
                     .SetText(MRow + 5, 1, MyShet.GetText(T, 9))
-                    .AddSpanCell(MRow + 5, 1, 1, 4)
+                    .AddSpanCell(MRow + 5, 1, 1, 3)
                     .Cells((MRow + 1), 0, MRow + 5, 3).Border = New FarPoint.Win.LineBorder(Color.DarkGray, 1, True, True, True, True)
                     .Cells((MRow + 1), 1, MRow + 3, 1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
                     .Cells(MRow + 1, 3, MRow + 3, 3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
@@ -125,7 +125,6 @@ Public Class PrjReport
                     If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
                 End With
                 If SaveDialog.FileName <> "" Then
-                    fp1.Save(SaveDialog.FileName, False)
                     Cursor = Cursors.Default
                     pi.PdfFileName = SaveDialog.FileName
                     pi.PrintToPdf = True
