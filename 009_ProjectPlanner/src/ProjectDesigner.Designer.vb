@@ -213,7 +213,7 @@ Partial Class ProjectDesigner
         Me.rbExit.Description = "Exits the Project Planner  (Ctrl+F4)"
         Me.rbExit.Id = 15
         Me.rbExit.ImageIndex = 2
-        Me.rbExit.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F4)
+        Me.rbExit.ItemShortcut = New DevExpress.XtraBars.BarShortcut((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F4))
         Me.rbExit.LargeImageIndex = 11
         Me.rbExit.Name = "rbExit"
         '
