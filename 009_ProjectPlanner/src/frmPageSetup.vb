@@ -24,6 +24,10 @@ Public Class frmPageSetup
             ckVertical.Checked = True
         End If
 
+        ckUseScaling.Checked = PrintSet.UseSmartPrint
+        spinPagesTall.Value = PrintSet.SmartPrintPagesTall
+        spinPagesWide.Value = PrintSet.SmartPrintPagesWide
+
     End Sub
 
     Private Sub ApplySettings()
