@@ -303,7 +303,7 @@ L0:
         ' The numeric test runs before the date test, so numeric text is shown as a number.
         ' Numbers get two decimals with the regional grouping, e.g. 1234.5 becomes "1,234.50".
         If IsNumeric(rdr(FldName)) Then
-            cVal = FormatNumber(Val(rdr(FldName)), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            cVal = FormatNumber(CDbl(rdr(FldName)), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
         Else
             If IsDate(rdr(FldName)) Then
                 cVal = FormatDateTime(rdr(FldName), DateFormat.ShortDate)
@@ -325,7 +325,7 @@ L0:
             Case bgColor.bgGray
                 cell.FillColor = Color.Gray
             Case bgColor.bgCrimson
-                cell.FillColor = Color.Lavender
+                cell.FillColor = Color.Crimson
             Case bgColor.bgLightBlue
                 cell.FillColor = Color.LightBlue
             Case bgColor.bgLightYellow
