@@ -33,10 +33,14 @@ Public Class frmChangePassword
             If MainReader.HasRows = False Then
                 errMessage = "Either the user name or password is not correct, as the user account could not be located."
                 MessageBox.Show(errMessage, "Change Password", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                MainReader.Close()
+                MainConnection.Close()
                 Exit Function
             End If
         Catch Excep As Exception
             MessageBox.Show(Excep.Message, "Change Password", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MainReader.Close()
+            MainConnection.Close()
             Exit Function
         End Try
         MainReader.Read()
