@@ -47,12 +47,7 @@ Public Class frmLogin
         MyKey1 = UCase(Trim(ActFile.Key))     'Get the Key from the Action File
         MyKey2 = DUnScramble(MyKey1)
 
-        If UName = "OVERRIDEPASSWORD" Or UCase(UPass) = "OVERRIDEPASSWORD" Then ' Authenticate Login as "Override User"
-            UserRights = StrDup(1200, "1")
-            strUserUid = "FullRights"
-            Me.Close()
-
-        ElseIf UCase(UName) = MyKey2 Or UCase(UPass) = MyKey2 Then
+        If UCase(UName) = MyKey2 Or UCase(UPass) = MyKey2 Then
 
             'Authenticate Login
             UserRights = StrDup(1200, "1")      'Use to test all the modules
@@ -81,6 +76,7 @@ Public Class frmLogin
                 ConnectMain.Close()
                 Return
             End Try
+            Try
             ComMain = New OleDbCommand(sSql, ConnectMain)
             ComMain.Parameters.AddWithValue("UserName", UName)
             ComMain.Parameters.AddWithValue("UPassword", UPass)
@@ -138,6 +134,14 @@ Public Class frmLogin
             DRead.Close()
             ConnectMain.Close()
             Me.Close()
+            Catch ErrExpt As Exception
+                MessageBox.Show(ErrExpt.Message, "Login", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+                If DRead IsNot Nothing Then DRead.Close()
+                If ComMain IsNot Nothing Then ComMain.Dispose()
+                If ComMain2 IsNot Nothing Then ComMain2.Dispose()
+                ConnectMain.Close()
+            End Try
 
         End If
 
