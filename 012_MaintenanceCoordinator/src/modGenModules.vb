@@ -126,6 +126,7 @@ Module modGenModules
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "New User Login", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If MainReader IsNot Nothing Then MainReader.Close()
             Return 0
         End Try
         MainReader.Close()
