@@ -28,7 +28,12 @@ Module modMainData
             Exit Function
         End Try
         myCommand = New System.Data.OleDb.OleDbCommand(strSql, myConnection)
-        myReader = myCommand.ExecuteReader()
+        Try
+            myReader = myCommand.ExecuteReader(System.Data.CommandBehavior.CloseConnection)
+        Catch
+            myConnection.Close()
+            Throw
+        End Try
         MainDataReader = myReader
         myReader = Nothing
     End Function
