@@ -44,9 +44,14 @@ Module AssetsData
         ''''''''''''Create an OleDb DataReader
         Dim Reader As OleDbDataReader
 
-        ' ExecuteReader is outside the Try, so a bad statement reaches the caller as an exception.
+        ' A bad statement reaches the caller as an exception.
         ' The connection stays open while the reader is in use.
-        Reader = sqlcomm.ExecuteReader()
+        Try
+            Reader = sqlcomm.ExecuteReader(CommandBehavior.CloseConnection)
+        Catch
+            oleMainConnect.Close()
+            Throw
+        End Try
         dReader = Reader
 
         Return dReader
@@ -128,9 +133,8 @@ Module AssetsData
         ' placeholder.
         cmd.Parameters.AddWithValue("AttachID_del", AttachID)
 
-        dRows = ds.Rows(0)
-
         Try
+            dRows = ds.Rows(0)
             cmd.ExecuteNonQuery()
             ' AcceptChanges marks the filled row Unchanged, so the Update below has nothing to
             ' send. The DELETE command has already done the work.
@@ -243,9 +247,8 @@ Module AssetsData
         Dim cmd As New OleDbCommand(stRdel, thisConnection)
         cmd.Parameters.AddWithValue("SubID_del", SubID)
 
-        dRow = ds.Rows(0)
-
         Try
+            dRow = ds.Rows(0)
             cmd.ExecuteNonQuery()
             ' Marks the row Unchanged so the later adapter Update sends nothing. The delete itself
             ' is done by the command above.
@@ -342,9 +345,8 @@ Module AssetsData
         Dim cmd As New OleDbCommand(stRdel, thisConnection)
         cmd.Parameters.AddWithValue("RecID_del", RecID)
 
-        dRow = ds.Rows(0)
-
         Try
+            dRow = ds.Rows(0)
             cmd.ExecuteNonQuery()
             dRow.AcceptChanges()
         Catch ex As Exception
@@ -478,13 +480,14 @@ Module AssetsData
 
             Dim sqlcomm As OleDbCommand
             sqlcomm = New OleDbCommand(strSql, oleWOConnect)
-            Dim Reader As OleDbDataReader = sqlcomm.ExecuteReader()
+            Dim Reader As OleDbDataReader = sqlcomm.ExecuteReader(CommandBehavior.CloseConnection)
             dReader = Reader
 
         Catch ex As Exception
             ' The message includes the connection text and the SQL.
             Dim msg As String = ex.Message & vbCrLf & _
             "Connection:" & vbCrLf & connWork & vbCrLf & vbCrLf & strSql
+            oleWOConnect.Close()
             MessageBox.Show(msg, "WODataReader (OPEN Error)", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -545,7 +548,7 @@ Module AssetsData
 
         'get default values for columns (if any)
 
-        adapter.Fill(ds.Tables(tblName)) 'lets try having this in
+        adapter.Fill(ds.Tables(tblName).Clone()) 'lets try having this in
 
         ACCSave = False
 
