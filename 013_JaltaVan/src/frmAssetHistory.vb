@@ -127,7 +127,13 @@ Public Class frmAssetHistory
 
         End Try
 
-        ' OK is returned even when nothing was saved.
+        ' A row that failed to save keeps the dialog open and shows its error.
+        If Me.MCMainDataSet.EquipLog.HasErrors Then
+            MessageBox.Show(Me.MCMainDataSet.EquipLog.GetErrors()(0).RowError, "Save History", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        ' OK is returned even when the update raised an exception.
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
         Me.Hide()
