@@ -41,11 +41,11 @@ Public Class frmAssetWORpt
             End If
 
             If cboStatus.SelectedIndex = 0 Then ' Use Completion Date for Comp WOs
-                WOCriteria &= String.Format("AND CompletionDate >= #{0}# AND CompletionDate <= #{1}# ", dateStart.EditValue, dateEnd.EditValue)
-                WOSORTStatus &= String.Format("AND CompletionDate >= #{0}# AND CompletionDate <= #{1}# ", dateStart.EditValue, dateEnd.EditValue)
+                WOCriteria &= String.Format(Globalization.CultureInfo.InvariantCulture, "AND CompletionDate >= #{0:MM/dd/yyyy}# AND CompletionDate < #{1:MM/dd/yyyy}# ", DateValue(dateStart.EditValue), DateValue(dateEnd.EditValue).AddDays(1))
+                WOSORTStatus &= String.Format(Globalization.CultureInfo.InvariantCulture, "AND CompletionDate >= #{0:MM/dd/yyyy}# AND CompletionDate < #{1:MM/dd/yyyy}# ", DateValue(dateStart.EditValue), DateValue(dateEnd.EditValue).AddDays(1))
             Else ' Otherwise use Start Date
-                WOCriteria &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", dateStart.EditValue, dateEnd.EditValue)
-                WOSORTStatus &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", dateStart.EditValue, dateEnd.EditValue)
+                WOCriteria &= String.Format(Globalization.CultureInfo.InvariantCulture, "AND StartDate >= #{0:MM/dd/yyyy}# AND StartDate < #{1:MM/dd/yyyy}# ", DateValue(dateStart.EditValue), DateValue(dateEnd.EditValue).AddDays(1))
+                WOSORTStatus &= String.Format(Globalization.CultureInfo.InvariantCulture, "AND StartDate >= #{0:MM/dd/yyyy}# AND StartDate < #{1:MM/dd/yyyy}# ", DateValue(dateStart.EditValue), DateValue(dateEnd.EditValue).AddDays(1))
             End If
         End If
 
