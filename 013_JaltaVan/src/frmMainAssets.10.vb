@@ -24,12 +24,12 @@ Partial Public Class frmMainAssets
             If Not lookDate.DRAll Then
                 ' The dates are put into the query as MM/dd/yyyy text, and both ends of the range
                 ' are inclusive.
-                sDateStart = Format(lookDate.DRStart, "MM/dd/yyyy")
-                sDateEnd = Format(lookDate.DREnd, "MM/dd/yyyy")
+                sDateStart = lookDate.DRStart.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+                sDateEnd = lookDate.DREnd.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
                 sSQL = "SELECT * FROM FuelUsage WHERE Date >= '" & sDateStart
                 sSQL = sSQL & "' AND Date <= '" & sDateEnd & "' ORDER BY Date"
-                sCriteria = FormatDateTime(CDate(sDateStart), DateFormat.ShortDate)
-                sCriteria = sCriteria & " - " & FormatDateTime(CDate(sDateEnd), DateFormat.ShortDate)
+                sCriteria = FormatDateTime(CDate(lookDate.DRStart), DateFormat.ShortDate)
+                sCriteria = sCriteria & " - " & FormatDateTime(CDate(lookDate.DREnd), DateFormat.ShortDate)
                 sCriteria = sCriteria & " (Fuel Usage Report)"
             End If
 
@@ -390,6 +390,7 @@ Partial Public Class frmMainAssets
                 Dim sErr As String
                 sErr = ex.Message
                 If InStr(sErr, "DeleteCommand") < 1 And InStr(sErr, "Concurrency") < 1 Then
+                    MessageBox.Show(sErr, "Save Special Fields Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             End Try
         End If
