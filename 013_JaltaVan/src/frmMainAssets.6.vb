@@ -16,8 +16,8 @@ Partial Public Class frmMainAssets
         BonusSkins.Register()
         Dim theme As DevExpress.LookAndFeel.UserLookAndFeel = DevExpress.LookAndFeel.UserLookAndFeel.Default
 
-        Dim userSkin As String = theme.ToString
-        ' If no skin was saved, the string form of the default look and feel object is used as the
+        Dim userSkin As String = theme.SkinName
+        ' If no skin was saved, the skin name of the default look and feel object is used as the
         ' skin name.
         DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", userSkin)
 
