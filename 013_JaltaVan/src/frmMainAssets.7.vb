@@ -236,6 +236,7 @@ Partial Public Class frmMainAssets
         MainConnectionString = MainConnect()
         MainConnection = New OleDbConnection(MainConnectionString)
         Try
+        Try
             MainConnection.Open()
         Catch ex As Exception
             If GiveFeedback Then MessageBox.Show(ex.Message, "Check Reference", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -267,6 +268,9 @@ Partial Public Class frmMainAssets
         End If
         MainReader.Close()
         Return True
+        Finally
+            MainConnection.Dispose()
+        End Try
     End Function
 
     Private Sub btnAutoReference_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAutoReference.Click
