@@ -343,7 +343,7 @@ Partial Public Class frmMainAssets
 
         ' Intercept remove button
         If e.Button.ButtonType = NavigatorButtonType.Remove Then
-            If Rt_Delete = False Then Call NotAllowed() : Exit Sub
+            If Rt_Delete = False Then e.Handled = True : Call NotAllowed() : Exit Sub
             ' Setting Handled cancels the navigator's own removal. Answering Yes leaves it
             ' unhandled so the default remove goes ahead.
             If MessageBox.Show("Do you want to remove the selected Special record?", "Delete Record", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.No Then e.Handled = True
@@ -555,6 +555,7 @@ Partial Public Class frmMainAssets
 
 
     Private Sub rbRptFuelCurrent_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptFuelCurrent.ItemClick
+        If bsAssets.Count < 1 Then Exit Sub
         Dim DRange As New zalsaRex.clsLookups
         If DRange.ShowDateRange(True, "", "") = 1 Then
             Dim vRow As DataRowView = bsAssets.Current
@@ -564,9 +565,9 @@ Partial Public Class frmMainAssets
             ' Without "all dates", the query is rebuilt with both bounds inclusive. Dates are
             ' written month/day/four-digit year.
             If DRange.DRAll = False Then
-                Dim rdStart As String = Format(DRange.DRStart, "MM/dd/yyyy")
-                Dim rdEnd As String = Format(DRange.DREnd, "MM/dd/yyyy")
-                stSQL = "SELECT * FROM FuelUsage WHERE AssetUID = '" & vRow("EquipID").ToString & "' AND Date >= '"
+                Dim rdStart As String = DRange.DRStart.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+                Dim rdEnd As String = DRange.DREnd.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+                stSQL = "SELECT * FROM FuelUsage WHERE AssetUID = " & vRow("EquipID").ToString & " AND Date >= '"
                 stSQL += rdStart & "' AND Date <= '" & rdEnd
                 stSQL += "' ORDER BY Date"
             End If
