@@ -1,6 +1,7 @@
 Imports DevExpress.XtraEditors
 Imports System.Data.OleDb
 Imports System.ComponentModel
+Imports System.Collections.Generic
 
 Public Class frmProperties
 
@@ -33,6 +34,11 @@ Public Class frmProperties
       RWV("Description") = "New Record"  ' temporary
       Dim CurrIndex As Integer = bsProperties.Position
       bsProperties.EndEdit()
+      ' remember the ids of the rows already stored so the new one can be told apart after the refill
+      Dim OldIDs As New List(Of Integer)
+      For Each Row As DataRow In Me.MCMainDataSet.Properties.Rows
+        If Row.RowState <> DataRowState.Added AndAlso Row.RowState <> DataRowState.Deleted Then OldIDs.Add(CInt(Row("UniqueID")))
+      Next
       ' Saving and refilling gives the new row its stored UniqueID; the refill clears the table,
       ' so the old position is put back afterwards.
       taProperties.Update(Me.MCMainDataSet.Properties)
@@ -40,11 +46,17 @@ Public Class frmProperties
       bsProperties.Position = CurrIndex
       ' test to see if we are at the new record
       RWV = bsProperties.Current
-      ' If the refill ordered rows differently, the row is looked up by its placeholder text; Find
-      ' returns the first match, so an older row still named "New Record" can be picked instead.
-      If RWV("Description") <> "New Record" Then
+      ' If the refill ordered rows differently, the row is looked up by its placeholder text and
+      ' an id that was not stored before, so an older row still named "New Record" is passed over.
+      If RWV("Description").ToString <> "New Record" OrElse OldIDs.Contains(CInt(RWV("UniqueID"))) Then
         ' try to find the record
-        bsProperties.Position = bsProperties.Find("Description", "New Record")
+        For i As Integer = 0 To bsProperties.Count - 1
+          Dim Cand As DataRowView = bsProperties(i)
+          If Cand("Description").ToString = "New Record" AndAlso Not OldIDs.Contains(CInt(Cand("UniqueID"))) Then
+            bsProperties.Position = i
+            Exit For
+          End If
+        Next
       End If
       ' show the details tab and focus on the first element
       TabControl.SelectedTabPage = tabDetails
@@ -56,7 +68,6 @@ Public Class frmProperties
   End Sub
 
   Private Sub DeleteRecord()
-    HasChanges = True
     '---- remember the id
     Dim DRV As DataRowView = bsProperties.Current
     Dim RecID As Integer = DRV.Item("UniqueID")
@@ -64,8 +75,9 @@ Public Class frmProperties
     Dim DelString As String = "Do you really want to delete the selected record?" & vbCrLf & vbCrLf & RecDesc
     Try
       If MessageBox.Show(DelString, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
+        Dim DelRow As DataRow = DRV.Row
         bsProperties.RemoveCurrent()
-        DelTheRecord(RecID)
+        If DelTheRecord(RecID) Then DelRow.AcceptChanges()
       End If
     Catch Ex As Exception
       MessageBox.Show(Ex.Message, "Delete Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -90,12 +102,12 @@ Public Class frmProperties
     Dim sql_2 As String = "DELETE Properties WHERE UniqueID = @Record_del"
     UpdCmd = New OleDbCommand(sql_2, MainConnect)
     UpdCmd.Parameters.AddWithValue("Record_del", RecID)
-    ' Requires the SELECT to have found the row; otherwise this throws outside the Try and reaches
-    ' the caller's handler.
-    Dim DetailRow As DataRow = dtDetailData.Rows(0)
     '---- try to delete the record
     ' do the detail record first
     Try
+      ' Requires the SELECT to have found the row; otherwise this throws and the handler below
+      ' reports it.
+      Dim DetailRow As DataRow = dtDetailData.Rows(0)
       UpdCmd.ExecuteNonQuery()
       ' Marks the row unchanged, so the adapter Update below has nothing left to send.
       DetailRow.AcceptChanges()
