@@ -28,10 +28,12 @@ Public Class frmSpecialFields
         Catch ex As Exception
             Dim TheMessage As String = ex.Message
             ' A message containing "currency" gets one retry. Other messages that contain "Delete"
-            ' are not shown.
+            ' are shown and the deleted rows are restored.
             If InStr(TheMessage, "currency") > 0 Then
                 Try
-                    Me.MCMainDataSet.Special.Merge(Me.MCMainDataSet.Special)
+                    Dim Fresh As DataTable = Me.MCMainDataSet.Special.Clone()
+                    taSpecial.Fill(Fresh)
+                    Me.MCMainDataSet.Special.Merge(Fresh, True)
                     bsSpecial.EndEdit()
                     taSpecial.Update(Me.MCMainDataSet.Special)
                 Catch ex2 As Exception
@@ -40,6 +42,11 @@ Public Class frmSpecialFields
             Else
                 If InStr(TheMessage, "Delete") < 1 Then
                     MessageBox.Show(ex.Message, "Save Special Error", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                Else
+                    MessageBox.Show(ex.Message, "Delete Special Error", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                    For Each delRow As DataRow In Me.MCMainDataSet.Special.Select("", "", DataViewRowState.Deleted)
+                        delRow.RejectChanges()
+                    Next
                 End If
             End If
         End Try
@@ -51,6 +58,7 @@ Public Class frmSpecialFields
         ' With no group listed, Accept does nothing and the dialog stays open.
         If bsSpecial.Count > 0 Then
             SaveChanges()
+            If Me.MCMainDataSet.Special.GetChanges() IsNot Nothing Then Exit Sub
             Me.DialogResult = DialogResult.OK
             Dim dRow As DataRowView = bsSpecial.Current
             ' The caller reads the chosen group's UniqueID from Tag.
@@ -116,7 +124,7 @@ oops:
             SaveChanges()
             ' Fill clears and reloads the table, which moves the position, so the group is found
             ' again by name.
-            taSpecial.Fill(Me.MCMainDataSet.Special)
+            If Me.MCMainDataSet.Special.GetChanges() Is Nothing Then taSpecial.Fill(Me.MCMainDataSet.Special)
             bsSpecial.Position = bsSpecial.Find("GroupName", GroupTitle)
         End If
     End Sub
