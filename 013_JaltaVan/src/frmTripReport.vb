@@ -62,8 +62,8 @@ Public Class frmTripReport
         Dim myReturn As String = ""
         ' The first condition only starts the AND chain; trips saved without a purpose count too.
         Dim mySql As String = "SELECT * FROM TripLog WHERE (Purpose Is Null Or Purpose <> 'Who Cares Charlie')"
-        qTripStart = Format$(dateStart.EditValue, "MM/dd/yyyy")
-        qTripEnd = Format$(dateEnd.EditValue, "MM/dd/yyyy")
+        qTripStart = CDate(dateStart.EditValue).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        qTripEnd = CDate(dateEnd.EditValue).Date.AddDays(1).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         ' The text decides whether a filter applies. A Tag left over from an earlier lookup is
         ' ignored after "Use All" restores the text.
@@ -76,7 +76,7 @@ Public Class frmTripReport
         If txtPurpose.Text <> "Use All" Then mySql &= " AND Purpose = '" & Replace(txtPurpose.Text, "'", "''") & "'"
         ' A trip matches only if it both starts on or after the start date and ends on or before
         ' the end date.
-        If ckAllDates.Checked = False Then mySql &= " AND TripStart >= #" & qTripStart.ToString & "# AND TripEnd <= #" & qTripEnd.ToString & "#"
+        If ckAllDates.Checked = False Then mySql &= " AND TripStart >= #" & qTripStart.ToString & "# AND TripEnd < #" & qTripEnd.ToString & "#"
 
         mySql &= " ORDER BY TripStart, AssetUID"
 
