@@ -94,8 +94,9 @@ Public Class frmTripTracker
 
             Try
                 If MessageBox.Show(Msg, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
+                    Dim DelRow As DataRow = drv.Row
                     bsTripTracker.RemoveCurrent()
-                    DelFuelRecord(drv.Item("UniqueID"))
+                    If DelFuelRecord(RecUid) Then DelRow.AcceptChanges()
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Delete Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -105,9 +106,8 @@ Public Class frmTripTracker
     End Sub
 
     ''' <summary>
-    ''' Returns False only when the DELETE command throws. It returns True even if the adapter
-    ''' update fails. If no row has the id, Rows(0) throws outside these handlers, and the error
-    ''' reaches DeleteRecord's handler.
+    ''' Returns False when the DELETE command throws or no row has the id. It returns True even
+    ''' if the adapter update fails.
     ''' </summary>
     Private Function DelFuelRecord(ByVal RecUid As Integer) As Boolean
         Me.Cursor = Cursors.WaitCursor
@@ -129,8 +129,8 @@ Public Class frmTripTracker
         myConnection.Open()
         Mycmd = New OleDb.OleDbCommand(strUpdate, myConnection)
         Mycmd.Parameters.AddWithValue("RecID_del", RecUid)
-        MyRow = MyDataTable.Rows(0)
         Try
+            MyRow = MyDataTable.Rows(0)
             Mycmd.ExecuteNonQuery()
             ' Marks the fetched row unchanged, so the Update below finds nothing to send for it.
             ' The DELETE command above has already removed the record.
@@ -177,7 +177,8 @@ Public Class frmTripTracker
 
     Private Sub btnUpdateMeter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateMeter.Click
         Dim drv As DataRowView = frmMainAssets.bsAssets.Current
-        Dim CurValue As Double = CDbl(drv.Item("MeterValue").ToString)
+        Dim CurValue As Double = If(Trim(drv.Item("MeterValue").ToString) = "", 0.0, CDbl(drv.Item("MeterValue").ToString))
+        If Trim(calcMeterEnd.Text) = "" Then Exit Sub
         Dim NewValue As Double = CDbl(calcMeterEnd.Text)
         Dim Msg As String
 
