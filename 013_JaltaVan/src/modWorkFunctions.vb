@@ -182,6 +182,7 @@ Module modWorkFunctions
         Catch ex As Exception
             retStr = "Error"
             MessageBox.Show(ex.Message, "New Task ID (Read)", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If rsW IsNot Nothing Then rsW.Close()
             Return retStr
         End Try
         ' Only the first settings row is used. The counter update below targets that row by
@@ -189,7 +190,7 @@ Module modWorkFunctions
         rsW.Close()
         'must create own record with current date
         'to update next record to autoincrement
-        sqlUpdate = "SELECT NextWO, SettingsID FROM WOSettings WHERE SettingsID = '" & settingsID.ToString & "'"
+        sqlUpdate = "SELECT NextWO, SettingsID FROM WOSettings WHERE SettingsID = " & settingsID.ToString
 
         Dim daInc As New OleDbDataAdapter(sqlUpdate, AssetsData.WOConnect())
         Dim dsInc As New MCWorkDataSet
@@ -252,7 +253,7 @@ Module modWorkFunctions
     ''' rule.
     ''' </summary>
     Function GetInstructions(ByVal RecGuid As Integer) As String
-        Dim sql As String = "SELECT * FROM Instructions WHERE InstructID = '" & RecGuid.ToString & "'"
+        Dim sql As String = "SELECT * FROM Instructions WHERE InstructID = " & RecGuid.ToString
         Dim retStr As String = ""
         Dim rs As OleDbDataReader = AssetsData.WODataReader(sql)
         Try
@@ -462,7 +463,7 @@ Module modWorkFunctions
     ''' </summary>
     Function EquipReference(ByVal RecGuid As Integer) As String
         'retrieves the current asset's reference number
-        Dim sql As String = "SELECT * FROM Equipment WHERE EquipID = '" & RecGuid.ToString & "'"
+        Dim sql As String = "SELECT * FROM Equipment WHERE EquipID = " & RecGuid.ToString
         Dim retStr As String = "" 'default to nothing
         Dim rs As OleDbDataReader = AssetsData.MainDataReader(sql)
         Try
@@ -491,7 +492,7 @@ Module modWorkFunctions
         Dim sqlnew As String = "SELECT InstructID,  Instructions FROM Instructions WHERE InstructID = @InstructID"
         Dim sqlUpd As String = "UPDATE Instructions  " & _
             "SET InstructID = @InstructID_New, Instructions = @Instructions_New " & _
-            "WHERE InstructID = '" & InstructGuid.ToString & "'"
+            "WHERE InstructID = " & InstructGuid.ToString
         Dim cn As OleDbConnection
         Dim cm As OleDbCommand
         Dim da As OleDbDataAdapter
@@ -503,7 +504,6 @@ Module modWorkFunctions
 
         'need connection for command object
         cn = New OleDbConnection(newCn)
-        cn.Open()
         'command object
         cm = New OleDbCommand(sqlUpd, cn)
         dr = dt.Rows(0)
@@ -512,6 +512,7 @@ Module modWorkFunctions
         'parameters
         cm.Parameters.AddWithValue("@InstructID_New", dr("InstructID"))
         cm.Parameters.AddWithValue("@Instructions_New", dr("Instructions"))
+        cn.Open()
 
 
         Try
@@ -805,9 +806,13 @@ Module modWorkFunctions
                 drWorkOrs("LogType") = "Work Order"
                 drWorkOrs("ParentID") = rs("UniqueID")
                 ' WOType indexes TaskType, so it must lie within 0 to 12, and GetTaskTypes must
-                ' have run first. This code sits outside any Try, so a bad value raises to the
-                ' caller.
-                logMemo = TaskType(CInt(rs("WOType")))
+                ' have run first. A bad value closes the reader and raises to the caller.
+                Try
+                    logMemo = TaskType(CInt(rs("WOType")))
+                Catch
+                    rs.Close()
+                    Throw
+                End Try
                 If Not IsDBNull(rs("TaskID")) Then
                     logMemo += "-" & rs("TaskID")
                 End If
