@@ -57,6 +57,7 @@ Module modXLSAssetReports
             rdr = myCmd.ExecuteReader
         Catch ex As Exception
             Call MessageBox.Show(ex.Message & vbCrLf & vbCrLf & rptSQL, "Open Data Reader", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            conn.Close()
             Exit Sub
         End Try
         ' Stops here so an empty spreadsheet is never shown.
