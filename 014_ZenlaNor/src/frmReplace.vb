@@ -70,10 +70,8 @@ Public Class frmReplace
         End Using
         Exit Sub
 CDError:
-        If Command() = "JQTester" Then
-            Dim strError As String = "Could not update."
-            Dim s As Int16 = MessageBox.Show(strError & vbCrLf & vbCrLf & Err.Description + vbCrLf + vbCrLf + UPDateSQL, "Change Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End If
+        Dim strError As String = "Could not update."
+        Dim s As Int16 = MessageBox.Show(strError & vbCrLf & vbCrLf & Err.Description + vbCrLf + vbCrLf + UPDateSQL, "Change Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Private Sub PerfomUpdate(ByVal UPDateSQL As String)
@@ -88,11 +86,9 @@ CDError:
             Dim Rows As Integer = Command.ExecuteNonQuery()
 
         Catch ex As OleDbException
-            If Interaction.Command() = "JQTester" Then
-                Dim strError = "Could not update." & vbCrLf & vbCrLf
+            Dim strError = "Could not update." & vbCrLf & vbCrLf
 
-                Dim s As Int16 = MessageBox.Show(strError & Err.Description + vbCrLf + vbCrLf + UPDateSQL, "Change Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
+            Dim s As Int16 = MessageBox.Show(strError & ex.Message + vbCrLf + vbCrLf + UPDateSQL, "Change Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             Connection.Close()
