@@ -121,6 +121,7 @@ Public Class frmBarCheckout
             Dim Msgerr As String
             Msgerr = ex.Message & vbNewLine & vbNewLine & "Sub Procedure: Checkout"
             MessageBox.Show(Msgerr, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            thisView.Row.RejectChanges()
             Cursor = Cursors.Default
             Exit Sub
         End Try
