@@ -19,11 +19,12 @@ Partial Class frmInventoryLook
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmInventoryLook))
         Me.TreeList1 = New DevExpress.XtraTreeList.TreeList()
-        Me.bsInventory = New System.Windows.Forms.BindingSource()
+        Me.bsInventory = New System.Windows.Forms.BindingSource(Me.components)
         Me.MCMainDataSet = New LanbeRex.MCMainDataSet()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
         Me.btnAccept = New DevExpress.XtraEditors.SimpleButton()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -72,6 +73,7 @@ Partial Class frmInventoryLook
         Me.colUser8 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colTemp = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.taInventory = New LanbeRex.MCMainDataSetTableAdapters.InventoryTableAdapter()
+        Me.components.Add(Me.taInventory)
         Me.DataNavigator1 = New DevExpress.XtraEditors.DataNavigator()
         CType(Me.TreeList1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.bsInventory, System.ComponentModel.ISupportInitialize).BeginInit()
