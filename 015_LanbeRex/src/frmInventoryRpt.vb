@@ -115,8 +115,8 @@ Public Class frmInventoryRpt
             ' The cost range is applied only when both bounds are numeric; one bound alone adds
             ' nothing. The range goes into the query only, not into PartFilter.
             If IsNumeric(calcLower.Text) And IsNumeric(calcHigher.Text) Then
-                SQLstring = SQLstring & "AND (UnitPrice >= " & calcLower.Text
-                SQLstring = SQLstring & " AND UnitPrice <= " & calcHigher.Text & ") "
+                SQLstring = SQLstring & "AND (UnitPrice >= " & CDec(calcLower.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
+                SQLstring = SQLstring & " AND UnitPrice <= " & CDec(calcHigher.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ") "
             End If
         End If
         SQLstring = SQLstring & "ORDER BY "
