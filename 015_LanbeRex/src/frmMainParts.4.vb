@@ -21,7 +21,7 @@ Partial Public Class frmMainParts
 
                 ' The designer image is copied only when ShowDesigner returns 1. Any other result
                 ' keeps the current picture.
-                If bcode.ShowDesigner(txtBarcodeText.Text, CStr(drv("Description"))) = 1 Then
+                If bcode.ShowDesigner(txtBarcodeText.Text, drv("Description").ToString) = 1 Then
                     picBarCode.Image = bcode.BarImage
                     ' Written to the row now: Mono's EndEdit does not read bound controls back on save.
                     picBarCode.DataBindings("Image").WriteValue()
