@@ -54,7 +54,7 @@ Partial Public Class frmMainParts
         If bsInventory.Count > 0 Then
             selID = curView("PartCnt")
             ' Only the first 100 characters of the description go into the delete prompt.
-            selDescription = Mid$(curView("Description"), 1, 100)
+            selDescription = Mid$(curView("Description").ToString, 1, 100)
             mesText = "Do you really want to delete the selected record?" & vbCrLf & vbCrLf & selDescription
         End If
         If dAction = "Remove" Then
@@ -90,6 +90,10 @@ Partial Public Class frmMainParts
             bsInventory.EndEdit()
             taInventory.Update(Me.MCMainDataSet.Inventory)
             Cursor = Cursors.Default
+            If Me.MCMainDataSet.Inventory.HasErrors Then
+                Dim errRows() As DataRow = Me.MCMainDataSet.Inventory.GetErrors()
+                MessageBox.Show(errRows.Length.ToString & " record(s) could not be saved." & vbNewLine & vbNewLine & errRows(0).RowError, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         Catch ex As Exception
             Dim mesText As String = ex.Message & vbNewLine & vbNewLine & "Sub Procedure: Save Inventory"
             ' InStr returns 0 when the text is absent, so only errors whose message mentions
@@ -380,7 +384,11 @@ SearchError:
             If foundColor Then Exit Do
         Loop While findID <= 99999
 
-        txtReference.Text = newRef
+        If foundColor Then
+            txtReference.Text = newRef
+        Else
+            MessageBox.Show("A unique Reference could not be found.", "Check Reference", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
     End Sub
     Private Sub btnSelectMfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectMfg.Click
         If Not Rt_Edit Then
@@ -502,6 +510,7 @@ SearchError:
 
     Private Sub btnOpenPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenPicture.Click
         ' The same file in the application folder is overwritten on every open.
+        If picPicture.Image Is Nothing Then Exit Sub
         Dim picPath As String = AppPath() & "\Default.jpg"
         picPicture.Image.Save(picPath)
         LaunchApp(picPath)
