@@ -289,7 +289,7 @@ Partial Public Class frmMainParts
             bsSpecial.EndEdit()
             taSpecial.Update(MCMainDataSet.Special)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Save Special Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -429,13 +429,29 @@ Partial Public Class frmMainParts
             ' Doubling each single quote keeps a quote in the scanned text inside the string
             ' literal of the filter expression. The % on both sides makes this a substring match
             ' on Reference, so scanning "A12" also shows "XA123".
-            bsInventory.Filter = "[Reference] Like '%" & Replace(sBarFind, "'", "''") & "%'"
+            bsInventory.Filter = "[Reference] Like '%" & EscapeLikeValue(sBarFind) & "%'"
         Else
             ' Blank or whitespace-only text shows all parts again.
             bsInventory.RemoveFilter()
         End If
 
     End Sub
+
+    Private Function EscapeLikeValue(s As String) As String
+        ' Brackets and wildcards are wrapped in brackets so they match literally.
+        Dim sb As New System.Text.StringBuilder
+        For Each c As Char In s
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString
+    End Function
 
     Private Sub rgFilters_CaptionButtonClick(sender As Object, e As DevExpress.XtraBars.Ribbon.RibbonPageGroupEventArgs) Handles rgFilters.CaptionButtonClick
         Me.rbFilterWizard.PerformClick()
