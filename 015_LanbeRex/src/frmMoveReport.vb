@@ -10,8 +10,8 @@ Public Class frmMoveReport
         Dim strStart As String
         Dim strEnd As String
 
-        strStart = FormatDateTime(CDate(dateStart.EditValue), vbShortDate)
-        strEnd = FormatDateTime(CDate(dateEnd.EditValue), vbShortDate)
+        strStart = CDate(dateStart.EditValue).ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
+        strEnd = CDate(dateEnd.EditValue).ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
         Dim strSelect As String = "SELECT Parts_Move.*, Parts_Move.Account as xAcct, Parts_Move.PartCnt as PartID, Inventory.PartCnt, Inventory.Description, Inventory.Reference,"
         strSelect &= "Inventory.PartNo, Inventory.MinLevel, Inventory.MaxLevel, Inventory.InstockQty, Inventory.Reorder,"
         strSelect &= " Inventory.UnitPrice, Inventory.PartCnt "
