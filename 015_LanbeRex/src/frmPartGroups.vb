@@ -122,9 +122,11 @@ Public Class frmPartGroups
             If Ans = Windows.Forms.DialogResult.Yes Then
                 ' The group row is only removed in memory here; HasChanges stays set until the
                 ' table is saved or the edit cancelled.
-                bsPartGroups.RemoveCurrent()
                 Dim Success As Boolean = DelItem(dr("GroupID"))
-                HasChanges = True
+                If Success Then
+                    bsPartGroups.RemoveCurrent()
+                    HasChanges = True
+                End If
             End If
         Catch e1 As Exception
             MessageBox.Show(e1.Message, "Delete Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -153,12 +155,12 @@ Public Class frmPartGroups
         Conn.Open()
         Dim Comm1 As New OleDbCommand(sqlDelete, Conn)
         Comm1.Parameters.AddWithValue("ItemID_del", ItemID)
-        Dr = DT.Rows(0)
+        If DT.Rows.Count > 0 Then Dr = DT.Rows(0)
 
         ' Commit changes (cause the delete command to be fired)
         Try
             Comm1.ExecuteNonQuery()
-            Dr.AcceptChanges()
+            If Dr IsNot Nothing Then Dr.AcceptChanges()
         Catch E1 As Exception
             MessageBox.Show(E1.Message, "Delete Item Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Conn.Close()
