@@ -8,6 +8,7 @@ Public Class frmSpecialFields
     End Sub
 
     Private CompanyGuid As Integer = -1
+    Private SaveFailed As Boolean = False
 
     Public Sub LoadandConnect(GrpUid As Integer)
 
@@ -27,6 +28,7 @@ Public Class frmSpecialFields
             ShowField(txtGroupTitle, "GroupName", rdr)
 
         End If
+        rdr.Close()
 
     End Sub
 
@@ -41,6 +43,7 @@ Public Class frmSpecialFields
 
     Private Sub SaveChanges()
         Cursor = Cursors.WaitCursor
+        SaveFailed = False
         Try
             ' Commit pending edits from the bound text boxes to the current row first, or Update
             ' would not write the last typed value.
@@ -48,6 +51,7 @@ Public Class frmSpecialFields
             taSpecial.Update(MCMainDataSet.Special)
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            SaveFailed = True
             Cursor = Cursors.Default
         End Try
         Cursor = Cursors.Default
@@ -58,6 +62,7 @@ Public Class frmSpecialFields
         ' With no visible rows, Accept does nothing and the dialog stays open.
         If bsSpecial.Count > 0 Then
             SaveChanges()
+            If SaveFailed Then Exit Sub
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Dim drv As DataRowView
             drv = bsSpecial.Current
