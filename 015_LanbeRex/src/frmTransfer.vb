@@ -69,7 +69,7 @@ Public Class frmTransfer
         Dim strSql As String = "SELECT * FROM Inventory WHERE " & sfield & " = ?"
         Dim strConn As String = txtConnection.Text
 
-        Dim r As OleDb.OleDbDataReader
+        Dim r As OleDb.OleDbDataReader = Nothing
         Dim MyConnection As OleDb.OleDbConnection
         Dim myCommand As OleDb.OleDbCommand
         Try
@@ -80,6 +80,7 @@ Public Class frmTransfer
             MessageBox.Show(Ex.Message & vbNewLine & vbNewLine & strSql & vbNewLine & strConn, "Open Data Reader", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
+        Try
         myCommand = New OleDb.OleDbCommand(strSql, MyConnection)
         myCommand.Parameters.AddWithValue("@Value", sValue)
         r = myCommand.ExecuteReader
@@ -121,9 +122,15 @@ Public Class frmTransfer
             End If
         Else
             txtRemDecription.Text = "No matching record found"
+            txtRemDecription.Tag = Nothing
         End If
-        r.Close()
-        MyConnection.Close()
+        Catch Ex As Exception
+            ClearFields()
+            MessageBox.Show(Ex.Message & vbNewLine & vbNewLine & strSql, "Find Match", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If r IsNot Nothing Then r.Close()
+            MyConnection.Close()
+        End Try
     End Sub
     Private Sub frmTransfer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -211,6 +218,7 @@ Public Class frmTransfer
                 FileOpen(FileHandle, SaveFileDialog1.FileName, OpenMode.Output)
             Catch Ex As Exception
                 MessageBox.Show("The selected file could not be saved." & vbNewLine & Ex.Message, "Save File", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
 
             Finally
                 FileClose(FileHandle)
@@ -317,19 +325,19 @@ Public Class frmTransfer
             MessageBox.Show("The transfer amount can not be less than one.", "Perform Transfer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
-        If Trim(txtRemDecription.Text) = "" Then
+        If Trim(txtRemDecription.Text) = "" OrElse txtRemDecription.Tag Is Nothing Then
             MessageBox.Show("It appears that you are not connected to a remote database, or no matching record was found.", "Perform Transfer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
         ' Index 0 is "Transfer Local to Remote": the remote row gains the quantity and the local
-        ' row loses it. The remote side is written first, and UpdateLocal runs whatever
-        ' UpdateRemote returns.
+        ' row loses it. The remote side is written first, and UpdateLocal runs only when
+        ' UpdateRemote succeeds.
         If cboTransferType.SelectedIndex = 0 Then       'Transfer to remote and remove from local
-            UpdateRemote(txtConnection.Text, txtRemDecription.Tag, calTranferAmt.EditValue, True)
+            If Not UpdateRemote(txtConnection.Text, txtRemDecription.Tag, calTranferAmt.EditValue, True) Then Exit Sub
             UpdateLocal(calTranferAmt.EditValue, False)
 
         Else
-            UpdateRemote(txtConnection.Text, txtRemDecription.Tag, calTranferAmt.EditValue, False)
+            If Not UpdateRemote(txtConnection.Text, txtRemDecription.Tag, calTranferAmt.EditValue, False) Then Exit Sub
             UpdateLocal(calTranferAmt.EditValue, True)
         End If
         'Refresh remote data
