@@ -19,9 +19,10 @@ Partial Class frmUserFields
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmUserFields))
         Me.txtUser3 = New DevExpress.XtraEditors.TextEdit()
-        Me.bsSpecial = New System.Windows.Forms.BindingSource()
+        Me.bsSpecial = New System.Windows.Forms.BindingSource(Me.components)
         Me.MCMainDataSet = New LanbeRex.MCMainDataSet()
         Me.lblUser8 = New DevExpress.XtraEditors.LabelControl()
         Me.txtUser7 = New DevExpress.XtraEditors.TextEdit()
@@ -42,7 +43,7 @@ Partial Class frmUserFields
         Me.txtGroupTitle = New DevExpress.XtraEditors.TextEdit()
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.Label2 = New System.Windows.Forms.Label()
         Me.btnOK = New DevExpress.XtraEditors.SimpleButton()
         Me.taSpecial = New LanbeRex.MCMainDataSetTableAdapters.SpecialTableAdapter()
