@@ -17,7 +17,7 @@ Module modExcelReports
     Public Sub SSInventoryReport(rptSQL As String, Optional rptTitle As String = "Inventory Report")
 
         Dim myReport As New talviRio.clsRpts
-        SS1 = myReport.setSpread("Inventory Report", True, False, False, 17)
+        SS1 = myReport.setSpread(rptTitle, True, False, False, 17)
         myReport.DoColumnWidth(SS1, 0, 16, 170)
 
         If Trim(rptSQL) = "" Then
@@ -35,6 +35,7 @@ Module modExcelReports
             rdr = cm.ExecuteReader
         Catch ex As Exception
             MessageBox.Show(ex.Message & vbCrLf & vbCrLf & rptSQL, "Open Data Reader", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cn.Close()
             Return
         End Try
 
@@ -150,6 +151,7 @@ Module modExcelReports
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message & vbCrLf & vbCrLf & RptSql, "Open Data Reader", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cn.Close()
             Return
         End Try
 
