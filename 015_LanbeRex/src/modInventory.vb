@@ -202,7 +202,7 @@ Module modInventory
 L0:
         strMsg = Err.Description & vbCrLf & vbCrLf & "SQL: " & strSQL
         MessageBox.Show(strMsg, "FindGroupID", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        dr1.Close()
+        If dr1 IsNot Nothing Then dr1.Close()
     End Function
 
     Public Function FindGroupID(ByVal GroupName As String, ByVal PartID As Integer) As Integer
