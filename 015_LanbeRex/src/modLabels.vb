@@ -62,6 +62,7 @@ Module modLabels
         IAlign.KeepAspectRatio = False
         IAlign.StretchHorz = True
         IAlign.StretchVert = True
+        rt.Cells(CellRow, CellCol).Style.ImageAlign = IAlign
         Try
             rt.Cells(CellRow, CellCol).Image = LabelImage
         Catch ex As Exception
@@ -124,6 +125,7 @@ Module modLabels
         IAlign.KeepAspectRatio = False
         IAlign.StretchHorz = True
         IAlign.StretchVert = True
+        rt.Cells(CellRow, CellCol).Style.ImageAlign = IAlign
         Try
             rt.Cells(CellRow, CellCol).Image = LabelImage
         Catch ex As Exception
@@ -255,6 +257,7 @@ Module modLabels
         If rdr.HasRows = False Then
             LabelString = "Inventory record not returned" & vbCrLf & vbCrLf & SQL
             MessageBox.Show(LabelString, "Print Label", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            rdr.Close()
             Exit Sub
         End If
 

@@ -10,6 +10,7 @@ Namespace C1.C1Preview
         Public ReadOnly Property Borders As New Borders
         Public ReadOnly Property GridLines As New Borders
         Public ReadOnly Property Spacing As New Spacing
+        Public Property ImageAlign As ImageAlign
 
         Public Property FontSize As Single
             Get
