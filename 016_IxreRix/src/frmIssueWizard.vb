@@ -107,7 +107,6 @@ Public Class frmIssueWizard
             ' brings back the IssueID the database assigned to the new record.
             taIssues.Fill(ObmeRelDataSet.Issues)
             rs = CType(bsIssues.Current, DataRowView)
-            IssueUid = CInt(rs("IssueID"))
 
             If Not IsDBNull(rs("Reference")) Then
                 ' After the reload the current row may not be the new one, so it is found again by
@@ -116,6 +115,7 @@ Public Class frmIssueWizard
             Else
                 bsIssues.Position = bsIssues.Find("Reference", sNewNumber)
             End If
+            IssueUid = CInt(CType(bsIssues.Current, DataRowView)("IssueID"))
             AddingRecord = False
         Catch ex As Exception
             AddingRecord = False
