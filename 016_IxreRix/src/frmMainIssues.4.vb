@@ -65,6 +65,8 @@ Partial Public Class frmMainIssues
             Else 'if not, force it to be
                 bsIssues.Position = bsIssues.Find("Reference", iReason)
             End If
+            Cols = bsIssues.Current
+            IssueUid = Cols.Item("IssueID")
 
             TabControl.SelectedTabPage = tabDetails
 
@@ -544,7 +546,7 @@ Partial Public Class frmMainIssues
 
         'First set a default filter for the main issue views
         Dim FilterDate As Date = DateAdd(DateInterval.Day, -30, Now)
-        sFilter = "IssueDate >= #" & FilterDate.ToString & "#"
+        sFilter = "IssueDate >= #" & FilterDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         With cboViewOptions
             Select Case .SelectedIndex
@@ -553,7 +555,7 @@ Partial Public Class frmMainIssues
 
                 Case 1 'Last 90 Days
                     FilterDate = DateAdd(DateInterval.Day, -90, Now)
-                    sFilter = "IssueDate >= #" & FilterDate.ToString & "#"
+                    sFilter = "IssueDate >= #" & FilterDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#"
                     FilterRecords(sFilter)
 
                 ' Any other index, including no selection, shows all open items regardless of
