@@ -19,9 +19,10 @@ Partial Class frmRptIssueStatus
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmRptIssueStatus))
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
         Me.btnOK = New DevExpress.XtraEditors.SimpleButton()
         Me.groupDates = New DevExpress.XtraEditors.GroupControl()
