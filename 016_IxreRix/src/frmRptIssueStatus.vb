@@ -5,7 +5,7 @@
 Public Class frmRptIssueStatus
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         'tag return value for sql SELECT command
-        Dim strCommand As String = "SELECT * FROM Issues WHERE IssueDate >= #" & dateStart.EditValue.ToString() & "# AND IssueDate <= #" & dateEnd.EditValue.ToString() & "# "
+        Dim strCommand As String = "SELECT * FROM Issues WHERE IssueDate >= #" & CDate(dateStart.EditValue).ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND IssueDate <= #" & CDate(dateEnd.EditValue).ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# "
         'IssuesType. 0=Maintenance only, 1=Production only, 2=Show ALL issues
         If cboIssueTypes.SelectedIndex <> 2 Then strCommand &= "AND IssueType = " & cboIssueTypes.SelectedIndex.ToString() & " "
         '0=show all, 1=open only, 2=closed only
