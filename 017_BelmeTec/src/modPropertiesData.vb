@@ -30,12 +30,13 @@ Module modPropertiesData
 
         Try
             Dim cmd As New OleDb.OleDbCommand(strSql, cnMain)
-            drMain = cmd.ExecuteReader()
+            drMain = cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             MainDataReader = drMain
 
         Catch ex As Exception
             MessageBox.Show(ex.Message & vbCrLf & strSql, "Open Data Reader", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cnMain.Close()
         End Try
 
     End Function
@@ -56,7 +57,7 @@ Module modPropertiesData
 
         strCon = MainConnect()
         strSql = "SELECT ParentUID FROM Prop_Inventory WHERE ParentUID = " & ParentUid.ToString
-        strDel = "DELETE Prop_Inventory WHERE ParentUID = @ParentID_del"
+        strDel = "DELETE Prop_Inventory WHERE ParentUID = ?"
 
         adp = New OleDb.OleDbDataAdapter(strSql, strCon)
         table = New DataTable("Prop_Inventory")
@@ -120,7 +121,7 @@ Module modPropertiesData
 
         cn.Close()
 
-        Return True
+        Return DelALL_Special
 
     End Function
 
@@ -158,10 +159,9 @@ Module modPropertiesData
 
         Dim bSuccess As Boolean = False
 
-        DelALL_Inventory(RecID)
-        DelALL_Special(RecID)
+        bSuccess = DelALL_Inventory(RecID)
+        bSuccess = DelALL_Special(RecID) And bSuccess
 
-        bSuccess = True
         Return bSuccess
 
     End Function
