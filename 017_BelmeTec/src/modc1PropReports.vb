@@ -239,7 +239,7 @@ Module modc1PropReports
 
 		If rdr.HasRows Then
 			' Each Special row makes its own headed section. GroupName and Title1 to Title8 are
-			' passed straight in as strings, so they must not be null. Only the Field values get
+			' read through fmtString, so a null gives an empty string. The Field values get
 			' the null check in InfoRow.
 			While rdr.Read
 				Dim area As New RenderArea
@@ -248,17 +248,17 @@ Module modc1PropReports
 				Dim rText As C1.C1Preview.RenderParagraph
 				rText = New C1.C1Preview.RenderParagraph
 
-				SectionHeader(doc, rdr("GroupName"))
+				SectionHeader(doc, fmtString(rdr, "GroupName"))
 				rndrInfoRow(ctble, 1, " ", " ")
 
-				InfoRow(ctble, 2, rdr("Title1"), rdr, "Field1")
-				InfoRow(ctble, 3, rdr("Title2"), rdr, "Field2")
-				InfoRow(ctble, 4, rdr("Title3"), rdr, "Field3")
-				InfoRow(ctble, 5, rdr("Title4"), rdr, "Field4")
-				InfoRow(ctble, 6, rdr("Title5"), rdr, "Field5")
-				InfoRow(ctble, 7, rdr("Title6"), rdr, "Field6")
-				InfoRow(ctble, 8, rdr("Title7"), rdr, "Field7")
-				InfoRow(ctble, 9, rdr("Title8"), rdr, "Field8")
+				InfoRow(ctble, 2, fmtString(rdr, "Title1"), rdr, "Field1")
+				InfoRow(ctble, 3, fmtString(rdr, "Title2"), rdr, "Field2")
+				InfoRow(ctble, 4, fmtString(rdr, "Title3"), rdr, "Field3")
+				InfoRow(ctble, 5, fmtString(rdr, "Title4"), rdr, "Field4")
+				InfoRow(ctble, 6, fmtString(rdr, "Title5"), rdr, "Field5")
+				InfoRow(ctble, 7, fmtString(rdr, "Title6"), rdr, "Field6")
+				InfoRow(ctble, 8, fmtString(rdr, "Title7"), rdr, "Field7")
+				InfoRow(ctble, 9, fmtString(rdr, "Title8"), rdr, "Field8")
 
 				rndrInfoRow(ctble, 10, " ", " ")
 
