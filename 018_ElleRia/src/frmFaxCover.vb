@@ -79,7 +79,7 @@ Public Class frmFaxCover
             ' columns 0 and 4 and let each value span 3, so values cover columns 1-3 and 5-7.
             RndrCell(cRT, 0, 0, sCompanyName, 14, True, "Center", "None")
             cRT.Cells(0, 0).SpanCols = 8
-            cRT.Cells(0, 0).CellStyle.TextAngle = 90.0F ' set text angle to 90 degrees 
+            cRT.Cells(0, 0).CellStyle.TextAngle = 0.0F ' set text angle to 0 degrees 
             RndrCell(cRT, 1, 0, sAddress, 10, True, "Center", "None")
             cRT.Cells(1, 0).SpanCols = 8
 
