@@ -7,9 +7,11 @@ Public Class frmPOLookup
     Private Sub bsPurchase_CurrentChanged(sender As Object, e As EventArgs) Handles bsPurchase.CurrentChanged
         If bsPurchase.Count > 0 Then
             Dim v As DataRowView = CType(bsPurchase.Current, DataRowView)
-            ' A null PONum keeps the label's previous text.
+            ' A null PONum clears the label's text.
             If Not IsDBNull(v("PONum")) Then
                 lblCurrentRecord.Text = CStr(v("PONum"))
+            Else
+                lblCurrentRecord.Text = String.Empty
             End If
         End If
     End Sub
