@@ -41,7 +41,7 @@ Public Class frmVendorsRpt
         'Add dates if needed
         If Not ckIncludeAllDates.Checked Then
             ' Both bounds are inclusive. With the load defaults, only today's orders match.
-            sSQL &= String.Format("AND PODate >= #{0}# AND PODate <= #{1}# ", dateStart.EditValue, dateEnd.EditValue)
+            sSQL &= String.Format(System.Globalization.CultureInfo.InvariantCulture, "AND PODate >= #{0:MM/dd/yyyy}# AND PODate <= #{1:MM/dd/yyyy}# ", CDate(dateStart.EditValue), CDate(dateEnd.EditValue))
         End If
 
         'Add sort order at the end
