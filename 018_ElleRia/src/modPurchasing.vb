@@ -351,7 +351,7 @@ Module modPurchasing
 
             Dim CmdUp As New OleDbCommandBuilder(DataAdap)
 
-            DataAdap.ContinueUpdateOnError = True
+            DataAdap.ContinueUpdateOnError = False
             DataAdap.UpdateCommand = CmdUp.GetUpdateCommand
 
             DataAdap.Update(NewSet, "POSetup")
@@ -399,6 +399,7 @@ Module modPurchasing
         End Try
 
         AcctReader.Close()
+        AcctConnection.Close()
 
         Return tok
     End Function
@@ -772,6 +773,7 @@ Module modPurchasing
             If Not AcctReader.HasRows Then
                 tok = "Error"
                 AcctReader.Close()
+                AcctConnection.Close()
                 Return tok
             Else
                 AcctReader.Read()
@@ -781,6 +783,8 @@ Module modPurchasing
             tok = "Error"
             MessageBox.Show(ex.Message, "Default Ship To", _
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+            AcctReader.Close()
+            AcctConnection.Close()
             Return tok
         End Try
 
@@ -846,6 +850,7 @@ Module modPurchasing
         Try
             If Not AcctReader.HasRows Then
                 AcctReader.Close()
+                AcctConnection.Close()
                 Exit Function
             Else
                 AcctReader.Read()
@@ -857,6 +862,7 @@ Module modPurchasing
             MessageBox.Show(ex.Message, "Get Unit Price", _
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             AcctReader.Close()
+            AcctConnection.Close()
             Exit Function
         End Try
 
@@ -934,6 +940,7 @@ Module modPurchasing
             tRow("Account") = Account
 
             tRow.EndEdit()
+            pSet.Tables("Parts_Move").Rows.Add(tRow)
             Dim CMB As New OleDbCommandBuilder(pDataAdap)
             pDataAdap.UpdateCommand = CMB.GetUpdateCommand
 
@@ -1015,6 +1022,7 @@ Module modPurchasing
             pok = False
         End Try
 
+        pConnection.Close()
         Return pok
     End Function
 
@@ -1077,6 +1085,7 @@ Module modPurchasing
                                     MessageBoxButtons.OK, MessageBoxIcon.Warning)
             pok = False
         End Try
+        pConnection.Close()
 
 
         Return pok
@@ -1307,6 +1316,7 @@ Module modPurchasing
                     End If
                 End If
             End If
+            trow.Close()
         End If
 
         Return pok
@@ -1424,7 +1434,7 @@ Module modPurchasing
 
         imgbytes = AcctDataSet.Tables("MainSettings").Rows.Count
 
-        If imgbytes > 0 Then
+        If imgbytes > 0 AndAlso Not IsDBNull(AcctDataSet.Tables("MainSettings").Rows(imgbytes - 1)("Logo")) Then
             Dim imgbit As Byte() = _
                 CType(AcctDataSet.Tables("MainSettings").Rows(imgbytes - 1)("Logo"), Byte())
             imgstream = New MemoryStream(imgbit)
@@ -1571,6 +1581,7 @@ Module modPurchasing
         Dim tSubject As String = "There is a newly created purchase document ready for your review."
         Dim tMsg As String = tSubject
         Dim tMailTo As String = DefaultEMailTo()
+        Dim tDefaultTo As String = tMailTo
 
         If cMP = "True" Then
             Dim strNEW As String = _
@@ -1589,9 +1600,10 @@ Module modPurchasing
             rdNEW = cmdNEW.ExecuteReader
 
             If rdNEW.HasRows Then
-                rdNEW.Read()
+                Do While rdNEW.Read()
                 If rdNEW("UniqueID") <> CurrentGuid Then
-
+                    tMsg = tSubject
+                    tMailTo = tDefaultTo
                     If Not IsDBNull(rdNEW("PONum")) Then
                         tMsg += vbCrLf + "Document No: " + rdNEW("PONum")
                     End If
@@ -1609,9 +1621,11 @@ Module modPurchasing
                         End If
                     End If
                 End If
+                Loop
             End If
 
             rdNEW.Close()
+            connNEW.Close()
 
         End If
 
