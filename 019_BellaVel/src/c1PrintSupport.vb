@@ -125,9 +125,9 @@ Module c1PrintSupport
         End If
         area = New RenderArea()
         rp = New RenderParagraph()
-        mfont = New Font("Ariel", fSize, FontStyle.Regular)
+        mfont = New Font("Arial", fSize, FontStyle.Regular)
         If fBold = True Then
-            mfont = New Font("Ariel", fSize, FontStyle.Bold)
+            mfont = New Font("Arial", fSize, FontStyle.Bold)
         End If
         rp.Content.AddText(rText, mfont, tClr)
         area.Children.Add(rp)
