@@ -51,7 +51,7 @@ Public Class frmBellaVel
         Dim _defaultLookAndFeel As UserLookAndFeel = DevExpress.LookAndFeel.UserLookAndFeel.Default
         ' Reads the skin saved under "Maintenance Coordinator"; if none is saved, the default
         ' look-and-feel's name is used.
-        Me.DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", _defaultLookAndFeel.ToString)
+        Me.DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", _defaultLookAndFeel.SkinName)
 
         ' Without incident rights the panel is left empty.
         If Rt_Inc Then
