@@ -23,10 +23,11 @@ Public Class frmChart
             .AddExtension = True
             .Filter = "Chart Designer (chd)|*.chd"
             .FilterIndex = 1
+            .FileName = ""
+            .Title = "Save Layout"
         End With
 
-        ' SaveDialog is shared with the exports, so Filter is reset here, while FileName and Title
-        ' keep whatever the last export left.
+        ' SaveDialog is shared with the exports, so Filter, FileName and Title are reset here.
         If SaveDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             Chart1.SaveToFile(SaveDialog.FileName)
         End If
@@ -38,10 +39,9 @@ Public Class frmChart
             With OpenDialog
                 .Filter = "Chart Designer (chd)|*.chd"
                 .FilterIndex = 1
-                .ShowDialog()
             End With
-            ' The load is gated on FileName alone, not on the dialog result.
-            If OpenDialog.FileName <> "" Then
+            ' The load is gated on the dialog result and on FileName.
+            If OpenDialog.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso OpenDialog.FileName <> "" Then
                 Chart1.LoadFromFile(OpenDialog.FileName)
             End If
 
@@ -136,30 +136,34 @@ Public Class frmChart
 
             'Use file extension to determine image type
             Dim strType As String = SaveDialog.FileName
+            Dim strExt As String = UCase(Path.GetExtension(strType))
 
-            ' The format comes from the first test whose extension text appears anywhere in the
-            ' upper-cased path, so the order of these branches decides the format when several
-            ' appear.
-            If InStr(UCase(strType), ".BMP") > 0 Then
-                Chart1.ExportToImage(strType, Imaging.ImageFormat.Bmp)
-            ElseIf InStr(UCase(strType), ".EMF") > 0 Then
-                Chart1.ExportToImage(strType, Imaging.ImageFormat.Emf)
-            ElseIf InStr(UCase(strType), ".TIFF") > 0 Then
-                Chart1.ExportToImage(strType, Imaging.ImageFormat.Tiff)
-            ElseIf InStr(UCase(strType), ".PNG") > 0 Then
-                Chart1.ExportToImage(strType, Imaging.ImageFormat.Png)
-            ElseIf InStr(UCase(strType), ".JPG") > 0 Then
-                Chart1.ExportToImage(strType, Imaging.ImageFormat.Jpeg)
-            ElseIf InStr(UCase(strType), ".GIF") > 0 Then
-                Chart1.ExportToImage(strType, Imaging.ImageFormat.Gif)
-            ElseIf InStr(UCase(strType), ".BMP") > 0 Then
-                Chart1.ExportToImage(strType, Imaging.ImageFormat.Bmp)
-            ElseIf InStr(UCase(strType), ".WMF") > 0 Then
-                Chart1.ExportToImage(strType, Imaging.ImageFormat.Wmf)
-            End If
-            'Open File
-            '---------------------------------------------------
+            ' The format comes from the extension at the end of the file name; a name whose
+            ' extension is not listed is not exported.
             Try
+                If strExt = ".BMP" Then
+                    Chart1.ExportToImage(strType, Imaging.ImageFormat.Bmp)
+                ElseIf strExt = ".EMF" Then
+                    Chart1.ExportToImage(strType, Imaging.ImageFormat.Emf)
+                ElseIf strExt = ".TIFF" Then
+                    Chart1.ExportToImage(strType, Imaging.ImageFormat.Tiff)
+                ElseIf strExt = ".PNG" Then
+                    Chart1.ExportToImage(strType, Imaging.ImageFormat.Png)
+                ElseIf strExt = ".JPG" Then
+                    Chart1.ExportToImage(strType, Imaging.ImageFormat.Jpeg)
+                ElseIf strExt = ".GIF" Then
+                    Chart1.ExportToImage(strType, Imaging.ImageFormat.Gif)
+                ElseIf strExt = ".BMP" Then
+                    Chart1.ExportToImage(strType, Imaging.ImageFormat.Bmp)
+                ElseIf strExt = ".WMF" Then
+                    Chart1.ExportToImage(strType, Imaging.ImageFormat.Wmf)
+                Else
+                    Cursor = Cursors.Default
+                    MessageBox.Show("Unsupported image file type: " & Path.GetExtension(strType), "Export File", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
+                'Open File
+                '---------------------------------------------------
                 Dim myProcess As New Process
                 myProcess.StartInfo.FileName = SaveDialog.FileName
                 myProcess.Start()
