@@ -31,7 +31,7 @@ Public Class frmFieldsReport
     End Sub
 
     Private Sub frmFieldsReport_Load(ByVal sender As System.Object, ByVal e As EventArgs) Handles MyBase.Load
-        dateStart.EditValue = Now  'set start date to current date in the mask
+        dateStart.EditValue = Today  'set start date to current date in the mask
         dateEnd.EditValue = Now  'set end date to current date in the mask
         ' Preselects Injuries, so Accept always has a field to sort by.
         listFields.SelectedIndex = 0
@@ -49,7 +49,7 @@ Public Class frmFieldsReport
     Private Sub btnAccept_Click(sender As Object, e As EventArgs) Handles btnAccept.Click
         Dim SQL As String = "SELECT * FROM Incidents "
         If Not ckUseAllDates.Checked Then
-            SQL &= String.Format("WHERE IncDate >= #{0}# AND IncDate <= #{1}# ", dateStart.EditValue, dateEnd.EditValue)
+            SQL &= String.Format(System.Globalization.CultureInfo.InvariantCulture, "WHERE IncDate >= #{0:MM/dd/yyyy HH:mm:ss}# AND IncDate <= #{1:MM/dd/yyyy HH:mm:ss}# ", CDate(dateStart.EditValue), CDate(dateEnd.EditValue))
         End If
         SQL &= "ORDER BY "
         '-- order as needed
