@@ -33,8 +33,8 @@ Public Class frmIncReport
     End Sub
 
     Private Sub frmIncReport_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' Both dates default to the current date and time.
-        dateStart.EditValue = Now
+        ' The start date defaults to the start of today, the end date to the current time.
+        dateStart.EditValue = Today
         dateEnd.EditValue = Now
     End Sub
 
@@ -72,9 +72,9 @@ Public Class frmIncReport
             strOrder &= "AND TreatmentType = " & (cboTreatment.SelectedIndex - 1).ToString & " "
         End If
         If Not ckUseAllDates.Checked Then 'ok go ahead and add in the dates in DB format
-            ' The EditValues are formatted with the current culture's default date format between
+            ' The EditValues are formatted month-first with the invariant culture between
             ' # delimiters.
-            strOrder &= String.Format("AND IncDate >= #{0}# AND IncDate <= #{1}# ", dateStart.EditValue, dateEnd.EditValue)
+            strOrder &= String.Format(Globalization.CultureInfo.InvariantCulture, "AND IncDate >= #{0:MM/dd/yyyy HH:mm:ss}# AND IncDate <= #{1:MM/dd/yyyy HH:mm:ss}# ", dateStart.EditValue, dateEnd.EditValue)
         End If
         ' The filter carries the same conditions as the query, without SELECT or ORDER BY.
         strFilter = "JobProcedures >= 0 " & strOrder 'exclude WO checklist items
