@@ -79,6 +79,7 @@ Public Class frmIncidentWiz
             ' them.
             bsIncidents.EndEdit()
             taIncidents.Update(ObmeRelDataSet.Incidents)
+            IncGuid = CInt(rowView.Item("IncidentID"))
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
