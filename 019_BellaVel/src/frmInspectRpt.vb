@@ -45,7 +45,7 @@ Public Class frmInspectRpt
 
     Private Sub frmInspectRpt_Load(sender As Object, e As EventArgs) Handles Me.Load
         'Set Default Data Values
-        dateStart.EditValue = Now
+        dateStart.EditValue = Today
         dateEnd.EditValue = Now
 
         cboStatus.Properties.Items.Add("View All")
@@ -107,7 +107,7 @@ Public Class frmInspectRpt
             strFilter &= "AND Location = '" & txtLocation.Text.Replace("'", "''") & "' "
         End If
         If Not ckUseAllDates.Checked Then
-            strFilter &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", dateStart.EditValue, dateEnd.EditValue)
+            strFilter &= String.Format(System.Globalization.CultureInfo.InvariantCulture, "AND StartDate >= #{0:MM/dd/yyyy HH:mm:ss}# AND StartDate <= #{1:MM/dd/yyyy HH:mm:ss}# ", dateStart.EditValue, dateEnd.EditValue)
         End If
 
         ' The field keeps only the WHERE conditions. The local variable of the same name then
