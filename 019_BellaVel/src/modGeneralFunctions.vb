@@ -355,6 +355,8 @@ Public Module modGeneralFunctions
             End Try
         End If
 
+        Message.Attachments.Dispose()
+        Message.Dispose()
         Return mBln
     End Function
     Public Function ValidEmail(strToCheck As String, Optional ShowErr As Boolean = True) As Boolean
@@ -481,7 +483,7 @@ Public Module modGeneralFunctions
             Return 0
         End If
     End Function
-    Public Sub TimeHrsMins(intFullTime As Integer, intHours As Integer, intMins As Integer)
+    Public Sub TimeHrsMins(intFullTime As Integer, ByRef intHours As Integer, ByRef intMins As Integer)
         If intFullTime > 59 Then
             intHours = Fix(intFullTime / 60)
             intMins = intFullTime Mod 60
