@@ -248,6 +248,8 @@ Module modInspections
         Catch ex As Exception
             MessageBox.Show(LastError & ex.Message, "Inspection New Copy (Assign)", MessageBoxButtons.OK, MessageBoxIcon.Error)
             returnValue = ErrorValue
+            sqlread.Close()
+            connection.Close()
             Return returnValue
         End Try
         reader.Close()
@@ -310,7 +312,7 @@ Module modInspections
 
         ' Jet date literals between # are read month-first whatever the Windows locale, hence the
         ' fixed MM/dd order.
-        Dim genDateStr As String = Format(genDate, "MM/dd/yyyy")
+        Dim genDateStr As String = genDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         ' Strictly earlier than genDate, so a row starting on genDate waits for a later run. Each
         ' run advances a schedule one step, because the copy it creates is picked up only by a
         ' later run.
@@ -319,6 +321,7 @@ Module modInspections
         Dim dbcomm As New OleDb.OleDbCommand(sql, connection)
 
         Dim dbread As OleDb.OleDbDataReader = dbcomm.ExecuteReader()
+        Try
 
         If dbread.HasRows Then
 
@@ -375,8 +378,10 @@ Module modInspections
 
             End While
         End If
-        dbread.Close()
-        connection.Close()
+        Finally
+            dbread.Close()
+            connection.Close()
+        End Try
 
     End Sub
 
