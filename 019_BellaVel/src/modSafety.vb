@@ -222,10 +222,10 @@ Module modSafety
 
 
                 Else
-                    mNumber = 1
+                    mNumber = 2
                 End If
 
-                NewIncidentID = Format(DateAndTime.Now, "yyMM") & "-" & Trim(dreader.Item("NextIncident").ToString)
+                NewIncidentID = Format(DateAndTime.Now, "yyMM") & "-" & Trim(If(IsDBNull(dreader.Item("NextIncident")), "1", dreader.Item("NextIncident")).ToString)
             Else
                 If Not IsDBNull(dreader.Item("NextInspect")) Then
                     If RowBack Then
@@ -278,7 +278,7 @@ Module modSafety
 
     Public Function IncType(ByVal Index As Short) As String
         Return Choose(Index + 1, "First Aid", "Lost Time", "Near Miss", "Medical Treatment", "Restricted Work",
-          "Property Damage", "Other")
+          "Property Damage", "Hazard ID", "Other")
     End Function
 
     Public Function IncWorkStatus(ByVal Index As Short) As String
@@ -351,6 +351,7 @@ Module modSafety
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fill Issues Combos", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            cnNW.Close()
             Exit Sub
         End Try
 
