@@ -177,6 +177,7 @@ Module modWorkFunctions
         Catch ex As Exception
             NewID = "Error"
             MessageBox.Show(ex.Message, "New Task ID (Read)", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            danRead.Close()
             GoTo EndThisTaskID
         End Try
         danRead.Close()
@@ -482,7 +483,6 @@ UniqueDone:
         adaptSML.Fill(theTable)
 
         cnn = New OleDbConnection(strCnn)
-        cnn.Open()
 
         cmdUpd = New OleDbCommand(strUpd, cnn)
 
@@ -496,6 +496,7 @@ UniqueDone:
         ' order as their placeholders in strUpd.
         cmdUpd.Parameters.AddWithValue("@InstructID_New", dRow.Item("InstructID"))
         cmdUpd.Parameters.AddWithValue("@Instructions_New", dRow.Item("Instructions"))
+        cnn.Open()
         Try
             cmdUpd.ExecuteNonQuery()
             ' AcceptChanges marks the row unchanged, so the adapter Update below finds nothing to
