@@ -2,8 +2,8 @@ Imports DevExpress.XtraEditors
 
 Public Class ucAssociate
     ''' <summary>
-    ''' RefreshData and AddNewRecord both read this value, and FilterByParent leaves it unchanged.
-    ''' New rows therefore get this IncidentID even after filtering to a different incident.
+    ''' RefreshData and AddNewRecord both read this value, and FilterByParent sets it.
+    ''' New rows therefore get the IncidentID of the incident currently filtered to.
     ''' </summary>
     Public ParentGuid As Integer = -1
     Private Sub rbClose_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbClose.ItemClick
@@ -30,6 +30,7 @@ Public Class ucAssociate
     End Sub
 
     Public Sub FilterByParent(IncGuid As Integer)
+        ParentGuid = IncGuid
         bsAssociate.Filter = "IncidentID = " & IncGuid.ToString
         UpdateDataControl()
     End Sub
@@ -57,7 +58,7 @@ Public Class ucAssociate
             End If
 
             rbDBCancelChanges.Enabled = True
-            rbDBDelete.Enabled = True
+            rbDBDelete.Enabled = Rt_Admin Or Rt_Delete
             rbDBSaveChanges.Enabled = True
         Else
             rbDBMoveFirst.Enabled = False
@@ -112,8 +113,11 @@ Public Class ucAssociate
         ElseIf dAction = "AddNew" Then
             AddNewRecord()
         ElseIf dAction = "EndEdit" Then
-            ' Without the edit right, a save silently does nothing.
-            If Rt_Edit = False Then Exit Sub
+            ' Without the edit right, a save is refused with a message.
+            If Rt_Edit = False Then
+                NotAllowed()
+                Exit Sub
+            End If
             Try
                 Cursor = Cursors.WaitCursor
                 ' EndEdit commits the edits pending in the bound controls to the DataRow, so
