@@ -283,7 +283,7 @@ Partial Public Class ucCompensation
         If Rt_Edit = False Then
             Exit Sub
         End If
-        If Rt_Delete = False Then
+        If Rt_New = False Then
             Exit Sub
         End If
         If bsCompensation.Count < 1 Then
@@ -312,6 +312,8 @@ Partial Public Class ucCompensation
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Add Attachment Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
+        Else
+            bsAttachments.CancelEdit()
         End If
         docs = Nothing
     End Sub
