@@ -49,7 +49,7 @@ Partial Public Class ucInspections
                 rbDBMoveNext.Enabled = True
             End If
             rbDBCancelChanges.Enabled = True
-            rbDBDelete.Enabled = True
+            rbDBDelete.Enabled = Rt_Admin Or Rt_Delete
             rbDBSaveChanges.Enabled = True
         Else
             rbDBMoveFirst.Enabled = False
@@ -167,9 +167,9 @@ Partial Public Class ucInspections
             AddNewRecord()
 
         ElseIf dAction = "EndEdit" Then  'Save changes
-            ' Without edit rights, save returns with no message, unlike the buttons that call
-            ' NotAllowed.
+            ' Without edit rights, save is refused with a message.
             If Not Rt_Edit Then
+                NotAllowed()
                 Exit Sub
             End If
 
@@ -204,6 +204,7 @@ Partial Public Class ucInspections
         Dim nResult As DialogResult
         Dim dRow As System.Data.DataRowView
         Dim nPosition As Integer
+        Dim oReference As Object
 
         nResult = MessageBox.Show("Do you want to create a new Inspection record?", "Add Record", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
 
@@ -224,14 +225,15 @@ Partial Public Class ucInspections
                 dRow("Status") = 0
                 dRow("RecurranceInfo") = "None"
                 nPosition = Me.bsInspections.Position
+                oReference = dRow("Reference")
 
                 ' The row is committed and saved at once. The table is then refilled so the grid
-                ' shows the row as stored, and the position is restored by index rather than by
-                ' key.
+                ' shows the row as stored, and the position is restored by the row's Reference.
                 Me.bsInspections.EndEdit()
                 Me.taInspections.Update(Me.ObmeRelDataSet.Inspections)
                 Me.taInspections.Fill(Me.ObmeRelDataSet.Inspections)
-                Me.bsInspections.Position = nPosition
+                nPosition = Me.bsInspections.Find("Reference", oReference)
+                If nPosition >= 0 Then Me.bsInspections.Position = nPosition
 
                 TabControl.SelectedTabPage = tabDetails
                 txtDescription.Focus()
