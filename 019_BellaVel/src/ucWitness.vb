@@ -207,8 +207,9 @@ Public Class ucWitness
             Call AddNewRecord()
         ElseIf dAction = "EndEdit" Then
             If Rt_Edit = False Then
-                ' Without edit rights the save ends here with no message, even though the save
+                ' Without edit rights the save is refused with a message, even though the save
                 ' buttons may be enabled.
+                NotAllowed()
                 Exit Sub
             End If
             Try
