@@ -236,9 +236,8 @@ Public Class frmAccUpgrade
         Dim strMessage As String
 
         If Not OkToProceed() Then Exit Sub
-        ' From here, a runtime error in any step moves on to the next statement instead of
-        ' stopping the upgrade.
-        On Error Resume Next
+        ' From here, a runtime error in any step stops the upgrade and is reported to the user.
+        On Error GoTo ImportError
         strMessage = "Are you sure you want to upgrade the destination databases with information from an older Access version?"
         strMessage &= vbCrLf & vbCrLf & "WARNING: This action is not reverible unless retored from a backup, and cannot be stopped once started"
 
@@ -295,6 +294,11 @@ Public Class frmAccUpgrade
         lblImporting.Text = "Import Complete."
         Me.Cursor = Cursors.Default
         MessageBox.Show("Import Completed", "Import", MessageBoxButtons.OK)
+        Exit Sub
+ImportError:
+        lblImporting.Text = "Import stopped."
+        Me.Cursor = Cursors.Default
+        MessageBox.Show(Err.Description, "Import Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     ''' <summary>
