@@ -166,8 +166,9 @@ Module modAssets
                 End If
                 newDR = Nothing
             End While
-            dr.Close()
+            cnAccess.Close()
         End If
+        dr.Close()
         Exit Sub
 ErrorHandler:
         If Command() = "DevTestUser" Then
@@ -216,6 +217,7 @@ ErrorHandler:
 ' Any error ends the sub quietly, keeping the Equip2 fields copied so far. The asset is still
 ' saved.
 ErrorHandler:
+        If drDAO IsNot Nothing Then drDAO.Close()
     End Sub
     Sub ImportAttachments(ByVal oldID As Integer, ByVal NewID As Integer, ByVal ModNo As Short)
 
@@ -284,6 +286,7 @@ ErrorHandler:
             cnAccess.Close()
         End If
         drDAO.Close()
+        cnDAO.Close()
     End Sub
     Private Sub ImportHistory(ByVal oldID As Integer, ByVal NewID As Integer)
         On Error GoTo ErrorHandler
@@ -327,8 +330,10 @@ ErrorHandler:
                     ACCSave(DTS, adaptTable, ADOTable)
                 End With
             End While
+            cnAccess.Close()
         End If
         drDAO.Close()
+        cnDAO.Close()
         Exit Sub
 ' Any error drops the remaining log entries for this asset without notice.
 ErrorHandler:
@@ -415,8 +420,10 @@ ErrorHandler:
                 End With
                 newDR = Nothing
             End While
+            cnAccess.Close()
         End If
         drDAO.Close()
+        cnDAO.Close()
     End Sub
 
 End Module
