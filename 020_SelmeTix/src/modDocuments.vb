@@ -142,6 +142,8 @@ Module modDocuments
             'close connection
 310:        dcDest.Close()
 320:    End If
+        drSource.Close()
+        dcSource.Close()
 
         Exit Sub
 
@@ -244,7 +246,7 @@ ErrorHandler:
                     End If
 
 
-251:                If Not IsDBNull(drSource("Picture")) And drSource("DocType") = 2 Then
+251:                If Not IsDBNull(drSource("Picture")) AndAlso Not IsDBNull(drSource("DocType")) AndAlso drSource("DocType") = 2 Then
 252:                    drDest("DocType") = 1
 253:                    drDest("DocLink") = "Sorry, but image document could not be imported."
                     Else
@@ -258,12 +260,14 @@ ErrorHandler:
 270:                ACCSave(dataDest, daDest, NewTable)
 
 280:            End While
+                dcDest.Close()
 
             End If
 
             'close reader
 290:        drSource.Close()
 310:    End If
+        dcSource.Close()
 
 320:    Exit Sub
 
@@ -378,6 +382,8 @@ ErrorHandler:
 
 
 347:    End If
+        drSource.Close()
+        dcSource.Close()
 
 348:    Exit Sub
 
@@ -503,6 +509,8 @@ ErrorHandler:
 
 
 347:    End If
+        drSource.Close()
+        dcSource.Close()
 
 348:    Exit Sub
 
@@ -634,12 +642,14 @@ ErrorHandler:
                     ACCSave(dataDest, daDest, NewTable)
 
                 End While
+                dcDest.Close()
 
             End If
 
             'close reader
             drSource.Close()
         End If
+        dcSource.Close()
 
     End Sub
 
