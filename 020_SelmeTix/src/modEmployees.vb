@@ -138,12 +138,14 @@ Module modEmployees
                     ' row just added.
                     DestWrkCMD = New System.Data.OleDb.OleDbCommand("SELECT @@IDENTITY", DestConn)
                     OldID = CInt(DestWrkCMD.ExecuteScalar)
+                    ImportTraining(I, OldID)
+                    ImportHRActivties(I, OldID)
                 End If
                 DestRow = Nothing
             Loop
-            RS.Close()
             DestConn.Close()
         End If
+        RS.Close()
 
         Exit Sub
 
@@ -246,8 +248,10 @@ Err_Handler:
                 DestDS.Tables(DestTable).Rows.Add(DestRow)
                 ACCSave(DestDS, DestDA, DestTable)
             Loop
+            DestConn.Close()
         End If
         RS.Close()
+        Conn.Close()
 
     End Sub
 
@@ -407,8 +411,10 @@ Err_Handler:
                 DestDS.Tables(DestTable).Rows.Add(DestRow)
                 ACCSave(DestDS, DestDA, DestTable)
             Loop
+            DestConn.Close()
         End If
         RS.Close()
+        Conn.Close()
 
     End Sub
 
