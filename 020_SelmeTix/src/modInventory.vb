@@ -106,10 +106,10 @@ Module modInventory
                 End If
                 accDR = Nothing
             End While
-            rMS.Close()
             accCN.Close()
 
         End If
+        rMS.Close()
 
         'Parts Subs
         DoPartSubs()
@@ -209,8 +209,10 @@ errHandler:
 
                 accDR = Nothing
             Loop
+            accCN.Close()
 
         End If
+        rMS.Close()
 
     End Sub
 
@@ -277,9 +279,11 @@ errHandler:
                 ACCSave(accDS, ACCADAP, tblName)
 
             End While
+            accCN.Close()
 
         End If
         sRS.Close()
+        scn.Close()
 
     End Sub
 
@@ -337,9 +341,11 @@ errHandler:
                 ACCSave(accDS, ACCADAP, tblName)
 
             End While
+            accCN.Close()
 
         End If
         sRS.Close()
+        scn.Close()
 
 
     End Sub
