@@ -60,7 +60,7 @@ Public Class frmMainProcedures
         ' Bonus skins must be registered before a saved skin name that refers to one is assigned.
         DevExpress.UserSkins.BonusSkins.Register()
         ul = DevExpress.LookAndFeel.UserLookAndFeel.Default
-        DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", ul.ToString)
+        DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", ul.SkinName)
 
         ' The fill is guarded so the form still opens, with an empty document table, if the load
         ' fails.
@@ -122,7 +122,7 @@ Public Class frmMainProcedures
     Private Sub TreeView1_AfterCollapse(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterCollapse
         On Error Resume Next
         Dim myNode As System.Windows.Forms.TreeNode
-        myNode = Me.TreeView1.SelectedNode
+        myNode = e.Node
 
         ' On Error Resume Next covers the case where no node is selected. Index 0 is the closed
         ' folder image.
@@ -133,7 +133,7 @@ Public Class frmMainProcedures
         On Error Resume Next
         Dim myNode As System.Windows.Forms.TreeNode
 
-        myNode = Me.TreeView1.SelectedNode
+        myNode = e.Node
 
         ' Index 1 is the open folder image.
         myNode.ImageIndex = 1
@@ -207,6 +207,7 @@ Public Class frmMainProcedures
             NodeTag = Trim(Mid(retTag, 2, 100))
             PopulateDocuments(NodeTag)
         End If
+        UpdateTreeOptions()
 
         ' From here on SelectedNode holds the bare folder ID, not the tag.
         SelectedNode = NodeTag
@@ -423,7 +424,7 @@ L0:
             If Update_Docs() Then
                 ' A null or negative DocumentID means the row still lacks its database key. The
                 ' table is refilled to pick up the stored ID.
-                If IsDBNull(dRV("DocumentID")) Or dRV("DocumentID") < 0 Then
+                If IsDBNull(dRV("DocumentID")) OrElse dRV("DocumentID") < 0 Then
                     Me.taProcedures.Fill(Me.MCMainDataSet.Procedures)
                     bsDocs.Position = newID
                 End If
