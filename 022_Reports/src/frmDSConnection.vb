@@ -41,7 +41,7 @@ Public Class frmDSConnection
             .FileName = "*.mdb"
             .Multiselect = False
             .ShowReadOnly = False
-            .Filter = "All Files|*.*"
+            .Filter = "Microsoft Access Databases (*.mdb)|*.mdb"
             .FilterIndex = 1
 
         End With
@@ -67,7 +67,12 @@ Public Class frmDSConnection
     Private Sub OpenConnect_ShowTables(ByVal strConn As String)
         lstObjects.Items.Clear()
         Using olecon As New OleDb.OleDbConnection(strConn)
-            olecon.Open()
+            Try
+                olecon.Open()
+            Catch ex As Exception
+                ' The list stays empty, so Finish shows the validation message.
+                Exit Sub
+            End Try
             Dim TableInfo As DataTable = olecon.GetOleDbSchemaTable( _
                                 Data.OleDb.OleDbSchemaGuid.Tables, New Object() _
                                 {Nothing, Nothing, Nothing, "TABLE"})
