@@ -79,6 +79,7 @@ Public Class frmRptWizard
         Next
 
         rs.Close()
+        cn.Close()
 
         If ClearItems Then cbo.Properties.Items.Clear()
 
@@ -644,6 +645,7 @@ Public Class frmRptWizard
 
         ' Get the first table name
         j = InStr(strSQL, " ")
+        If j = 0 Then j = Len(strSQL) + 1
         If j > 1 Then
             ' There is something there
             sTable = Trim(Mid(strSQL, 1, j - 1))
@@ -685,6 +687,7 @@ Public Class frmRptWizard
                 j = InStr(sTable, "=")
                 sTable = Mid(sTable, j + 2, Len(sTable))
                 j = InStr(sTable, " ")
+                If j = 0 Then j = Len(sTable) + 1
                 cboJoin2.Text = Mid(sTable, 1, j - 1)
 
                 strSQL = Trim(Mid(strSQL, j + 1, Len(strSQL)))
@@ -767,7 +770,11 @@ Public Class frmRptWizard
         str = Trim(Mid(str, j + 1, Len(str)))
 
         aValue = Trim(str)
-        aValue = RemoveCharacter(aValue, "'")
+        If Len(aValue) > 1 And aValue.StartsWith("'") And aValue.EndsWith("'") Then
+            aValue = Replace(Mid(aValue, 2, Len(aValue) - 2), "''", "'")
+        Else
+            aValue = RemoveCharacter(aValue, "'")
+        End If
         aValue = Replace(aValue, "#", "")
 
         ' Only four criteria rows exist. A fifth or later condition falls into Case Else and
@@ -808,6 +815,8 @@ Public Class frmRptWizard
 
             strSQL = Trim(Mid(strSQL, j + 9, Len(strSQL)))
 
+        Else
+            strSQL = ""
         End If
 
         Do While InStr(strSQL, ",") > 0
