@@ -16,9 +16,10 @@ Public Class ucCharts
     End Sub
 
     Private Sub rbSaveLayout_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSaveLayout.ItemClick
-        ' SaveDialog is shared with the export handlers, so FileName and Title from an earlier
-        ' export carry over; only AddExtension, Filter and FilterIndex are reset.
+        ' SaveDialog is shared with the export handlers, so Title from an earlier export carries
+        ' over; only FileName, AddExtension, Filter and FilterIndex are reset.
         With SaveDialog
+            .FileName = ""
             .AddExtension = True
             .Filter = "Chart Designer (chd)|*.chd"
             .FilterIndex = 1
@@ -40,8 +41,7 @@ Public Class ucCharts
                 .Filter = "Chart Designer (chd)|*.chd"
                 .FilterIndex = 1
             End With
-            OpenDialog.ShowDialog()
-            If OpenDialog.FileName <> "" Then
+            If OpenDialog.ShowDialog() = Windows.Forms.DialogResult.OK AndAlso OpenDialog.FileName <> "" Then
                 Chart1.LoadFromFile(OpenDialog.FileName)
             End If
         Catch ex As Exception
@@ -109,35 +109,39 @@ Public Class ucCharts
         If SaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The cursor is reset below, outside the If, so it also runs after Cancel.
             Me.Cursor = Cursors.WaitCursor
-            Dim name As String = SaveDialog.FileName
-            ' The format comes from the first extension text found anywhere in the path, tested in
-            ' this order, not from the filter the user picked; for example "x.png.jpg" exports as
-            ' PNG.
-            If InStr(UCase(name), ".BMP") > 0 Then
-                Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Bmp)
-            ElseIf InStr(UCase(name), ".EMF") > 0 Then
-                Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Emf)
-            ElseIf InStr(UCase(name), ".TIFF") > 0 Then
-                Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Tiff)
-            ElseIf InStr(UCase(name), ".PNG") > 0 Then
-                Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Png)
-            ElseIf InStr(UCase(name), ".JPG") > 0 Then
-                Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Jpeg)
-            ElseIf InStr(UCase(name), ".GIF") > 0 Then
-                Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Gif)
-            ElseIf InStr(UCase(name), ".BMP") > 0 Then
-                Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Bmp)
-            ElseIf InStr(UCase(name), ".WMF") > 0 Then
-                Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Wmf)
-            End If
-            ' Opening runs even when no extension matched above, and its failure is reported
-            ' without undoing the export.
             Try
-                Dim pro As New System.Diagnostics.Process
-                pro.StartInfo.FileName = SaveDialog.FileName
-                pro.Start()
-            Catch ex As Exception
-                MessageBox.Show(ex.Message, "Export File", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Dim name As String = SaveDialog.FileName
+                Dim ext As String = UCase(System.IO.Path.GetExtension(name))
+                ' The format comes from the file's own extension, not from the filter the user
+                ' picked; for example "x.png.jpg" exports as JPEG.
+                If ext = ".BMP" Then
+                    Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Bmp)
+                ElseIf ext = ".EMF" Then
+                    Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Emf)
+                ElseIf ext = ".TIFF" Then
+                    Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Tiff)
+                ElseIf ext = ".PNG" Then
+                    Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Png)
+                ElseIf ext = ".JPG" Then
+                    Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Jpeg)
+                ElseIf ext = ".GIF" Then
+                    Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Gif)
+                ElseIf ext = ".BMP" Then
+                    Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Bmp)
+                ElseIf ext = ".WMF" Then
+                    Chart1.ExportToImage(name, System.Drawing.Imaging.ImageFormat.Wmf)
+                End If
+                ' Opening runs even when no extension matched above, and its failure is reported
+                ' without undoing the export.
+                Try
+                    Dim pro As New System.Diagnostics.Process
+                    pro.StartInfo.FileName = SaveDialog.FileName
+                    pro.Start()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Export File", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
+            Finally
+                Me.Cursor = Cursors.Default
             End Try
         End If
         Me.Cursor = Cursors.Default
