@@ -144,17 +144,12 @@ Partial Public Class ucSSReports
                     I = MyStyle.Font.Italic
                     u = MyStyle.Font.Underline
                     CurCell = fp1.ActiveSheet.Cells(row, col)
-                    ' A cell keeps at most one style here. Bold takes precedence over italic, and
-                    ' italic over underline, so a bold italic cell comes out bold only.
-                    If B = True Then
-                        CurCell.Font = New Drawing.Font(FontName, FontSize, FontStyle.Bold)
-                    ElseIf I = True Then
-                        CurCell.Font = New Drawing.Font(FontName, FontSize, FontStyle.Italic)
-                    ElseIf u = True Then
-                        CurCell.Font = New Drawing.Font(FontName, FontSize, FontStyle.Underline)
-                    Else
-                        CurCell.Font = New Drawing.Font(FontName, FontSize, FontStyle.Regular)
-                    End If
+                    ' Each cell keeps its own bold, italic and underline flags together.
+                    Dim NewStyle As FontStyle = FontStyle.Regular
+                    If B = True Then NewStyle = NewStyle Or FontStyle.Bold
+                    If I = True Then NewStyle = NewStyle Or FontStyle.Italic
+                    If u = True Then NewStyle = NewStyle Or FontStyle.Underline
+                    CurCell.Font = New Drawing.Font(FontName, FontSize, NewStyle)
                 Next
             Next
         Catch ex As Exception
