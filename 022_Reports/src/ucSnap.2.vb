@@ -50,11 +50,19 @@ Partial Public Class ucSnap
             Dim oleAdapter As New OleDb.OleDbDataAdapter
 
             'Open connection
-            objConn.Open()
+            Try
+                objConn.Open()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Add Data Source", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                oleAdapter.Dispose()
+                objConn.Dispose()
+                frmDSConnection.Dispose()
+                Exit Sub
+            End Try
 
             'Populate Dataset Object
             Dim objDataSet As New DataSet
-            ' Only the fill loop is guarded; on a failure, tables filled so far stay and are still
+            ' The fill loop is guarded apart from the open; on a fill failure, tables filled so far stay and are still
             ' bound below, and the error is shown only under the QATester argument.
             Try
                 For intList As Integer = 0 To frmDSConnection.lstObjects.ItemCount - 1
@@ -71,19 +79,23 @@ Partial Public Class ucSnap
 
                         Dim strSelect As String = "SELECT * FROM " & strQuery
                         'Populate Command
-                        Dim oleCommand As New OleDb.OleDbCommand(strSelect, objConn)
+                        Using oleCommand As New OleDb.OleDbCommand(strSelect, objConn)
                         oleAdapter.SelectCommand = oleCommand
 
                         ' Each checked object becomes its own DataTable, named by the item's
                         ' value; the one adapter is reused, with its SelectCommand replaced on
                         ' each pass.
                         oleAdapter.Fill(objDataSet, strQuery)
+                        End Using
                     End If
                 Next
             Catch ex As Exception
                 If Command() = "QATester" Then
                     MessageBox.Show(ex.Message, "Add Data Source", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
+            Finally
+                oleAdapter.Dispose()
+                objConn.Dispose()
             End Try
 
             ' This replaces the document's current data source; if nothing was checked, an empty
