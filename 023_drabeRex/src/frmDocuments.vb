@@ -147,13 +147,13 @@ Public Class frmDocuments
 
     Private Sub TreeView1_AfterCollapse(sender As Object, e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterCollapse
         On Error Resume Next
-        Dim cNode As TreeNode = TreeView1.SelectedNode
+        Dim cNode As TreeNode = e.Node
         cNode.ImageIndex = 0
     End Sub
 
     Private Sub TreeView1_AfterExpand(sender As Object, e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterExpand
         On Error Resume Next
-        Dim cNode As TreeNode = TreeView1.SelectedNode
+        Dim cNode As TreeNode = e.Node
         cNode.ImageIndex = 1
     End Sub
 
@@ -214,6 +214,7 @@ Public Class frmDocuments
         If Len(sValue) > 1 Then
             nSelected = Trim(Mid(sValue, 2, 100))
             PopulateDocuments(nSelected)
+            UpdateTreeOptions()
         Else
             nSelected = Trim(Mid(sValue, 2, 100))
         End If
@@ -323,7 +324,7 @@ L0:
     End Sub
 
     Private Sub AddNewDocument()
-        Dim frmDoc As New frmNewDoc
+        Using frmDoc As New frmNewDoc
         If frmDoc.ShowDialog() = DialogResult.OK Then
             Dim fnode As TreeNode = TreeView1.SelectedNode
             Try
@@ -359,7 +360,7 @@ L0:
                 ' column.
                 PictureEdit1.LoadImage()
             ElseIf docType = 2 Then
-                Dim frmLink As New frmAttachments
+                Using frmLink As New frmAttachments
                 frmLink.txtAttachDescription.Text = docName
                 If frmLink.ShowDialog() = DialogResult.OK Then
                     If Trim(frmLink.txtAttachDescription.Text) <> "" Then docName = frmLink.txtAttachDescription.Text
@@ -374,6 +375,7 @@ L0:
                     bsDocs.CancelEdit()
                     Return
                 End If
+                End Using
             End If
             docView("Description") = Mid(Trim(docName), 1, 50)
             ' Val turns the id text into a number, so "12" is stored as 12.
@@ -386,6 +388,7 @@ L0:
             End If
 
         End If
+        End Using
     End Sub
 
     ''' <summary>
