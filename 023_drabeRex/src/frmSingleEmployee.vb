@@ -89,7 +89,7 @@ Public Class frmSingleEmployee
 
     Private Function AddDocument() As Boolean
         AddDocument = False
-        Dim fNewDoc As New frmNewDoc
+        Using fNewDoc As New frmNewDoc
         If fNewDoc.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Names longer than 30 characters are cut to 30; a blank name adds no row.
             Dim DescString As String = Mid(fNewDoc.txtDocName.Text, 1, 30)
@@ -110,7 +110,7 @@ Public Class frmSingleEmployee
                 ' PictureEdit1 is bound to Picture, so the chosen image goes into the new row.
                 PictureEdit1.LoadImage()
             ElseIf DocType = DocLink Then
-                Dim fAttachment As New frmAttachments
+                Using fAttachment As New frmAttachments
                 fAttachment.txtAttachDescription.Text = DescString
 
                 If fAttachment.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -130,6 +130,7 @@ Public Class frmSingleEmployee
                     bsDocuments.CancelEdit()
                     Exit Function
                 End If
+                End Using
             End If
 
             dr("Description") = Mid(Trim(DescString), 1, 50)
@@ -141,6 +142,7 @@ Public Class frmSingleEmployee
             SaveChanges()
             AddDocument = True
         End If
+        End Using
 
     End Function
 
@@ -148,7 +150,7 @@ Public Class frmSingleEmployee
         ' Position, not Count: Mono raises PositionChanged at position -1 while the fill adds rows.
         If bsDocuments.Position >= 0 Then
             Dim dr As DataRowView = CType(bsDocuments.Current, DataRowView)
-            If Not IsDBNull(dr("Description")) Then lblEmployee.Text = dr("Description")
+            If Not IsDBNull(dr("Description")) Then lblEmployee.Text = dr("Description") Else lblEmployee.Text = ""
 
         Else
             lblEmployee.Text = ""
