@@ -19,13 +19,15 @@ Partial Class frmSpecialFields
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSpecialFields))
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnOK = New DevExpress.XtraEditors.SimpleButton()
         Me.txtUser3 = New DevExpress.XtraEditors.TextEdit()
-        Me.bsSpecial = New System.Windows.Forms.BindingSource()
+        Me.bsSpecial = New System.Windows.Forms.BindingSource(Me.components)
         Me.MCMainDataSet = New drabeRex.MCMainDataSet()
+        Me.components.Add(Me.MCMainDataSet)
         Me.lblUser8 = New DevExpress.XtraEditors.LabelControl()
         Me.txtUser7 = New DevExpress.XtraEditors.TextEdit()
         Me.lblUser7 = New DevExpress.XtraEditors.LabelControl()
