@@ -21,6 +21,7 @@ Module modDocImages
         Dim dr As OleDbDataReader
 
         dr = TreeReader(strSql, strConn)
+        Try
         Dim images As Integer = 0
         Dim curWdth As Integer = 0
         If dr.HasRows Then
@@ -61,7 +62,9 @@ Module modDocImages
                 images = images + 1
             End While
         End If
+        Finally
         dr.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Works like getImagesInGroupBox but for a panel, and does not set Left, so every picture
@@ -72,6 +75,7 @@ Module modDocImages
         Dim dr As OleDbDataReader
 
         dr = TreeReader(strSql, strConn)
+        Try
         Dim images As Integer = 0
         If dr.HasRows Then
             While dr.Read
@@ -95,7 +99,9 @@ Module modDocImages
                 images = images + 1
             End While
         End If
+        Finally
         dr.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Returns True only when a file matching imageFileName exists in folderInfo and has been
@@ -138,8 +144,8 @@ Module modDocImages
         'Save the Bitmap to the stream
         img.Image.Save(stream, Imaging.ImageFormat.Jpeg)
 
-        Dim safeImageSize As Integer = stream.Capacity - 1
-        ReDim img_byte(safeImageSize)
+        Dim safeImageSize As Integer = CInt(stream.Length)
+        ReDim img_byte(safeImageSize - 1)
         stream.Position = 0
         stream.Read(img_byte, 0, safeImageSize)
 
@@ -184,7 +190,7 @@ Module modDocImages
             If intQRepDocs < 1 Then
                 If objRmpReader.objOpenDocDialog(strConn) Then
                     intQRepDocs = objRmpReader.DocID
-
+                Else
                     Exit Sub
                 End If
             End If
@@ -192,14 +198,17 @@ Module modDocImages
             Dim cnnGripeForm As OleDbConnection
             cnnGripeForm = New OleDbConnection(strConn)
             cnnGripeForm.Open()
+            Try
             ' Table and column names cannot be bound as parameters, so they come from strQRepDocs
             ' and strStyleText. Only the text and DocCnt are bound, in that order.
             command = New OleDbCommand("UPDATE " & strQRepDocs & " SET " & strStyleText & " = ? WHERE DocCnt = ?", cnnGripeForm)
             command.Parameters.Add("@Text", OleDbType.LongVarWChar).Value = modDocImages.cboDocCreateText1
             command.Parameters.AddWithValue("@DocCnt", intQRepDocs)
             command.ExecuteNonQuery()
-            command.Dispose()
+            Finally
+            If command IsNot Nothing Then command.Dispose()
             cnnGripeForm.Close()
+            End Try
         End If
     End Sub
     Public Function cboDocCreateText1() As String
@@ -249,6 +258,7 @@ Module modDocImages
             If intQRepDocs < 1 Then
                 If objRmpReader.objOpenDocDialog(strConn) Then
                     intQRepDocs = objRmpReader.DocID
+                Else
                     Exit Sub
                 End If
             End If
@@ -258,12 +268,15 @@ Module modDocImages
             Dim cnnGripeForm As OleDbConnection
             cnnGripeForm = New OleDbConnection(strConn)
             cnnGripeForm.Open()
+            Try
             command = New OleDbCommand("UPDATE " & strQRepDocs & " SET " & strStyleText & " = ? WHERE DocCnt = ?", cnnGripeForm)
             command.Parameters.Add("@Text", OleDbType.LongVarWChar).Value = modDocImages.cboCarLFGCreateText1
             command.Parameters.AddWithValue("@DocCnt", intQRepDocs)
             command.ExecuteNonQuery()
-            command.Dispose()
+            Finally
+            If command IsNot Nothing Then command.Dispose()
             cnnGripeForm.Close()
+            End Try
         End If
     End Sub
     ''' <summary>
