@@ -11,7 +11,7 @@ Module modSpecial
 
         AddSpecialFields = 2
 
-        Dim fIssues As New frmSpecialGroups
+        Using fIssues As New frmSpecialGroups
 
         fIssues.LoadandConnect(ModNo)
 
@@ -74,6 +74,7 @@ Module modSpecial
                 AddSpecialFields = 2
             End If
         End If
+        End Using
     End Function
 
     ''' <summary>
@@ -100,14 +101,13 @@ Module modSpecial
         Dim dsT As DataTable = New DataTable("Special")
 
         daT.Fill(dsT)
+        drT = dsT.Rows(0)
         cn = New OleDb.OleDbConnection(connstring)
         cn.Open()
 
         cmd = New OleDb.OleDbCommand(sqlstring, cn)
 
         cmd.Parameters.AddWithValue("UniqueID_del", RecGuid)
-
-        drT = dsT.Rows(0)
 
         Try
             cmd.ExecuteNonQuery()
