@@ -85,6 +85,7 @@ Partial Public Class frmAddPart
 
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
         'picklist is drawing from Inventory table. User signals return on current selection in picklist 
+        If bsInventory.Current Is Nothing Then Exit Sub
         Dim rowview As DataRowView = CType(bsInventory.Current, DataRowView)
         Dim intSelection As Integer = rowview("PartCnt")
         ' The caller reads the chosen part's PartCnt from Tag after the dialog returns.
@@ -179,6 +180,7 @@ Partial Public Class frmAddPart
                         If CType(myReader("UniqueID"), Guid) <> IDGuid Then
                             'Error, ID is not this one  
                             myReader.Close()
+                            myConnection.Close()
                             Return False
                         End If
                     End While
@@ -187,12 +189,15 @@ Partial Public Class frmAddPart
                         MessageBox.Show(ex.Message, _
                                     "Check Reference ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
+                    myReader.Close()
+                    myConnection.Close()
                     Exit Function
                 End Try
 
             End If
             ' Reached with no rows or only the record's own rows, which both count as unique.
             myReader.Close()
+            myConnection.Close()
 
             ReturnValue = True '... do nothing and make no noise  
         End If
@@ -302,9 +307,10 @@ Partial Public Class frmAddPart
     Private Sub DeleteRecord()
         'current iPart, validate,then delete
 
+        If bsInventory.Current Is Nothing Then Exit Sub
         Dim iPart As DataRowView = CType(bsInventory.Current, DataRowView)
         Dim intPartCnt As Integer = iPart("PartCnt")
-        Dim strPartDesc As String = iPart("Description")
+        Dim strPartDesc As String = iPart("Description").ToString()
         Dim strMess As String = "Do you really want to remove the selected inventory item?" & vbCrLf & vbCrLf & strPartDesc
 
         Try
@@ -591,7 +597,9 @@ Partial Public Class frmAddPart
             If frmV.ShowDialog = Windows.Forms.DialogResult.OK Then
                 VendorName = frmV.btnAccept.Tag
                 newID = frmV.Tag
-            Else : Exit Sub
+            Else
+                frmV.Dispose()
+                Exit Sub
             End If
             frmV.Dispose()
         Else : Exit Sub
