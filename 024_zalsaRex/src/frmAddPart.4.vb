@@ -62,6 +62,13 @@ Partial Public Class frmAddPart
 
             da.Update(MCMainDataSet, "Inventory")
 
+            ' Rows skipped by ContinueUpdateOnError carry a row error. Report them so the user knows
+            ' those edits were not saved.
+            If MCMainDataSet.Tables("Inventory").HasErrors Then
+                Dim errRows As DataRow() = MCMainDataSet.Tables("Inventory").GetErrors()
+                MessageBox.Show(errRows.Length & " record(s) could not be saved." & vbCrLf & vbCrLf & errRows(0).RowError, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
