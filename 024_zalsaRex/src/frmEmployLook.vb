@@ -84,7 +84,7 @@ Public Class frmEmployLook
         btnCancel.Enabled = True
 
         Dim drvSelected As DataRowView = bsEmployees.Current
-        If drvSelected.Item("EmployID").ToString <> RecID Then bsEmployees.Position = bsEmployees.Find("EmployID", RecID)
+        If drvSelected IsNot Nothing AndAlso drvSelected.Item("EmployID").ToString <> RecID Then bsEmployees.Position = bsEmployees.Find("EmployID", RecID)
 
     End Sub
 
@@ -135,10 +135,11 @@ Public Class frmEmployLook
     ''' </summary>
     Private Sub DeleteRecord()
         'This procedure deletes the current record from the DataSet.
+        If bsEmployees.Count < 1 Then Exit Sub
         HasChanges = True
         Dim iRec As DataRowView
         iRec = bsEmployees.Current
-        Dim EMName As String = iRec.Item("Name")
+        Dim EMName As String = iRec.Item("Name").ToString()
 
         Dim DelMessage As String = "Do you really want to delete the selected employee?" & vbCrLf & _
                                     vbCrLf & EMName
@@ -227,6 +228,7 @@ Public Class frmEmployLook
     ''' dialog and raises FormClosing, which would otherwise ask again.
     ''' </summary>
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
+        If bsEmployees.Count < 1 Then Exit Sub
 
         If HasChanges Then
             Dim ans As DialogResult = MessageBox.Show("You have unsaved changes. Do you still want to exit?" _
@@ -309,6 +311,7 @@ Public Class frmEmployLook
                 Do While sqlRead.Read
                     If CType(sqlRead("EmployID"), Guid) <> IDGuid Then
                         sqlRead.Close()
+                        sqlConn.Close()
                         CheckPass = False
                         Exit Function
                     End If
@@ -316,11 +319,14 @@ Public Class frmEmployLook
             Catch ex As Exception
                 If GiveFeedback Then MessageBox.Show(ex.Message, _
                        "Check Task ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                sqlRead.Close()
+                sqlConn.Close()
                 Exit Function
             End Try
         End If
 
         sqlRead.Close()
+        sqlConn.Close()
         CheckPass = True
 
         Return CheckPass
@@ -640,8 +646,8 @@ Public Class frmEmployLook
     ''' <summary>
     ''' EndEdit comes first so the row being edited is committed to the table before Update sends
     ''' it. OleDbCommandBuilder derives the update and delete commands from SELECT * FROM Employees,
-    ''' which needs a primary key in that result. Errors are shown here and not rethrown, so the
-    ''' EndEdit handler clears HasChanges even after a failed save.
+    ''' which needs a primary key in that result. Errors are rethrown to the EndEdit handler, which
+    ''' shows them and leaves HasChanges set after a failed save.
     ''' </summary>
     Private Sub SaveChanges()
 
@@ -663,7 +669,7 @@ Public Class frmEmployLook
             TheAdapter.Update(MCMainDataSet, "Employees")
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
 
     End Sub
