@@ -203,12 +203,13 @@ PartsError:
     End Sub
 
     Private Sub DeleteRecord()
+        If bsInventory.Count < 1 Then Exit Sub
         Dim drv As DataRowView = bsInventory.Current
         Dim msg As String
         Dim ItemDesc As String
 
         Dim ItemID As Integer = drv("PartCnt")
-        ItemDesc = drv("Description")
+        ItemDesc = drv("Description").ToString()
         msg = "Do you really want to remove the selected inventory item?" & vbCrLf & vbCrLf & ItemDesc
         Try
             If MessageBox.Show(msg, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = System.Windows.Forms.DialogResult.Yes Then
@@ -252,9 +253,8 @@ PartsError:
 
         Dim drv As DataRow
 
-        drv = tabParts.Rows(0)
-
         Try
+            drv = tabParts.Rows(0)
             cmd.ExecuteNonQuery()
             drv.AcceptChanges()
         Catch ex As Exception
@@ -293,6 +293,8 @@ PartsError:
     ''' and btnCancel.Tag the display text. Hide keeps the form alive so the caller can read them.
     ''' </summary>
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
+        ' An empty list has no current row to read PartCnt from.
+        If bsInventory.Count < 1 Then Exit Sub
         If HasChanges Then
             If MessageBox.Show("You have unsaved changes. Do you still want to exit?", "Unsaved Information", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.No Then
                 Exit Sub
@@ -310,7 +312,7 @@ PartsError:
         If Not IsDBNull(drv("Reference")) Then ItemDesc = ItemDesc & "[" & Trim(drv("Reference")) & "] "
         If Not IsDBNull(drv("PartNo")) Then ItemDesc = ItemDesc & Trim(drv("PartNo")) & " - "
         If Not IsDBNull(drv("Description")) Then ItemDesc = ItemDesc & Trim(drv("Description"))
-        Dim SortItem As String = drv("Description")
+        Dim SortItem As String = drv("Description").ToString()
         Me.Tag = ItemID
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         btnAccept.Tag = SortItem
@@ -569,7 +571,7 @@ PartsError:
             oleAdapter.InsertCommand = cBuild.GetInsertCommand()
             oleAdapter.Update(MCMainDataSet, "Inventory")
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 
