@@ -59,6 +59,7 @@ Public Module modLookups
         ' The loop bound is taken once from the starting length, while NewStr may get shorter
         ' inside the loop.
         For i = 1 To Len(NewStr)
+            If i > Len(NewStr) Then Exit For
             If (Not IsNumeric(Mid(NewStr, i, 1))) Then
                 NewStr = Mid(NewStr, i, Len(NewStr))
                 Exit For
@@ -135,7 +136,7 @@ Public Module modLookups
 
         strSQL = "SELECT * FROM " & tblName
         OleDbDataAdapter1 = New OleDbDataAdapter(strSQL, strConn)
-        OleDbDataAdapter1.Fill(ds.Tables.Item(tblName))
+        If ds.Tables.Item(tblName).Rows.Count = 0 Then OleDbDataAdapter1.Fill(ds.Tables.Item(tblName))
         ACCSave = False
 
         ' The builder derives its commands from the adapter's SELECT * on tblName.
