@@ -1,5 +1,7 @@
 Public Class frmMailAccount
 
+    Private mbSaved As Boolean
+
     Private Sub ckUseOutlook_CheckedChanged(sender As Object, e As EventArgs) Handles ckUseOutlook.CheckedChanged
         ' With Outlook chosen, the SMTP settings and the SMTP test button on that tab are locked,
         ' and the Outlook test button takes its place.
@@ -44,7 +46,9 @@ Public Class frmMailAccount
     End Sub
     Private Sub SaveSettings()
         Set_sMail()
+        mbSaved = False
         If OpenMailAcctFile("Save") = True Then
+            mbSaved = True
         End If
     End Sub
 
@@ -55,6 +59,11 @@ Public Class frmMailAccount
     Private Sub btnAccept_Click(sender As Object, e As EventArgs) Handles btnAccept.Click
         Me.Cursor = Cursors.WaitCursor
         Call SaveSettings()
+        If Not mbSaved Then
+            Me.Cursor = Cursors.Default
+            MessageBox.Show("The mail account settings could not be saved.", "Mail account", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Hide()
         Me.Cursor = Cursors.Default
