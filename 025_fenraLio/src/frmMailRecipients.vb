@@ -1,10 +1,16 @@
 Public Class frmMailRecipients
     Private Sub frmMailRecipients_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Errors are skipped: if a Fill fails, the next line still runs and the form opens.
-        On Error Resume Next
-
-        Me.taContacts.Fill(Me.MCMainDataSet.Contacts)
-        Me.taEmployees.Fill(Me.MCMainDataSet.Employees)
+        ' If a Fill fails the user is told and may retry; on cancel the form still opens.
+        Dim bRetry As Boolean
+        Do
+            bRetry = False
+            Try
+                Me.taContacts.Fill(Me.MCMainDataSet.Contacts)
+                Me.taEmployees.Fill(Me.MCMainDataSet.Employees)
+            Catch ex As Exception
+                bRetry = (System.Windows.Forms.MessageBox.Show("The recipient lists could not be loaded:" & vbCrLf & ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.RetryCancel, System.Windows.Forms.MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Retry)
+            End Try
+        Loop While bRetry
 
         ' ckEmployees starts checked, so the active-only filter is set here to match it when the
         ' form opens.
