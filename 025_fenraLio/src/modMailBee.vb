@@ -26,10 +26,10 @@ Module modMailBee
 
         If Trim(sToMail) = vbNullString Then
             MessageBox.Show("You mail settings are not setup correctly. Could not send!", "Send Requests", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return True
+            Return False
         End If
 
-        sendMailBee = True
+        sendMailBee = False
 
         strTempFolderPath = ""
 
@@ -79,7 +79,7 @@ Module modMailBee
         ' http://www.afterlogic.com/mailbee.net/docs/POP3andSMTPoverSSL.aspx)
         If (ServerPort = 587) Then
             server1.SslMode = SslStartupMode.UseStartTls
-        Else
+        ElseIf ServerPort <> 25 Then
             server1.SslMode = SslStartupMode.OnConnect
         End If
 
@@ -98,6 +98,15 @@ Module modMailBee
                 mailer.To.Add(sTo)
             End If
             strTo = CCAddress
+        Loop
+        sTo = ""
+        CCAddress = ""
+        Do While Trim(strCC) <> vbNullString
+            ExtractPartOf(strCC, sTo, CCAddress, ";")
+            If Trim(sTo) <> vbNullString Then
+                mailer.Cc.Add(sTo)
+            End If
+            strCC = CCAddress
         Loop
         mailer.Subject = strSubject
 
@@ -152,7 +161,7 @@ Module modMailBee
         MailFrom = Trim(sMail.UserName) & "<" & Trim(sMail.MailAddress) & ">"
         mailer.From.AsString = MailFrom
 
-        server3.SslMode = SslStartupMode.OnConnect
+        If ServerPort <> 25 Or sMail.SSLType <> "None" Then server3.SslMode = SslStartupMode.OnConnect
 
         Select Case sMail.SSLType
             Case "TLS"
@@ -173,7 +182,7 @@ Module modMailBee
                 server3.SslMode = SslStartupMode.UseStartTls
             Else
                 If sMail.SMTPPort = 465 Or sMail.SSLType = "SSL" Then
-                Else
+                ElseIf ServerPort <> 25 Or sMail.SSLType <> "None" Then
                     server3.SslMode = SslStartupMode.OnConnect
                 End If
             End If
@@ -330,6 +339,15 @@ Module modMailBee
                 End If
                 strTo = CCAddress
             Loop
+            sTo = ""
+            CCAddress = ""
+            Do While Trim(strCC) <> vbNullString
+                ExtractPartOf(strCC, sTo, CCAddress, ";")
+                If Trim(sTo) <> vbNullString Then
+                    mailer.Cc.Add(sTo)
+                End If
+                strCC = CCAddress
+            Loop
 
 
             mailer.Subject = strSubject
@@ -411,7 +429,7 @@ Module modMailBee
             End Try
             ' Use SSL over dedicated port (for more info: 
             ' http://www.afterlogic.com/mailbee.net/docs/POP3andSMTPoverSSL.aspx)
-            If Trim(sMail.SSLType) <> "None" And ((port = 25) And (Trim(sMail.SSLType) <> "Auto")) Then
+            If Trim(sMail.SSLType) <> "None" And (((port = 25) And (Trim(sMail.SSLType) <> "Auto")) Or (port = 587)) Then
                 server.SslMode = SslStartupMode.UseStartTls
             Else
                 If port <> 25 Then
