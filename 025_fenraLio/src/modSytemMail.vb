@@ -16,6 +16,20 @@ Module modSytemMail
             End If
             strTo = cc
         Loop
+        Do While Trim(strCC) <> vbNullString
+            ExtractPartOf(strCC, strTo1, cc, ";")
+            If Trim(strTo1) <> vbNullString Then
+                MailMsg.CC.Add(strTo1) 'CC address
+            End If
+            strCC = cc
+        Loop
+        Do While Trim(strAttachments) <> vbNullString
+            ExtractPartOf(strAttachments, strTo1, cc, ";")
+            If Trim(strTo1) <> vbNullString Then
+                MailMsg.Attachments.Add(New Attachment(Trim(strTo1))) 'Attachment path
+            End If
+            strAttachments = cc
+        Loop
         MailMsg.Subject = strSubject
         MailMsg.Body = strBody
         MailMsg.IsBodyHtml = True
@@ -39,7 +53,12 @@ Module modSytemMail
 
 
         Catch ex As Exception
+            MailNETSend = -1
             MsgBox(ex.Message)
+        Finally
+            MailMsg.Attachments.Dispose()
+            MailMsg.Dispose()
+            MailClient.Dispose()
         End Try
         Return MailNETSend
     End Function
