@@ -297,8 +297,9 @@ Module modWOSupport
 
         Catch ex As Exception
             Throw (ex)
+        Finally
+            eRead.Close()
         End Try
-        eRead.Close()
     End Function
 
     Public Sub EmployeeNamePay(ByVal EmployID As Integer, ByRef empName As String, ByRef empHourRate As Double)
@@ -451,7 +452,7 @@ Module modWOSupport
 ' Reached both by falling through on success and on any error. The reader and connection are
 ' closed on both paths.
 Err_Handler:
-        dr.Close()
+        If dr IsNot Nothing Then dr.Close()
         CnMain.Close()
 
         If Err.Number > 0 Then
@@ -487,10 +488,13 @@ Err_Handler:
 
                     Dim ms As New MemoryStream(imgData)
                     ' store it in bitmap
-                    Dim bmp As New Bitmap(ms)
+                    Dim bmp As Bitmap
+                    Using src As New Bitmap(ms)
+                        bmp = New Bitmap(src)
+                    End Using
                     ms.Close()
 
-                    Return bmp
+                    GetImageFromDB = bmp
 
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
