@@ -158,9 +158,9 @@ Public Class printWO
         Dim SignLines As Short = 3     'Set of how many lines to draw when printing
         Dim PartLines As Short = 3
         Dim StepsLines As Short = 5
-        ' Types below 6 take the PM line counts and PM control text. IsPM below is only True for
-        ' types 4 and under, so type 5 gets PM line counts together with the WO section options.
-        If rdr("WOType") < 6 Then
+        ' Types below 5 take the PM line counts and PM control text, the same types for which
+        ' IsPM below is True.
+        If rdr("WOType") < 5 Then
             SignLines = setPMSignLines
             PartLines = setPMPartLines
             StepsLines = setPMStepsLines
@@ -1845,9 +1845,9 @@ Public Class printWO
                     LineNumber += 1
                     If Not IsDBNull(rdr("HoursNeed")) Then   'find out the number of hours needed.
                         Hours = FormatNumber(rdr("HoursNeed"), 1)
-                        ' The cost is HoursNeed times ntime with no further scaling. Example: 2.5
-                        ' with ntime 40 gives 100.00. Rows with a null HoursNeed add 0.
-                        If ntime > 0 Then HoursCost = (rdr("HoursNeed") * ntime)
+                        ' The cost is HoursNeed, in minutes, times the hourly ntime divided by 60.
+                        ' Example: 150 with ntime 40 gives 100.00. Rows with a null HoursNeed add 0.
+                        If ntime > 0 Then HoursCost = (rdr("HoursNeed") * ntime / 60)
                     End If
                     TotalCosts += HoursCost                 'add the total cost of hours needed.
 
@@ -2313,8 +2313,8 @@ RdrExit:
         Exit Sub
 WOAuditsErr:
         MessageBox.Show(Err.Description, "Print Audits", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        dr.Close()
-        dataCnct.Close()
+        If dr IsNot Nothing Then dr.Close()
+        If dataCnct IsNot Nothing Then dataCnct.Close()
     End Sub
 
 
