@@ -111,7 +111,7 @@ Partial Class frmEditProcedure
       '
       Me.SpellChecker1.CheckAsYouTypeOptions.CheckControlsInParentContainer = True
       Me.SpellChecker1.Culture = New System.Globalization.CultureInfo("en-US")
-      Me.SpellChecker1.ParentContainer = Me.txtTasks
+      Me.SpellChecker1.ParentContainer = Me
       Me.SpellChecker1.SpellCheckMode = DevExpress.XtraSpellChecker.SpellCheckMode.AsYouType
       '
       'btnCheckSpelling
