@@ -42,7 +42,7 @@ Public Class frmEditProcedure
 
    Private Sub btnCheckSpelling_Click(sender As Object, e As EventArgs) Handles btnCheckSpelling.Click
         ' Only the tasks text is checked on request.
-        SpellChecker1.Check(txtTasks.Text)
+        SpellChecker1.Check(txtTasks)
    End Sub
 
 End Class
