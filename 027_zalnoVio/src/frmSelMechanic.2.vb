@@ -57,7 +57,8 @@ Partial Public Class frmSelMechanic
         End Try
 
         Dim MCCmd As OleDbCommand = New OleDbCommand(sSQL, DBCon)
-        Dim Reader As OleDbDataReader
+        Dim Reader As OleDbDataReader = Nothing
+        Try
         Reader = MCCmd.ExecuteReader
 
         cbo.Properties.Items.Clear()
@@ -75,8 +76,10 @@ Partial Public Class frmSelMechanic
 
         End If
 
-        Reader.Close()
-        DBCon.Close()
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
+            DBCon.Close()
+        End Try
 
     End Sub
 
@@ -283,7 +286,7 @@ Partial Public Class frmSelMechanic
                 ' This is today plus one month, written as a # date literal for the BindingSource
                 ' filter, e.g. "StartDate < #07/15/2025#". Jallavo starting on or after that date
                 ' are hidden.
-                FilDate = Format(DateAdd(DateInterval.Month, 1, Now), "MM/dd/yyyy")
+                FilDate = Format(DateAdd(DateInterval.Month, 1, Now), "MM\/dd\/yyyy")
                 FilDate = "StartDate < #" & FilDate & "#"
                 EmployID = drv("EmployID").ToString
 
