@@ -18,7 +18,7 @@ Public Class frmDateRange
 
         ' Does End Date = Start Date
 
-        If DateValue(Me.dateStart.EditValue) > DateValue(Me.dateEnd.EditValue) Then
+        If IsDate(Me.dateStart.EditValue) AndAlso IsDate(Me.dateEnd.EditValue) AndAlso DateValue(Me.dateStart.EditValue) > DateValue(Me.dateEnd.EditValue) Then
 
             ' Raising the end date fires its change event and reruns this check, which then finds
             ' the dates equal and stops.
