@@ -25,7 +25,7 @@ Partial Public Class frmMainTools
         DevExpress.UserSkins.BonusSkins.Register()
         Dim uLookAndFeel As UserLookAndFeel = UserLookAndFeel.Default
         ' The saved skin name is used, with the current default look and feel as the fallback.
-        DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", uLookAndFeel.ToString)
+        DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", uLookAndFeel.SkinName)
 
         RefreshData()
 
@@ -358,6 +358,9 @@ Partial Public Class frmMainTools
         End If
         ' Set Up
         rdrv = CType(bsTools.Current, DataRowView)
+        If rdrv Is Nothing Then
+            Exit Sub
+        End If
         keyID = rdrv("ToolID")
         keiter = 0
         refText = CleanReference(txtDescription.Text)
@@ -455,7 +458,7 @@ Partial Public Class frmMainTools
         comToolInfo.Parameters.AddWithValue("@Reference", IDtoCheck)
         rdrToolInfo = comToolInfo.ExecuteReader
 
-        ' Any error while reading returns False and closes nothing further.
+        ' Any error while reading returns False and closes only the connection.
         If rdrToolInfo.HasRows Then
             Try
                 Do While rdrToolInfo.Read
@@ -463,6 +466,7 @@ Partial Public Class frmMainTools
                     ' as a duplicate.
                     If rdrToolInfo("ToolID") <> ID Then
                         rdrToolInfo.Close()
+                        conToolInfo.Close()
                         unique = False
                         Return unique
                     End If
@@ -471,11 +475,13 @@ Partial Public Class frmMainTools
                 If GiveFeedback Then
                     MessageBox.Show(ex.Message, "Check Task ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
+                conToolInfo.Close()
                 Exit Function
             End Try
         End If
 
         rdrToolInfo.Close()
+        conToolInfo.Close()
         unique = True
         Return unique
     End Function
