@@ -173,6 +173,7 @@ Module modToolReports
         Dim rptTitle As String = rdr("Description")
         Dim doc As C1PrintDocument = rptBasicSettings(rptTitle)
         ToolGeneral(doc, rdr)
+        rdr.Close()
         PrintSpecialFields(doc, RecUid.ToString)
         Dim PreviewForm = New DALTATOPreview.daltatoPreview
         ' showPreview wins over qwkPrint. qwkPrint only matters when showPreview is False, and if
