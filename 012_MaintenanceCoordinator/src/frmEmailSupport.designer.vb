@@ -20,7 +20,8 @@ Partial Class frmEmailSupport
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmEmailSupport))
-        Me.largeImages = New System.Windows.Forms.ImageList()
+        Me.components = New System.ComponentModel.Container()
+        Me.largeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.Label1 = New System.Windows.Forms.Label()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.txtUserInfo = New System.Windows.Forms.TextBox()
