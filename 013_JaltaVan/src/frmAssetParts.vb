@@ -145,9 +145,10 @@ Public Class frmAssetParts
         myConnection.Open()
         myCommand = New System.Data.OleDb.OleDbCommand(mySQLdelete, myConnection)
         myCommand.Parameters.AddWithValue("RecID_del", RecID)
-        ' If the SELECT found no row, this throws before the delete runs.
-        Dim dsRow As DataRow = dsReturnedDS.Rows(0)
         Try
+            ' If the SELECT found no row, this throws before the delete runs and the handler below
+            ' reports it.
+            Dim dsRow As DataRow = dsReturnedDS.Rows(0)
             myCommand.ExecuteNonQuery()
             ' Marks the row Unchanged, so the adapter Update below has nothing to send.
             dsRow.AcceptChanges()

@@ -1383,8 +1383,8 @@ Flush:
         ' runs.
         If LKP.ShowDateRange(True, "", "") <> 1 Then Exit Sub
 
-        Dim ToDate As String = Format(LKP.DRStart, "MM/dd/yyyy")
-        Dim FromDate As String = Format(LKP.DREnd, "MM/dd/yyyy")
+        Dim ToDate As String = LKP.DRStart.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+        Dim FromDate As String = LKP.DREnd.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
 
         Dim rptsql As String = "SELECT * FROM EquipLog WHERE EquipCnt = " & RecID.ToString() & " "
         ' The dates are written as #MM/dd/yyyy# literals, so the range is read in month/day order
