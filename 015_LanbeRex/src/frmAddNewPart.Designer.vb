@@ -19,11 +19,12 @@ Partial Class frmAddNewPart
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAddNewPart))
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
-        Me.MediumImages = New System.Windows.Forms.ImageList()
+        Me.MediumImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnSelect = New DevExpress.XtraEditors.SimpleButton()
         Me.lblDescription = New System.Windows.Forms.Label()
         Me.txtDescription = New DevExpress.XtraEditors.TextEdit()

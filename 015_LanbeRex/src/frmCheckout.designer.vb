@@ -19,8 +19,9 @@ Partial Class frmCheckout
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCheckout))
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
         Me.btnSelect = New DevExpress.XtraEditors.SimpleButton()

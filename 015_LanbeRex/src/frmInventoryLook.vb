@@ -57,6 +57,7 @@ Public Class frmInventoryLook
                 tl.AppendNode(New Object() {dt.Item("PName"), dt.Item("Reference"), dt.Item("Manufacturer"), dt.Item("PartNo")}, rootNode).Tag = dt.Item("PartID").ToString
             Loop
         End If
+        dt.Close()
     End Sub
 
     Private Sub CreateParentNode(tl As DevExpress.XtraTreeList.TreeList, GroupTitle As String, ParentID As Integer)

@@ -290,7 +290,7 @@ Partial Public Class frmMainParts
         If bsParts_Subs.Count < 1 Then Exit Sub
 
         Dim drvParts As DataRowView = CType(bsParts_Subs.Current, DataRowView)
-        Dim strItem As String = CStr(drvParts("Description"))
+        Dim strItem As String = drvParts("Description").ToString
         Dim strMsg As String = "Do you really want to remove the selected substitute part?" & vbCrLf & vbCrLf & strItem
 
         Try

@@ -19,12 +19,13 @@ Partial Class frmPartGroups
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPartGroups))
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnSelect = New DevExpress.XtraEditors.SimpleButton()
         Me.dataGroups = New DevExpress.XtraEditors.DataNavigator()
-        Me.bsPartGroups = New System.Windows.Forms.BindingSource()
+        Me.bsPartGroups = New System.Windows.Forms.BindingSource(Me.components)
         Me.MCMainDataSet = New LanbeRex.MCMainDataSet()
         Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
         Me.lblCurrentRecord = New System.Windows.Forms.Label()
