@@ -862,13 +862,13 @@ Module modIssueRpts
             Dim doc As C1PrintDocument = rptBasicSettings(rptTitle)
             'Schedule Maintenance
             If frmMstrSummary.ckScheduledWO.Checked Then
-                SQLRpt = "SELECT * FROM WorkOrders WHERE StartDate >= #" & sDate.ToString & "# AND StartDate <= #" & eDate.ToString & "# ORDER BY StartDate, TaskID"
+                SQLRpt = "SELECT * FROM WorkOrders WHERE StartDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND StartDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY StartDate, TaskID"
                 MstrScheduledMaintenance(doc, SQLRpt)
             End If
 
             'Maintenance Issues
             If frmMstrSummary.ckMaintIssues.Checked Then
-                SQLRpt = "SELECT * FROM Issues WHERE IssueType = 0 AND IssueDate >= #" & sDate.ToString & "# AND IssueDate <= #" & eDate.ToString & "# ORDER BY IssueDate, Reference"
+                SQLRpt = "SELECT * FROM Issues WHERE IssueType = 0 AND IssueDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND IssueDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY IssueDate, Reference"
                 RenderText(doc, Chr(13) & Chr(10) & "Maintenance Issues", "Blue", 12, True)
                 Dim tTime As Integer = PortraitIssues(doc, SQLRpt)
                 If tTime > 0 Then
@@ -880,7 +880,7 @@ Module modIssueRpts
             If frmMstrSummary.ckProdIssues.Checked Then
                 ' IssueType 1 is headed "General Issues", matching the "Top General Issues" title
                 ' elsewhere.
-                SQLRpt = "SELECT * FROM Issues WHERE IssueType = 1 AND IssueDate >= #" & sDate.ToString & "# AND IssueDate <= #" & eDate.ToString & "# ORDER BY IssueDate, Reference"
+                SQLRpt = "SELECT * FROM Issues WHERE IssueType = 1 AND IssueDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND IssueDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY IssueDate, Reference"
                 RenderText(doc, Chr(13) & Chr(10) & "General Issues", "Blue", 12, True)
                 Dim tTime As Integer = PortraitIssues(doc, SQLRpt)
                 If tTime > 0 Then
@@ -892,7 +892,7 @@ Module modIssueRpts
             If frmMstrSummary.ckResolvedIssues.Checked Then
                 ' Resolved issues are selected by DateResolved but still ordered by IssueDate. No
                 ' down time total is printed for this section.
-                SQLRpt = "SELECT * FROM Issues WHERE IsCompleted = True AND DateResolved >= #" & sDate.ToString & "# AND DateResolved <= #" & eDate.ToString & "# ORDER BY IssueDate, Reference"
+                SQLRpt = "SELECT * FROM Issues WHERE IsCompleted = True AND DateResolved >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND DateResolved <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY IssueDate, Reference"
                 RenderText(doc, Chr(13) & Chr(10) & "Resolved Issues", "Blue", 12, True)
                 PortraitIssues(doc, SQLRpt)
             End If
@@ -902,7 +902,7 @@ Module modIssueRpts
                 ' The join brings in both tables' columns. IssueParts reads QtyUsed and
                 ' Description together with the issue's IssueDate and Reference.
                 SQLRpt = "SELECT IssueParts.*, Issues.* FROM IssueParts INNER JOIN Issues ON IssueParts.IssueID = "
-                SQLRpt += "Issues.IssueID WHERE Issues.IssueDate >= #" & sDate.ToString & "# AND Issues.IssueDate <= #" & eDate.ToString
+                SQLRpt += "Issues.IssueID WHERE Issues.IssueDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND Issues.IssueDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
                 SQLRpt += "# ORDER BY Issues.IssueDate, Issues.Reference"
                 RenderText(doc, Chr(13) & Chr(10) & "Inventory Usage", "Blue", 12, True)
                 IssueParts(doc, SQLRpt, False)
@@ -910,7 +910,7 @@ Module modIssueRpts
 
             'Production Counts
             If frmMstrSummary.ckProductCounts.Checked Then
-                SQLRpt = "SELECT * FROM Counts WHERE CntDate >= #" & sDate.ToString & "# AND CntDate <= #" & eDate.ToString & "# ORDER BY CntDate, Line"
+                SQLRpt = "SELECT * FROM Counts WHERE CntDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND CntDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY CntDate, Line"
                 MstrProductionNos(doc, SQLRpt)
             End If
 
@@ -1012,7 +1012,7 @@ Module modIssueRpts
                 tSort = "Reference, IssueDate"
         End Select
 
-        Dim strSQL As String = "SELECT * FROM Issues WHERE IssueType = " & IssuesType.ToString & " AND IssueDate >= #" & sDate.ToString & "# AND IssueDate <= #" & eDate.ToString & "# ORDER BY " & tSort
+        Dim strSQL As String = "SELECT * FROM Issues WHERE IssueType = " & IssuesType.ToString & " AND IssueDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND IssueDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ORDER BY " & tSort
         If SQLRpt <> "" Then strSQL = SQLRpt
 
         If frmIssueWizSort.ckUseAllDates.Checked Then strSQL = "SELECT * FROM Issues WHERE IssueType = " & IssuesType.ToString & " ORDER BY " & tSort
@@ -1204,7 +1204,7 @@ Module modIssueRpts
         Dim doc As C1PrintDocument = rptBasicSettings(rptTitle, False)
 
         Dim SQLRpt As String = "SELECT IssueParts.*, Issues.* FROM IssueParts INNER JOIN Issues ON IssueParts.IssueID = "
-        SQLRpt += "Issues.IssueID WHERE Issues.IssueDate >= #" & sDate.ToString & "# AND Issues.IssueDate <= #" & eDate.ToString
+        SQLRpt += "Issues.IssueID WHERE Issues.IssueDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND Issues.IssueDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
         SQLRpt += "# ORDER BY Issues.IssueDate, Issues.Reference"
         RenderText(doc, Chr(13) & Chr(10) & "Inventory Usage", "Blue", 12, True)
         IssueParts(doc, SQLRpt, False)
@@ -1482,14 +1482,14 @@ Module modIssueRpts
 
         Dim rptTitle As String = "Production Report" & Chr(13) & Chr(10)
         rptTitle += FormatDateTime(sDate, DateFormat.ShortDate) & " - " & FormatDateTime(eDate, DateFormat.ShortDate)
-        Dim strSQL As String = "SELECT * FROM Counts WHERE CntDate >= #" & sDate.ToString & "# "
-        strSQL += "AND CntDate <= #" & eDate.ToString & "# "
+        Dim strSQL As String = "SELECT * FROM Counts WHERE CntDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# "
+        strSQL += "AND CntDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# "
         ' Doubling single quotes keeps a line name inside the SQL literal, so A'1 is sent as
         ' 'A''1'.
         strSQL += "AND Line = '" & Replace(nLine, "'", "''") & "' "
         strSQL += "ORDER BY CntDate"
         'Chart Sql+
-        Dim cSql As String = "SELECT * FROM Issues WHERE IssueDate >= #" & sDate.ToString & "# AND IssueDate <= #" & eDate.ToString & "# AND Line = '" & Replace(nLine, "'", "''") & "' ORDER BY IssueDate, IssueID"
+        Dim cSql As String = "SELECT * FROM Issues WHERE IssueDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND IssueDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND Line = '" & Replace(nLine, "'", "''") & "' ORDER BY IssueDate, IssueID"
         Dim cSeries1 As Series = New Series
         Dim tDefault As Int16 = 0
         If tDefault = 1 Then
@@ -1586,7 +1586,7 @@ Module modIssueRpts
     Public Sub PrintAssignments(ByVal sDate As Date, ByVal eDate As Date)
 
         Dim sSQL As String = "SELECT * FROM Issues WHERE IssueType = " & IssuesType.ToString & " "
-        sSQL += "AND IssueDate >= #" & sDate.ToString & "# AND IssueDate <= #" & eDate.ToString & "# "
+        sSQL += "AND IssueDate >= #" & sDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# AND IssueDate <= #" & eDate.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# "
         sSQL += "AND (Status = 'Needs Attention' OR Status = '>>URGENT ISSUE<<') AND IsCompleted = False "
         sSQL += "ORDER BY IssueDate, Reference"
 
