@@ -240,29 +240,29 @@ Partial Public Class frmMainPurchase
     End Sub
 
     Private Sub rbOverDue30_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbOverDue30.ItemClick
-        Dim ThirtyDaysAgo As Date = Format(DateAdd(DateInterval.Day, -30, Now), "MM/dd/yyyy")
+        Dim ThirtyDaysAgo As Date = DateAdd(DateInterval.Day, -30, Today)
         ' Rows with Status 2 dated on or before the cutoff are kept. A PO dated exactly on the
         ' cutoff day is included.
-        Dim strFilter As String = "PODate <= #" & ThirtyDaysAgo & "# AND Status = 2"
+        Dim strFilter As String = "PODate <= #" & Format(ThirtyDaysAgo, "MM\/dd\/yyyy") & "# AND Status = 2"
         FilterRecords(strFilter, "PODate, PONum")
     End Sub
 
     Private Sub rbOverDue60_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbOverDue60.ItemClick
-        Dim ThirtyDaysAgo As Date = Format(DateAdd(DateInterval.Day, -60, Now), "MM/dd/yyyy")
-        Dim strFilter As String = "PODate <= #" & ThirtyDaysAgo & "# AND Status = 2"
+        Dim ThirtyDaysAgo As Date = DateAdd(DateInterval.Day, -60, Today)
+        Dim strFilter As String = "PODate <= #" & Format(ThirtyDaysAgo, "MM\/dd\/yyyy") & "# AND Status = 2"
         FilterRecords(strFilter, "PODate, PONum")
     End Sub
 
     Private Sub rbOverdue90_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbOverdue90.ItemClick
-        Dim ThirtyDaysAgo As Date = Format(DateAdd(DateInterval.Day, -90, Now), "MM/dd/yyyy")
-        Dim strFilter As String = "PODate <= #" & ThirtyDaysAgo & "# AND Status = 2"
+        Dim ThirtyDaysAgo As Date = DateAdd(DateInterval.Day, -90, Today)
+        Dim strFilter As String = "PODate <= #" & Format(ThirtyDaysAgo, "MM\/dd\/yyyy") & "# AND Status = 2"
         FilterRecords(strFilter, "PODate, PONum")
     End Sub
 
     Private Sub rbOverdueAll_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbOverdueAll.ItemClick
         ' The cutoff is today, so every Status 2 PO dated today or earlier matches.
-        Dim ThirtyDaysAgo As Date = Format(Now, "MM/dd/yyyy")
-        Dim strFilter As String = "PODate <= #" & ThirtyDaysAgo & "# AND Status = 2"
+        Dim ThirtyDaysAgo As Date = Today
+        Dim strFilter As String = "PODate <= #" & Format(ThirtyDaysAgo, "MM\/dd\/yyyy") & "# AND Status = 2"
         FilterRecords(strFilter, "PODate, PONum")
     End Sub
 

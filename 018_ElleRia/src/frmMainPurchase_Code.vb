@@ -408,15 +408,14 @@ Partial Public Class frmMainPurchase
         Dim EndDate As Date
         Dim FilterString As String = ""
         Select Case RptType
-            ' Formatting to a date string and converting back drops the time of day, leaving
-            ' midnight of the cutoff date.
-            Case 1 : EndDate = Format(Now(), "MM/dd/yyyy")
-            Case 2 : EndDate = DateAdd(DateInterval.Day, -30, Now()) : EndDate = Format(EndDate, "MM/dd/yyyy")
-            Case 3 : EndDate = DateAdd(DateInterval.Day, -60, Now()) : EndDate = Format(EndDate, "MM/dd/yyyy")
-            Case 4 : EndDate = DateAdd(DateInterval.Day, -90, Now()) : EndDate = Format(EndDate, "MM/dd/yyyy")
+            ' Today has no time of day, leaving midnight of the cutoff date.
+            Case 1 : EndDate = Today
+            Case 2 : EndDate = DateAdd(DateInterval.Day, -30, Today)
+            Case 3 : EndDate = DateAdd(DateInterval.Day, -60, Today)
+            Case 4 : EndDate = DateAdd(DateInterval.Day, -90, Today)
         End Select
         ' The # delimiters mark the cutoff as a date literal in the OleDb SQL text.
-        FilterString = "SELECT * FROM Purchase WHERE Status < 3 AND DateOrdered <= #" & EndDate & "# ORDER BY VendorReference"
+        FilterString = "SELECT * FROM Purchase WHERE Status < 3 AND DateOrdered <= #" & Format(EndDate, "MM\/dd\/yyyy") & "# ORDER BY VendorReference"
         Me.Cursor = Cursors.WaitCursor
         AgingPOReport(FilterString, "Back Orders Report")
         Me.Cursor = Cursors.Default
