@@ -424,8 +424,8 @@ Module SafeData
 
         ' Only the date part of delEnding is used, and the comparison is strict. With delEnding on
         ' day D, a task completed on D-1 is deleted and one completed on D is kept.
-        Dim sSql As String = "SELECT * FROM SafetyTasks WHERE Completed = True and CompletionDate < #" & delEnding.ToShortDateString & "#"
-        Dim delStr As String = "DELETE FROM SafetyTasks WHERE Completed = True and CompletionDate < #" & delEnding.ToShortDateString & "#"
+        Dim sSql As String = "SELECT * FROM SafetyTasks WHERE Completed = True and CompletionDate < #" & delEnding.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+        Dim delStr As String = "DELETE FROM SafetyTasks WHERE Completed = True and CompletionDate < #" & delEnding.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
         '/// prepare to write to databases
         Dim ada As New OleDb.OleDbDataAdapter(sSql, ConnStr)
         Dim Ds As New DataTable("SafetyTasks")
@@ -471,12 +471,12 @@ Module SafeData
         PurgeInspections = False
         Dim ConnStr As String = SafeConnect()
 
-        Dim sSql As String = "SELECT * FROM Inspections WHERE (Status = 2 OR Status = 3) AND DateInspected < #" & delEnding.ToShortDateString & "#"
-        Dim delStr As String = "DELETE FROM Inspections WHERE (Status = 2 OR Status = 3) AND DateInspected < #" & delEnding.ToShortDateString & "#"
+        Dim sSql As String = "SELECT * FROM Inspections WHERE (Status = 2 OR Status = 3) AND DateInspected < #" & delEnding.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
+        Dim delStr As String = "DELETE FROM Inspections WHERE (Status = 2 OR Status = 3) AND DateInspected < #" & delEnding.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
 
         ' This replaces the statement above. The delete that actually runs matches every Status of
         ' 2 or more, while the row check below uses only 2 and 3.
-        delStr = "DELETE FROM Inspections WHERE Status >= 2  AND DateInspected < #" & delEnding.ToShortDateString & "#"
+        delStr = "DELETE FROM Inspections WHERE Status >= 2  AND DateInspected < #" & delEnding.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#"
         '/// prepare to write to databases
         Dim ada As New OleDb.OleDbDataAdapter(sSql, ConnStr)
         Dim Ds As New DataTable("Inspections")

@@ -19,6 +19,7 @@ Partial Class frmChart
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmChart))
         Dim XyDiagram1 As DevExpress.XtraCharts.XYDiagram = New DevExpress.XtraCharts.XYDiagram()
         Dim DxChartSeriesSerializableItem0 As DevExpress.XtraCharts.Series = New DevExpress.XtraCharts.Series()
@@ -27,7 +28,7 @@ Partial Class frmChart
         Dim SideBySideBarSeriesLabel2 As DevExpress.XtraCharts.SideBySideBarSeriesLabel = New DevExpress.XtraCharts.SideBySideBarSeriesLabel()
         Dim SideBySideBarSeriesLabel3 As DevExpress.XtraCharts.SideBySideBarSeriesLabel = New DevExpress.XtraCharts.SideBySideBarSeriesLabel()
         Me.RibbonControl1 = New DevExpress.XtraBars.Ribbon.RibbonControl()
-        Me.smallImages = New System.Windows.Forms.ImageList()
+        Me.smallImages = New System.Windows.Forms.ImageList(Me.components)
         Me.rbChartWizard = New DevExpress.XtraBars.BarButtonItem()
         Me.rbChartData = New DevExpress.XtraBars.BarButtonItem()
         Me.rbOpenLayout = New DevExpress.XtraBars.BarButtonItem()
@@ -40,7 +41,7 @@ Partial Class frmChart
         Me.rmPrint = New DevExpress.XtraBars.BarSubItem()
         Me.rbPrintChart = New DevExpress.XtraBars.BarButtonItem()
         Me.rbPrintPreview = New DevExpress.XtraBars.BarButtonItem()
-        Me.largeImages = New System.Windows.Forms.ImageList()
+        Me.largeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.pageHome = New DevExpress.XtraBars.Ribbon.RibbonPage()
         Me.rgWizard = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.rgFile = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()

@@ -4,7 +4,7 @@ Public Class frmDateRange
 
 
     Private Sub frmDateRange_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        dateStart.EditValue = Now
+        dateStart.EditValue = Today
         dateEnd.EditValue = Now
 
     End Sub

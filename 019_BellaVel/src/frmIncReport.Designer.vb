@@ -277,7 +277,7 @@ Partial Class frmIncReport
         Me.cboIncidentTypes.Location = New System.Drawing.Point(47, 26)
         Me.cboIncidentTypes.Name = "cboIncidentTypes"
         Me.cboIncidentTypes.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
-        Me.cboIncidentTypes.Properties.Items.AddRange(New Object() {"View All", "First Aid", "Lost Time", "Near Miss", "Medical Treatment", "Restricted Work", "Property Damage", "Other"})
+        Me.cboIncidentTypes.Properties.Items.AddRange(New Object() {"View All", "First Aid", "Lost Time", "Near Miss", "Medical Treatment", "Restricted Work", "Property Damage", "Hazard ID", "Other"})
         Me.cboIncidentTypes.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         Me.cboIncidentTypes.Size = New System.Drawing.Size(161, 20)
         Me.cboIncidentTypes.TabIndex = 0

@@ -19,6 +19,7 @@ Partial Class frmIncidentWiz
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim SuperToolTip1 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip
         Dim ToolTipTitleItem1 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem
         Dim ToolTipItem1 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem
@@ -33,18 +34,18 @@ Partial Class frmIncidentWiz
         Dim ToolTipTitleItem4 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem
         Dim ToolTipItem4 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnAccept = New DevExpress.XtraEditors.SimpleButton()
         Me.btnNext = New DevExpress.XtraEditors.SimpleButton()
         Me.btnPrevious = New DevExpress.XtraEditors.SimpleButton()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.HugeImages = New System.Windows.Forms.ImageList()
+        Me.HugeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.TabControl = New DevExpress.XtraTab.XtraTabControl()
         Me.tabEmployee = New DevExpress.XtraTab.XtraTabPage()
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
         Me.btnSelectEmployee = New DevExpress.XtraEditors.SimpleButton()
         Me.txtAge = New DevExpress.XtraEditors.TextEdit()
-        Me.bsIncidents = New System.Windows.Forms.BindingSource()
+        Me.bsIncidents = New System.Windows.Forms.BindingSource(Me.components)
         Me.ObmeRelDataSet = New BellaVel.ObmeRelDataSet()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.txtJobTitle = New DevExpress.XtraEditors.TextEdit()

@@ -19,9 +19,10 @@ Partial Class frmInspectGenerate
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmInspectGenerate))
         Me.gridGenerated = New DevExpress.XtraGrid.GridControl()
-        Me.bsInspections = New System.Windows.Forms.BindingSource()
+        Me.bsInspections = New System.Windows.Forms.BindingSource(Me.components)
         Me.ObmeRelDataSet = New BellaVel.ObmeRelDataSet()
         Me.gridInspections = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colInspectionID = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -42,7 +43,7 @@ Partial Class frmInspectGenerate
         Me.colListName = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colListID = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.btnGenerate = New DevExpress.XtraEditors.SimpleButton()
-        Me.largeImages = New System.Windows.Forms.ImageList()
+        Me.largeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnPrintAll = New DevExpress.XtraEditors.SimpleButton()
         Me.btnPrintSelected = New DevExpress.XtraEditors.SimpleButton()

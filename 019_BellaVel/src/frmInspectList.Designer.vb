@@ -19,9 +19,10 @@ Partial Class frmInspectList
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmInspectList))
         Me.gridSafeConnect = New DevExpress.XtraGrid.GridControl()
-        Me.bsInspectList = New System.Windows.Forms.BindingSource()
+        Me.bsInspectList = New System.Windows.Forms.BindingSource(Me.components)
         Me.ObmeRelDataSet = New BellaVel.ObmeRelDataSet()
         Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colListID = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -29,7 +30,7 @@ Partial Class frmInspectList
         Me.lblCurrentRecord = New System.Windows.Forms.Label()
         Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl()
         Me.lblType = New System.Windows.Forms.Label()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.colItem = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.btnOK = New DevExpress.XtraEditors.SimpleButton()
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()

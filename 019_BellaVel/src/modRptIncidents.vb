@@ -111,9 +111,9 @@ Module modRptIncidents
         End Select
         Dim rArea As New RenderArea()
         Dim rParagraph As New RenderParagraph()
-        Dim rFont As New Font("Ariel", fSize, FontStyle.Regular)
+        Dim rFont As New Font("Arial", fSize, FontStyle.Regular)
         If fBold = True Then
-            rFont = New Font("Ariel", fSize, FontStyle.Bold)
+            rFont = New Font("Arial", fSize, FontStyle.Bold)
         End If
 
         rParagraph.Content.AddText(rText, rFont, rColor)
@@ -929,8 +929,8 @@ Module modRptIncidents
 
         ' The # delimiters are the Access/Jet date-literal syntax for OLE DB. Both ends are
         ' inclusive.
-        Dim sSql = "SELECT * FROM CompCosts WHERE RecDate >= #" & startDate.ToString & "# AND " _
-        & "RecDate <= #" & endDate.ToString & "# ORDER BY RecDate"
+        Dim sSql = "SELECT * FROM CompCosts WHERE RecDate >= #" & startDate.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# AND " _
+        & "RecDate <= #" & endDate.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# ORDER BY RecDate"
         Dim rdr As OleDb.OleDbDataReader
         Try
             rdr = SafeData.SafeDataReader(sSql)
@@ -1097,12 +1097,12 @@ Module modRptIncidents
 
         Dim strTitle As String
         strTitle = "Opened Workers Compensation Claims"
-        Dim sSql = "SELECT * FROM Compensation WHERE DateOpen >= #" & startDate.ToString & "# AND " _
-        & "DateOpen <= #" & endDate.ToString & "# ORDER BY DateOpen"
+        Dim sSql = "SELECT * FROM Compensation WHERE DateOpen >= #" & startDate.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# AND " _
+        & "DateOpen <= #" & endDate.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# ORDER BY DateOpen"
         If ByOpen = False Then
             strTitle = "Closed Workers Compensation Claims"
-            sSql = "SELECT * FROM Compensation WHERE DateClosed >= #" & startDate.ToString & "# AND " _
-            & "DateClosed <= #" & endDate.ToString & "# ORDER BY DateClosed"
+            sSql = "SELECT * FROM Compensation WHERE DateClosed >= #" & startDate.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# AND " _
+            & "DateClosed <= #" & endDate.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# ORDER BY DateClosed"
         End If
 
         Dim rdr As OleDb.OleDbDataReader
@@ -1236,7 +1236,7 @@ Module modRptIncidents
                 monCnt = DateDiff(DateInterval.Month, startDate, endDate) + 1
             Case 1 'Group by Types
                 strTitle = "Incidents by Types"
-                monCnt = 7
+                monCnt = 8
             Case 2 'Group by Work Status
                 strTitle = "Incidents by Work Status"
                 monCnt = 2

@@ -32,7 +32,7 @@ Public Class ucTasksList
                 rbDBMoveLast.Enabled = True
                 rbDBMoveNext.Enabled = True
             End If
-            rbDBDelete.Enabled = True
+            rbDBDelete.Enabled = Rt_Admin Or Rt_Delete
         Else
             rbDBMoveFirst.Enabled = False
             rbDBMovePrevious.Enabled = False
