@@ -229,6 +229,7 @@ Trap_Error:
 
             dsDest.Tables("AltContacts").Rows.Add(drDest)
             ACCSave(dsDest, daDest, "AltContacts")
+            connDes.Close()
             drDest = Nothing
         End If
 
@@ -702,7 +703,9 @@ Trap_Error:
             Loop
 
             drSrc.Close()
+            connDes.Close()
         End If
+        connSrc.Close()
 
     End Sub
 

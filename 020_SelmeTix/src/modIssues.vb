@@ -115,6 +115,7 @@ Module modIssues
 
             newCN.Close()
         End If
+        ScrCN.Close()
 
         Exit Sub
 Err_Handler:
@@ -220,8 +221,10 @@ Err_Handler:
 
                 newRow = Nothing
             Loop
+            newCN.Close()
         End If
         ScrReader.Close()
+        ScrCN.Close()
 
         Exit Sub
 

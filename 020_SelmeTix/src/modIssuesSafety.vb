@@ -224,8 +224,10 @@ Err_Handler:
                 ACCSave(newDESDs, newDESAdp, newTblName)
             Loop
 
+            newConDes.Close()
         End If
         DESDataReader.Close()
+        openConn.Close()
 
 
     End Sub
@@ -292,8 +294,10 @@ Err_Handler:
                 ACCSave(newDESDs, newDESAdp, newTblName)
             Loop
 
+            newConDes.Close()
         End If
         DESDataReader.Close()
+        openConn.Close()
 
     End Sub
     Private Sub ImportCompensation(ByVal oldCnt As Integer, ByVal NewUID As Integer)
@@ -378,8 +382,10 @@ Err_Handler:
                 End If
             Loop
 
+            newConDes.Close()
         End If
         DESDataReader.Close()
+        openConn.Close()
 
     End Sub
     Private Sub ImportCompCosts(ByVal oldCnt As Integer, ByVal NewUID As Integer, ByVal OldCompCnt As Integer)
@@ -442,6 +448,7 @@ Err_Handler:
                 End If
             Loop
 
+            newConDes.Close()
         End If
         DESDataReader.Close()
         openConn.Close()

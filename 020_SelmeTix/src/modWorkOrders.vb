@@ -506,6 +506,7 @@ ErrHandler:
         nwDS.Tables(DestTable).Rows.Add(nwRow)
 
         ACCSave(nwDS, nwAdapter, DestTable)
+        nwConnection.Close()
 
         nwRow = Nothing
 
@@ -544,6 +545,7 @@ ErrHandler:
         nwDS.Tables(DestTable).Rows.Add(nwRow)
 
         ACCSave(nwDS, nwAdapter, DestTable)
+        nwConnection.Close()
 
         nwRow = Nothing
 
@@ -825,9 +827,11 @@ ErrHandler:
 
                 nwRow = Nothing
             Loop
+            nwConnection.Close()
         End If
 
         ODR.Close()
+        SourceConn.Close()
     End Sub
 
     ''' <summary>
@@ -900,9 +904,11 @@ ErrHandler:
 
                 nwRow = Nothing
             Loop
+            nwConnection.Close()
         End If
 
         ODR.Close()
+        SourceConn.Close()
     End Sub
 
     ''' <summary>
