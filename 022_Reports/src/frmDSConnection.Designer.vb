@@ -19,6 +19,7 @@ Partial Class frmDSConnection
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDSConnection))
         TabControl1 = New DevExpress.XtraTab.XtraTabControl()
         tabConnection = New DevExpress.XtraTab.XtraTabPage()
@@ -30,7 +31,7 @@ Partial Class frmDSConnection
         LabelControl1 = New DevExpress.XtraEditors.LabelControl()
         Panel1 = New System.Windows.Forms.Panel()
         Label1 = New System.Windows.Forms.Label()
-        largeImages = New System.Windows.Forms.ImageList()
+        largeImages = New System.Windows.Forms.ImageList(Me.components)
         tabDataObjects = New DevExpress.XtraTab.XtraTabPage()
         txtDSName = New DevExpress.XtraEditors.TextEdit()
         LabelControl2 = New DevExpress.XtraEditors.LabelControl()

@@ -53,7 +53,7 @@ Public Class frmMCReports
         Dim defLook As DevExpress.LookAndFeel.UserLookAndFeel = DevExpress.LookAndFeel.UserLookAndFeel.Default
         ' Reads the skin from the user's saved application settings and falls back to the current
         ' default look and feel.
-        DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", defLook.ToString())
+        DefaultLookAndFeel1.LookAndFeel.SkinName = GetSetting("Maintenance Coordinator", "LookandFeel", "Skin", defLook.SkinName)
         Me.Activate()
 
         ShowControl(Me.ucSSReports, "Spreadsheet Reports")
