@@ -22,12 +22,13 @@ Partial Class frmDoctoFolder
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDoctoFolder))
         Me.grpFolders = New DevExpress.XtraEditors.GroupControl()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
-        Me.treeImages = New System.Windows.Forms.ImageList()
+        Me.treeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnMovetoFolder = New DevExpress.XtraEditors.SimpleButton()
-        Me.medImages = New System.Windows.Forms.ImageList()
+        Me.medImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
         CType(Me.grpFolders, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grpFolders.SuspendLayout()

@@ -19,6 +19,7 @@ Partial Class frmSpecialGroups
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSpecialGroups))
         Me.tabDetails = New DevExpress.XtraTab.XtraTabPage()
         Me.txtField2 = New DevExpress.XtraEditors.TextEdit()
@@ -42,9 +43,9 @@ Partial Class frmSpecialGroups
         Me.lblField5 = New DevExpress.XtraEditors.LabelControl()
         Me.txtField5 = New DevExpress.XtraEditors.TextEdit()
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
-        Me.smallImages = New System.Windows.Forms.ImageList()
+        Me.smallImages = New System.Windows.Forms.ImageList(Me.components)
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.largeImages = New System.Windows.Forms.ImageList()
+        Me.largeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.XtraTabControl1 = New DevExpress.XtraTab.XtraTabControl()
         Me.tabLookup = New DevExpress.XtraTab.XtraTabPage()
         Me.grpRecords = New DevExpress.XtraEditors.GroupControl()
