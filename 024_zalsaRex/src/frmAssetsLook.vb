@@ -213,9 +213,10 @@ Public Class frmAssetsLook
         Dim myDesc As String
         Dim message As String
 
+        If bsAssets.Count < 1 Then Exit Sub
         mydrv = CType(bsAssets.Current, DataRowView)
         EquipGuid = CType(mydrv("EquipID"), Integer)
-        myDesc = CType(mydrv("Description"), String)
+        myDesc = mydrv("Description").ToString()
         message = "Do you really want to delete the selected asset?" & vbCrLf & vbCrLf & myDesc
 
         Try
@@ -251,8 +252,8 @@ Public Class frmAssetsLook
         mycb = New OleDb.OleDbCommand(mysql_del, myconx)
         mycb.Parameters.AddWithValue("AssetID_del", AssetID)
 
-        Dim drv As DataRow = mydt.Rows(0)
         Try
+            Dim drv As DataRow = mydt.Rows(0)
             mycb.ExecuteNonQuery()
             drv.AcceptChanges()
         Catch ex As Exception
@@ -298,7 +299,7 @@ Public Class frmAssetsLook
 
         mydrv = CType(bsAssets.Current, DataRowView)
         EquipID = CInt(mydrv("EquipID"))
-        Desc = CType(mydrv("Description"), String)
+        Desc = mydrv("Description").ToString()
 
         If Not IsDBNull(mydrv("Reference")) Then
             Ref = CType(mydrv("Reference"), String)
@@ -399,16 +400,20 @@ Public Class frmAssetsLook
                     ' re-checking a saved reference still passes.
                     If DR("EquipID") <> IDGuid Then
                         DR.Close()
+                        ConnDB.Close()
                         Exit Function
                     End If
                 End While
             Catch ex As Exception
                 If GiveFeedback Then MessageBox.Show(ex.Message, "Check Reference ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                DR.Close()
+                ConnDB.Close()
                 Exit Function
             End Try
         End If
 
         DR.Close()
+        ConnDB.Close()
 
         UniqueReference = True
 
@@ -656,7 +661,7 @@ Public Class frmAssetsLook
             myDataAdapter.Update(Me.MCMainDataSet, "Equipment")
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
 
         End Try
 
