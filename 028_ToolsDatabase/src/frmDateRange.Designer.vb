@@ -19,9 +19,10 @@ Partial Class frmDateRange
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDateRange))
         Me.ckUasAllDates = New DevExpress.XtraEditors.CheckEdit()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.dateEnd = New DevExpress.XtraEditors.DateEdit()
         Me.btnAccept = New DevExpress.XtraEditors.SimpleButton()
         Me.dateStart = New DevExpress.XtraEditors.DateEdit()

@@ -19,9 +19,10 @@ Partial Class frmInspectEdit
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmInspectEdit))
         Me.lblTitle = New System.Windows.Forms.Label()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.btnCancel = New DevExpress.XtraEditors.SimpleButton()
         Me.btnAccept = New DevExpress.XtraEditors.SimpleButton()
         Me.lblDate = New DevExpress.XtraEditors.LabelControl()

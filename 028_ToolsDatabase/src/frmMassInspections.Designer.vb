@@ -19,6 +19,7 @@ Partial Class frmMassInspections
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMassInspections))
         Me.gridTools = New DevExpress.XtraEditors.GroupControl()
         Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
@@ -64,7 +65,7 @@ Partial Class frmMassInspections
         Me.rbClearAll = New DevExpress.XtraBars.BarButtonItem()
         Me.rbRecordInspect = New DevExpress.XtraBars.BarButtonItem()
         Me.rbClose = New DevExpress.XtraBars.BarButtonItem()
-        Me.LargeImages = New System.Windows.Forms.ImageList()
+        Me.LargeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.RibbonPage1 = New DevExpress.XtraBars.Ribbon.RibbonPage()
         Me.rgSelection = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.rgCreate = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
