@@ -253,8 +253,13 @@ Namespace Tests
                 End Sub, New KeyValuePair(Of String, Action(Of Form))("frmTripTracker", Sub(t)
                                                                                    Handle(t, "btnAddNew_Click")
                                                                                    Handle(t, "btnSaveChanges_Click")
+                                                                                   ' A second trip, saved, then deleted (Yes) and the list saved again.
+                                                                                   Handle(t, "btnAddNew_Click")
+                                                                                   Handle(t, "btnSaveChanges_Click")
+                                                                                   Handle(t, "btnDelete_Click")
+                                                                                   Handle(t, "btnSaveChanges_Click")
                                                                                    t.Close()
-                                                                               End Sub),
+                                                                               End Sub), Answer("MessageBoxForm", DialogResult.Yes),
                 Reply("frmTripReport", Sub(r)
                                            DirectCast(Part(r, "ckAllDates"), DevExpress.XtraEditors.CheckEdit).Checked = True
                                            Handle(r, "btnAccept_Click")
@@ -434,8 +439,17 @@ Namespace Tests
             Run(Sub(f)
                     Press(f, "rbOpenProperties")
                     Press(f, "rbPropertyAssignment")
-                End Sub, Reply("frmProperties", look), Reply("frmProperties", look))
+                    Press(f, "rbOpenProperties")
+                End Sub, Reply("frmProperties", look), Reply("frmProperties", look), Reply("frmProperties", Sub(p)
+                                                                                                             ' Deleting a property (Yes), then saving the list.
+                                                                                                             Dim bs As BindingSource = Part(p, "bsProperties")
+                                                                                                             bs.Position = bs.Find("Description", "South Yard")
+                                                                                                             Nav(p, "dataMain", "Remove")
+                                                                                                             Nav(p, "dataMain", "EndEdit")
+                                                                                                             p.Close()
+                                                                                                         End Sub), Answer("MessageBoxForm", DialogResult.Yes))
             Assert.AreEqual({"North Plant 2", "North Plant 2"}, shown.ToArray())
+            Assert.AreEqual({"North Plant"}, Query("SELECT Description FROM Properties").Rows.Cast(Of DataRow).Select(Function(r) r(0)).ToArray())
             Assert.AreEqual("", String.Join(vbLf, Troubles))
         End Sub
 
@@ -581,9 +595,10 @@ Namespace Tests
                 cmd.Parameters.AddWithValue("@t", "Descale boiler")
                 cmd.ExecuteNonQuery()
             End Using
-            Dim listed As Integer = -1, shown As New List(Of String)
+            Dim listed As Integer = -1, shown As New List(Of String), dated As New List(Of String)
             Run(Sub(f)
                     Press(f, "rbAssetWO")
+                    Press(f, "rbRptWorkOrders")
                     Press(f, "rbRptWorkOrders")
                 End Sub, Reply("frmAssetWOs", Sub(w)
                                                   listed = DirectCast(Part(w, "bsWorkOrders"), BindingSource).Count
@@ -594,7 +609,13 @@ Namespace Tests
                                                                                                                    DirectCast(Part(r, "ckUseAllDates"), DevExpress.XtraEditors.CheckEdit).Checked = True
                                                                                                                    DirectCast(Part(r, "cboStatus"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 1
                                                                                                                    Handle(r, "btnAccept_Click")
-                                                                                                               End Sub), Preview(shown))
+                                                                                                               End Sub), Preview(shown),
+                Reply("frmAssetWORpt", Sub(r)
+                                           ' The default range, today to today, with the same-dates warning answered Yes.
+                                           DirectCast(Part(r, "cboStatus"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 1
+                                           Handle(r, "btnAccept_Click")
+                                       End Sub), Answer("MessageBoxForm", DialogResult.Yes), Preview(dated))
+            StringAssert.Contains("Descale boiler", dated.Single(), "a work order started today is in today's report")
             Assert.AreEqual(1, listed)
             Assert.AreEqual(2, shown.Count, "the work order printed from the list, then the report")
             StringAssert.Contains("PRIMARY ASSET: BOILER", shown(0))
