@@ -400,10 +400,17 @@ Namespace Tests
 
         <Test>
         Public Sub InventorySpreadsheetReport()
+            Exec("UPDATE Inventory SET UnitPrice = ?", 12.5)
             Dim frm = OpenMain()
             Dim cells As New List(Of String)
             Using drv As New Driver()
-                drv.On("frmInventoryRpt", Sub(f) Click(f, "btnAccept"))
+                drv.On("frmInventoryRpt", Sub(f)
+                                              ' A cost range typed as the culture shows it, thousands separator included.
+                                              DirectCast(Part(f, "ckIgnoreCosts"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                                              DirectCast(Part(f, "calcLower"), Control).Text = "1"
+                                              DirectCast(Part(f, "calcHigher"), Control).Text = (1000).ToString("N2")
+                                              Click(f, "btnAccept")
+                                          End Sub)
                 drv.On("frmSpread", Sub(f)
                                         Dim grid = AllControls(f).OfType(Of DataGridView)().First()
                                         For Each r As DataGridViewRow In grid.Rows
@@ -525,12 +532,18 @@ Namespace Tests
             Using drv As New Driver()
                 drv.On("frmTransfer", Sub(f)
                                           DirectCast(Part(f, "txtConnection"), Control).Text = remoteConn
+                                          ' By description the remote database has no match: nothing is transferred.
+                                          DirectCast(Part(f, "cboSearchField"), Object).SelectedIndex = 1
+                                          Click(f, "btnSearch")
+                                          DirectCast(Part(f, "calTranferAmt"), DevExpress.XtraEditors.BaseEdit).EditValue = 4
+                                          Click(f, "btnPerformTransfer")
                                           DirectCast(Part(f, "cboSearchField"), Object).SelectedIndex = 0
                                           Click(f, "btnSearch")
                                           DirectCast(Part(f, "calTranferAmt"), DevExpress.XtraEditors.BaseEdit).EditValue = 4
                                           DirectCast(Part(f, "cboTransferType"), Object).SelectedIndex = 0
                                           Click(f, "btnPerformTransfer")
                                       End Sub)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
                 drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
                 drv.On("frmTransfer", Sub(f) f.DialogResult = DialogResult.Cancel)
                 Click(frm, "rbInventoryTransfer")
@@ -564,6 +577,8 @@ Namespace Tests
 
         <Test>
         Public Sub InventoryBarcodeAndLabelsForSelectedParts()
+            ' A part may have no description; its barcode designer still opens.
+            Exec("UPDATE Inventory SET Description = NULL WHERE PartCnt = 1")
             Dim frm = OpenMain()
             ShowPageOf(frm, DirectCast(Part(frm, "picBarCode"), Control))
             DirectCast(Part(frm, "TabbedControlGroup1"), DevExpress.XtraLayout.TabbedControlGroup).SelectedTabPage = DirectCast(Part(frm, "groupBarcode"), DevExpress.XtraLayout.LayoutControlGroup)
