@@ -348,6 +348,28 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub IssuesNewIssueInASortedListPrintsItself()
+            Exec("INSERT INTO Issues (IssueType, Reference, Issue, Status) VALUES (0, 'R-1', 'Leaking valve', 'Needs Attention')")
+            Dim file As String = Path.Combine(WorkDir, "new.txt")
+            Dim answers As New Dictionary(Of String, Action(Of Form)) From {
+                {"New Issue", Sub(o) o.DialogResult = DialogResult.No},
+                {"frmPrintPreview", Sub(w)
+                                        DirectCast(Part(w, "C1PrintDocument1"), C1.C1Preview.C1PrintDocument).Export(file)
+                                        w.DialogResult = DialogResult.Cancel
+                                    End Sub}}
+            Dim trouble As String = Run(Sub(f)
+                                            ' Sorted by reference, as the filter wizard can leave it: the new reference sorts before R-1.
+                                            DirectCast(Part(f, "bsIssues"), BindingSource).Sort = "Reference"
+                                            CallOn(f, "dataActions", "AddNew")
+                                            CallOn(f, "rbPrintPreview_ItemClick", Nothing, Nothing)
+                                        End Sub, answers)
+            Assert.AreEqual("", trouble)
+            Dim text As String = IO.File.ReadAllText(file)
+            StringAssert.Contains(Format(Now, "yyMM") & "-", text)
+            StringAssert.DoesNotContain("Leaking valve", text)
+        End Sub
+
+        <Test>
         Public Sub IssuesWorkAssignmentSheetToFile()
             Exec("INSERT INTO Issues (IssueType, Reference, Issue, AssignedTo, Crew) VALUES (0, 'R-8', 'Belt slip', 'Sam Hill', 'Night')")
             Dim id As Integer = CInt(Query("SELECT IssueID FROM Issues").Rows(0)(0))
