@@ -183,6 +183,12 @@ Namespace Tests
             Assert.AreEqual("BAKE", lk.recRef)
             Assert.AreEqual("Night", lk.recCrew)
             Assert.Greater(lk.recUID, 0)
+            ' The details of an employee no longer on file open empty, and Cancel closes them.
+            drv = New Driver("frmEmployLook", Sub(f) Click(f, "btnCancel"))
+            rc = lk.ShowEmployees(Conn, False, False, "999")
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(2, rc)
         End Sub
 
         <Test>
@@ -223,6 +229,44 @@ Namespace Tests
                 Assert.AreEqual("Belt", box.Text)
                 Assert.Greater(CInt(box.Tag), 0)
             End Using
+        End Sub
+
+        <Test>
+        Public Sub LookupsPartsAcceptsNothingFromAnEmptyList()
+            ' Only a discontinued part: the list of active parts is empty, so Accept has nothing to pick.
+            Exec("INSERT INTO Inventory (Description, PartNo, Discontinue) VALUES (?, ?, ?)", "Old Belt", "OB-1", True)
+            Dim lk As New clsLookups
+            Dim drv As New Driver("frmPartsLook",
+                Sub(f)
+                    Click(f, "btnAccept")
+                    Click(f, "btnCancel")
+                End Sub)
+            Dim rc As Short = lk.ShowParts(Conn)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual(2, rc)
+        End Sub
+
+        <Test>
+        Public Sub LookupsAddPartTellsOfAnEditItCouldNotSave()
+            ' Another user changes the part while it is open here: the edit is not saved, and the user is told.
+            Exec("INSERT INTO Inventory (Description, PartNo, Manufacturer, Discontinue) VALUES (?, ?, ?, ?)", "Filter", "F-10", "Brand", False)
+            Dim lk As New clsLookups
+            Dim boxes As Driver = Nothing
+            Dim drv As New Driver("frmAddPart",
+                Sub(f)
+                    GoTo_(f, "bsInventory", "PartNo", "F-10")
+                    Exec("UPDATE Inventory SET Manufacturer = ? WHERE PartNo = ?", "Other Brand", "F-10")
+                    DirectCast(Part(f, "txtDescription"), Control).Text = "Oil Filter"
+                    boxes = New Driver("", Nothing)
+                    Dim nav As DevExpress.XtraEditors.DataNavigator = Part(f, "dataParts")
+                    nav.PerformClick(nav.Buttons.EndEdit)
+                    boxes.Dispose()
+                    Click(f, "btnCancel")
+                End Sub)
+            lk.ShowAddPart(Conn)
+            drv.Dispose()
+            StringAssert.Contains("Update Record Error", boxes.ToString())
         End Sub
 
         <Test>
