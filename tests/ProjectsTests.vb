@@ -283,6 +283,12 @@ Namespace Tests
                                                                                  Click(f, "btnAccept")
                                                                              End Sub)))
             Assert.AreEqual(FarPoint.Win.Spread.Centering.Horizontal, Sheet.PrintInfo.Centering)
+            Assert.AreEqual("", Drive("rbPrintSetup", [Step]("frmPageSetup", Sub(f)
+                                                                                 CType(Part(f, "ckUseScaling"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                                                                 Click(f, "btnAccept")
+                                                                             End Sub)))
+            Assert.AreEqual("", Drive("rbPrintSetup", [Step]("frmPageSetup", Sub(f) Click(f, "btnAccept"))))
+            Assert.IsTrue(Sheet.PrintInfo.UseSmartPrint, "the setup opened again and accepted keeps the scaling")
             Dim pages As Integer = 0
             Assert.AreEqual("", Drive("rbPrintPreview", [Step]("PrintPreviewWindow", Sub(f)
                                                                                          pages = CInt(f.GetType().GetProperty("PageCount").GetValue(f))
