@@ -354,6 +354,8 @@ Namespace Tests
         <Test>
         Public Sub PropertiesReportShowsTheProperty()
             Exec("UPDATE Properties SET Notes = ? WHERE UniqueID = 1", "{\rtf1 Roof checked}")
+            ' A group using one of its eight titles: the other titles are null.
+            Exec("INSERT INTO Special (ParentID, ModuleNo, GroupName, Title1, Field1) VALUES (?, ?, ?, ?, ?)", 1, 7000, "Site", "Roof type", "Slate")
             Dim frm = OpenMain()
             Dim text As String = ""
             Using drv As New Driver()
@@ -368,6 +370,7 @@ Namespace Tests
             StringAssert.Contains("Harbour House", text)
             StringAssert.Contains("Boiler", text)
             StringAssert.Contains("Desk", text)
+            StringAssert.Contains("Slate", text)
             Dim notesButton = DirectCast(Part(frm, "rbPrintNotes"), DevExpress.XtraBars.BarItem)
             Dim enabledWhilePrinting As Boolean = True
             Using drv As New Driver()
