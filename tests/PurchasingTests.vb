@@ -307,6 +307,8 @@ Namespace Tests
         Public Sub PurchasingPreviewsThePurchaseOrderWithItsLines()
             Dim id = AddPO("PO-P", 1)
             Exec(Buy, "INSERT INTO POItems (PO_ID, Description, Qty, UnitPrice, PartID, ItemNo) VALUES (?, ?, ?, ?, ?, ?)", id, "Hose clamp", 4, 1.5, -1, 1)
+            ' a company with no logo stored
+            Exec(Main, "INSERT INTO MainSettings (Company) VALUES (?)", "Test Co")
             Dim text As String = ""
             Using drv As New Driver()
                 Dim frm = OpenMain()
@@ -492,6 +494,40 @@ Namespace Tests
             StringAssert.Contains("PO-AGE", text)
         End Sub
 
+
+        <Test>
+        Public Sub PurchasingVendorReportTakesTheChosenDatesOnADayFirstMachine()
+            For Each po In {New KeyValuePair(Of String, Date)("PO-JAN", New Date(2025, 1, 5)), New KeyValuePair(Of String, Date)("PO-MAY", New Date(2025, 5, 1))}
+                Exec(Buy, "INSERT INTO Purchase (PONum, PODate, DocType, Status, Supplier, BlanketCnt, VendorID) VALUES (?, ?, 1, 1, ?, -1, 4)", po.Key, po.Value, "Acme")
+            Next
+            Dim text As String = ""
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Try
+                Using drv As New Driver()
+                    Dim frm = OpenMain()
+                    drv.On("frmVendorsRpt", Sub(f)
+                                                ' as the vendor lookup sets them
+                                                DirectCast(Part(f, "txtVendor"), Control).Text = "Acme"
+                                                DirectCast(Part(f, "txtVendor"), Control).Tag = 4
+                                                DirectCast(Part(f, "dateStart"), DevExpress.XtraEditors.DateEdit).EditValue = New Date(2025, 1, 5)
+                                                DirectCast(Part(f, "dateEnd"), DevExpress.XtraEditors.DateEdit).EditValue = New Date(2025, 1, 5)
+                                                Click(f, "btnAccept")
+                                            End Sub)
+                    drv.On("Form", Sub(f) Answer(f, "Acme orders"))
+                    drv.On("frmPrintPreview", Sub(f)
+                                                  text = PreviewText(f)
+                                                  f.DialogResult = DialogResult.Cancel
+                                              End Sub)
+                    Click(frm, "rbVendorRpt")
+                    Assert.AreEqual("", drv.ToString())
+                End Using
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+            StringAssert.Contains("PO-JAN", text)
+            StringAssert.DoesNotContain("PO-MAY", text)
+        End Sub
 
         <Test>
         Public Sub PurchasingWritesTheDocumentToTheAssetHistory()
