@@ -120,6 +120,30 @@ Namespace Tests
             Assert.AreEqual("B-2", Cell(2, 0).Value)
         End Sub
         <Test>
+        Public Sub ReportsSetupWithoutSortReopens()
+            ' Saved setups that end at the table, or at a criterion whose text holds an apostrophe.
+            For Each saved As String In {"SELECT Parts.PartNo, Parts.Qty FROM Parts", "SELECT Parts.PartNo, Parts.Qty FROM Parts WHERE Parts.PartNo <> 'O''Ring'"}
+                Dim rps As String = Path.Combine(Environment.CurrentDirectory, "Saved.rps")
+                File.WriteAllText(rps, Conn & "|" & saved & "|Report")
+                Dim rebuilt As String = Nothing
+                Dim chosen As Boolean = False
+                Using boxes As New UtilsBoxes(Function(f)
+                                                  If f.Name = "frmRptWizard" Then
+                                                      UtilsBoxes.Run(f, "btnAccept_Click", f, EventArgs.Empty)
+                                                      rebuilt = CStr(f.Tag)
+                                                      Return DialogResult.None
+                                                  End If
+                                                  ' The open dialog comes first; any later box is answered OK.
+                                                  If chosen Then Return DialogResult.OK
+                                                  chosen = True
+                                                  Return UtilsBoxes.Choose(CType(Member(Report, "OpenDialog"), FileDialog), rps)
+                                              End Function)
+                    Report.OpenSetup()
+                End Using
+                Assert.AreEqual(saved, rebuilt)
+            Next
+        End Sub
+        <Test>
         Public Sub ReportsChartFromSelection()
             NewReport()
             Dim ws As DevExpress.Spreadsheet.Worksheet = Sheet()
@@ -188,9 +212,17 @@ Namespace Tests
         <Test>
         Public Sub ReportsSnapDataSource()
             ' Snap Reports group: Add Data Source with a custom database and one ticked table.
+            Dim blankFailed As Exception = Nothing
             Using boxes As New UtilsBoxes(Function(f)
                                               If f.Name <> "frmDSConnection" Then Return DialogResult.OK
                                               CType(Member(f, "ckUseCustom"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                              ' The Data Objects page shown first with the custom text still blank lists nothing.
+                                              Try
+                                                  CType(Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPageIndex = 1
+                                              Catch ex As Exception
+                                                  blankFailed = ex
+                                              End Try
+                                              CType(Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPageIndex = 0
                                               CType(Member(f, "txtConnection"), Control).Text = Conn
                                               CType(Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPageIndex = 1
                                               Dim list As DevExpress.XtraEditors.CheckedListBoxControl = CType(Member(f, "lstObjects"), DevExpress.XtraEditors.CheckedListBoxControl)
@@ -205,6 +237,7 @@ Namespace Tests
             Dim snap As DevExpress.Snap.SnapControl = CType(Member(Member(Main, "ucSnap"), "SnapControl1"), DevExpress.Snap.SnapControl)
             Dim ds As DataSet = CType(snap.Document.DataSource, DataSet)
             Assert.AreEqual(2, ds.Tables("Parts").Rows.Count)
+            Assert.IsNull(blankFailed)
         End Sub
         <Test>
         Public Sub ReportsChartDesignerLayoutAndPicture()
@@ -233,6 +266,12 @@ Namespace Tests
                 UtilsBoxes.Run(charts, "rbOpenLayout_ItemClick", Nothing, Nothing)
             End Using
             Assert.AreEqual("A-1", chart.Series(0).Points(0).Argument)
+            ' Open Layout again, cancelled: the chart stays as it is.
+            chart.Series.Clear()
+            Using boxes As New UtilsBoxes(Function(f) DialogResult.Cancel)
+                UtilsBoxes.Run(charts, "rbOpenLayout_ItemClick", Nothing, Nothing)
+            End Using
+            Assert.AreEqual(0, chart.Series.Count)
         End Sub
         <Test>
         Public Sub ReportsWizardChoicesBuildTheReport()
