@@ -291,6 +291,23 @@ Namespace Tests
             Dim bs = Source(reg, "bsIncidents")
             Assert.AreEqual(1, bs.Count)
             Assert.AreEqual("INC-2", DirectCast(bs(0), DataRowView)("Reference"))
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Try
+                Using drv As New Driver
+                    drv.On("frmIncReport", Sub(f)
+                                               DirectCast(Part(f, "dateStart"), DevExpress.XtraEditors.DateEdit).EditValue = New Date(2026, 3, 4)
+                                               DirectCast(Part(f, "dateEnd"), DevExpress.XtraEditors.DateEdit).EditValue = New Date(2026, 3, 6)
+                                               Click(f, "btnAccept")
+                                           End Sub)
+                    Click(reg, "rbFilterWizard")
+                    Assert.IsEmpty(drv.Troubles, drv.ToString())
+                End Using
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+            Assert.AreEqual(1, bs.Count, "day-first regional dates: 4 to 6 March")
+            Assert.AreEqual("INC-2", DirectCast(bs(0), DataRowView)("Reference"))
         End Sub
         <Test>
         Public Sub SafetyAssociateReportIsAddedToTheIncident()
@@ -798,11 +815,11 @@ Namespace Tests
                 Click(reg, "rbReportWizard")
                 Assert.IsEmpty(drv.Troubles, drv.ToString())
             End Using
-            Assert.AreEqual(7, points.Count, "every incident type")
+            Assert.AreEqual(8, points.Count, "every incident type")
             Assert.AreEqual(1.0, points.Single(Function(p) p.Argument = "First Aid").Value)
-            Assert.AreEqual(1.0, points.Single(Function(p) p.Argument = "Other").Value)
+            Assert.AreEqual(1.0, points.Single(Function(p) p.Argument = "Hazard ID").Value, "type 6 as the incident screens enter it")
             StringAssert.Contains("Incidents by Types", text)
-            StringAssert.Contains("Other", text)
+            StringAssert.Contains("Hazard ID", text)
         End Sub
 
         <Test>
@@ -829,6 +846,21 @@ Namespace Tests
             Assert.AreEqual("Yard", points(0).Argument)
             Assert.AreEqual(2.0, points(0).Value)
             StringAssert.Contains("Incidents by Locations", text)
+            points.Clear()
+            Using drv As New Driver
+                drv.On("frmFieldsReport", Sub(f)
+                                              DirectCast(Part(f, "listFields"), ListBox).SelectedIndex = 1
+                                              Click(f, "btnAccept")
+                                          End Sub)
+                drv.On("frmChart", Sub(f)
+                                       points.AddRange(DirectCast(Part(f, "Chart1"), DevExpress.XtraCharts.ChartControl).Series(0).Points)
+                                       Click(f, "rbClose")
+                                   End Sub)
+                drv.On("frmPrintPreview", Sub(f) f.Close())
+                Click(reg, "rbRptIncidentFields")
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Assert.AreEqual(1.0, points.Single().Value, "the default dates take in today's incident from midnight")
         End Sub
 
         <Test>
