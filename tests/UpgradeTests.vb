@@ -95,7 +95,7 @@ Namespace Tests
         End Function
 
         ''' <summary>
-        ''' Older databases (main, purchasing, issues, safety) with a mechanic, a property, an asset on
+        ''' Older databases (main, purchasing, issues, safety) with a mechanic and a training of theirs, a property, an asset on
         ''' that property, a work order on the asset, a down-time issue and an accident go into new
         ''' databases: the sources are chosen in the window's file dialogs, the RTF step is declined
         ''' and the upgrade confirmed. Records land with their links mapped to the new keys.
@@ -114,6 +114,7 @@ Namespace Tests
                 "Configuration (Company TEXT(40), Address1 TEXT(50), Address2 TEXT(50), City TEXT(30))",
                 "Users (UserName TEXT(30))", "Contacts (Company TEXT(40))", "Quick (QField LONG, Item TEXT(30))",
                 "Mechanics (MechCnt LONG, Name TEXT(40))",
+                "Training (MechCnt LONG, Certificate TEXT(30), [Date] DATETIME, Description TEXT(30), Institution TEXT(30), RenewDate DATETIME)",
                 "Properties (PropCnt LONG, Description TEXT(50))",
                 "Parts (PartCnt LONG, Description TEXT(40))", "Parts_Subs (PartCnt LONG, Description TEXT(40))",
                 "Parts_Costs (PartCnt LONG, [Date] DATETIME)", "Parts_Move (PartCnt LONG, [Date] DATETIME)",
@@ -129,6 +130,7 @@ Namespace Tests
                 "SubAssembly (EquipCnt LONG)", "Problem (AssCnt LONG, Description TEXT(40))"},
                 {"Configuration", "Company", "Demo", "Address1", "1 Mill Road", "Address2", "Unit 4", "City", "Leeds"},
                 {"Mechanics", "MechCnt", 3, "Name", "Ann Smith"},
+                {"Training", "MechCnt", 3, "Description", "Forklift", "Date", New Date(2009, 2, 3)},
                 {"Properties", "PropCnt", 5, "Description", "North Plant"},
                 {"Equipment", "EquipCnt", 7, "Description", "Press", "Reference", "P-7"},
                 {"Equip2", "EquipCnt", 7, "PropCnt", 5},
@@ -176,6 +178,9 @@ Namespace Tests
             Dim settings As DataRow = Rows("MCMain.mdb", "SELECT Address1, Address2 FROM MainSettings")(0)
             Assert.AreEqual({"1 Mill Road", "Unit 4"}, {settings("Address1"), settings("Address2")})
             Dim employID As Object = Rows("MCMain.mdb", "SELECT EmployID FROM Employees WHERE Name = 'Ann Smith'")(0)(0)
+            Dim training As DataRowCollection = Rows("MCMain.mdb", "SELECT EmployID, recDate FROM Training WHERE Description = 'Forklift'")
+            Assert.AreEqual(1, training.Count, "mechanic's training")
+            Assert.AreEqual({employID, New Date(2009, 2, 3)}, {training(0)("EmployID"), training(0)("recDate")})
             Dim propertyID As Object = Rows("MCMain.mdb", "SELECT UniqueID FROM Properties WHERE Description = 'North Plant'")(0)(0)
             Dim asset As DataRow = Rows("MCMain.mdb", "SELECT EquipID, PropertyID FROM Equipment WHERE Description = 'Press'")(0)
             Assert.AreEqual(propertyID, asset("PropertyID"))
