@@ -33,13 +33,14 @@ Public Class frmHRSchedule
         End If
     End Sub
     Private Sub ValidateDates()
-        On Error Resume Next
+        On Error GoTo SkipCheck
         ' Compares dates only, so the times are ignored; an end before the start is reset to the
         ' start. That change fires dateEnd_EditValueChanged again, which then finds the two equal
         ' and stops.
         If DateValue(Me.dateStart.EditValue) > DateValue(Me.dateEnd.EditValue) Then
             Me.dateEnd.EditValue = Me.dateStart.EditValue
         End If
+SkipCheck:
     End Sub
 
     Private Sub dateStart_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dateStart.EditValueChanged

@@ -209,7 +209,7 @@ Partial Public Class frmMainHR
         Dim Sql As String
         If frmDateRange.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Sql = "SELECT * FROM HRActivities WHERE AppType = 'General' "
-            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
+            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format(System.Globalization.CultureInfo.InvariantCulture, "AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
             Sql &= "ORDER BY AppType, StartDate"
             HRScheduleReport(Sql, "General Items Report")
         End If
@@ -223,8 +223,8 @@ Partial Public Class frmMainHR
             If frmDateRange.ckUasAllDates.Checked = False Then
                 ' Jet/Access reads # date literals month-first, so the dates are formatted as
                 ' MM/dd/yyyy whatever the machine's regional settings are.
-                sDate = Format(frmDateRange.dateStart.EditValue, "MM/dd/yyyy")
-                eDate = Format(frmDateRange.dateEnd.EditValue, "MM/dd/yyyy")
+                sDate = Format(frmDateRange.dateStart.EditValue, "MM\/dd\/yyyy")
+                eDate = Format(frmDateRange.dateEnd.EditValue, "MM\/dd\/yyyy")
                 Sql &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", sDate, eDate)
             End If
             Sql &= "ORDER BY AppType, StartDate"
@@ -238,8 +238,8 @@ Partial Public Class frmMainHR
         If frmDateRange.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Sql = "SELECT * FROM HRActivities WHERE EndDate > #1/1/1900# "
             ' EndDate > #1/1/1900# keeps only activities with an end date after that day. The
-            ' range values are inserted in their default string form inside # delimiters.
-            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
+            ' range values are inserted in the invariant, month-first form inside # delimiters.
+            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format(System.Globalization.CultureInfo.InvariantCulture, "AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
             Sql &= "ORDER BY AppType, StartDate"
             HRScheduleReport(Sql, "Activities Report")
         End If
@@ -251,8 +251,8 @@ Partial Public Class frmMainHR
         If frmDateRange.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Sql = "SELECT * FROM HRActivities WHERE AppType = 'Training' "
             If frmDateRange.ckUasAllDates.Checked = False Then
-                sDate = Format(frmDateRange.dateStart.EditValue, "MM/dd/yyyy")
-                eDate = Format(frmDateRange.dateEnd.EditValue, "MM/dd/yyyy")
+                sDate = Format(frmDateRange.dateStart.EditValue, "MM\/dd\/yyyy")
+                eDate = Format(frmDateRange.dateEnd.EditValue, "MM\/dd\/yyyy")
                 Sql &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", sDate, eDate)
             End If
             Sql &= "ORDER BY AppType, StartDate"
@@ -265,7 +265,7 @@ Partial Public Class frmMainHR
         Dim Sql As String
         If frmDateRange.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Sql = "SELECT * FROM HRActivities WHERE AppType = 'Leave' "
-            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
+            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format(System.Globalization.CultureInfo.InvariantCulture, "AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
             Sql &= "ORDER BY AppType, StartDate"
             HRScheduleReport(Sql, "Leaves Report")
         End If
@@ -276,7 +276,7 @@ Partial Public Class frmMainHR
         Dim Sql As String
         If frmDateRange.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Sql = "SELECT * FROM HRActivities WHERE AppType = 'Vacation' "
-            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format("AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
+            If frmDateRange.ckUasAllDates.Checked = False Then Sql &= String.Format(System.Globalization.CultureInfo.InvariantCulture, "AND StartDate >= #{0}# AND StartDate <= #{1}# ", frmDateRange.dateStart.EditValue, frmDateRange.dateEnd.EditValue)
             Sql &= "ORDER BY AppType, StartDate"
             HRScheduleReport(Sql, "Vacations Report")
         End If
