@@ -23,7 +23,8 @@ Partial Class frmReplace
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmReplace))
-        Me.largeImages = New System.Windows.Forms.ImageList()
+        Me.components = New System.ComponentModel.Container()
+        Me.largeImages = New System.Windows.Forms.ImageList(Me.components)
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.cboColumns = New DevExpress.XtraEditors.ComboBoxEdit()
