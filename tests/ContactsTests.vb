@@ -301,6 +301,12 @@ Namespace Tests
         Public Sub ContactsAlternateContactIsAddedAndSaved()
             Dim frm = OpenMain()
             Dim nav = DirectCast(Part(frm, "dataAltContacts"), DevExpress.XtraEditors.DataNavigator)
+            ' A cancelled prompt leaves no blank row behind.
+            Using drv As New Driver
+                drv.On(InputBox, Sub(f) f.DialogResult = DialogResult.Cancel)
+                nav.PerformClick(nav.Buttons.Append)
+                Assert.AreEqual("", drv.ToString())
+            End Using
             Using drv As New Driver
                 drv.On(InputBox, Sub(f) Answer(f, "Sam Smith"))
                 nav.PerformClick(nav.Buttons.Append)
@@ -309,6 +315,7 @@ Namespace Tests
             Click(frm, "rvSaveChanges")
             Assert.AreEqual(1, Query("SELECT * FROM AltContacts WHERE ContactID = 1 AND AltName = 'Sam Smith'").Rows.Count)
             Assert.AreEqual(1, Query("SELECT * FROM AltContacts WHERE AltName = 'Jane Doe'").Rows.Count)
+            Assert.AreEqual(2, Query("SELECT * FROM AltContacts").Rows.Count)
         End Sub
 
         <Test>
