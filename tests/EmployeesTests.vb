@@ -291,9 +291,11 @@ Namespace Tests
             Application.DoEvents()
             TypeInto(DirectCast(Part(frm, "txtPensionPlan"), Control), "Final Salary")
             TypeInto(DirectCast(Part(frm, "txtMedSelfPlan"), Control), "Gold")
+            TypeInto(DirectCast(Part(frm, "dateCreditUnionEligible"), Control), "3/2/2026")
             Click(frm, "rbSaveChanges")
             Click(frm, "rbRefresh")
             Assert.AreEqual("2|Final Salary|Gold", String.Join("|", Query("SELECT EmployID, PensionPlan, MedicalPlan FROM Benefits").Rows(0).ItemArray))
+            Assert.AreEqual(#3/2/2026#, CDate(Query("SELECT CreditEligible FROM Benefits").Rows(0)(0)))
             SelectEmployee(frm, "Bob Baker")
             Assert.AreEqual("Final Salary", DirectCast(Part(frm, "txtPensionPlan"), Control).Text)
         End Sub
