@@ -160,6 +160,18 @@ Namespace Tests
                     UtilsBoxes.Run(frm, "btnOpen_Click", frm, EventArgs.Empty)
                 End Using
                 PickTable(frm, "cboTables", "Inventory")
+                ' Text typed without quotes is no value: the failed update is reported.
+                Using boxes As New ImportBoxes(Function(f)
+                                                  If TypeOf f IsNot ZenlaNor.frmReplace Then Return DialogResult.OK
+                                                  DirectCast(UtilsBoxes.Part(f, "cboColumns"), DevExpress.XtraEditors.ComboBoxEdit).Text = "Description"
+                                                  DirectCast(UtilsBoxes.Part(f, "txtOldText"), DevExpress.XtraEditors.TextEdit).Text = "Bolt"
+                                                  DirectCast(UtilsBoxes.Part(f, "txtNewText"), DevExpress.XtraEditors.TextEdit).Text = "Screw"
+                                                  f.BeginInvoke(New MethodInvoker(AddressOf DirectCast(UtilsBoxes.Part(f, "btnAccept"), Button).PerformClick))
+                                                  Return DialogResult.None
+                                              End Function)
+                    UtilsBoxes.Run(frm, "btnReplace_Click", frm, EventArgs.Empty)
+                    Assert.Contains("Change Data", boxes.Captions)
+                End Using
                 Using boxes As New ImportBoxes(Function(f)
                                                   Dim rep = DirectCast(f, ZenlaNor.frmReplace)
                                                   Dim cbo = DirectCast(UtilsBoxes.Part(rep, "cboColumns"), DevExpress.XtraEditors.ComboBoxEdit)
