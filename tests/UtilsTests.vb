@@ -182,7 +182,7 @@ Namespace Tests
         Public Sub BackupKeepsChosenFolderAndCopiesDatabasesIntoIt()
             Dim work As String = UtilsBoxes.NewWorkFolder()
             Dim dest As String = Path.Combine(work, "Backups")
-            Dim dbs() As String = {"MCMain", "MCWork", "ZalroZa", "IxreRix", "BellaVel"}
+            Dim dbs() As String = {"MCMain", "MCWork", "ZalroZa", "Personal", "IxreRix", "BellaVel"}
             For Each db As String In dbs
                 File.WriteAllText("C:\Maintenance Coordinator ACC\" & db & ".mdb", db)
             Next
