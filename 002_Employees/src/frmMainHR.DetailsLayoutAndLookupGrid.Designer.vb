@@ -7,7 +7,7 @@ Partial Class frmMainHR
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeComponentDetailsLayoutAndLookupGrid()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMainHR))
         Dim SerializableAppearanceObject3 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
         Dim ToolTipTitleItem3 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()

@@ -5,7 +5,7 @@ Partial Class frmMainHR
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeComponentBenefitsTabLayout()
         Me.dateLifeEligible.Location = New System.Drawing.Point(243, 182)
         Me.dateLifeEligible.MenuManager = Me.RibbonControl1
         Me.dateLifeEligible.Name = "dateLifeEligible"

@@ -5,7 +5,7 @@ Partial Class frmMainHR
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart9()
+    Private Sub InitializeComponentEndInit()
         CType(Me.dateTermination.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ckInactive.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtEmgContact.Properties, System.ComponentModel.ISupportInitialize).EndInit()
