@@ -805,12 +805,12 @@ Partial Class frmMainParts
         Me.RibbonControl1.ApplicationButtonText = "File"
         Me.RibbonControl1.ExpandCollapseItem.Id = 0
         Me.RibbonControl1.Images = Me.smallImages
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
-        InitializeComponentPart8()
+        InitializeComponentRibbon()
+        InitializeComponentDetailsLayoutControls()
+        InitializeComponentDetailsLayoutTabs()
+        InitializeComponentPartLayoutControls()
+        InitializeComponentPartLayoutGroups()
+        InitializeComponentListGridsDockAndForm()
+        InitializeComponentEndInit()
     End Sub
 End Class

@@ -2,7 +2,7 @@ Partial Class frmMainParts
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeComponentEndInit()
         CType(Me.groupAttachments, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LayoutControlItem23, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LayoutControlItem25, System.ComponentModel.ISupportInitialize).EndInit()

@@ -2,7 +2,7 @@ Partial Class frmMainParts
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeComponentPartLayoutGroups()
         '
         'txtInStockQty
         '

@@ -5,7 +5,7 @@ Partial Class frmMainParts
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentDetailsLayoutTabs()
         Me.lblPartSubs.TextSize = New System.Drawing.Size(0, 0)
         Me.lblPartSubs.TextToControlDistance = 0
         Me.lblPartSubs.TextVisible = False
