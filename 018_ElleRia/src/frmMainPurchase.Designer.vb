@@ -769,13 +769,13 @@ Partial Class frmMainPurchase
         Me.RibbonControl1.ApplicationButtonText = "File"
         Me.RibbonControl1.ExpandCollapseItem.Id = 0
         Me.RibbonControl1.Images = Me.SmallImages
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
-        InitializeComponentPart8()
+        InitializeComponentRibbonItems()
+        InitializeComponentRibbonPagesAndSpecialFields()
+        InitializeComponentItemsGridAndGeneralEditors()
+        InitializeComponentGeneralTabLayout()
+        InitializeComponentSpecialLayoutAndStatusControls()
+        InitializeComponentStatusLayoutAndLookupGrid()
+        InitializeComponentLookupColumnsDockAndEndInit()
     End Sub
 
 End Class
