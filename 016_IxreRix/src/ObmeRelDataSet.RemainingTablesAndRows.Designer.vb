@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 '''<summary>
-'''The tables and row classes of ObmeRelDataSet that .2, .3 and .4 use but do not declare.
+'''The tables and row classes of ObmeRelDataSet that the other pieces use but do not declare.
 '''</summary>
 Partial Public Class ObmeRelDataSet
 
