@@ -887,9 +887,9 @@ Partial Class frmMainProperties
         'imagesLarge
         '
         Me.imagesLarge.ImageStream = CType(resources.GetObject("imagesLarge.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeComponentLookupAndDetailsTabs()
+        InitializeComponentSpecialFieldsAndAssetsTab()
+        InitializeComponentInventoryAndTreeDocsTabs()
+        InitializeComponentNavBarAndEndInit()
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Class frmMainProperties
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentSpecialFieldsAndAssetsTab()
         Me.lblCity.Size = New System.Drawing.Size(496, 24)
         Me.lblCity.Text = "Property City"
         Me.lblCity.TextSize = New System.Drawing.Size(98, 13)

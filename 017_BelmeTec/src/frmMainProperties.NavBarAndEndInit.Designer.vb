@@ -5,7 +5,7 @@ Partial Class frmMainProperties
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeComponentNavBarAndEndInit()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMainProperties))
         Me.navMainGroup.ItemLinks.AddRange(New DevExpress.XtraNavBar.NavBarItemLink() {New DevExpress.XtraNavBar.NavBarItemLink(Me.nbPreviewRecord), New DevExpress.XtraNavBar.NavBarItemLink(Me.nbNotes)})
         Me.navMainGroup.LargeImageIndex = 16
