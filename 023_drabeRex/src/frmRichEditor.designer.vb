@@ -484,9 +484,9 @@ Partial Class frmRichEditor
         Me.RepositoryItemFontEdit1.AutoHeight = False
         Me.RepositoryItemFontEdit1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.RepositoryItemFontEdit1.Name = "RepositoryItemFontEdit1"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeComponentTextAndTableItems()
+        InitializeComponentTableLayoutItemsAndPages()
+        InitializeComponentBarControllerAndEndInit()
     End Sub
 
     Friend WithEvents AddParagraphsToTableOfContentItem1 As DevExpress.XtraRichEdit.UI.AddParagraphsToTableOfContentItem

@@ -5,7 +5,7 @@ Partial Class frmRichEditor
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentBarControllerAndEndInit()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmRichEditor))
         Me.RichEditBarController1.BarItems.Add(Me.ToggleFontBoldItem1)
         Me.RichEditBarController1.BarItems.Add(Me.ToggleFontItalicItem1)
