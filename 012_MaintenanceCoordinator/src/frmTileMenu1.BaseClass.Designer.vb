@@ -1,4 +1,0 @@
-Partial Class frmTileMenu1
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmMainAssets
-	Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class ucInspections
-    Inherits DevExpress.XtraEditors.XtraUserControl
-
-End Class
