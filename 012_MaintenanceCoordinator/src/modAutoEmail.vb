@@ -408,7 +408,7 @@ L0:
         Try
             cnx.Open()
         Catch excp As Exception
-            MessageBox.Show(excp.Message, "Check New JallaVo", _
+            MessageBox.Show(excp.Message, "Check New Work Orders", _
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
@@ -448,7 +448,7 @@ L0:
         Try
             cnx.Open()
         Catch excp As Exception
-            MessageBox.Show(excp.Message, "Check New JallaVo", _
+            MessageBox.Show(excp.Message, "Check New Work Orders", _
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
@@ -490,7 +490,7 @@ L0:
         End If
         If AutoWOs = False Then Exit Sub
         ' Cutoff is today plus AutoDaysAdvance. With the default of 5, a run on the 10th selects
-        ' StartDate before the 15th. There is no lower bound, so jallavo whose start has
+        ' StartDate before the 15th. There is no lower bound, so work orders whose start has
         ' already passed are still picked up until AutoEmailSent is set. MM/dd/yyyy matches the
         ' month-first form that Access expects inside #...# literals.
         Dim HoldDate As String = Format(DateAdd(DateInterval.Day, AutoDaysAdvance, Now), "MM/dd/yyyy")
@@ -510,7 +510,7 @@ L0:
         Try
             cnx.Open()
         Catch excp As Exception
-            MessageBox.Show(excp.Message, "Check Auto JallaVo", _
+            MessageBox.Show(excp.Message, "Check Auto Work Orders", _
                         MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try

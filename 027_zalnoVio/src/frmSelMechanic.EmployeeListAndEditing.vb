@@ -284,7 +284,7 @@ Partial Public Class frmSelMechanic
                 lblEmployee.Text = drv("Name")
 
                 ' This is today plus one month, written as a # date literal for the BindingSource
-                ' filter, e.g. "StartDate < #07/15/2025#". Jallavo starting on or after that date
+                ' filter, e.g. "StartDate < #07/15/2025#". Work orders starting on or after that date
                 ' are hidden.
                 FilDate = Format(DateAdd(DateInterval.Month, 1, Now), "MM\/dd\/yyyy")
                 FilDate = "StartDate < #" & FilDate & "#"
@@ -292,7 +292,7 @@ Partial Public Class frmSelMechanic
 
                 ' A work order matches if the employee is in any of the three assignment slots.
                 FilDate &= " AND (Assign1 = " & EmployID & " OR Assign2 = " & EmployID & " OR Assign3 = " & EmployID & ") "
-                ' Only jallavo with a status below 9 are shown.
+                ' Only work orders with a status below 9 are shown.
                 FilDate &= " AND Status < 9"
 
                 bsWorkOrders.Filter = FilDate
