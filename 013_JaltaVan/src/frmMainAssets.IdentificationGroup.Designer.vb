@@ -5,7 +5,7 @@ Partial Class frmMainAssets
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentIdentificationGroup()
         Dim SuperToolTip405 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip()
         Dim ToolTipTitleItem417 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem()
         Dim ToolTipItem417 As DevExpress.Utils.ToolTipItem = New DevExpress.Utils.ToolTipItem()

@@ -1,6 +1,6 @@
 Partial Class frmMainAssets
 
-    ' Controls and layout items that InitializeComponentPart4 arranges but no designer piece declares.
+    ' Controls and layout items that InitializeComponentIdentificationGroup arranges but no designer piece declares.
     ' The layout items are created here so that part runs; the controls stay unset as that part leaves them.
     Friend WithEvents lblOwnerType As New DevExpress.XtraLayout.LayoutControlItem()
     Friend WithEvents lblPONo As New DevExpress.XtraLayout.LayoutControlItem()

@@ -2,7 +2,7 @@ Partial Class frmMainAssets
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeComponentOwnershipWarrantyAndLookupGrid()
         lblSafetyIns.Size = New System.Drawing.Size(339, 24)
         lblSafetyIns.Text = "Safety Instructions"
         lblSafetyIns.TextSize = New System.Drawing.Size(92, 13)

@@ -2,7 +2,7 @@ Partial Class frmMainAssets
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeComponentUserFieldsLinksAndAttachmentsLayout()
         dataAttachments.Size = New System.Drawing.Size(205, 19)
         dataAttachments.StyleController = LayoutControl3
         dataAttachments.TabIndex = 27

@@ -5,7 +5,7 @@ Partial Class ucIncidents
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeComponentAttachmentsTabAndEndInit()
         '
         'dateInvestigated
         '

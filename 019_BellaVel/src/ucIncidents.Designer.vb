@@ -897,10 +897,10 @@ Partial Class ucIncidents
         Me.TabControl.SelectedTabPage = Me.tabLookup
         Me.TabControl.Size = New System.Drawing.Size(1000, 491)
         Me.TabControl.TabIndex = 2
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeComponentLookupAndDetailsTabs()
+        InitializeComponentGeneralTab()
+        InitializeComponentCausesActionAndInvestigationTabs()
+        InitializeComponentAttachmentsTabAndEndInit()
     End Sub
 
 End Class

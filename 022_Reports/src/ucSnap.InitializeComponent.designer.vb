@@ -467,10 +467,10 @@ Partial Class ucSnap
         '
         Me.RibbonControl1.ExpandCollapseItem.Id = 0
         Me.RibbonControl1.Images = Me.smallImages
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializeComponentDocumentCommandItems()
+        InitializeComponentTableAndFieldItems()
+        InitializeComponentChartMailMergeAndToolsPages()
+        InitializeComponentRibbonPagesAndDocking()
+        InitializeComponentBarControllerItems()
     End Sub
 End Class

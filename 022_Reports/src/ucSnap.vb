@@ -24,7 +24,7 @@ Partial Public Class ucSnap
     Inherits DevExpress.XtraEditors.XtraUserControl
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeComponentBarControllerItems()
         CType(Me.SnapBarController1, DevExpress.XtraBars.Commands.CommandBarController).BarItems.Add(Me.rbAddDataSource)
         CType(Me.SnapBarController1, DevExpress.XtraBars.Commands.CommandBarController).BarItems.Add(Me.PasteItem1)
         CType(Me.SnapBarController1, DevExpress.XtraBars.Commands.CommandBarController).BarItems.Add(Me.CutItem1)

@@ -897,9 +897,9 @@ Partial Class frmMainTools
         'rbMassInspect
         '
         Me.rbMassInspect.Caption = "Add Multiple Inspections"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
+        InitializeComponentRibbonPagesAndEditors()
+        InitializeComponentDetailsLayout()
+        InitializeComponentGridsAndNavBar()
     End Sub
 
 End Class

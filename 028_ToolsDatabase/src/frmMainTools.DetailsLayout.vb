@@ -9,7 +9,7 @@ Partial Public Class frmMainTools
 #Region "Layout Code"
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeComponentDetailsLayout()
         '
         'cboLocation
         '

@@ -2,7 +2,7 @@ Partial Class frmMainTools
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeComponentGridsAndNavBar()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMainTools))
         Me.lblUser6.TextSize = New System.Drawing.Size(88, 13)
         Me.lblUser7.Control = Me.txtUser7
