@@ -314,11 +314,6 @@ Public Class frmConnections
             .Multiselect = False
             .ShowReadOnly = False
 
-            ' These assignments replace the Access filter set above, and the last Filter wins, so
-            ' the dialog lists all files.
-            .Filter = "All Files|*.*"
-            .FilterIndex = 1
-
         End With
 
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
