@@ -13,8 +13,8 @@ Public Class frmPageSetup
     Private Sub frmPageSetup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PrintSet = ProjectDesigner.SS1.ActiveSheet.PrintInfo
 
-        ' Boxes are only ever set to True here, so Centering.None leaves both at their unchecked
-        ' default.
+        ' The centering boxes are only ever set to True here, so Centering.None leaves both at
+        ' their unchecked default.
         If PrintSet.Centering = FarPoint.Win.Spread.Centering.Both Then
             ckHorizontal.Checked = True
             ckVertical.Checked = True

@@ -9,7 +9,7 @@ Module modMainData
         Return My.Settings.MCMainConnectionString
     End Function
     ''' <summary>
-    ''' Returns a reader on a connection that stays open, so the caller must close the reader.
+    ''' Returns a reader whose connection closes with it, so the caller must close the reader.
     ''' Returns Nothing if the connection cannot open. A blank statement is reported but still
     ''' executed.
     ''' </summary>

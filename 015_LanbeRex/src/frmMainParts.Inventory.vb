@@ -96,8 +96,8 @@ Partial Public Class frmMainParts
             End If
         Catch ex As Exception
             Dim mesText As String = ex.Message & vbNewLine & vbNewLine & "Sub Procedure: Save Inventory"
-            ' InStr returns 0 when the text is absent, so only errors whose message mentions
-            ' DeleteCommand are shown; those are dropped without any message.
+            ' InStr returns 0 when the text is absent, so only errors whose message lacks
+            ' DeleteCommand are shown; those that mention it are dropped without any message.
             If InStr(mesText, "DeleteCommand") < 1 Then MessageBox.Show(mesText, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Cursor = Cursors.Default
         End Try

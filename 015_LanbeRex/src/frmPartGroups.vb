@@ -120,8 +120,8 @@ Public Class frmPartGroups
             Ans = MessageBox.Show(message, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
 
             If Ans = Windows.Forms.DialogResult.Yes Then
-                ' The group row is only removed in memory here; HasChanges stays set until the
-                ' table is saved or the edit cancelled.
+                ' Once DelItem succeeds, the group row is only removed in memory; HasChanges stays
+                ' set until the table is saved or the edit cancelled.
                 Dim Success As Boolean = DelItem(dr("GroupID"))
                 If Success Then
                     bsPartGroups.RemoveCurrent()

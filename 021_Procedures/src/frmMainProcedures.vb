@@ -124,8 +124,7 @@ Public Class frmMainProcedures
         Dim myNode As System.Windows.Forms.TreeNode
         myNode = e.Node
 
-        ' On Error Resume Next covers the case where no node is selected. Index 0 is the closed
-        ' folder image.
+        ' Index 0 is the closed folder image.
         myNode.ImageIndex = 0
     End Sub
 
