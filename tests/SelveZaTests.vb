@@ -89,6 +89,21 @@ Namespace Tests
             Dim levels As String = StrDup(59, "0") & "01101000000000000000" & StrDup(40, "0")
             Dim id As Integer = AddUser(DefaultMain, "CLERK", "X", levels, 2)
             Assert.AreEqual("01101000000000000000", New selveZa.clsModules().GetModuleRights(id.ToString(), selveZa.clsModules.ModuleNo.Inventory, ""))
+            ' an id that is no user gets no rights
+            Assert.IsFalse(New selveZa.clsModules().GetModuleRights((id + 1).ToString(), selveZa.clsModules.ModuleNo.Inventory, "").Contains("1"))
+            ' nor through the module's own start: under the runner its argument line names no user
+            Dim inv As Type = GetType(LanbeRex.frmMainParts).Assembly.GetType("LanbeRex.modInventory")
+            Dim saved = inv.GetFields().ToDictionary(Function(f) f, Function(f) f.GetValue(Nothing))
+            Dim conn As String = zalsaRex.modLookups.connMain
+            Try
+                zalsaRex.modLookups.connMain = ""
+                inv.GetMethod("MainStartup").Invoke(Nothing, Nothing)
+                Assert.IsFalse(CStr(inv.GetField("UserModRights").GetValue(Nothing)).Contains("1"))
+                Assert.IsFalse(CBool(inv.GetField("Rt_Edit").GetValue(Nothing)))
+            Finally
+                zalsaRex.modLookups.connMain = conn
+                For Each f In saved : f.Key.SetValue(Nothing, f.Value) : Next
+            End Try
         End Sub
 
         <Test>

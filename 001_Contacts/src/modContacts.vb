@@ -7,7 +7,7 @@ Module modContacts
     Public ModuleID As Short = 6000
     Public DemoMode As Boolean = False
     Public strUserUid As String = ""
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
     Public AllowUpdate As Boolean = True
 
     Public Rt_Admin As Boolean = True
@@ -46,10 +46,6 @@ Module modContacts
             End
         End If
 
-        ' developer mode
-        If KeyWord = "DevAccess" Then
-            UserModRights = StrDup(20, "1")
-        Else
             ' We need to remove the userUID from the Command string
             ' Check the length of the key
             If Len(KeyWord) > 6 Then
@@ -79,7 +75,6 @@ Module modContacts
                     End If
                 End If
             End If
-        End If
         Call AssignModuleRights()
     End Sub
 

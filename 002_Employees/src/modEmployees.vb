@@ -22,7 +22,7 @@ Module modEmployees
     Public Rt_Benefits As Boolean = True
     Public Rt_Notes As Boolean = True
 
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
     Public strUserGuid As String
 
     Public Sub MainStartup()
@@ -42,9 +42,6 @@ Module modEmployees
             End
         End If
 
-        If sFullCommand = "WelriTia" Then
-            UserModRights = StrDup(20, "1")
-        Else
             If Len(sFullCommand) > 6 Then
                 strUserGuid = Trim$(Mid(sFullCommand, 7, Len(sFullCommand)))
                 If Trim(strUserGuid) <> "" Then
@@ -66,7 +63,6 @@ Module modEmployees
                     End If
                 End If
             End If
-        End If
 
         AssignModuleRights()
 

@@ -109,7 +109,7 @@ Public Class clsModules
     End Function
 
     Public Function GetModuleRights(ByVal strGuld As String, ByVal ModNo As ModuleNo, Optional ByVal SettingsFile As String = "") As String
-        GetModuleRights = "111111111111111111111111111111"
+        GetModuleRights = "000000000000000000000000000000"
         SettingsFile = DefaultSettingsFilePath(SettingsFile)
 
         If Trim(strGuld) = "" Then

@@ -20,7 +20,7 @@ Module modAssets
     Public strUserUid As String
 
     'user rights array variables
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
 
     Public Rt_Admin As Boolean = True
     Public Rt_Edit As Boolean = True
@@ -62,9 +62,6 @@ Module modAssets
         'the command line
 
         'evaluate the user's id, then retrieve the rights
-        If strPassedString = "JQSample" Then
-            UserModRights = StrDup(20, "1")
-        Else
             If Len(strPassedString) > 6 Then
                 strUserUid = Trim(Mid(strPassedString, 7, Len(strPassedString)))
                 'if the user id is still blank, then just exit
@@ -89,8 +86,6 @@ Module modAssets
 
                 End If
             End If
-
-        End If
 
         'now after the array has been loaded, assign
         'the boolean security variables so the

@@ -1,6 +1,6 @@
 Module modInventory
     Public strUserID As String
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
     Public PartID As Integer = -1
     Public ModuleID As Short = 3000
     Public DemoMode As Boolean = False

@@ -1,7 +1,7 @@
 Module modIssues
 
     Public strUserGuid As String
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
     Public DemoMode As Boolean = False
 
     Public AllowUpdate As Boolean = True
@@ -69,11 +69,7 @@ Module modIssues
             End If
         End If
 
-        If Command() = "MSFenlemex" Then
-            UserModRights = StrDup(20, "1")
-            IssuesType = IMaintenance
-
-        ElseIf Len(ModuleIDNo) > 6 Then
+        If Len(ModuleIDNo) > 6 Then
             ' Strip GUID and Check Security
             strUserGuid = Trim(Mid(ModuleIDNo, 7, Len(ModuleIDNo)))
             If Trim(strUserGuid) <> "" Then

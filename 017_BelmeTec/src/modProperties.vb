@@ -10,7 +10,7 @@ Module modProperties
 
     Public DemoMode As Boolean = True
     Public UserUID As String = ""
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
     Public AllowUpdate As Boolean = True
     'Module/User specific Permissions
     Public Rt_Admin As Boolean = True

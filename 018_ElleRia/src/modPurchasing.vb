@@ -8,7 +8,7 @@ Module modPurchasing
     'These are administrative variables used by the application
     Public ModuleNo As Object = 7000
     Public strUserUid As String
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
     Public DemoMode As Boolean = False
     Public AllowUpdate As Boolean = True
 
@@ -57,9 +57,6 @@ Module modPurchasing
             End
         End If
 
-        If UAccess = "WelriTia" Then
-            UserModRights = StrDup(20, "1")
-        Else
             If Len(UAccess) > 6 Then
                 strUserUid = Trim(Mid$(UAccess, 7, Len(UAccess)))
 
@@ -89,7 +86,6 @@ Module modPurchasing
                     End If
                 End If
             End If
-        End If
 
         AssignModuleRights()
 

@@ -8,7 +8,7 @@ Imports zalnoVio
 Module modSafety
 
     Public strUserUid As String
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
     Public DemoMode As Boolean = False
     Public AllowUpdate As Boolean = True
 

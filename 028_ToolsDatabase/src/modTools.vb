@@ -7,7 +7,7 @@ Imports zalsaRex
 ''' </summary>
 Module modTools
     Public strUserID As String
-    Public UserModRights As String
+    Public UserModRights As String = StrDup(20, "0")
     Public DemoMode As Boolean = False
     Public AllowUpdate As Boolean = True
 
