@@ -459,7 +459,7 @@ Namespace Tests
             Exec("INSERT INTO Equipment (Description, Reference, InService) VALUES (?, ?, True)", "Pump", "PMP1")
             Dim lathe As Integer = NewId("Equipment", "EquipID", "Description", "Lathe")
             Dim pump As Integer = NewId("Equipment", "EquipID", "Description", "Pump")
-            Dim shown As New List(Of String), att As DataTable = Nothing, link As DataTable = Nothing, log As DataTable = Nothing
+            Dim shown As New List(Of String), att As DataTable = Nothing, link As DataTable = Nothing, log As DataTable = Nothing, kept As Integer = 0
             Run(Sub(f)
                     Dim bs As BindingSource = Part(f, "bsAssets")
                     bs.Position = bs.Find("Description", "Lathe")
@@ -470,6 +470,15 @@ Namespace Tests
                     att = Query("SELECT ParentID, Description, Path FROM Attachments")
                     link = Query("SELECT ParentID, ChildID, Description FROM Rec_Links")
                     log = Query("SELECT EquipCnt, Entry FROM EquipLog")
+                    ' Without delete rights the navigator's Remove is refused and the link stays.
+                    Dim rights As FieldInfo = Asm.GetType("JaltaVan.modAssets").GetField("Rt_Delete")
+                    rights.SetValue(Nothing, False)
+                    Try
+                        Nav(f, "dataLinked", "Remove")
+                    Finally
+                        rights.SetValue(Nothing, True)
+                    End Try
+                    kept = DirectCast(Part(f, "bsLinks"), BindingSource).Count
                     Press(f, "rbDBDelete")
                     Press(f, "rbSaveChanges")
                 End Sub, Reply("frmAttachments", Sub(a)
@@ -485,8 +494,9 @@ Namespace Tests
                 Reply("frmDateRange", Sub(d)
                                           DirectCast(Part(d, "ckUseAllDates"), DevExpress.XtraEditors.CheckEdit).Checked = True
                                           Handle(d, "btnAccept_Click")
-                                      End Sub), Preview(shown), Answer("MessageBoxForm", DialogResult.Yes), Answer("MessageBoxForm", DialogResult.Yes))
+                                      End Sub), Preview(shown), Answer("MessageBoxForm", DialogResult.OK), Answer("MessageBoxForm", DialogResult.Yes), Answer("MessageBoxForm", DialogResult.Yes))
             Assert.AreEqual(1, att.Rows.Count)
+            Assert.AreEqual(1, kept)
             Assert.AreEqual({lathe, "Manual", "/tmp/manual.pdf"}, att.Rows(0).ItemArray)
             Assert.AreEqual({lathe, pump, "PMP1 - Pump"}, link.Rows(0).ItemArray)
             Assert.AreEqual({lathe, "Oil change"}, log.Rows(0).ItemArray)

@@ -422,11 +422,11 @@ Partial Public Class frmMainAssets
         If bsAssets.Count < 1 Then Exit Sub
 
         If e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.Remove Then
+            e.Handled = True
             If Not Rt_Delete Then
                 NotAllowed()
                 Exit Sub
             End If
-            e.Handled = True
             RemoveLinkedAsset()
         ElseIf e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.EndEdit Then
             SaveLinkedAssets()
