@@ -357,6 +357,19 @@ Namespace Tests
             Exec("INSERT INTO Parts_Move (PartCnt, ActivityType, Qty, ActDate) VALUES (?, ?, ?, ?)", 1, "Normal Checkout", 2, New Date(2020, 1, 6))
             Exec("INSERT INTO Parts_Move (PartCnt, ActivityType, Qty, ActDate) VALUES (?, ?, ?, ?)", 1, "Item Received", 5, Date.Today)
             Dim frm = OpenMain()
+            ' Without delete rights the range delete is refused, as the costs range delete is.
+            Dim rtDelete = GetType(LanbeRex.frmMainParts).Assembly.GetType("LanbeRex.modInventory").GetField("Rt_Delete")
+            rtDelete.SetValue(Nothing, False)
+            Try
+                Using drv As New Driver()
+                    drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+                    DirectCast(Part(frm, "mnuMoveDeleteRange"), DevExpress.XtraBars.BarItem).PerformClick()
+                    Assert.AreEqual("", drv.ToString())
+                End Using
+            Finally
+                rtDelete.SetValue(Nothing, True)
+            End Try
+            Assert.AreEqual(2, Query("SELECT * FROM Parts_Move").Rows.Count)
             Using drv As New Driver()
                 drv.On("frmSelectDate", Sub(f)
                                             Dim cal = DirectCast(Part(f, "MonthCalendar1"), MonthCalendar)

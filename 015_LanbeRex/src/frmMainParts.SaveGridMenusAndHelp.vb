@@ -218,6 +218,10 @@ ErrorHandler:
         Dim ErrMsg As String
         Dim sDate As String
 
+        If Not Rt_Edit OrElse Not Rt_Delete Then
+            NotAllowed()
+            Exit Sub
+        End If
 
         ' Same date prompt and confirmation as the costs range delete, acting on Parts_Move for
         ' the current part.
