@@ -136,13 +136,26 @@ Namespace Tests
 
         <Test>
         Public Sub PropertiesStartLoadsPropertiesAssetsAndInventory()
+            Exec("INSERT INTO Properties (City) VALUES (?)", "Hull")
             Dim frm = OpenMain()
-            Assert.AreEqual(2, Source(frm, "bsProperties").Count)
+            Assert.AreEqual(3, Source(frm, "bsProperties").Count)
             Assert.AreEqual("Harbour House", DirectCast(Source(frm, "bsProperties").Current, DataRowView)("Description"))
             Assert.AreEqual(1, Source(frm, "bsAssets").Count, "assets of the current property")
             Assert.AreEqual(1, Source(frm, "bsInventory").Count)
             Source(frm, "bsProperties").MoveNext()
             Assert.AreEqual(0, Source(frm, "bsAssets").Count)
+            ' A property with no description: the caption clears, and saving and its notes work.
+            Source(frm, "bsProperties").MoveNext()
+            Assert.AreEqual("", DirectCast(Part(frm, "lblCurrentRecord"), DevExpress.XtraBars.BarItem).Caption)
+            DirectCast(Source(frm, "bsProperties").Current, DataRowView)("City") = "Hull Quay"
+            Click(frm, "rbSaveChanges")
+            Assert.AreEqual(1, Query("SELECT * FROM Properties WHERE City = 'Hull Quay'").Rows.Count)
+            Using drv As New Driver()
+                drv.On("frmRichEditor", Sub(f) f.DialogResult = DialogResult.Cancel)
+                Click(frm, "rbPropNotes")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.IsTrue(DirectCast(Part(frm, "rbPropNotes"), DevExpress.XtraBars.BarItem).Enabled)
         End Sub
 
         <Test>

@@ -103,7 +103,7 @@ Partial Public Class frmMainProperties
         If bsProperties.Count > 0 Then
             selUid = CInt(drv("UniqueID"))
             ' Only the first 100 characters of the description are shown in the delete prompt.
-            selDesc = Mid(CStr(drv("Description")), 1, 100)
+            selDesc = Mid(drv("Description").ToString, 1, 100)
             selMessage = "Do you really want to delete the selected record?" & vbNewLine & vbNewLine & selDesc
         End If
         ' Remove and AddNew match only when the user also holds the matching right. Without it,
@@ -290,7 +290,7 @@ Partial Public Class frmMainProperties
             If Not IsDBNull(row.Item("Description")) Then
                 lblCurrentRecord.Caption = CStr(row.Item("Description"))
             Else
-                lblCurrentRecord.Caption = CStr(row.Item("Description"))
+                lblCurrentRecord.Caption = ""
             End If
             ' Restrict the related grids to rows belonging to the current property.
             bsSpecial.Filter = "ParentID = " & row.Item("UniqueID").ToString

@@ -424,10 +424,9 @@ Partial Public Class frmMainProperties
             Dim drv As DataRowView
             drv = bsProperties.Current
             PropUid = drv("UniqueID")
-            ' A null Description leaves the caption showing the previous record's text rather than
-            ' clearing it.
+            ' A null Description clears the caption.
             If Not IsDBNull(drv("Description")) Then lblCurrentRecord.Caption = drv("Description")
-            If Not IsDBNull(drv("Description")) Then lblCurrentRecord.Caption = drv("Description")
+            If IsDBNull(drv("Description")) Then lblCurrentRecord.Caption = ""
             ' The filters are built by string concatenation from UniqueID, so it has to be
             ' numeric. For UniqueID 42, Inventory gets "ParentUID = 42".
             bsSpecial.Filter = "ParentID = " & drv("UniqueID").ToString

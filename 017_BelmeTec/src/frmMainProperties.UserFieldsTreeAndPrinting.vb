@@ -604,7 +604,7 @@ Partial Public Class frmMainProperties
         Dim AddNotes As New drabeRex.clsDocs
 
         proprow = bsProperties.Current
-        Lean = "Notes for: " & UCase(proprow.Item("Description"))
+        Lean = "Notes for: " & UCase(proprow.Item("Description").ToString)
         Narrative = Lean & vbCrLf & vbCrLf
 
         ' Existing notes replace the "Notes for:" heading completely; the heading is used only
