@@ -592,6 +592,8 @@ Namespace Tests
                 drv.On("frmFaxCover", Sub(f)
                                           DirectCast(Part(f, "txtTo"), Control).Text = "Jo Supplier"
                                           DirectCast(Part(f, "txtFaxNumber"), Control).Text = "555-0100"
+                                          ' The spin's up arrow: a two-page fax.
+                                          DirectCast(Part(f, "spinPages"), DevExpress.XtraEditors.SpinEdit).PerformClick(New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.SpinUp))
                                           Click(f, "btnPreview")
                                           f.DialogResult = DialogResult.Cancel
                                       End Sub)
@@ -604,6 +606,30 @@ Namespace Tests
             End Using
             StringAssert.Contains("Jo Supplier", text)
             StringAssert.Contains("555-0100", text)
+            StringAssert.Contains("2.00", text)
+        End Sub
+
+        <Test>
+        Public Sub PurchasingReportChartsOnePointAGroup()
+            For Each po In {New KeyValuePair(Of String, Integer)("Plant", 10), New KeyValuePair(Of String, Integer)("Shop", 20)}
+                Dim id = AddPO("PO-" & po.Key, 1)
+                Exec(Buy, "UPDATE Purchase SET DateOrdered = ?, CostCenter = ?, CostTotal = ? WHERE UniqueID = ?", Today, po.Key, po.Value, id)
+            Next
+            ' The report draws its chart on the program's default frmCharts.
+            Dim forms = GetType(ElleRia.frmMainPurchase).Assembly.GetType("ElleRia.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+            Dim chart = DirectCast(Part(Part(forms, "frmCharts"), "Chart1"), DevExpress.XtraCharts.ChartControl)
+            Using drv As New Driver()
+                Dim frm = OpenMain()
+                drv.On("frmPOWizard", Sub(f)
+                                          DirectCast(Part(f, "cboSortBy"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 3
+                                          Click(f, "btnOK")
+                                      End Sub)
+                drv.On("Form", Sub(f) Answer(f, "Cost centres"))
+                drv.On("frmPrintPreview", Sub(f) f.DialogResult = DialogResult.Cancel)
+                Click(frm, "rbReporWizard")
+                Assert.AreEqual("", drv.ToString())
+            End Using
+            Assert.AreEqual({"Plant=10", "Shop=20"}, chart.Series(0).Points.Select(Function(p) p.Argument & "=" & p.Value).ToArray())
         End Sub
 
 

@@ -199,7 +199,7 @@ Partial Class frmFaxCover
         Me.spinPages.Location = New System.Drawing.Point(429, 123)
         Me.spinPages.Name = "spinPages"
         Me.spinPages.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton})
-        Me.spinPages.Properties.MaxValue = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.spinPages.Properties.MaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.spinPages.Properties.MinValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.spinPages.Size = New System.Drawing.Size(100, 20)
         Me.spinPages.TabIndex = 39

@@ -124,7 +124,7 @@ Module modBuyReports
             cPallete = "Office"
         End If
 
-        pGroupBy = "???"
+        pGroupBy = "Zorvan"
         ' Rows must arrive sorted by the grouping field. A group ends only when the label changes
         ' from the previous row, so a group split across the result set gives a separate point for
         ' each run.
