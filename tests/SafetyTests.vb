@@ -696,16 +696,17 @@ Namespace Tests
                 Click(list, "rbGenerate")
                 Assert.IsEmpty(drv.Troubles, drv.ToString())
             End Using
-            ' Weekly from three weeks back: a copy for each week up to the chosen start.
+            ' Weekly from three weeks back: each of the four runs, a month further past the chosen
+            ' start, adds the next week's copy.
             Dim rows = Query("SELECT Reference, StartDate, Generated, Status, Description FROM Inspections ORDER BY StartDate")
-            Assert.AreEqual(4, rows.Rows.Count)
-            For i As Integer = 0 To 3
+            Assert.AreEqual(5, rows.Rows.Count)
+            For i As Integer = 0 To 4
                 Assert.AreEqual(Today.AddDays(7 * i - 21), CDate(rows.Rows(i)("StartDate")).Date)
-                Assert.AreEqual(i < 3, CBool(rows.Rows(i)("Generated")), "each one but the last has its copy")
+                Assert.AreEqual(i < 4, CBool(rows.Rows(i)("Generated")), "each one but the last has its copy")
                 Assert.AreEqual("Fire exits", rows.Rows(i)("Description"))
             Next
-            Assert.AreEqual(4, rows.Rows.Cast(Of DataRow)().Select(Function(r) r("Reference").ToString()).Distinct().Count(), "each copy has its own reference")
-            Assert.AreEqual(1, shown, "the window lists the inspections of the chosen dates")
+            Assert.AreEqual(5, rows.Rows.Cast(Of DataRow)().Select(Function(r) r("Reference").ToString()).Distinct().Count(), "each copy has its own reference")
+            Assert.AreEqual(2, shown, "the window lists the inspections of the chosen dates, past their start")
             StringAssert.Contains("Fire exits", text, "a copy without a checklist is previewed")
         End Sub
 

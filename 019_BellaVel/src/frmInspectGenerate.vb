@@ -17,9 +17,9 @@ Public Class frmInspectGenerate
             intMonthsOut = 0
             '-generate annual
             intMonthsOut = 1
-            ' Runs four times (intMonthsOut 1 to 4), each call with the same dateSTART.
+            ' Runs four times (intMonthsOut 1 to 4), each call a month further past dateSTART.
             While intMonthsOut < 5
-                GenerateNewInspections(dateSTART)
+                GenerateNewInspections(DateAdd(DateInterval.Month, intMonthsOut, dateSTART))
                 intMonthsOut = intMonthsOut + 1
             End While
 
