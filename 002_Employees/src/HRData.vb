@@ -365,13 +365,8 @@ L0:
 
 	Private Function DelALL_Documents(ByVal ParentUid As Integer) As Boolean
 
-		' If this single DELETE on DocGroups succeeds, the function returns here and the loop over
-		' GroupIDs below does not run.
-		DelALL_Documents = oleDeleteRecs(connMain, "DocGroups", "RecordID", ParentUid)
-		If DelALL_Documents Then Exit Function
-
 		' Get the RecordID added to the DocGroups table within tblDocs
-		Dim dr As OleDb.OleDbDataReader = MainDataReader(("SELECT * From DocGroups WHERE RecordID = '" & ParentUid.ToString & "'"))
+		Dim dr As OleDb.OleDbDataReader = MainDataReader(("SELECT * From DocGroups WHERE RecordID = " & ParentUid.ToString))
 		If dr.HasRows Then
 			Do While dr.Read
 				DelALL_Docs(CInt(dr.Item("GroupID")))
@@ -381,7 +376,7 @@ L0:
 		' The reader is closed before DelALL_DocGroups opens its own connection against the same
 		' table.
 		dr.Close()
-		DelALL_DocGroups(ParentUid)
+		DelALL_Documents = DelALL_DocGroups(ParentUid)
 
 	End Function
 
