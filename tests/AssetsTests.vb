@@ -510,7 +510,9 @@ Namespace Tests
         <Test>
         Public Sub AssetsNotesPictureBarcodeAndLabels()
             Exec("INSERT INTO Equipment (Description, Reference, Selected) VALUES (?, ?, True)", "Lathe", "LAT1")
-            Dim shown As New List(Of String), picture As String = Path.Combine(WorkDir, "lathe.png")
+            ' The picture stands in a folder of its own: Mono's file dialog makes thumbnails of the pictures
+            ' in the folder it lists, and an Open pressed meanwhile deadlocks with that thread.
+            Dim shown As New List(Of String), picture As String = Path.Combine(Directory.CreateDirectory(Path.Combine(WorkDir, "pictures")).FullName, "lathe.png")
             Using b As New Drawing.Bitmap(8, 8)
                 b.Save(picture, Drawing.Imaging.ImageFormat.Png)
             End Using
