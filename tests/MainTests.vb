@@ -323,11 +323,15 @@ Namespace Tests
                     cmd.Parameters.AddWithValue("@Status", CInt(wo(0)))
                     cmd.ExecuteNonQuery()
                 Next
+                ' and a ready one with no end date, pending
+                Dim ready As New OleDbCommand("INSERT INTO WorkOrders (StartDate, Status) VALUES (?, 7)", cn)
+                ready.Parameters.AddWithValue("@StartDate", Today.AddDays(-3))
+                ready.ExecuteNonQuery()
             End Using
             Try
                 CType(MainDialogs.Part(menu, "mnuRefreshCharts"), DevExpress.XtraBars.BarItem).PerformClick()
                 Dim chart = CType(MainDialogs.Part(menu, "grpOpenWOs"), Control).Controls.OfType(Of DevExpress.XtraCharts.ChartControl)().Single()
-                Assert.AreEqual({"Defined:1", "Pending:1", "Late:1", "In Progress:1"}, chart.Series(0).Points.Select(Function(p) p.Argument & ":" & p.Value).ToArray())
+                Assert.AreEqual({"Defined:1", "Pending:2", "Late:1", "In Progress:1"}, chart.Series(0).Points.Select(Function(p) p.Argument & ":" & p.Value).ToArray())
             Finally
                 menu.Dispose()
             End Try

@@ -81,6 +81,7 @@ Partial Public Class frmMainHR
                     ' re-checking a saved reference on its own record still reports it as unique.
                     If dReader.Item("EmployID") <> ID Then
                         dReader.Close()
+                        Connection.Close()
                         Exists = False
                         Exit Function
                     End If
@@ -89,6 +90,7 @@ Partial Public Class frmMainHR
                 If GiveFeedback = True Then
                     MessageBox.Show(ex.Message, "Check Task ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
+                Connection.Close()
                 Exit Function
             End Try
 
@@ -97,6 +99,7 @@ Partial Public Class frmMainHR
         ' Reached only when there were no matching rows, or every matching row was the current
         ' record.
         dReader.Close()
+        Connection.Close()
 
         Exists = True
 

@@ -54,12 +54,12 @@ Partial Public Class frmTileMenu1
                 If Not myReader("Status") = 9 Then
                     ' The order of these tests matters. Status 0 or below counts as Defined and 1
                     ' to 6 as In Progress. Only the remaining statuses are checked against EndDate
-                    ' for overdue; the rest are Pending.
+                    ' for overdue; the rest, and those with no EndDate, are Pending.
                     If myReader("Status") < 1 Then
                         iDefRow = iDefRow + 1       'This is a Defined Charge, Count it
                     ElseIf myReader("Status") > 0 And myReader("Status") < 7 Then
                         iInProg = iInProg + 1       'This is an In Progress WO count it
-                    ElseIf myReader("EndDate") < Now() Then
+                    ElseIf Not IsDBNull(myReader("EndDate")) AndAlso myReader("EndDate") < Now() Then
                         iLate = iLate + 1           'This is a WO that is overdue
                     Else
                         'This is a Pending Work Order
@@ -72,6 +72,7 @@ Partial Public Class frmTileMenu1
             CreateChart(iDefRow, iPending, iLate, iInProg)
         End If
         myReader.Close()
+        objConn.Close()
 
     End Sub
 
