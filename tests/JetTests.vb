@@ -116,6 +116,9 @@ Namespace Tests
             ' Purchase's number columns come back as text; Employees gets its memo back
             Assert.AreEqual(GetType(String), JetTestDb.Query(buy, "SELECT CostCenter FROM Purchase").Columns(0).DataType)
             Assert.IsTrue(u.ColumnExists(main, "Employees", "recMemo"))
+            ' MainSettings gets its primary key on SettingsID
+            JetTestDb.Exec(main, "INSERT INTO MainSettings (SettingsID) VALUES (1)")
+            Assert.Throws(Of OleDbException)(Sub() JetTestDb.Exec(main, "INSERT INTO MainSettings (SettingsID) VALUES (1)"))
         End Sub
 
         ''' <summary>The Purchasing update adds its columns once; later calls find PrintList and stop.</summary>

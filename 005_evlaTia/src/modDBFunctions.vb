@@ -188,6 +188,8 @@ L1:
         oIndex.Name = fldName
         oIndex.PrimaryKey = True
         oIndex.unique = True
+        oIndex.Columns.Append(fldName)
+        oTable.Indexes.Append(oIndex)
 L0:
         oCatalog = Nothing
         oTable = Nothing

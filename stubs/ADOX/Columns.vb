@@ -11,6 +11,16 @@ Namespace ADOX
             _table = table
         End Sub
 
+        ''' <summary>An index's columns: the names appended, kept until the index is appended.</summary>
+        Friend Sub New()
+        End Sub
+
+        Friend ReadOnly Names As New List(Of String)
+
+        Public Sub Append(Item As Object)
+            Names.Add(CStr(Item))
+        End Sub
+
         Default Public ReadOnly Property Item(Index As Object) As Column
             Get
                 For Each n In Catalog.ColumnNames(_connectionString, _table)

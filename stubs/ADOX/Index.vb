@@ -5,6 +5,7 @@ Namespace ADOX
         Public Property Name As String
         Public Property PrimaryKey As Boolean
         Public Property Unique As Boolean
+        Public ReadOnly Property Columns As New Columns()
     End Class
 
 End Namespace

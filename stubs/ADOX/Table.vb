@@ -26,6 +26,12 @@ Namespace ADOX
             End Set
         End Property
 
+        Public ReadOnly Property Indexes As Indexes
+            Get
+                Return New Indexes(_connectionString, _name)
+            End Get
+        End Property
+
         Public ReadOnly Property Columns As Columns
             Get
                 Return New Columns(_connectionString, _name)
