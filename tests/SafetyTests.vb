@@ -121,8 +121,8 @@ Namespace Tests
                                                             End Try
                                                         End Sub))
                         Return
-                    ElseIf Steps.Skip(NextStep).Any(Function(st) st.Key = name) Then
-                        ' A window a later step answers, waiting behind the one now due.
+                    ElseIf NextStep < Steps.Count AndAlso Steps.Any(Function(st) st.Key = name) Then
+                        ' A window a step answers, waiting behind the one now due.
                         Continue For
                     Else
                         Troubles.Add(name & ": " & f.Text & " " & String.Join(" ", AllControls(f).Select(Function(c) c.Text)))
@@ -272,6 +272,7 @@ Namespace Tests
             End Using
             StringAssert.Contains("Ann Smith", text)
             StringAssert.Contains("Yard", text)
+            StringAssert.Contains("Frequent", text, "the probability shows though no work assignment is named")
         End Sub
 
         <Test>

@@ -47,15 +47,23 @@ Namespace Tests
         Public Sub ConnectionsEditedInTheDialogAreSavedAndReadBack()
             NewDataFolder()
             Dim edited As String = selveZa.CreateConnection("C:\Maintenance Coordinator ACC\Other.mdb")
+            Dim afterCancel As DialogResult = DialogResult.OK
             Using d As New MainDialogs(Function(f)
                                            If TypeOf f Is selveZa.frmConnections Then
                                                CType(MainDialogs.Part(f, "txtMainDB"), Control).Text = edited
+                                               f.GetType().GetMethod("txtMainDB_KeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {Nothing, Nothing})
+                                               ' Close, then Cancel in the prompt: the result goes back to None, so the form stays open
+                                               CType(MainDialogs.Part(f, "btnClose"), Button).PerformClick()
+                                               afterCancel = f.DialogResult
                                                CType(MainDialogs.Part(f, "btnAccept"), Button).PerformClick()
                                                Return True
                                            End If
+                                           If f.Text = "Accept Changes" Then f.DialogResult = DialogResult.Cancel : Return True
                                            Return False
                                        End Function)
                 Assert.AreEqual(1, New selveZa.clsModules().ShowConnections(False, ""))
+                Assert.Contains("Accept Changes", d.Captions)
+                Assert.AreEqual(DialogResult.None, afterCancel)
                 Assert.Contains("Changes Made", d.Captions)
             End Using
             Dim m As New selveZa.clsModules

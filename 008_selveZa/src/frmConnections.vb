@@ -228,6 +228,7 @@ Public Class frmConnections
             If ans = System.Windows.Forms.DialogResult.Yes Then
                 btnAccept.PerformClick()
             ElseIf ans = System.Windows.Forms.DialogResult.Cancel Then
+                Me.DialogResult = System.Windows.Forms.DialogResult.None
                 Exit Sub
             Else
                 Me.DialogResult = System.Windows.Forms.DialogResult.Cancel

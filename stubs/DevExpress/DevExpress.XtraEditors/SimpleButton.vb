@@ -7,6 +7,21 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
         End Sub
+        ' A modal XtraForm takes the button's result after Click, as Windows does (see XtraForm).
+        Protected Overrides Sub OnClick(e As EventArgs)
+            Dim frm As XtraForm = TryCast(FindForm(), XtraForm)
+            Dim result As System.Windows.Forms.DialogResult = DialogResult
+            If frm Is Nothing OrElse Not frm.Modal OrElse result = System.Windows.Forms.DialogResult.None Then
+                MyBase.OnClick(e)
+                Return
+            End If
+            DialogResult = System.Windows.Forms.DialogResult.None
+            Try
+                frm.ClickWithResult(result, Sub() MyBase.OnClick(e))
+            Finally
+                DialogResult = result
+            End Try
+        End Sub
         Public Shadows ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject()
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
         Public Property ButtonStyle As DevExpress.XtraEditors.Controls.BorderStyles

@@ -32,11 +32,40 @@ Namespace DevExpress.XtraEditors
         ' Mono leaves the caller of a modal window disabled when the window ends by Hide (the dialogs' Close
         ' buttons here): it ends by a dialog result instead, which hides it as well.
         Protected Overrides Sub SetVisibleCore(value As Boolean)
-            If Not value AndAlso Modal AndAlso DialogResult = DialogResult.None Then
+            If Not value AndAlso Modal AndAlso _held.HasValue Then
+                ' hidden in a button's Click: it ends now, by the result held so far
+                _ended = True
+                MyBase.DialogResult = If(_held.Value = DialogResult.None, DialogResult.Cancel, _held.Value)
+            ElseIf Not value AndAlso Modal AndAlso DialogResult = DialogResult.None Then
                 DialogResult = DialogResult.Cancel
             Else
                 MyBase.SetVisibleCore(value)
             End If
+        End Sub
+        ' Mono ends a modal window as soon as its DialogResult is set, a button's before the button's Click runs;
+        ' Windows ends it after the click, unless Click set the result back to None: a SimpleButton's result is
+        ' held here during its Click and set on the window after it, or when Click hides the window.
+        Private _held As DialogResult?
+        Private _ended As Boolean
+        Public Shadows Property DialogResult As DialogResult
+            Get
+                Return If(_held, MyBase.DialogResult)
+            End Get
+            Set(value As DialogResult)
+                If _held.HasValue Then _held = value Else MyBase.DialogResult = value
+            End Set
+        End Property
+        Friend Sub ClickWithResult(result As DialogResult, click As Action)
+            Dim outer As DialogResult? = _held
+            _held = result
+            Try
+                click()
+            Finally
+                Dim r As DialogResult = _held.Value
+                _held = outer
+                If r <> DialogResult.None AndAlso Not _ended Then DialogResult = r
+                If outer Is Nothing Then _ended = False
+            End Try
         End Sub
     End Class
 End Namespace
