@@ -234,9 +234,15 @@ Namespace Tests
             Sheet.SetActiveCell(7, 0)
             Assert.AreEqual("", Drive("rbMoveTaskUp"))
             Assert.AreEqual("First|Second", Sheet.GetText(5, 0) & "|" & Sheet.GetText(7, 0))
+            Dim file As String = Path.Combine(WorkDir, "plan.ppr")
+            Run("SaveTheFile", file)
             Sheet.SetActiveCell(5, 0)
             Assert.AreEqual("", Drive("rbDeleteTask", Answer("Yes")))
             Assert.AreEqual("Second", Sheet.GetText(5, 0))
+            ' Saved over the file that held both tasks, the project reopens with the one left.
+            Run("SaveTheFile", file)
+            Run("LoadFromFile", file)
+            Assert.AreEqual("Second|", Sheet.GetText(5, 0) & "|" & Sheet.GetText(7, 0))
         End Sub
 
         <Test>
@@ -330,6 +336,12 @@ Namespace Tests
                                                                           Click(f, "rbClose")
                                                                       End Sub)))
             Assert.AreEqual("|Drain tank|||||", shown)
+            ' Moved down, the task leaves the first task row blank and keeps its title when reopened.
+            Sheet.SetActiveCell(5, 0)
+            Assert.AreEqual("", Drive("rbMoveTaskDown"))
+            Run("SaveTheFile", file)
+            Run("LoadFromFile", file)
+            Assert.AreEqual("Drain tank", Sheet.GetText(7, 0))
         End Sub
 
         <Test>

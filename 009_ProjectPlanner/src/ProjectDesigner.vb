@@ -654,6 +654,8 @@ Public Class ProjectDesigner
         Length = Len(PFile)
         H = FreeFile()
         Try
+            ' Random access writes over the old records and keeps any beyond them, so the old file goes first.
+            If IO.File.Exists(FName) Then Kill(FName)
             FileOpen(H, FName, OpenMode.Random, , , Length)
         Catch errcode As Exception
             MessageBox.Show(ErrorToString(),
@@ -854,6 +856,8 @@ L1:
         End If
         SetupProject(StartDate1, EndDate1, PrjType)
 
+        ' The row of the last loaded record is cleared, or a blank first row would draw it untitled.
+        PFile.SSRow = -1
         For R As Int32 = 5 To SS1.ActiveSheet.RowCount - 1 Step 2
             GetTaskInfo(R)
             If Trim(PFile.SSRow) > 4 Then
