@@ -289,7 +289,19 @@ Namespace Tests
             Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Sharpened", 9940)
             Dim log As String = ""
             Dim drv As New ProceduresScreen.Driver()
-            drv.On(Main, Sub(f) Click(f, "rbInspectAdd"))
+            Dim page As String = ""
+            drv.On(Main, Sub(f)
+                ' A user with the inspection right but not the history right opens the inspections from the link.
+                Dim rights As FieldInfo = GetType(frmMainTools).Assembly.GetType("Tools_Database.modTools").GetField("Rt_History")
+                rights.SetValue(Nothing, False)
+                Try
+                    DirectCast(Part(f, "nbToolInspection"), DevExpress.XtraNavBar.NavBarItem).PerformClick()
+                Finally
+                    rights.SetValue(Nothing, True)
+                End Try
+                page = DirectCast(Part(f, "tabControl"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage.Name
+                Click(f, "rbInspectAdd")
+            End Sub)
             drv.On("frmInspectEdit", Sub(f)
                 DirectCast(Part(f, "txtInspectedBy"), Control).Text = "Bob Ray"
                 DirectCast(Part(f, "txtComments"), Control).Text = "Teeth checked"
@@ -304,6 +316,7 @@ Namespace Tests
             End Sub)
             Run(drv)
             Dim insp As DataRow = Query("SELECT ToolID, recDate, Inspector, Comments FROM ToolInspect").Rows.Cast(Of DataRow).Single()
+            Assert.AreEqual("tabInspections", page)
             Assert.AreEqual("Bob Ray", insp("Inspector"))
             ' Cancelling the comment list keeps what was typed.
             Assert.AreEqual("Teeth checked", insp("Comments"))
@@ -399,9 +412,13 @@ Namespace Tests
         Public Sub ToolsReportsCheckedOutAndDetailSheet()
             Dim pipe As Integer = AddTool("Pipe wrench")
             AddTool("Saw")
-            Exec("UPDATE Tools SET IsAvailable = False, Building = ? WHERE ToolID = ?", "North", pipe)
+            Exec("UPDATE Tools SET IsAvailable = False, Building = ?, DueDate = ? WHERE ToolID = ?", "North", Today.AddDays(-1), pipe)
+            Exec("UPDATE Tools SET IsAvailable = False, DueDate = ? WHERE ToolID = ?", Today.AddDays(1), AddTool("Drill"))
+            Exec("UPDATE Tools SET NextInspect = ? WHERE Description = 'Saw'", New Date(2026, 3, 22))
             Dim listed As String = ""
             Dim sheet As String = ""
+            Dim pastDue As String = ""
+            Dim due As String = ""
             Dim drv As New ProceduresScreen.Driver()
             drv.On(Main, Sub(f) Click(f, "rbRptCheckedOut"))
             drv.On("frmPrintPreview", Sub(f)
@@ -416,7 +433,36 @@ Namespace Tests
                 sheet = f.Controls(0).Text
                 f.Close()
             End Sub)
-            Run(drv)
+            ' On a day-first machine (en-GB, set for the run below): the past-due filter and report, and the inspections due in a range.
+            drv.On(Main, Sub(f)
+                Click(f, "rvFilterPastDue")
+                pastDue = String.Join("|", DirectCast(Part(f, "bsTools"), BindingSource).Cast(Of DataRowView).Select(Function(r) r("Description")))
+                Click(f, "rbRptOverDue")
+            End Sub)
+            drv.On("frmPrintPreview", Sub(f)
+                pastDue &= " " & f.Controls(0).Text
+                f.Close()
+            End Sub)
+            drv.On(Main, Sub(f) Click(f, "rbRptFutureInspections"))
+            drv.On("frmDateRange", Sub(f)
+                DirectCast(Part(f, "dateStart"), DevExpress.XtraEditors.DateEdit).EditValue = New Date(2026, 3, 20)
+                DirectCast(Part(f, "dateEnd"), DevExpress.XtraEditors.DateEdit).EditValue = New Date(2026, 3, 25)
+                Click(f, "btnAccept")
+            End Sub)
+            drv.On("frmPrintPreview", Sub(f)
+                due = f.Controls(0).Text
+                f.Close()
+            End Sub)
+            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            Try
+                Run(drv)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+            StringAssert.StartsWith("Pipe wrench ", pastDue)
+            StringAssert.DoesNotContain("Drill", pastDue)
+            StringAssert.Contains("Saw", due)
             StringAssert.Contains("Pipe wrench", listed)
             StringAssert.DoesNotContain("Saw", listed)
             StringAssert.Contains("12.5", sheet)

@@ -438,7 +438,7 @@ Module modRptIncidents
 
         cString = IncProbability(rdr("Probability"))
         RndrCell(rTable, 1, 0, "Probability of Recurrence:", 10, False, "Left", "None")
-        If Not IsDBNull(rdr("MadeAssignment")) Then
+        If Not IsDBNull(rdr("Probability")) Then
             RndrCell(rTable, 1, 1, cString, 10, False, "Left", "None")
         End If
 

@@ -513,9 +513,9 @@ Partial Public Class frmMainTools
     End Sub
 
     Private Sub rbRptOverDue_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbRptOverDue.ItemClick
-        Dim sDate As String = FormatDateTime(Now(), DateFormat.ShortDate)
+        Dim sDate As String = Now().ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         ' Only tools due strictly before today are listed, so a tool due today is not yet past
-        ' due. The date is inserted in the local short date format.
+        ' due. The date is inserted month first, as Jet reads a date literal.
         Dim sSQL As String = "SELECT * FROM Tools WHERE IsAvailable = False AND DueDate < #" & sDate & "# ORDER BY Description"
         RptCheckedOutList(sSQL, "All Past Due Tools")
     End Sub

@@ -27,7 +27,7 @@ Partial Public Class frmMainTools
          sTitle = sTitle & FormatDateTime(d1, vbShortDate) & " - " & FormatDateTime(d2, vbShortDate)
          ' Both bounds are inclusive, and the # marks delimit date literals in the query. A range
          ' of the 1st to the 31st includes tools due on either day.
-         sSql = "SELECT * FROM Tools WHERE NextInspect >= #" & d1 & "# AND NextInspect <= #" & d2
+         sSql = "SELECT * FROM Tools WHERE NextInspect >= #" & d1.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# AND NextInspect <= #" & d2.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
          sSql = sSql & "# ORDER BY NextInspect"
 
          RptInspectionList(sSql, sTitle)
@@ -118,7 +118,7 @@ Partial Public Class frmMainTools
 
       ' Only checked-out tools whose DueDate is earlier than the current moment are shown. Now
       ' includes the time, so a tool due earlier today already counts.
-      bsTools.Filter = "IsAvailable = False AND DueDate < #" & Now() & "#"
+      bsTools.Filter = "IsAvailable = False AND DueDate < #" & Now().ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "#"
       bsTools.Sort = "Description"
 
    End Sub
@@ -136,7 +136,7 @@ Partial Public Class frmMainTools
    End Sub
 
    Private Sub nbToolInspection_LinkClicked(sender As Object, e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles nbToolInspection.LinkClicked
-      If Not Rt_History Then
+      If Not Rt_Inspect Then
          NotAllowed()
          Exit Sub
       End If
