@@ -121,8 +121,8 @@ Namespace Tests
         End Sub
         <Test>
         Public Sub ReportsSetupWithoutSortReopens()
-            ' Saved setups that end at the table, or at a criterion whose text holds an apostrophe.
-            For Each saved As String In {"SELECT Parts.PartNo, Parts.Qty FROM Parts", "SELECT Parts.PartNo, Parts.Qty FROM Parts WHERE Parts.PartNo <> 'O''Ring'"}
+            ' Saved setups that end at the table, or at a criterion whose text holds an apostrophe, or name fields without their table.
+            For Each saved As String In {"SELECT Parts.PartNo, Parts.Qty FROM Parts", "SELECT Parts.PartNo, Parts.Qty FROM Parts WHERE Parts.PartNo <> 'O''Ring'", "SELECT PartNo, Qty FROM Parts"}
                 Dim rps As String = Path.Combine(Environment.CurrentDirectory, "Saved.rps")
                 File.WriteAllText(rps, Conn & "|" & saved & "|Report")
                 Dim rebuilt As String = Nothing
@@ -142,6 +142,7 @@ Namespace Tests
                 End Using
                 Assert.AreEqual(saved, rebuilt)
             Next
+            Assert.AreEqual("B-2", Cell(1, 0).Value)
         End Sub
         <Test>
         Public Sub ReportsChartFromSelection()
@@ -182,6 +183,8 @@ Namespace Tests
             Using boxes As New UtilsBoxes(Function(f)
                                               CType(Member(f, "ckLandscrape"), DevExpress.XtraEditors.CheckEdit).Checked = True
                                               CType(Member(f, "ckPrintGrid"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                                              ' A fit-to-page box cleared by the user.
+                                              CType(Member(f, "spinHeight"), Control).Text = ""
                                               UtilsBoxes.Run(f, "btnClose_Click", f, EventArgs.Empty)
                                               Return DialogResult.None
                                           End Function)
@@ -207,6 +210,15 @@ Namespace Tests
                     UtilsBoxes.Run(uc, "rbFormatCells_ItemClick", Nothing, Nothing)
                 End Using
                 Assert.AreEqual(Color.Yellow.ToArgb(), sheet.Cells(0, 1).BackColor.ToArgb())
+                ' New Report from the wizard's SQL, whose fields have no table name.
+                Using boxes As New UtilsBoxes(Function(f)
+                                                  CType(Member(f, "txtConnection"), Control).Text = Conn
+                                                  f.Tag = "SELECT PartNo, Qty FROM Parts"
+                                                  Return DialogResult.OK
+                                              End Function)
+                    UtilsBoxes.Run(uc, "rnNewReport_ItemClick", Nothing, Nothing)
+                End Using
+                Assert.AreEqual("B-2", CType(Member(uc, "fp1"), FarPoint.Win.Spread.FpSpread).ActiveSheet.Cells(1, 0).Text)
             End Using
         End Sub
         <Test>

@@ -57,14 +57,13 @@ Partial Public Class ExcelReports
         FCount = 0
         ' Names are stored from index 1, and index 0 is never used. The loop stops at 99 commas,
         ' and the last piece can make 100, which still fits the array of 0 to 100 that ShowReport
-        ' allocates. For example, "SELECT a.Name, b.Qty FROM t" gives " a.Name" and "b.Qty": the
-        ' first piece keeps its leading space.
+        ' allocates. For example, "SELECT a.Name, b.Qty FROM t" gives "a.Name" and "b.Qty".
         Do While InStr(TempStr, ",") > 0 And FCount < 99
             X = InStr(TempStr, ",")
             If X > 0 Then
                 FCount = FCount + 1
                 ' Pieces are split on every comma, including commas inside expressions.
-                FNames(FCount) = Mid(TempStr, 1, X - 1)
+                FNames(FCount) = Trim(Mid(TempStr, 1, X - 1))
                 TempStr = Trim(Mid(TempStr, X + 1, Len(TempStr)))
             End If
         Loop

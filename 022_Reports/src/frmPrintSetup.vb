@@ -43,9 +43,8 @@ Public Class frmPrintSetup
         End If
 
         option1.FitToPage = ckFitToPage.Checked
-        ' CInt throws if the spin text is empty or not a number.
-        option1.FitToHeight = CInt(spinHeight.Text)
-        option1.FitToWidth = CInt(spinWide.Text)
+        option1.FitToHeight = Val(spinHeight.Text)
+        option1.FitToWidth = Val(spinWide.Text)
 
         option1.BlackAndWhite = ckPrintBlackWhite.Checked
         option1.PrintGridlines = ckPrintGrid.Checked

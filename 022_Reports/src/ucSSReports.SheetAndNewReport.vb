@@ -159,7 +159,7 @@ Partial Public Class ucSSReports
             intPos = InStr(strFields, ",")
             If intPos > 0 Then
                 FCount = FCount + 1
-                FNames(FCount) = Mid$(strFields, 1, intPos - 1)
+                FNames(FCount) = Trim(Mid$(strFields, 1, intPos - 1))
                 strFields = Trim(Mid(strFields, intPos + 1, Len(strFields)))
             End If
         Loop
