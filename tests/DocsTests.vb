@@ -304,6 +304,33 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub DocsEmployeeDocumentDeleteThatFailsIsShown()
+            JetTestDb.Exec(Conn, "INSERT INTO Documents (GrpCnt, DocType, Description, DocLink, FolderID) VALUES (?, ?, ?, ?, ?)", 850, 2, "Contract", "/tmp/contract.pdf", 7)
+            Dim shown As String = ""
+            Dim drv As New Driver()
+            drv.On("frmSingleEmployee", Sub(f)
+                ' Another user renames the document while it is shown here.
+                JetTestDb.Exec(Conn, "UPDATE Documents SET Description = 'Contract 2024'")
+                Dim nav = DirectCast(Part(f, "dataDocs"), DevExpress.XtraEditors.DataNavigator)
+                nav.PerformClick(nav.Buttons.Remove)
+            End Sub)
+            drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+            drv.On("frmSingleEmployee", Sub(f)
+                Dim nav = DirectCast(Part(f, "dataDocs"), DevExpress.XtraEditors.DataNavigator)
+                nav.PerformClick(nav.Buttons.EndEdit)
+            End Sub)
+            drv.On("MessageBoxForm", Sub(f)
+                shown = f.Text
+                f.DialogResult = DialogResult.OK
+            End Sub)
+            Call New clsDocs().ShowEmployDocs(7, "Documents for: Bob Baker", Conn)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual("Update Record Error", shown)
+            Assert.AreEqual(1, Query("SELECT * FROM Documents").Rows.Count)
+        End Sub
+
+        <Test>
         Public Sub DocsLinksAttachment()
             Dim docs As New clsDocs
             Dim drv As New Driver()

@@ -75,12 +75,13 @@ Public Class frmSingleEmployee
         Try
 
             ' With this set, failed rows get a row error and the rest still update, so the catch
-            ' below does not see per-row failures.
+            ' below does not see per-row failures; they are shown after the update.
             Me.taDocuments.Adapter.ContinueUpdateOnError = True
             ' A row still being edited in the binding source is not sent by Update, so the edit is
             ' committed first.
             bsDocuments.EndEdit()
             Me.taDocuments.Update(Me.MCMainDataSet.Documents)
+            If Me.MCMainDataSet.Documents.HasErrors Then MessageBox.Show(Me.MCMainDataSet.Documents.GetErrors()(0).RowError, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Update Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
