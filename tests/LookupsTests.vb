@@ -288,6 +288,36 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub LookupsAddPartChecksAndMakesReference()
+            ' Purchasing's Add Item: a part's reference made with the auto-ID button, then checked.
+            Exec("INSERT INTO Inventory (Description, PartNo, Reference, Discontinue) VALUES (?, ?, ?, ?)", "Filter", "F-10", "FILT00001", False)
+            Exec("INSERT INTO Inventory (Description, Discontinue) VALUES (?, ?)", "Filter element", False)
+            Dim lk As New clsLookups
+            Dim auto As String = "", boxes As Driver = Nothing
+            Dim drv As New Driver("frmAddPart",
+                Sub(f)
+                    boxes = New Driver("", Nothing)
+                    CallByName(Part(f, "tabControl"), "SelectedTabPage", CallType.Let, Part(f, "tabDetails"))
+                    GoTo_(f, "bsInventory", "Description", "Filter element")
+                    Press(f, "btnAutoID")
+                    auto = DirectCast(Part(f, "txtReference"), Control).Text
+                    DirectCast(Part(f, "txtReference"), Control).Text = "FILT00001"
+                    Press(f, "btnCheckReference")
+                    GoTo_(f, "bsInventory", "PartNo", "F-10")
+                    DirectCast(Part(f, "txtReference"), Control).Text = "FILT00001"
+                    Press(f, "btnCheckReference")
+                    boxes.Dispose()
+                    Click(f, "btnCancel")
+                End Sub)
+            lk.ShowAddPart(Conn)
+            drv.Dispose()
+            Assert.AreEqual("", drv.ToString())
+            Assert.AreEqual("FILT00002", auto)
+            ' Another part's reference warns; the part's own reference is unique.
+            Assert.AreEqual({"MessageBoxForm: WARNING OK", "MessageBoxForm: Check Reference OK"}, boxes.Troubles.Where(Function(t) t.StartsWith("MessageBox")).ToArray())
+        End Sub
+
+        <Test>
         Public Sub LookupsPicksVendor()
             Exec("INSERT INTO Contacts (Company, ContactName, Address1, City, State, Zip) VALUES (?, ?, ?, ?, ?, ?)", "Ace Supply", "Al", "1 Elm St", "Dayton", "OH", "45402")
             Exec("INSERT INTO Contacts (Company, ContactName) VALUES (?, ?)", "Best Parts", "Bea")

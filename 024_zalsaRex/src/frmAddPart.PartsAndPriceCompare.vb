@@ -109,7 +109,7 @@ Partial Public Class frmAddPart
         End If
 
         ' Passes the current row's key so that its own reference is not counted as a duplicate.
-        If UniqueReference(strRef, rowview("UniqueID"), True) = True Then
+        If UniqueReference(strRef, rowview("PartCnt"), True) = True Then
             MessageBox.Show("The 'Reference' is unique. No other matches were found.", _
                             "Check Reference", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
@@ -120,16 +120,16 @@ Partial Public Class frmAddPart
     End Sub
 
     ''' <summary>
-    ''' Returns True only when no record other than IDGuid holds the reference. An empty key, a
+    ''' Returns True only when no record other than ID holds the reference. An empty key, a
     ''' blank reference, a failed connection, a read error or a match on another record all give
     ''' False, because Exit Function returns the default False.
     ''' </summary>
-    Private Function UniqueReference(ByVal IDtoCheck As String, ByVal IDGuid As Guid, Optional ByVal GiveFeedback As Boolean = True) As Boolean
+    Private Function UniqueReference(ByVal IDtoCheck As String, ByVal ID As Integer, Optional ByVal GiveFeedback As Boolean = True) As Boolean
         Dim ReturnValue As Boolean = False
 
         ' The key is checked before the reference text. Messages appear only when GiveFeedback is
         ' True, so the auto-ID loop stays silent.
-        If IDGuid = Guid.Empty Then
+        If ID = 0 Then
             If GiveFeedback = True Then
                 MessageBox.Show("There is no key element supplied to test the Reference against.", _
                             "Check Reference", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -175,9 +175,9 @@ Partial Public Class frmAddPart
 
                 Try
                     ' Rows carrying this record's own key are the record itself. Any row with a
-                    ' different UniqueID means the reference is taken.
+                    ' different PartCnt means the reference is taken.
                     While myReader.Read 'sure to be a scattering, but check agains the current partno, which is the key
-                        If CType(myReader("UniqueID"), Guid) <> IDGuid Then
+                        If CInt(myReader("PartCnt")) <> ID Then
                             'Error, ID is not this one  
                             myReader.Close()
                             myConnection.Close()
@@ -216,7 +216,7 @@ Partial Public Class frmAddPart
 
         Dim rowview As DataRowView = CType(bsInventory.Current, DataRowView)
         Dim strID, strCntr, strREF As String
-        Dim KeyID As Guid = rowview("UniqueID")
+        Dim KeyID As Integer = rowview("PartCnt")
 
         Dim intCOunter As Integer = 0
 
@@ -409,8 +409,7 @@ Partial Public Class frmAddPart
         AddingRecord = False
         Try
             Dim rowview As DataRowView = CType(bsInventory.Current, DataRowView)
-            ' A fresh Guid gives the new part a non-empty key, which UniqueReference requires
-            ' before any reference check.
+            ' A fresh Guid gives the new part its UniqueID.
             rowview("UniqueID") = System.Guid.NewGuid
             rowview("Description") = "New Item"
             rowview("InStockQty") = 0

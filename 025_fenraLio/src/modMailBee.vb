@@ -21,7 +21,7 @@ Module modMailBee
         Dim bSPA As Boolean = sMail.UseSPA
         Dim ServerPort As Integer = sMail.SMTPPort
 
-        sToMail = GetSetting("Maintenance Coordinator", "Remote Requests", "MailTo", "")
+        sToMail = strMailTo
         strTo = sToMail
 
         If Trim(sToMail) = vbNullString Then
