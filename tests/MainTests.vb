@@ -337,6 +337,26 @@ Namespace Tests
             End Try
         End Sub
 
+        ''' <summary>On a Thai system (Buddhist calendar) the chart still counts only work orders starting within 30 days.</summary>
+        <Test>
+        Public Sub DashboardChartCutoffIsTheSameOnAnyRegionalSetting()
+            StartInStandardDemo()
+            Dim menu = ShowMenu()
+            For Each days In {-3, 60}
+                Exec(Conn.Replace("MCMain", "MCWork"), "INSERT INTO WorkOrders (StartDate, Status) VALUES (?, 0)", Today.AddDays(days))
+            Next
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Try
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("th-TH")
+                CType(MainDialogs.Part(menu, "mnuRefreshCharts"), DevExpress.XtraBars.BarItem).PerformClick()
+                Dim chart = CType(MainDialogs.Part(menu, "grpOpenWOs"), Control).Controls.OfType(Of DevExpress.XtraCharts.ChartControl)().Single()
+                Assert.AreEqual(1, chart.Series(0).Points(0).Value, "defined work orders")
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+                menu.Dispose()
+            End Try
+        End Sub
+
         Private Shared Function Scalar(ByVal conn As String, ByVal sql As String) As Object
             Using cn As New OleDbConnection(conn)
                 cn.Open()

@@ -36,10 +36,14 @@ Module HRData
 		End Try
 
 		cm = New OleDb.OleDbCommand(strSql, cn)
-		' The open connection is not bound to the reader, so closing the reader does not close the
-		' connection.
-		Dim dr As OleDb.OleDbDataReader = cm.ExecuteReader()
-		Return dr
+		' The open connection is bound to the reader, so closing the reader closes the connection;
+		' a failing ExecuteReader closes it before the error goes on to the caller.
+		Try
+			Return cm.ExecuteReader(CommandBehavior.CloseConnection)
+		Catch
+			cn.Close()
+			Throw
+		End Try
 	End Function
 
 	Public Function rptMainDataReader(ByVal rptSql As String, Optional ByVal HideFeedback As Boolean = False) As OleDb.OleDbDataReader

@@ -32,7 +32,7 @@ Partial Public Class frmTileMenu1
         iStartDate = DateAdd(DateInterval.Day, 30, Now)
         ' The date goes between # signs in month/day/year form. For example, a run on 03/15 gives
         ' a cutoff of 04/14, so earlier start dates, including past ones, are counted.
-        iDate = Format(iStartDate, "MM/dd/yyyy")
+        iDate = iStartDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
 
         iSQL = "SELECT * FROM WorkOrders WHERE StartDate < #" & iDate & "# AND Status < 9 ORDER BY StartDate"
 
@@ -103,7 +103,7 @@ Partial Public Class frmTileMenu1
 
         ' Equality against a date literal with no time part matches only StartDate values at
         ' midnight today.
-        iDate = Format(Now, "MM/dd/yy")
+        iDate = Now.ToString("MM/dd/yy", Globalization.CultureInfo.InvariantCulture)
 
         iSQL = "SELECT * FROM WorkOrders WHERE StartDate = #" & iDate & "# ORDER BY StartDate"
 
@@ -136,6 +136,7 @@ Partial Public Class frmTileMenu1
             MessageBox.Show("There are no work orders scheduled for today.", "Print Work Orders", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
         myReader.Close()
+        objConn.Close()
         objWO = Nothing
     End Sub
 

@@ -400,7 +400,7 @@ L0:
         ' Eleven-day window. A run on the 20th selects DateCreated after the 9th. A request whose
         ' mail keeps failing is retried each pass and then drops out unsent once it is older than
         ' that.
-        Dim HoldDate As String = Format(DateAdd(DateInterval.Day, -11, Now), "MM/dd/yyyy")
+        Dim HoldDate As String = DateAdd(DateInterval.Day, -11, Now).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim SQL As String = "SELECT * FROM WorkOrders WHERE DateCreated > #" & HoldDate & "# AND Status < 1 AND NewNoticeSent <> True"
 
         Dim cnxStr As String = modGenModules.connWork
@@ -439,7 +439,7 @@ L0:
         ' Only completions from the last 30 days, Status 9 and RequesterSendMail set are
         ' considered. The check is switched by AutoNewWO, the same flag as new-request mail, so
         ' clearing NewWOTo also stops completion notices.
-        Dim HoldDate As String = Format(DateAdd(DateInterval.Day, -30, Now), "MM/dd/yyyy")
+        Dim HoldDate As String = DateAdd(DateInterval.Day, -30, Now).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim SQL As String = "SELECT * FROM WorkOrders WHERE CompletionDate > #" & HoldDate & "# AND [DoneSent] <> True"
         SQL &= " AND Status = 9 AND RequesterSendMail = True ORDER BY CompletionDate"
         Dim cnxStr As String = modGenModules.connWork
@@ -493,7 +493,7 @@ L0:
         ' StartDate before the 15th. There is no lower bound, so work orders whose start has
         ' already passed are still picked up until AutoEmailSent is set. MM/dd/yyyy matches the
         ' month-first form that Access expects inside #...# literals.
-        Dim HoldDate As String = Format(DateAdd(DateInterval.Day, AutoDaysAdvance, Now), "MM/dd/yyyy")
+        Dim HoldDate As String = DateAdd(DateInterval.Day, AutoDaysAdvance, Now).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim SQL As String = "SELECT * FROM WorkOrders WHERE StartDate < #" & HoldDate & "# AND AutoEmailAllow = True AND AutoEmailSent <> True"
         SQL &= " AND Status = 7 ORDER BY StartDate"
         Dim cnxStr As String = modGenModules.connWork
@@ -618,7 +618,7 @@ L2:
     End Function
     Private Sub CheckNewReqs()
         If AutoPOs = False Then Exit Sub
-        Dim HoldDate As String = Format(DateAdd(DateInterval.Day, -11, Now), "MM/dd/yyyy")
+        Dim HoldDate As String = DateAdd(DateInterval.Day, -11, Now).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         ' Eleven-day window on Purchase.Date. Rows with SentEmail set or Status of 1 or more are
         ' skipped.
         Dim SQL As String = "SELECT * FROM Purchase WHERE Date > #" & HoldDate & "# AND [SentEmail] <> True AND Status < 1 ORDER BY Date"
@@ -658,7 +658,7 @@ L2:
         If AutoIssues = False Then Exit Sub
         ' Five-day window. Only the two exact Status strings below are mailed. Any other spelling
         ' or status is never selected.
-        Dim HoldDate As String = Format(DateAdd(DateInterval.Day, -5, Now), "MM/dd/yyyy")
+        Dim HoldDate As String = DateAdd(DateInterval.Day, -5, Now).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
         Dim SQL As String = "SELECT * FROM Issues WHERE Date > #" & HoldDate & "# AND [Emailed] <> True AND "
         SQL &= "(Status = 'Needs Attention' OR Status = '>>URGENT ISSUE<<') "
         SQL &= "ORDER BY Date"
