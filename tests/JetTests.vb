@@ -176,6 +176,25 @@ Namespace Tests
             Assert.AreEqual("Hose ()", back.Rows(1)("Label"))
         End Sub
 
+        ''' <summary>A row the database refuses makes ACCSave answer False; the next save answers for its own rows.</summary>
+        <Test>
+        Public Sub AccSave_AnswersFalseWhenARowIsRefused()
+            JetTestDb.NewFolder()
+            Dim conn As String = JetTestDb.NewDb("C:\Maintenance Coordinator ACC\MCMain.mdb",
+                "CREATE TABLE Codes (Code TEXT(10) PRIMARY KEY, Name TEXT(50))",
+                "INSERT INTO Codes (Code, Name) VALUES ('A', 'Belt')")
+            Dim ds As New DataSet()
+            Using c As New OleDbConnection(conn)
+                Dim da As New OleDbDataAdapter("SELECT * FROM Codes", c)
+                da.Fill(ds, "Codes")
+                ds.Tables("Codes").Rows.Add("A", "Filter")
+                Assert.IsFalse(evlaTia.modDBFunctions.ACCSave(ds, da, "Codes"))
+                ds.Tables("Codes").Rows.Add("B", "Hose")
+                Assert.IsTrue(evlaTia.modDBFunctions.ACCSave(ds, da, "Codes"))
+            End Using
+            Assert.AreEqual(2, JetTestDb.Query(conn, "SELECT * FROM Codes").Rows.Count)
+        End Sub
+
         ''' <summary>012's start reseeds the Users counter (ALTER COLUMN UserID COUNTER(n)) to the
         ''' highest id + 1, so the next new user takes the number after the last one left.</summary>
         <Test>

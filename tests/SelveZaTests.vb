@@ -72,6 +72,26 @@ Namespace Tests
             Assert.AreEqual(DefaultMain.Replace("MCMain", "MCWork"), m.getWOdb)
         End Sub
 
+        <Test>
+        Public Sub SingleUserAcceptOfANetworkPathKeepsTheDialogOpen()
+            NewDataFolder()
+            Dim afterAccept As DialogResult = DialogResult.Cancel
+            Using d As New MainDialogs(Function(f)
+                                           If TypeOf f Is selveZa.frmConnections Then
+                                               CType(MainDialogs.Part(f, "txtMainDB"), Control).Text = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=\\server\share\MCMain.mdb"
+                                               CType(MainDialogs.Part(f, "btnAccept"), Button).PerformClick()
+                                               afterAccept = f.DialogResult
+                                               CType(MainDialogs.Part(f, "btnClose"), Button).PerformClick()
+                                               Return True
+                                           End If
+                                           Return False
+                                       End Function)
+                Assert.AreEqual(2, New selveZa.clsModules().ShowConnections(True, ""))
+                Assert.Contains("Invalid Settings", d.Captions)
+            End Using
+            Assert.AreEqual(DialogResult.None, afterAccept)
+        End Sub
+
         ''' <summary>Adds a user to the main database after the schema updates the programs apply at start.</summary>
         Friend Shared Function AddUser(ByVal conn As String, ByVal name As String, ByVal password As String, ByVal levels As String, ByVal level As Short) As Integer
             Dim u As New evlaTia.clsUpdate

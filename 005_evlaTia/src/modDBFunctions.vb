@@ -247,9 +247,9 @@ L1:
     End Sub
     ''' <summary>
     ''' Any failed row leaves its error on that row and does not stop the update, because
-    ''' ContinueUpdateOnError is set. AcceptChanges then marks every row unchanged, failed rows too.
-    ''' So True means only that AcceptChanges did not throw. An exception from da.Update itself
-    ''' reaches the caller.
+    ''' ContinueUpdateOnError is set. AcceptChanges then marks every row unchanged, failed rows too,
+    ''' so a later save does not send them again. True means that every row of this save was
+    ''' written. An exception from da.Update itself reaches the caller.
     ''' </summary>
     Public Function ACCSave(ByVal ds As DataSet, ByVal da As OleDbDataAdapter, ByVal tblName As String) As Boolean
         Dim result As Boolean = False
@@ -260,14 +260,18 @@ L1:
         da.DeleteCommand = objCmdBuilder.GetDeleteCommand()
         da.InsertCommand = objCmdBuilder.GetInsertCommand()
         da.ContinueUpdateOnError = True
+        For Each failedRow As DataRow In ds.Tables(tblName).GetErrors()
+            failedRow.ClearErrors()
+        Next
         da.Update(ds, tblName)
+        Dim saved As Boolean = Not ds.Tables(tblName).HasErrors
         Try
             ds.AcceptChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Exit Function
         End Try
-        result = True
+        result = saved
         Return result
     End Function
 

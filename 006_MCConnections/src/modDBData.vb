@@ -118,7 +118,7 @@ Module modDBData
             ' SELECT @@IDENTITY returns the last auto-number made on this connection, so it must
             ' run on cnopp, the connection the adapter used for the insert.
             Dim SeqCmd As New OleDbCommand("SELECT @@IDENTITY", cnopp)
-            nreqRow("UniqueID") = CInt(SeqCmd.ExecuteScalar())
+            nreqRow(IndexField) = CInt(SeqCmd.ExecuteScalar())
             nIndex = nreqRow(IndexField)
             Loop
         End If

@@ -245,6 +245,7 @@ Public Class frmConnections
         If SingleUser Then
             If InStr(UCase(txtMainDB.Text), "C:") < 1 Or InStr(UCase(txtWorkDB.Text), "C:") < 1 Or InStr(UCase(txtBuyDB.Text), "C:") < 1 Then
                 MessageBox.Show(Invalid, "Invalid Settings", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Me.DialogResult = System.Windows.Forms.DialogResult.None
                 Exit Sub
             End If
         End If

@@ -62,7 +62,8 @@ Namespace DevExpress.XtraEditors
                 click()
             Finally
                 Dim r As DialogResult = _held.Value
-                _held = outer
+                ' a click inside another click leaves its result, None too, to the outer one, as the window's one result
+                If outer.HasValue Then _held = r Else _held = Nothing
                 If r <> DialogResult.None AndAlso Not _ended Then DialogResult = r
                 If outer Is Nothing Then _ended = False
             End Try
