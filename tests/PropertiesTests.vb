@@ -159,6 +159,16 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub PropertiesNotesAndPrintWithNoPropertyDoNothing()
+            Exec("DELETE FROM Properties")
+            Dim frm = OpenMain()
+            Click(frm, "rbPropNotes")
+            Click(frm, "rbPrintPreview")
+            Assert.IsTrue(DirectCast(Part(frm, "rbPropNotes"), DevExpress.XtraBars.BarItem).Enabled)
+            Assert.AreEqual(Cursors.Default, frm.Cursor)
+        End Sub
+
+        <Test>
         Public Sub PropertiesRightsReadTheirOwnCharacters()
             Try
                 SetGlobal("Rt_Admin", True)

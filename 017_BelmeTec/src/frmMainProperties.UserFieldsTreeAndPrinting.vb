@@ -561,6 +561,7 @@ Partial Public Class frmMainProperties
         Dim proprow As DataRowView
         Dim intUID As Integer
 
+        If bsProperties.Count < 1 Then Exit Sub
         proprow = bsProperties.Current
         intUID = proprow.Item("UniqueID")
         ' The preview, print-dialog and direct-print handlers differ only in their pntAction
@@ -572,6 +573,7 @@ Partial Public Class frmMainProperties
         Dim proprow As DataRowView
         Dim intUID As Integer
 
+        If bsProperties.Count < 1 Then Exit Sub
         proprow = bsProperties.Current
         intUID = proprow.Item("UniqueID")
 
@@ -583,6 +585,7 @@ Partial Public Class frmMainProperties
         Dim proprow As DataRowView
         Dim intUID As Integer
 
+        If bsProperties.Count < 1 Then Exit Sub
         proprow = bsProperties.Current
         intUID = proprow.Item("UniqueID")
 
@@ -596,6 +599,7 @@ Partial Public Class frmMainProperties
         Dim Narrative As String
 
 
+        If bsProperties.Count < 1 Then Exit Sub
         ' The button stays disabled and the wait cursor shows until the editor closes.
         rbPropNotes.Enabled = False
 

@@ -239,7 +239,7 @@ Public Class frmAssetsLook
 
         Dim mycon As String = MainConnect
         Dim mysql As String = "SELECT EquipID FROM Equipment WHERE EquipID = " & AssetID.ToString
-        Dim mysql_del As String = "DELETE Equipment WHERE EquipID = @AssetID_del"
+        Dim mysql_del As String = "DELETE FROM Equipment WHERE EquipID = ?"
 
         'Get data for the passed EquipID to delete
         Dim mydad As New OleDb.OleDbDataAdapter(mysql, mycon)
