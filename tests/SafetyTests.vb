@@ -392,6 +392,33 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub SafetyClaimTotalLeavesOutAnActivityWithoutAmount()
+            Dim frm = OpenMain()
+            Dim total As String = ""
+            Using drv As New Driver
+                For Each activity As String() In {({"X-ray", "120"}), ({"Phone call", "New"})}
+                    drv.On("frmClaimEdit", Sub(f)
+                                               Dim nav = DirectCast(Part(f, "dataClaims"), DevExpress.XtraEditors.DataNavigator)
+                                               f.BeginInvoke(New MethodInvoker(Sub() nav.PerformClick(nav.Buttons.Append)))
+                                           End Sub)
+                    drv.On(InputBox, Sub(f) Answer(f, activity(0)))
+                    drv.On(InputBox, Sub(f) Answer(f, activity(1)))
+                Next
+                drv.On("frmClaimEdit", Sub(f)
+                                           Click(f, "btnUpdateTotal")
+                                           total = DirectCast(Part(f, "txtClaimAmount"), Control).Text
+                                           ClickLater(f, "btnCancel")
+                                       End Sub)
+                Click(Register(frm), "rbWorkersComp")
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Assert.AreEqual("120.00", total)
+            Dim claims = ShowGroup(Of BellaVel.ucCompensation)(frm, "barCompensation")
+            Click(claims, "btnUpdateTotal")
+            Assert.AreEqual("120.00", DirectCast(Part(claims, "txtClaimAmount"), Control).Text, "the claims screen's total")
+        End Sub
+
+        <Test>
         Public Sub SafetyClaimsListShowsTheClaims()
             Exec("INSERT INTO Compensation (IncidentID, Name, ClaimNo, Completed) VALUES (1, 'Ann Smith', 'WC-7', False)")
             Dim frm = OpenMain()

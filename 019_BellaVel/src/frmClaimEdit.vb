@@ -239,7 +239,7 @@ Public Class frmClaimEdit
 
             For Rec = 1 To bsCompCosts.Count
                 drv = CType(bsCompCosts.Current, DataRowView)
-                Total = Total + drv("Amount")
+                If Not IsDBNull(drv("Amount")) Then Total = Total + drv("Amount")
 
                 If Rec < bsCompCosts.Count Then bsCompCosts.MoveNext()
             Next

@@ -178,7 +178,7 @@ Partial Public Class ucCompensation
         bsCompCosts.MoveFirst()
         For intCounter = 1 To bsCompCosts.Count
             Dim drv As DataRowView = CType(bsCompCosts.Current, DataRowView)
-            intCosts += drv("Amount")
+            If Not IsDBNull(drv("Amount")) Then intCosts += drv("Amount")
             ' The check skips the MoveNext on the final pass, so the loop runs exactly Count
             ' times.
             If intCounter < bsCompCosts.Count Then bsCompCosts.MoveNext()
