@@ -96,7 +96,7 @@ Namespace Tests
 
         ''' <summary>
         ''' Older databases (main, purchasing, issues, safety) with a mechanic and a training of theirs, a property, an asset on
-        ''' that property, a work order on the asset, a down-time issue and an accident go into new
+        ''' that property, a PM work order on the asset (no parts cost), a down-time issue and an accident with its claim go into new
         ''' databases: the sources are chosen in the window's file dialogs, the RTF step is declined
         ''' and the upgrade confirmed. Records land with their links mapped to the new keys.
         ''' </summary>
@@ -122,7 +122,7 @@ Namespace Tests
                 "Equipment (EquipCnt LONG, Description TEXT(60), Reference TEXT(30))",
                 "Equip2 (EquipCnt LONG, Account TEXT(30), BarText TEXT(40), Class TEXT(30), LeaseCompany TEXT(40), LeaseEnd DATETIME, LeaseStart DATETIME, License TEXT(20), LicState TEXT(20), LicRenewal DATETIME, Ownership SHORT, PropCnt LONG)",
                 "EquipLog (EquipCnt LONG, [Date] DATETIME)", "EquipParts (EquipCnt LONG)",
-                "Tasks (TaskCnt LONG, TaskID TEXT(20), TaskType SHORT, Status SHORT, Description TEXT(100), EquipCnt LONG)",
+                "Tasks (TaskCnt LONG, TaskID TEXT(20), TaskType SHORT, Status SHORT, Description TEXT(100), EquipCnt LONG, Materials CURRENCY, PMGroup YESNO)",
                 "TaskLabor (TaskCnt LONG)", "PartsNeed (TaskCnt LONG)", "Lines (Description TEXT(40))",
                 "Instructions (InstructCnt LONG, Description TEXT(40))", "RepairCodes (Description TEXT(40))", "PM_Groups (Title TEXT(40))",
                 "Tools (Description TEXT(40))", "ToolInsp (ToolCnt LONG, [Date] DATETIME)",
@@ -134,15 +134,17 @@ Namespace Tests
                 {"Properties", "PropCnt", 5, "Description", "North Plant"},
                 {"Equipment", "EquipCnt", 7, "Description", "Press", "Reference", "P-7"},
                 {"Equip2", "EquipCnt", 7, "PropCnt", 5},
-                {"Tasks", "TaskCnt", 9, "TaskID", "T-9", "TaskType", 0, "Status", 1, "Description", "Oil the press", "EquipCnt", 7})
+                {"Tasks", "TaskCnt", 9, "TaskID", "T-9", "TaskType", 0, "Status", 1, "Description", "Oil the press", "EquipCnt", 7, "PMGroup", True})
             OldDatabase("Old Buy.mdb", {"Purchase ([Date] DATETIME)", "POItems (POCnt LONG, PartNo TEXT(40))", "POQuick (Type LONG, Item TEXT(30))"})
             OldDatabase("Old Issues.mdb", {"DownTime (DownCnt LONG, [Date] DATETIME, Issue MEMO)", "IssueParts (DownCnt LONG)"},
                 {"DownTime", "DownCnt", 11, "Date", New Date(2009, 3, 4), "Issue", "Belt slips"})
             OldDatabase("Old Safety.mdb", {
                 "Accidents (AccCnt LONG, [Date] DATETIME, DaysLost TEXT(15), HomePhone TEXT(15), MechCnt LONG, Name TEXT(40))",
                 "Injured (AccCnt LONG, [Date] DATETIME)", "Witness (AccCnt LONG, [Date] DATETIME)",
-                "WorkerComp (AccCnt LONG, [Date] DATETIME)", "CompCosts (CompCnt LONG, [Date] DATETIME)"},
-                {"Accidents", "AccCnt", 13, "Date", New Date(2009, 5, 6), "DaysLost", "3", "HomePhone", "555-0100", "MechCnt", 3, "Name", "Ann Smith"})
+                "WorkerComp (CompCnt LONG, AccCnt LONG, [Date] DATETIME, ClaimNo TEXT(30), Amount TEXT(15), Closed DATETIME, Completed YESNO, Injuries TEXT(30), Name TEXT(40), Opened DATETIME, Reference TEXT(30), Reported DATETIME, User1 TEXT(30), User2 TEXT(30))",
+                "CompCosts (CompCnt LONG, [Date] DATETIME)"},
+                {"Accidents", "AccCnt", 13, "Date", New Date(2009, 5, 6), "DaysLost", "3", "HomePhone", "555-0100", "MechCnt", 3, "Name", "Ann Smith"},
+                {"WorkerComp", "CompCnt", 15, "AccCnt", 13, "ClaimNo", "C-15", "Opened", New Date(2009, 5, 8)})
 
             ' The program's own window: the default instance (My.Forms) that its modules report progress on.
             Dim forms As Object = GetType(SelmeTix.frmAccUpgrade).Assembly.GetType("SelmeTix.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
@@ -184,8 +186,9 @@ Namespace Tests
             Dim propertyID As Object = Rows("MCMain.mdb", "SELECT UniqueID FROM Properties WHERE Description = 'North Plant'")(0)(0)
             Dim asset As DataRow = Rows("MCMain.mdb", "SELECT EquipID, PropertyID FROM Equipment WHERE Description = 'Press'")(0)
             Assert.AreEqual(propertyID, asset("PropertyID"))
-            Dim wo As DataRow = Rows("MCWork.mdb", "SELECT UniqueID, AssetID, AssetName FROM WorkOrders WHERE Subject = 'Oil the press'")(0)
+            Dim wo As DataRow = Rows("MCWork.mdb", "SELECT UniqueID, AssetID, AssetName, PMMember FROM WorkOrders WHERE Subject = 'Oil the press'")(0)
             Dim woID As Object = wo("UniqueID")
+            Assert.IsTrue(CBool(wo("PMMember")), "PM member without a parts cost")
             Assert.AreEqual({asset("EquipID"), "Press"}, {wo("AssetID"), wo("AssetName")}, "work order's asset")
             Dim links As DataRowCollection = Rows("MCWork.mdb", "SELECT WorkID, AssetID, AssetName FROM WOAssets")
             Assert.AreEqual(1, links.Count, "work order's asset link")
@@ -194,6 +197,7 @@ Namespace Tests
             Assert.AreEqual(New Date(2009, 3, 4), Rows("IxreRix.mdb", "SELECT [Date] FROM Issues WHERE IssueDetails = 'Belt slips'")(0)(0))
             Dim incident As DataRow = Rows("BellaVel.mdb", "SELECT DaysLost, EmployID FROM Incidents")(0)
             Assert.AreEqual({"3", employID}, {incident("DaysLost"), incident("EmployID")})
+            Assert.AreEqual(New Date(2009, 5, 8), Rows("BellaVel.mdb", "SELECT DateOpen FROM Compensation WHERE ClaimNo = 'C-15'")(0)(0), "claim's opened date")
         End Sub
 
     End Class

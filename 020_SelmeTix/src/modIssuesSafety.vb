@@ -362,7 +362,7 @@ Err_Handler:
                 If Not IsDBNull(DESDataReader!Completed) Then newDESRow("Completed") = DESDataReader!Completed
                 If Not IsDBNull(DESDataReader!Injuries) Then newDESRow("Injuries") = Mid(DESDataReader!Injuries, 1, 30)
                 If Not IsDBNull(DESDataReader!Name) Then newDESRow("Name") = Mid(DESDataReader!Name, 1, 40)
-                If Not IsDBNull(DESDataReader!Opened) Then newDESRow("DateOpened") = DESDataReader!Opened
+                If Not IsDBNull(DESDataReader!Opened) Then newDESRow("DateOpen") = DESDataReader!Opened
                 If Not IsDBNull(DESDataReader!Reference) Then newDESRow("IncReference") = Mid(DESDataReader!Reference, 1, 30)
                 If Not IsDBNull(DESDataReader!Reported) Then newDESRow("DateReported") = DESDataReader!Reported
                 If Not IsDBNull(DESDataReader!User1) Then newDESRow("User1") = Mid(DESDataReader!User1, 1, 30)

@@ -340,11 +340,11 @@ ErrHandler:
                             strVal1 = ODR.Item("Materials").ToString
                             strVal1 = Replace(strVal1, "$", "")
                             .Item("CostParts") = Val(strVal1)
-                            If IsDBNull(ODR.Item("PMGroup")) = False Then
-                                .Item("PMMember") = ODR.Item("PMGroup")
-                            Else
-                                .Item("PMMember") = False
-                            End If
+                        End If
+                        If IsDBNull(ODR.Item("PMGroup")) = False Then
+                            .Item("PMMember") = ODR.Item("PMGroup")
+                        Else
+                            .Item("PMMember") = False
                         End If
                     End If
                     If IsDBNull(ODR.Item("NextMeter")) = False Then
