@@ -171,6 +171,11 @@ Namespace Tests
                 UtilsBoxes.Run(Main, "nbSSExportPDF_LinkClicked1", Nothing, Nothing)
             End Using
             StringAssert.Contains("B-2" & vbTab & "7", File.ReadAllText(pdf))
+            ' A folder that can't be written (sysfs, read-only even for root): the failure is shown.
+            Using boxes As New UtilsBoxes(Function(f) If(f.Text = "Export PDF", DialogResult.OK, UtilsBoxes.Choose(CType(Member(Report, "SaveDialog"), FileDialog), "/sys/Parts.pdf")))
+                UtilsBoxes.Run(Main, "nbSSExportPDF_LinkClicked1", Nothing, Nothing)
+                Assert.Contains("Export PDF", boxes.Captions)
+            End Using
             Using boxes As New UtilsBoxes(Function(f) UtilsBoxes.Choose(CType(Member(Report, "SaveDialog"), FileDialog), html))
                 UtilsBoxes.Run(Report, "rbExportHTML_ItemClick", Nothing, Nothing)
             End Using
@@ -223,8 +228,13 @@ Namespace Tests
         End Sub
         <Test>
         Public Sub ReportsSnapDataSource()
-            ' Snap Reports group: Add Data Source with a custom database and one ticked table.
+            ' Snap Reports group: Add Data Source with a custom database and the Parts table ticked.
             Dim blankFailed As Exception = Nothing
+            ' A second ticked table, whose name holds a space, fails to fill: the user is told.
+            Using cn As New OleDbConnection(Conn)
+                cn.Open()
+                Call New OleDbCommand("CREATE TABLE [Stock Take] (PartNo TEXT(20))", cn).ExecuteNonQuery()
+            End Using
             Using boxes As New UtilsBoxes(Function(f)
                                               If f.Name <> "frmDSConnection" Then Return DialogResult.OK
                                               CType(Member(f, "ckUseCustom"), DevExpress.XtraEditors.CheckEdit).Checked = True
@@ -239,12 +249,13 @@ Namespace Tests
                                               CType(Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPageIndex = 1
                                               Dim list As DevExpress.XtraEditors.CheckedListBoxControl = CType(Member(f, "lstObjects"), DevExpress.XtraEditors.CheckedListBoxControl)
                                               For i As Integer = 0 To list.ItemCount - 1
-                                                  If CStr(list.Items(i).Value) = "Parts" Then list.Items(i).CheckState = CheckState.Checked
+                                                  If {"Parts", "Stock Take"}.Contains(CStr(list.Items(i).Value)) Then list.Items(i).CheckState = CheckState.Checked
                                               Next
                                               UtilsBoxes.Run(f, "btnFinish_Click", f, EventArgs.Empty)
                                               Return DialogResult.None
                                           End Function)
                 UtilsBoxes.Run(Main, "nbSnapDataSource_LinkClicked", Nothing, Nothing)
+                Assert.Contains("Add Data Source", boxes.Captions)
             End Using
             Dim snap As DevExpress.Snap.SnapControl = CType(Member(Member(Main, "ucSnap"), "SnapControl1"), DevExpress.Snap.SnapControl)
             Dim ds As DataSet = CType(snap.Document.DataSource, DataSet)

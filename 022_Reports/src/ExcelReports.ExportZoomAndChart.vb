@@ -66,6 +66,7 @@ Partial Public Class ExcelReports
                 End Try
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message & vbCrLf & vbCrLf & SaveDialog.FileName, "Export PDF", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 

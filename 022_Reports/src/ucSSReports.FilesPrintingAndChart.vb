@@ -209,7 +209,7 @@ Partial Public Class ucSSReports
                 With SaveDialog
                     .Filter = "PDF|*.pdf"
                     .FilterIndex = 0
-                    .ShowDialog()
+                    If .ShowDialog() <> DialogResult.OK Then fp1.ActiveSheet.ZoomFactor = PreviousZoom : Return
                 End With
 
                 If SaveDialog.FileName <> "" Then

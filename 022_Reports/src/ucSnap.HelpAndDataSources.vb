@@ -62,8 +62,8 @@ Partial Public Class ucSnap
 
             'Populate Dataset Object
             Dim objDataSet As New DataSet
-            ' The fill loop is guarded apart from the open; on a fill failure, tables filled so far stay and are still
-            ' bound below, and the error is shown only under the QATester argument.
+            ' The fill loop is guarded apart from the open; on a fill failure the error is shown, and tables filled so
+            ' far stay and are still bound below.
             Try
                 For intList As Integer = 0 To frmDSConnection.lstObjects.ItemCount - 1
                     If frmDSConnection.lstObjects.Items(intList).CheckState = CheckState.Checked Then
@@ -90,9 +90,7 @@ Partial Public Class ucSnap
                     End If
                 Next
             Catch ex As Exception
-                If Command() = "QATester" Then
-                    MessageBox.Show(ex.Message, "Add Data Source", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                End If
+                MessageBox.Show(ex.Message, "Add Data Source", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 oleAdapter.Dispose()
                 objConn.Dispose()
