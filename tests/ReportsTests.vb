@@ -231,10 +231,7 @@ Namespace Tests
             ' Snap Reports group: Add Data Source with a custom database and the Parts table ticked.
             Dim blankFailed As Exception = Nothing
             ' A second ticked table, whose name holds a space, fails to fill: the user is told.
-            Using cn As New OleDbConnection(Conn)
-                cn.Open()
-                Call New OleDbCommand("CREATE TABLE [Stock Take] (PartNo TEXT(20))", cn).ExecuteNonQuery()
-            End Using
+            JetTestDb.Exec(Conn, "CREATE TABLE [Stock Take] (PartNo TEXT(20))")
             Using boxes As New UtilsBoxes(Function(f)
                                               If f.Name <> "frmDSConnection" Then Return DialogResult.OK
                                               CType(Member(f, "ckUseCustom"), DevExpress.XtraEditors.CheckEdit).Checked = True
