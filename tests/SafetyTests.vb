@@ -257,6 +257,7 @@ Namespace Tests
         End Sub
         <Test>
         Public Sub SafetyIncidentPreviewShowsTheReport()
+            Exec("UPDATE Incidents SET ImmediateCause = 'Oil on the floor', CorrectiveAction = 'Mop rota'")
             Dim reg = Register(OpenMain())
             Dim text As String = ""
             Using drv As New Driver
@@ -273,6 +274,8 @@ Namespace Tests
             StringAssert.Contains("Ann Smith", text)
             StringAssert.Contains("Yard", text)
             StringAssert.Contains("Frequent", text, "the probability shows though no work assignment is named")
+            StringAssert.Contains("Oil on the floor", text, "the causes show though no treatment is recorded")
+            StringAssert.Contains("Mop rota", text)
         End Sub
 
         <Test>
@@ -416,6 +419,83 @@ Namespace Tests
             Dim claims = ShowGroup(Of BellaVel.ucCompensation)(frm, "barCompensation")
             Click(claims, "btnUpdateTotal")
             Assert.AreEqual("120.00", DirectCast(Part(claims, "txtClaimAmount"), Control).Text, "the claims screen's total")
+        End Sub
+
+        <Test>
+        Public Sub SafetyRemovedPaymentsAreSaved()
+            Exec("INSERT INTO Compensation (IncidentID, Name, ClaimNo, Completed) VALUES (1, 'Ann Smith', 'WC-7', False)")
+            For Each memo As String In {"X-ray", "Physio"}
+                Exec("INSERT INTO CompCosts (ClaimID, RecDate, recMemo, Amount) VALUES (1, ?, ?, 10)", Today, memo)
+            Next
+            Dim remove As Action(Of Form) = Sub(f)
+                                                Dim nav = DirectCast(Part(f, "dataClaims"), DevExpress.XtraEditors.DataNavigator)
+                                                f.BeginInvoke(New MethodInvoker(Sub() nav.PerformClick(nav.Buttons.Remove)))
+                                            End Sub
+            Dim left As Integer = -1
+            Dim frm = OpenMain()
+            ' The claim window: a removal is saved on Close, and the last one by EndEdit.
+            Using drv As New Driver
+                drv.On("frmClaimEdit", remove)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("frmClaimEdit", Sub(f) ClickLater(f, "btnCancel"))
+                Click(Register(frm), "rbWorkersComp")
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Assert.AreEqual(1, Query("SELECT * FROM CompCosts").Rows.Count, "saved on Close")
+            Using drv As New Driver
+                drv.On("frmClaimEdit", remove)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("frmClaimEdit", Sub(f)
+                                           Dim nav = DirectCast(Part(f, "dataClaims"), DevExpress.XtraEditors.DataNavigator)
+                                           nav.PerformClick(nav.Buttons.EndEdit)
+                                           left = Query("SELECT * FROM CompCosts").Rows.Count
+                                           ClickLater(f, "btnCancel")
+                                       End Sub)
+                Click(Register(frm), "rbWorkersComp")
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Assert.AreEqual(0, left, "the only payment's removal is saved by EndEdit")
+            ' The claims screen's navigator, the same way.
+            Exec("INSERT INTO CompCosts (ClaimID, RecDate, recMemo, Amount) VALUES (1, ?, 'Crutches', 10)", Today)
+            Dim claims = ShowGroup(Of BellaVel.ucCompensation)(frm, "barCompensation")
+            Using drv As New Driver
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                Dim nav = DirectCast(Part(claims, "dataClaims"), DevExpress.XtraEditors.DataNavigator)
+                nav.PerformClick(nav.Buttons.Remove)
+                nav.PerformClick(nav.Buttons.EndEdit)
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            Assert.AreEqual(0, Query("SELECT * FROM CompCosts").Rows.Count, "the claims screen's EndEdit")
+        End Sub
+
+        <Test>
+        Public Sub SafetyRefusedOrganizationDeleteIsShownAndKept()
+            Exec("INSERT INTO Compensation (IncidentID, Name, ClaimNo, Completed) VALUES (1, 'Ann Smith', 'WC-7', False)")
+            Exec("INSERT INTO Organizations (Organization, OrganizationType) VALUES ('Acme Insurance', 0)")
+            Dim claims = ShowGroup(Of BellaVel.ucCompensation)(OpenMain(), "barCompensation")
+            Dim said As String = "", shown As Integer = -1
+            Using drv As New Driver
+                drv.On("frmOrganizations", Sub(f)
+                                               ' Another user changes it meanwhile, so the database refuses this user's delete.
+                                               Exec("UPDATE Organizations SET PhoneNo = '555 0100'")
+                                               Dim nav = DirectCast(Part(f, "dataOrganizations"), DevExpress.XtraEditors.DataNavigator)
+                                               f.BeginInvoke(New MethodInvoker(Sub() nav.PerformClick(nav.Buttons.Remove)))
+                                           End Sub)
+                drv.On("MessageBoxForm", Sub(f) f.DialogResult = DialogResult.Yes)
+                drv.On("MessageBoxForm", Sub(f)
+                                             said = CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+                                             f.DialogResult = DialogResult.OK
+                                         End Sub)
+                drv.On("frmOrganizations", Sub(f)
+                                               shown = Source(f, "bsOrganizations").Count
+                                               ClickLater(f, "btnCancel")
+                                           End Sub)
+                DirectCast(Part(claims, "txtInsCarrier"), DevExpress.XtraEditors.ButtonEdit).PerformClick(New DevExpress.XtraEditors.Controls.EditorButton())
+                Assert.IsEmpty(drv.Troubles, drv.ToString())
+            End Using
+            StringAssert.Contains("DeleteCommand", said, "the refusal is shown")
+            Assert.AreEqual(1, shown, "the refused organization stays listed")
+            Assert.AreEqual(1, Query("SELECT * FROM Organizations").Rows.Count)
         End Sub
 
         <Test>

@@ -135,13 +135,15 @@ Public Class frmClaimEdit
     End Sub
 
     ''' <summary>
-    ''' Close saves pending claim edits before hiding. If the save fails, the error is shown and the
-    ''' form still hides.
+    ''' Close saves pending claim and payment edits before hiding. If the save fails, the error is
+    ''' shown and the form still hides.
     ''' </summary>
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Try
             bsCompensation.EndEdit()
             taCompensation.Update(ObmeRelDataSet.Compensation)
+            bsCompCosts.EndEdit()
+            taCompCosts.Update(ObmeRelDataSet.CompCosts)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -149,7 +151,8 @@ Public Class frmClaimEdit
         Me.Hide()
     End Sub
     Private Sub dataClaims_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles dataClaims.ButtonClick
-        If bsCompCosts.Count > 0 Then
+        ' EndEdit also runs with no payments left, so removing the last one is saved.
+        If bsCompCosts.Count > 0 Or e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.EndEdit Then
             If e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.Remove Then
                 e.Handled = True
                 RemovePayment()

@@ -89,7 +89,13 @@ Public Class frmOrganizations
                 bsOrganizations.RemoveCurrent()
                 bsOrganizations.EndEdit()
                 ' Deletes are written to the database at once, independent of HasChanges.
-                taOrganizations.Update(ObmeRelDataSet.Organizations)
+                Try
+                    taOrganizations.Update(ObmeRelDataSet.Organizations)
+                Catch ex As Exception
+                    ' A delete the database refuses puts the row back in the list.
+                    If bView.Row.RowState = DataRowState.Deleted Then bView.Row.RejectChanges()
+                    MessageBox.Show(ex.Message, "Delete Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
             End If
         End If
     End Sub

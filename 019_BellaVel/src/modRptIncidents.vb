@@ -447,7 +447,7 @@ Module modRptIncidents
         RenderText(doc, " ", "Black", 12, False)
     End Sub
     Private Sub IncidentCauses(ByVal doc As C1PrintDocument, ByVal rdr As OleDb.OleDbDataReader)
-        If Not IsDBNull(rdr("TreatmentProvided")) Then
+        If Not IsDBNull(rdr("ImmediateCause")) Or Not IsDBNull(rdr("BasicCause")) Or Not IsDBNull(rdr("CorrectiveAction")) Then
             SectionHeader(doc, "CAUSE ANALYSIS")
 
             RenderText(doc, "IMMEDIATE CAUSE - Substandard acts of conditions that caused the incident:" & vbNewLine & vbNewLine, _

@@ -67,8 +67,9 @@ Partial Public Class ucCompensation
         UpdateDataControl()
     End Sub
     Private Sub dataClaims_ButtonClick(sender As Object, e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles dataClaims.ButtonClick
-        ' Both navigator actions are ignored while the current claim has no payments.
-        If bsCompCosts.Count <= 0 Then Exit Sub
+        ' Remove is ignored while the current claim has no payments; EndEdit still saves the
+        ' removal of the last one.
+        If bsCompCosts.Count <= 0 And e.Button.ButtonType <> DevExpress.XtraEditors.NavigatorButtonType.EndEdit Then Exit Sub
         If e.Button.ButtonType = DevExpress.XtraEditors.NavigatorButtonType.Remove Then
             ' Handled stops the navigator's own removal, so deletion only happens after the
             ' confirmation in RemovePayment.
