@@ -96,9 +96,9 @@ Namespace Tests
 
         ''' <summary>
         ''' Older databases (main, purchasing, issues, safety) with a mechanic and a training of theirs, a property, an asset on
-        ''' that property, a PM work order on the asset (no parts cost), a down-time issue and an accident with its claim go into new
-        ''' databases: the sources are chosen in the window's file dialogs, the RTF step is declined
-        ''' and the upgrade confirmed. Records land with their links mapped to the new keys.
+        ''' that property, a PM work order on the asset (no parts cost), a down-time issue with a part, an accident with its claim,
+        ''' injured-associate and witness reports, and a purchasing quick item go into new databases: the sources are chosen in the
+        ''' window's file dialogs, the RTF step is declined and the upgrade confirmed. Records land with their links mapped to the new keys.
         ''' </summary>
         <Test>
         Public Sub UpgradeImportsOlderDatabasesIntoCurrentOnes()
@@ -135,16 +135,20 @@ Namespace Tests
                 {"Equipment", "EquipCnt", 7, "Description", "Press", "Reference", "P-7"},
                 {"Equip2", "EquipCnt", 7, "PropCnt", 5},
                 {"Tasks", "TaskCnt", 9, "TaskID", "T-9", "TaskType", 0, "Status", 1, "Description", "Oil the press", "EquipCnt", 7, "PMGroup", True})
-            OldDatabase("Old Buy.mdb", {"Purchase ([Date] DATETIME)", "POItems (POCnt LONG, PartNo TEXT(40))", "POQuick (Type LONG, Item TEXT(30))"})
-            OldDatabase("Old Issues.mdb", {"DownTime (DownCnt LONG, [Date] DATETIME, Issue MEMO)", "IssueParts (DownCnt LONG)"},
-                {"DownTime", "DownCnt", 11, "Date", New Date(2009, 3, 4), "Issue", "Belt slips"})
+            OldDatabase("Old Buy.mdb", {"Purchase ([Date] DATETIME)", "POItems (POCnt LONG, PartNo TEXT(40))", "POQuick (Type LONG, Item TEXT(30))"},
+                {"POQuick", "Type", 3, "Item", "Net 30"})
+            OldDatabase("Old Issues.mdb", {"DownTime (DownCnt LONG, [Date] DATETIME, Issue MEMO)", "IssueParts (DownCnt LONG, CheckedOut YESNO, Description TEXT(40), PartCnt LONG, QtyUsed DOUBLE)"},
+                {"DownTime", "DownCnt", 11, "Date", New Date(2009, 3, 4), "Issue", "Belt slips"},
+                {"IssueParts", "DownCnt", 11, "CheckedOut", True, "Description", "Belt B-40", "QtyUsed", 2})
             OldDatabase("Old Safety.mdb", {
                 "Accidents (AccCnt LONG, [Date] DATETIME, DaysLost TEXT(15), HomePhone TEXT(15), MechCnt LONG, Name TEXT(40))",
-                "Injured (AccCnt LONG, [Date] DATETIME)", "Witness (AccCnt LONG, [Date] DATETIME)",
+                "Injured (AccCnt LONG, [Date] DATETIME, Cause TEXT(30), InjuredCnt LONG, JobSteps TEXT(30), Prevention TEXT(30), Sign TEXT(30), WhatHappened TEXT(30))",
+                "Witness (AccCnt LONG, [Date] DATETIME, Complain TEXT(30), ContinuedWorking TEXT(10), IncidentType LONG, Injuries TEXT(30), ObjectHandled TEXT(30), Property TEXT(30), PropertyReported TEXT(10), Reference TEXT(30), Told TEXT(30), WitnessCnt LONG, WitnessID TEXT(30), WitnessName TEXT(40))",
                 "WorkerComp (CompCnt LONG, AccCnt LONG, [Date] DATETIME, ClaimNo TEXT(30), Amount TEXT(15), Closed DATETIME, Completed YESNO, Injuries TEXT(30), Name TEXT(40), Opened DATETIME, Reference TEXT(30), Reported DATETIME, User1 TEXT(30), User2 TEXT(30))",
                 "CompCosts (CompCnt LONG, [Date] DATETIME)"},
                 {"Accidents", "AccCnt", 13, "Date", New Date(2009, 5, 6), "DaysLost", "3", "HomePhone", "555-0100", "MechCnt", 3, "Name", "Ann Smith"},
-                {"WorkerComp", "CompCnt", 15, "AccCnt", 13, "ClaimNo", "C-15", "Opened", New Date(2009, 5, 8)})
+                {"WorkerComp", "CompCnt", 15, "AccCnt", 13, "ClaimNo", "C-15", "Opened", New Date(2009, 5, 8)},
+                {"Injured", "AccCnt", 13, "Cause", "Wet floor"}, {"Witness", "AccCnt", 13, "WitnessName", "Bob Jones"})
 
             ' The program's own window: the default instance (My.Forms) that its modules report progress on.
             Dim forms As Object = GetType(SelmeTix.frmAccUpgrade).Assembly.GetType("SelmeTix.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
@@ -194,10 +198,17 @@ Namespace Tests
             Assert.AreEqual(1, links.Count, "work order's asset link")
             Dim link As DataRow = links(0)
             Assert.AreEqual({woID, asset("EquipID"), "Press"}, {link("WorkID"), link("AssetID"), link("AssetName")})
-            Assert.AreEqual(New Date(2009, 3, 4), Rows("IxreRix.mdb", "SELECT [Date] FROM Issues WHERE IssueDetails = 'Belt slips'")(0)(0))
+            Dim issue As DataRow = Rows("IxreRix.mdb", "SELECT [Date], IssueID FROM Issues WHERE IssueDetails = 'Belt slips'")(0)
+            Assert.AreEqual(New Date(2009, 3, 4), issue("Date"))
+            Assert.AreEqual(issue("IssueID"), Rows("IxreRix.mdb", "SELECT IssueID FROM IssueParts WHERE Description = 'Belt B-40'")(0)(0), "issue's part")
             Dim incident As DataRow = Rows("BellaVel.mdb", "SELECT DaysLost, EmployID FROM Incidents")(0)
             Assert.AreEqual({"3", employID}, {incident("DaysLost"), incident("EmployID")})
             Assert.AreEqual(New Date(2009, 5, 8), Rows("BellaVel.mdb", "SELECT DateOpen FROM Compensation WHERE ClaimNo = 'C-15'")(0)(0), "claim's opened date")
+            ' the accident's injured-associate and witness reports, under the new incident
+            Dim incidentID As Object = Rows("BellaVel.mdb", "SELECT IncidentID FROM Incidents")(0)(0)
+            Assert.AreEqual({incidentID, incidentID}, {Rows("BellaVel.mdb", "SELECT IncidentID FROM Associate WHERE Cause = 'Wet floor'")(0)(0),
+                            Rows("BellaVel.mdb", "SELECT IncidentID FROM Witness WHERE WitnessName = 'Bob Jones'")(0)(0)})
+            Assert.AreEqual(5002, Rows("ZalroZa.mdb", "SELECT ItemType FROM POQuick WHERE QItem = 'Net 30'")(0)(0), "purchasing quick item")
         End Sub
 
     End Class

@@ -1071,7 +1071,7 @@ Trap_Error:
         Dim strUIDFieldsSource As String = "Type"
         Dim nUIDSource As Integer
         Dim strSQLselectSource As String = "SELECT * FROM POQuick ORDER BY Type"
-        Dim strSQLSelectDestination As String = "SELECT * FROM POQuick ORDER BY QType"
+        Dim strSQLSelectDestination As String = "SELECT * FROM POQuick ORDER BY ItemType"
         Dim rdrSource As OleDbDataReader
         Dim nRowCnt As Integer
         Dim oldfield As Integer
@@ -1139,6 +1139,7 @@ Trap_Error:
             rdrSource.Close()
             connDes.Close()
         End If
+        connSource.Close()
 
         Exit Sub
 Trap_Error:

@@ -178,7 +178,7 @@ Err_Handler:
         Dim connScr As String
         ' oldCnt is an Integer, so the concatenated filter holds only digits.
         strSQL = "SELECT * FROM Injured WHERE AccCnt = " & oldCnt & " ORDER BY Date"
-        strNewSQL = "SELECT * FROM Associate ORDER BY Date"
+        strNewSQL = "SELECT * FROM Associate ORDER BY RecDate"
         TblName = "Injured"
         newTblName = "Associate"
         connDes = connDesSafe
@@ -240,7 +240,7 @@ Err_Handler:
         Dim connDes As String
         Dim connScr As String
         strSQL = "SELECT * FROM Witness WHERE AccCnt = " & oldCnt & " ORDER BY Date"
-        strNewSQL = "SELECT * FROM Witness ORDER BY Date"
+        strNewSQL = "SELECT * FROM Witness ORDER BY RecDate"
         TblName = "Witness"
         newTblName = "Witness"
         connDes = connDesSafe

@@ -49,8 +49,8 @@ Module modUpgradeUtility2
     End Function
 
     ''' <summary>
-    ''' Opens a reader on connSrcMain and returns it. The connection is not closed here and stays
-    ''' open while the returned reader is in use, so the caller must close the reader.
+    ''' Opens a reader on connSrcMain and returns it. The connection stays open while the returned
+    ''' reader is in use and closes with it, so the caller must close the reader.
     ''' </summary>
     Public Function AccessReader(ByVal strSql As String) As System.Data.OleDb.OleDbDataReader
 
@@ -66,6 +66,7 @@ Module modUpgradeUtility2
 
         If Trim(strSql) = "" Then
             MessageBox.Show(strError, "Open Data Reader", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            Exit Function
         End If
 
         StrConn = connSrcMain
@@ -86,9 +87,8 @@ Module modUpgradeUtility2
         End Try
 
 
-        ' Runs even when strSql is blank, after the message above has been shown.
         cmdTemp = New System.Data.OleDb.OleDbCommand(strSql, cnnCon)
-        rdrTemp = cmdTemp.ExecuteReader
+        rdrTemp = cmdTemp.ExecuteReader(CommandBehavior.CloseConnection)
 
         AccessReader = rdrTemp
 
@@ -159,6 +159,7 @@ Module modUpgradeUtility2
                 Dim strError As String = excSQL.Message & "(Open Connection)" & vbCrLf & vbCrLf & sSql & vbCrLf & vbCrLf & strConn
                 MessageBox.Show(strError, "Get New Employee UID", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
+            CnnTemp.Close()
         End Try
 
         GetEmployeeName = EmployName

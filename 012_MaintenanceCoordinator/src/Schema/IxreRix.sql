@@ -11,7 +11,9 @@ CREATE TABLE [IssueAssign] (
     [AssetID] LONG
 );
 CREATE TABLE [IssueParts] (
+    [UniqueID] COUNTER PRIMARY KEY,
     [IssueID] LONG,
+    [CheckedOut] YESNO,
     [QtyUsed] DOUBLE,
     [Description] TEXT(255),
     [PartCnt] LONG
