@@ -215,6 +215,18 @@ Namespace Tests
                     UtilsBoxes.Run(uc, "rbFormatCells_ItemClick", Nothing, Nothing)
                 End Using
                 Assert.AreEqual(Color.Yellow.ToArgb(), sheet.Cells(0, 1).BackColor.ToArgb())
+                ' AutoSum on one cell is refused (the cell keeps its value); on two cells of a column it sums into the last.
+                sheet.Cells(1, 0).Text = "7"
+                For Each rows As Integer In {1, 2}
+                    sheet.ClearSelection()
+                    sheet.AddSelection(1, 0, rows, 1)
+                    Using boxes As New UtilsBoxes(Function(f) DialogResult.OK)
+                        UtilsBoxes.Run(uc, "rbAutoSum_ItemClick", Nothing, Nothing)
+                        Assert.AreEqual(If(rows = 1, {"SUM CELLS"}, New String() {}), boxes.Captions.ToArray())
+                    End Using
+                Next
+                Assert.AreEqual("7", sheet.Cells(1, 0).Text)
+                Assert.AreEqual("=SUM(A2)", sheet.Cells(2, 0).Text)
                 ' New Report from the wizard's SQL, whose fields have no table name.
                 Using boxes As New UtilsBoxes(Function(f)
                                                   CType(Member(f, "txtConnection"), Control).Text = Conn

@@ -402,7 +402,7 @@ Partial Public Class ucSSReports
         ' The last cell of the one-line selection receives a SUM of the cells before it. Selecting
         ' 4 cells lists the first 3 and writes the formula into the 4th, so at least two cells are
         ' needed.
-        If r1 = r2 Then
+        If r1 = r2 And c1 < c2 Then
             'Sum column
             fp1.ActiveSheet.Cells(c1, r1, c2, r2).CellType = New FarPoint.Win.Spread.CellType.NumberCellType
             Dim CalCell As Cell = fp1.ActiveSheet.Cells(c2, r1)
@@ -420,7 +420,7 @@ Partial Public Class ucSSReports
             Next
 
             CalCell.Formula = SumIt
-        ElseIf c1 = c2 Then
+        ElseIf c1 = c2 And r1 < r2 Then
             'Sum row
             fp1.ActiveSheet.Cells(c1, r1, c2, r2).CellType = New FarPoint.Win.Spread.CellType.NumberCellType
             Dim CalCell As Cell = fp1.ActiveSheet.Cells(c1, r2)
