@@ -284,6 +284,21 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub ToolsDeleteEntryWithNoHistoryOrInspections()
+            AddTool("Saw")
+            Dim cursor As Cursor = Nothing
+            Dim drv As New ProceduresScreen.Driver()
+            drv.On(Main, Sub(f)
+                Click(f, "rbHistoryDelete")
+                Click(f, "rbInspectDelete")
+                cursor = f.Cursor
+            End Sub)
+            Run(drv)
+            Assert.AreEqual(Cursors.Default, cursor)
+            Assert.AreEqual(1, Query("SELECT * FROM Tools").Rows.Count)
+        End Sub
+
+        <Test>
         Public Sub ToolsInspectionAddedAndLogPrinted()
             AddTool("Saw")
             Exec("INSERT INTO QuickAssign (QItem, ItemType) VALUES (?, ?)", "Sharpened", 9940)

@@ -342,6 +342,8 @@ Partial Public Class frmMainTools
             Exit Sub
         End If
 
+        If bsCheckout.Count < 1 Then Exit Sub
+
         Dim sMsg As String = "Do you really want to delete the selected record?"
         ' No is the default button, so pressing Enter does not delete.
         If MessageBox.Show(sMsg, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = DialogResult.No Then
@@ -429,6 +431,7 @@ Partial Public Class frmMainTools
             Exit Sub
         End If
 
+        If bsToolInspect.Count < 1 Then Exit Sub
 
         Dim sMsg As String = "Do you really want to delete the selected record?"
         If MessageBox.Show(sMsg, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = DialogResult.No Then
