@@ -548,6 +548,19 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub AssetsWithoutPictureOpensAndExportsNothing()
+            Exec("INSERT INTO Equipment (Description, Reference) VALUES (?, ?)", "Lathe", "LAT1")
+            Dim file As String = Path.Combine(WorkDir, "lathe.png")
+            Run(Sub(f)
+                    Show(f, "tabOptions", "tabImage")
+                    Handle(f, "btnOpenPicture_Click")
+                    Handle(f, "btnExportPicture_Click")
+                End Sub, Reply("DialogForm", Sub(d) UtilsBoxes.Choose(d.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Select(Function(x) x.GetValue(d)).OfType(Of FileDialog)().First(), file)))
+            Assert.AreEqual("", String.Join(vbLf, Troubles))
+            Assert.IsFalse(IO.File.Exists(file))
+        End Sub
+
+        <Test>
         Public Sub AssetsDepreciationStraightLine()
             Exec("INSERT INTO Equipment (Description, PurchaseDate, Cost, SalvageValue, LifeTime) VALUES (?, ?, ?, ?, ?)", "Lathe", Today.AddYears(-2), "1000", 100, 5)
             Dim value As String = "", method As Integer = -1

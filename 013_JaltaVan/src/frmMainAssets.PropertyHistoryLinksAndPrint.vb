@@ -135,7 +135,7 @@ Partial Public Class frmMainAssets
         End If
     End Sub
     Private Sub btnOpenPicture_Click(sender As Object, e As EventArgs) Handles btnOpenPicture.Click
-        If bsAssets.Count > 0 Then
+        If bsAssets.Count > 0 AndAlso picPicture.Image IsNot Nothing Then
             Dim tmpImage As String = IO.Path.Combine(AppPath(), "Default.jpg")
             ' Each open overwrites the same Default.jpg in the application folder.
             picPicture.Image.Save(tmpImage)
@@ -144,7 +144,7 @@ Partial Public Class frmMainAssets
         End If
     End Sub
     Private Sub btnExportPicture_Click(sender As Object, e As EventArgs) Handles btnExportPicture.Click
-        If bsAssets.Count < 1 Then Exit Sub
+        If bsAssets.Count < 1 OrElse picPicture.Image Is Nothing Then Exit Sub
 
         Dim R As DataRowView = bsAssets.Current
         Dim tmpFile As String = AppPath() + "\Default.jpg"
