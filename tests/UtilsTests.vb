@@ -262,6 +262,9 @@ Namespace Tests
                 UtilsBoxes.Run(frm, "mnuFixWorkOrdersIndexProblems_Click", frm, EventArgs.Empty)
                 Assert.Contains("Duplicates Found", boxes.Captions)
             End Using
+            ' and leaves no connection open on the database (the process's open files name none)
+            Dim fds As New ProcessStartInfo("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            StringAssert.DoesNotContain(Path.GetFullPath("C:\Maintenance Coordinator ACC\MCWork.mdb"), Process.Start(fds).StandardOutput.ReadToEnd())
             Assert.AreEqual("ABCDEF", Exec(conn, "SELECT GROUP_CONCAT(WONumber, '') FROM (SELECT WONumber FROM WorkOrders ORDER BY WONumber)"))
             Assert.AreEqual(6L, CLng(Exec(conn, "SELECT COUNT(DISTINCT UniqueID) FROM WorkOrders")))
         End Sub

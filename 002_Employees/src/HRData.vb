@@ -410,18 +410,19 @@ L0:
 
 	''' <summary>
 	''' Removes the employee's child records from each dependent table, then the Special rows for
-	''' the current module. The shown steps do not delete the employee row itself.
+	''' the current module, and returns True when every step succeeded. The shown steps do not
+	''' delete the employee row itself.
 	''' </summary>
 	Public Function DeleteEmployee(ByVal ParentUid As Integer) As Boolean
 		DeleteEmployee = False
 
-		DelALL_Activites(ParentUid)
-		DelALL_Benefits(ParentUid)
-		DelALL_Dependants(ParentUid)
-		DelALL_Documents(ParentUid)
-		DelALL_Training(ParentUid)
+		DeleteEmployee = DelALL_Activites(ParentUid)
+		DeleteEmployee = DelALL_Benefits(ParentUid) And DeleteEmployee
+		DeleteEmployee = DelALL_Dependants(ParentUid) And DeleteEmployee
+		DeleteEmployee = DelALL_Documents(ParentUid) And DeleteEmployee
+		DeleteEmployee = DelALL_Training(ParentUid) And DeleteEmployee
 
-		DelALL_Special(ParentUid)
+		DeleteEmployee = DelALL_Special(ParentUid) And DeleteEmployee
 
 
 	End Function

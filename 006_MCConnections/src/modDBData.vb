@@ -126,6 +126,7 @@ Module modDBData
         rdrSource.Close()
         DataConn.Close()
         selConn.Close()
+        cnopp.Close()
         res = Saved
         Return res
 SaveErr:

@@ -12,6 +12,8 @@ Public Class frmConnections
     ''' file. Browsing for a path does not set it.
     ''' </summary>
     Private HasChanges As Boolean = False
+    ''' <summary>The shared DBPaths as the dialog found it, put back when the user declines the changes.</summary>
+    Private LoadedPaths As DatabasePathsFile
     
     Private Sub btnMainDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMainDB.Click
         Dim TMP As String
@@ -70,6 +72,7 @@ Public Class frmConnections
         Else
             lblUserMode.Caption = "Multiple Users"
         End If
+        LoadedPaths = DBPaths
         PopulateConnections()
     End Sub
 
@@ -153,7 +156,7 @@ Public Class frmConnections
             NumRecords = Fix(FileSize / nLength)
             If NumRecords > 0 Then
                 ' Only the first record is read, and it replaces the shared DBPaths at once,
-                ' before the user accepts anything.
+                ' before the user accepts anything; declining on Close puts the old one back.
                 FileGet(FF, DBPaths, 1)
                 PopulateConnections()
                 HasChanges = True
@@ -231,6 +234,7 @@ Public Class frmConnections
                 Me.DialogResult = System.Windows.Forms.DialogResult.None
                 Exit Sub
             Else
+                DBPaths = LoadedPaths
                 Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
                 Me.Tag = "Cancel"
                 Me.Hide()
