@@ -211,6 +211,44 @@ Namespace Tests
         End Sub
 
         <Test>
+        Public Sub LookupsDeleteThenSaveKeepsTheOtherEdits()
+            ' Assets (013) and Inventory (015) open these lookups editable: a row deleted, another
+            ' renamed (and an asset added), then saved with EndEdit.
+            Exec("INSERT INTO Equipment (Description, InService) VALUES (?, ?)", "Boiler", True)
+            Exec("INSERT INTO Equipment (Description, InService) VALUES (?, ?)", "Chiller", True)
+            Exec("INSERT INTO Inventory (Description, Discontinue) VALUES (?, ?)", "Belt", False)
+            Exec("INSERT INTO Inventory (Description, Discontinue) VALUES (?, ?)", "Filter", False)
+            Dim boxes As New List(Of String)
+            For Each look In {"frmAssetsLook|bsAssets|dataEquipment|Boiler|Chiller", "frmPartsLook|bsInventory|dataInventory|Belt|Filter"}
+                Dim p() As String = look.Split("|"c)
+                Dim drv As New Driver(p(0),
+                    Sub(f)
+                        Dim nav As DevExpress.XtraEditors.DataNavigator = Part(f, p(2))
+                        Using yes As New UtilsBoxes(Function(b) If(b Is f, DialogResult.None, DialogResult.Yes))
+                            GoTo_(f, p(1), "Description", p(3))
+                            nav.PerformClick(nav.Buttons.Remove)
+                            GoTo_(f, p(1), "Description", p(4))
+                            Dim page = Part(f, "tabDetails")
+                            page.Parent.SelectedTabPage = page
+                            TypeInto(Part(f, "txtDescription"), p(4) & " 2")
+                            If p(0) = "frmAssetsLook" Then nav.PerformClick(nav.Buttons.Append)
+                            nav.PerformClick(nav.Buttons.EndEdit)
+                            Click(f, "btnCancel")
+                            boxes.AddRange(yes.Captions.Skip(1))
+                        End Using
+                    End Sub)
+                Dim lk As New clsLookups
+                If p(0) = "frmAssetsLook" Then lk.ShowAssets(Conn, False) Else lk.ShowParts(Conn)
+                drv.Dispose()
+                Assert.AreEqual("", drv.ToString())
+            Next
+            ' Only the delete's question shows; the deleted rows are gone, the renames and the added asset saved.
+            Assert.AreEqual({"Warning", "Warning"}, boxes.ToArray())
+            Assert.AreEqual({"Chiller 2", "New Asset"}, JetTestDb.Query(Conn, "SELECT Description FROM Equipment ORDER BY Description").Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray())
+            Assert.AreEqual({"Filter 2"}, JetTestDb.Query(Conn, "SELECT Description FROM Inventory").Rows.Cast(Of DataRow)().Select(Function(r) r(0)).ToArray())
+        End Sub
+
+        <Test>
         Public Sub LookupsPicksPartWithoutReference()
             Exec("INSERT INTO Inventory (Description, PartNo, Manufacturer, Discontinue) VALUES (?, ?, ?, ?)", "Belt", "BT-1", "Gates", False)
             ' Inventory (015): the part movement report's part button; a part with no Reference.

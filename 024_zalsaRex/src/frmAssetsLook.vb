@@ -170,7 +170,7 @@ Public Class frmAssetsLook
             mydrv = CType(bsAssets.Current, DataRowView)
             mydrv("Description") = "New Asset"
             mydrv("InService") = True
-            mydrv("Meter") = 0
+            mydrv("MeterValue") = 0
             TabControl1.SelectedTabPage = tabDetails
             txtDescription.Focus()
 
@@ -224,7 +224,7 @@ Public Class frmAssetsLook
                       MessageBoxIcon.Warning) = DialogResult.Yes Then
                 HasChanges = True
                 bsAssets.RemoveCurrent()
-                DelEquipment(CType(mydrv("EquipID"), Integer))
+                If DelEquipment(CType(mydrv("EquipID"), Integer)) Then mydrv.Row.AcceptChanges()
 
             End If
         Catch ex As Exception

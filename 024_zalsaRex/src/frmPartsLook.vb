@@ -214,7 +214,7 @@ PartsError:
         Try
             If MessageBox.Show(msg, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = System.Windows.Forms.DialogResult.Yes Then
                 bsInventory.RemoveCurrent()
-                DelPart(drv.Item("PartCnt"))
+                If DelPart(drv.Item("PartCnt")) Then drv.Row.AcceptChanges()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Delete Record Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
